@@ -1,0 +1,20 @@
+Namespace Entity
+
+    Public Class 申請者
+        Implements IIndexable
+
+        Public Property 番号 As Integer?
+
+        Public Property 会社名 As String = String.Empty
+
+        Public Property 氏名 As String = String.Empty
+
+        ''' <summary>
+        ''' Empty when company and name are both blank; 番号 is ignored.
+        ''' </summary>
+        Public Function IsEmpty() As Boolean
+            Return String.IsNullOrEmpty(会社名) AndAlso String.IsNullOrEmpty(氏名)
+        End Function
+    End Class
+
+End Namespace

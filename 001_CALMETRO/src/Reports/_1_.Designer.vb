@@ -1,0 +1,74 @@
+Namespace Reports
+Partial Public Class 築造計画概要書_第1面
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents Label126 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_敷地の位置_用途地域 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_敷地の位置_その他の区域又は地区 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_代理者_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label27 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_代理者_資格_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label28 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_代理者_建築士事務所名_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_代理者_資格_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_代理者_資格_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label29 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_代理者_建築士事務所名_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_代理者_建築士事務所名_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label30 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label31 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label32 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label128 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label129 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label130 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label131 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line1 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label133 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label134 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label135 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label140 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label143 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工作物の概要_2_用途区分コード As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工作物の概要_2_高さ As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label146 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工作物の概要_2_工事種別_新築 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工作物の概要_2_工事種別_増築 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label147 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工作物の概要_2_工事種別_改築 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label148 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工作物の概要_2_工事種別_その他 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label149 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工作物の概要_2_工事種別_工事種別_その他 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label150 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工作物の概要_2_その他必要な事項 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label151 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label138 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label141 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label142 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label153 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label154 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label155 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label158 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label160 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工作物の概要_2_築造面積_申請部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label161 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label162 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工作物の概要_2_築造面積_申請以外の部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label163 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label164 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工作物の概要_2_築造面積_合計 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label165 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label175 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label176 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line15 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents TextBox_備考 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_設計者_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label1 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_設計者_資格_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label26 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_設計者_建築士事務所名_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_設計者_資格_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_設計者_資格_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label41 As GrapeCity.ActiveReports.SectionReportModel.Label
+End Class
+End Namespace

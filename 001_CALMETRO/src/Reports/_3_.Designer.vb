@@ -1,0 +1,18 @@
+Namespace Reports
+Partial Public Class 確認申請書_建築物_第3面
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Public Sub New()
+        Me.InitializeComponent()
+    End Sub
+
+    'レポートがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
+    Protected Overrides Sub Dispose(disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+
+    Private WithEvents PageHeader As GrapeCity.ActiveReports.SectionReportModel.PageHeader
+    Private WithEvents Detail As GrapeCity.ActiveReports.SectionReportModel.Detail
+    Private WithEvents PageFooter As GrapeCity.ActiveReports.SectionReportModel.PageFooter
+End Class
+End Namespace

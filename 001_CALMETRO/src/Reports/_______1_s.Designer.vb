@@ -1,0 +1,77 @@
+Namespace Reports
+Partial Public Class 確認申請書_建築物_第3面
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents TextBox_工事種別_新築 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工事種別_増築 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label65 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工事種別_改築 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label66 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工事種別_移転 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label67 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工事種別_用途変更 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label68 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工事種別_大規模の修繕 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label69 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工事種別_大規模の模様替 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label70 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line10 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label71 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label72 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label73 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label74 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label75 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label76 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label77 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築面積_建ぺい率 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Line11 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label81 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label84 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label85 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label86 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label87 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label88 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label89 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label90 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line12 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label91 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label92 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label93 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築物の数_同一敷地内の他の建築物の数 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_建築物の数_申請に係る建築物の数 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Line13 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label94 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label95 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label96 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label97 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label98 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label99 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line14 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label100 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label101 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label102 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line15 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line16 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line17 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label103 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label104 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label105 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label106 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line18 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label107 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line19 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label108 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line20 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents TextBox_延べ面積_容積率 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label133 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label134 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築物の高さ等_最高の高さ_他の建築物 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label138 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築物の高さ等_最高の高さ_申請に係る建築物 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label140 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築物の高さ等_階数_地上_他の建築物 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label141 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築物の高さ等_階数_地上_申請に係る建築物 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label143 As GrapeCity.ActiveReports.SectionReportModel.Label
+End Class
+End Namespace

@@ -1,0 +1,74 @@
+Namespace Reports
+Partial Public Class 建築工事届_第2面
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents Detail As GrapeCity.ActiveReports.SectionReportModel.Detail
+    Private WithEvents PageHeader As GrapeCity.ActiveReports.SectionReportModel.PageHeader
+    Private WithEvents PageFooter As GrapeCity.ActiveReports.SectionReportModel.PageFooter
+    Private WithEvents Line1 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label1 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label2 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label3 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label4 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築主_種別_国 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_建築主_種別_都道府県 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label5 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築主_種別_市区町村 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label6 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築主_種別_会社 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label7 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築主_種別_会社でない団体 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label8 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築主_種別_個人 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label9 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_資本の額又は出資の総額_0_1000 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label11 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_資本の額又は出資の総額_1000_3000 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label12 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_資本の額又は出資の総額_3000_10000 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label13 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_資本の額又は出資の総額_10000_100000 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label14 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_資本の額又は出資の総額_100000_x As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label15 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label26 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line2 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label27 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label28 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label29 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_敷地の位置_都市計画_市街化区域 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label30 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_敷地の位置_都市計画_市街化調整区域 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label31 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_敷地の位置_都市計画_区域区分非設定都市計画区域 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label32 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_敷地の位置_都市計画_準都市計画区域 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label33 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_敷地の位置_都市計画_都市計画区域及び準都市計画区域外 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label34 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_敷地の位置_地名地番 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Line3 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label35 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工事予定期間_着工予定期日 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工事予定期間_工事完了予定期日 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Line4 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label36 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label37 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工事種別_新築 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label38 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工事種別_増築 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工事種別_改築 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label39 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工事種別_移転 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label40 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line5 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label41 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label42 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_主要用途_居住専用建築物 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label43 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label44 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_主要用途_居住産業併用建築物 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label45 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label46 As GrapeCity.ActiveReports.SectionReportModel.Label
+End Class
+End Namespace

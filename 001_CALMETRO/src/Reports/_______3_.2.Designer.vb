@@ -1,0 +1,69 @@
+Namespace Reports
+Partial Public Class 確認申請書_建築物_第3面
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents TextBox_建築物の高さ等_階数_地下_他の建築物 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label144 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築物の高さ等_階数_地下_申請に係る建築物 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label146 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label148 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label149 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築物の高さ等_構造_主要 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_建築物の高さ等_構造_一部 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_建築物の高さ等_特例の適用の有無_有 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label151 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label152 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築物の高さ等_特例の適用の有無_無 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_建築物の高さ等_特例の区分_道路高さ制限不適用 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label153 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築物の高さ等_特例の区分_隣地高さ制限不適用 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label154 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label155 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築物の高さ等_特例の区分_北側高さ制限不適用 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工事着手予定年月日 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_特定工程工事終了予定年月日_特定工程工事終了予定年月日_1_回数 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_特定工程工事終了予定年月日_特定工程工事終了予定年月日_2_回数 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_特定工程工事終了予定年月日_特定工程工事終了予定年月日_3_回数 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label156 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label157 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label158 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_特定工程工事終了予定年月日_特定工程工事終了予定年月日_1_予定年月日 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_特定工程工事終了予定年月日_特定工程工事終了予定年月日_2_予定年月日 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_特定工程工事終了予定年月日_特定工程工事終了予定年月日_1_特定工程 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_特定工程工事終了予定年月日_特定工程工事終了予定年月日_2_特定工程 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_特定工程工事終了予定年月日_特定工程工事終了予定年月日_3_特定工程 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label159 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工事完了予定年月日 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_許可_認定等_許可_認定等_1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他必要な事項 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_備考 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_主要用途_概要 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_延べ面積_延べ面積_合計 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label130 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label131 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label132 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label135 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の区域_地域_地区又は街区 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label45 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label46 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label47 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label48 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築面積_建築面積_申請以外の部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_建築面積_建築面積_合計 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label49 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label78 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label79 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label82 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label28 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_敷地面積_敷地面積2_1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_敷地面積_敷地面積2_3 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_敷地面積_敷地面積2_2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_敷地面積_敷地面積2_4 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label32 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label_用途地域等_1_1 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_敷地面積_用途地域等1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_敷地面積_用途地域等3 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_敷地面積_用途地域等2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_敷地面積_用途地域等4 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+End Class
+End Namespace

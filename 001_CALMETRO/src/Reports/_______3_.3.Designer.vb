@@ -1,0 +1,74 @@
+Namespace Reports
+Partial Public Class 建築工事届_第3面
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents Detail As GrapeCity.ActiveReports.SectionReportModel.Detail
+    Private WithEvents PageHeader As GrapeCity.ActiveReports.SectionReportModel.PageHeader
+    Private WithEvents PageFooter As GrapeCity.ActiveReports.SectionReportModel.PageFooter
+    Private WithEvents Line1 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label1 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label2 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label3 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label6 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label7 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label8 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label9 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label10 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label11 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label12 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label14 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label15 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label16 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label13 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_資金_民間資金 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label17 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_資金_独立行政法人住宅金融支援機構 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label18 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_資金_公営 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label19 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label20 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_資金_独立行政法人都市再生機構 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_資金_その他 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label21 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label22 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築工法_在来工法 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label23 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築工法_プレハブ工法 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label24 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label25 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築工法_枠組壁工法 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label26 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_住宅の種類_専用住宅 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label27 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_住宅の種類_併用住宅 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label28 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_住宅の種類_その他の住宅 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label29 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_住宅の建て方_一戸建住宅 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label33 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_住宅の建て方_長屋建住宅 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label34 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_住宅の建て方_共同住宅 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label35 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label45 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label48 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_利用関係_持家 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label49 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_利用関係_貸家 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label52 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_利用関係_給与住宅 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label55 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label57 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_利用関係_分譲住宅 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_戸数_戸数1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_戸数_戸数2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_戸数_戸数3 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_戸数_戸数4 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工事部分の床面積の合計_工事部分の床面積の合計1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工事部分の床面積の合計_工事部分の床面積の合計2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工事部分の床面積の合計_工事部分の床面積の合計3 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工事部分の床面積の合計_工事部分の床面積の合計4 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label53 As GrapeCity.ActiveReports.SectionReportModel.Label
+End Class
+End Namespace

@@ -1,0 +1,74 @@
+Namespace Reports
+Partial Public Class 確認申請書_建築物_第4面
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents Label66 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label67 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label68 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label69 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label70 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label71 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label72 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label73 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label74 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label75 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label76 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label77 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label78 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_用途_区分2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_用途_区分1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_用途_区分3 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_用途_区分4 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_用途_区分5 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_構造_主要 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label184 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_構造_一部 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_階数_地階を除く階数 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_階数_地階の階数 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_階数_昇降機塔等の階の数 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_階数_地階の倉庫等の階の数 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_高さ_最高の高さ As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_高さ_最高の軒の高さ As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_建築設備の種類 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_1_階名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_屋根 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_外壁 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_軒裏 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_居室の床の高さ As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_便所の種類 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他必要な事項 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_用途_概要1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_用途_概要2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_用途_概要3 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_用途_概要4 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_用途_概要5 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工事種別_新築 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工事種別_増築 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox93 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工事種別_改築 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox95 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工事種別_移転 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox98 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工事種別_用途変更 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox100 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工事種別_大規模の修繕 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox102 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工事種別_大規模の模様替 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label186 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_確認の特例_建築物の区分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_確認の特例_当該認定型式の認定番号の区分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_確認の特例_確認の特例の適用の有無_有 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label191 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_確認の特例_確認の特例の適用の有無_無 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label192 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_確認の特例_当該認証型式部材の認証番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label194 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label195 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label196 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label197 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox109 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox110 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox111 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label79 As GrapeCity.ActiveReports.SectionReportModel.Label
+End Class
+End Namespace

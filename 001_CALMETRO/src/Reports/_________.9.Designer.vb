@@ -1,0 +1,73 @@
+Namespace Reports
+Partial Public Class 確認申請書_建築物_第4面
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents Label145 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label146 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label147 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label148 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label149 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label150 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label151 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label152 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label153 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Shape3 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape4 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Label154 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label155 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label156 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label157 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label158 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label159 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label160 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label161 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label162 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label163 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label164 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label165 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label166 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label167 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label168 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line18 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label58 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_確認の特例_審査の特例の適用の有無_有 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label59 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_確認の特例_審査の特例の適用の有無_無 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label169 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label170 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_主要構造部_耐火構造_防火上及び避難上支障がない主要構造部を有しない場合 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_主要構造部_建築基準法施行令第108条の3第1項第1号イ及びロに掲げる基準に適合する構造 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_主要構造部_準耐火構造 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_主要構造部_準耐火構造と同等の準耐火性能を有する構造_ロ_1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_主要構造部_準耐火構造と同等の準耐火性能を有する構造_ロ_2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label171 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label173 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label174 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label175 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label178 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_確認の特例_適合する一連の規定の区分_イ As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label179 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_確認の特例_適合する一連の規定の区分_ロ As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label180 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label181 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label182 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label183 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label185 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line15 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label177 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築基準法第21条及び第27条の規定の適用_建築基準法施行令第109条の5第1号に掲げる基準に適合する構造 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label187 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築基準法第21条及び第27条の規定の適用_建築基準法第21条第1項ただし書に該当する建築物 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label188 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築基準法第21条及び第27条の規定の適用_建築基準法施行令第110条第1号に掲げる基準に適合する構造 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label189 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line20 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label190 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_防火地域又は準防火地域における対策の状況_延焼防止建築物 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label193 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_防火地域又は準防火地域における対策の状況_準延焼防止建築物 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label198 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_防火地域又は準防火地域における対策の状況_その他 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label199 As GrapeCity.ActiveReports.SectionReportModel.Label
+End Class
+End Namespace

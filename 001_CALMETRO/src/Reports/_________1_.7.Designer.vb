@@ -1,0 +1,71 @@
+Namespace Reports
+Partial Public Class 建築計画概要書_第1面
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents Label81 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label82 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label83 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label84 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label85 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label86 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_3_電話番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_3_郵便番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_3_資格_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_3_資格_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label87 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_3_建築士事務所名_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_3_建築士事務所名_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label88 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_3_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label89 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label90 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label91 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_3_資格_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label92 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label93 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label94 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_3_建築士事務所名_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label95 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label96 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_3_所在地 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label97 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_3_作成又は確認した設計図書 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Line7 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label98 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label99 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label100 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label101 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label102 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label103 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label104 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label105 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label106 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label107 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label108 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label109 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label110 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label111 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label112 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label113 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label114 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label115 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label116 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label117 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label118 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label119 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_構造設備設計一級建築士である旨の表示をした者_建築士法第20条の2第1項の表示をした者_構造_設計_1_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_構造設備設計一級建築士である旨の表示をした者_建築士法第20条の2第1項の表示をした者_構造_設計_1_資格 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label120 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label121 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label122 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_構造設備設計一級建築士である旨の表示をした者_建築士法第20条の2第3項の表示をした者_構造_法適合_1_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_構造設備設計一級建築士である旨の表示をした者_建築士法第20条の2第3項の表示をした者_構造_法適合_1_資格 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label123 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label124 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_構造設備設計一級建築士である旨の表示をした者_建築士法第20条の3第1項の表示をした者_設備_設計_1_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_構造設備設計一級建築士である旨の表示をした者_建築士法第20条の3第1項の表示をした者_設備_設計_1_資格 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label125 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label126 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_構造設備設計一級建築士である旨の表示をした者_建築士法第20条の3第1項の表示をした者_設備_設計_2_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+End Class
+End Namespace

@@ -1,0 +1,70 @@
+Namespace Reports
+Partial Public Class 建築計画概要書_第1面
+   Inherits GrapeCity.ActiveReports.SectionReport
+
+   Private WithEvents Label189 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents Label190 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents Label191 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents Label192 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents TextBox_その他の工事監理者_工事監理者_1_電話番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+   Private WithEvents TextBox_その他の工事監理者_工事監理者_1_郵便番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+   Private WithEvents TextBox_その他の工事監理者_工事監理者_1_資格_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+   Private WithEvents TextBox_その他の工事監理者_工事監理者_1_資格_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+   Private WithEvents Label193 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents TextBox_その他の工事監理者_工事監理者_1_建築士事務所名_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+   Private WithEvents TextBox_その他の工事監理者_工事監理者_1_建築士事務所名_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+   Private WithEvents Label194 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents TextBox_その他の工事監理者_工事監理者_1_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+   Private WithEvents Label195 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents Label196 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents Label197 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents TextBox_その他の工事監理者_工事監理者_1_資格_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+   Private WithEvents Label198 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents Label199 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents Label200 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents TextBox_その他の工事監理者_工事監理者_1_建築士事務所名_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+   Private WithEvents Label201 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents Label202 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents TextBox_その他の工事監理者_工事監理者_1_所在地 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+   Private WithEvents Label203 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents TextBox_その他の工事監理者_工事監理者_1_工事と照合する設計図書 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+   Private WithEvents Line17 As GrapeCity.ActiveReports.SectionReportModel.Line
+   Private WithEvents Label204 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents Label205 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents Label206 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents Label207 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents Label208 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents Label213 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents TextBox_その他の工事監理者_工事監理者_2_電話番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+   Private WithEvents TextBox_その他の工事監理者_工事監理者_2_郵便番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+   Private WithEvents TextBox_その他の工事監理者_工事監理者_2_資格_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+   Private WithEvents TextBox_その他の工事監理者_工事監理者_2_資格_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+   Private WithEvents Label214 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents TextBox_その他の工事監理者_工事監理者_2_建築士事務所名_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+   Private WithEvents TextBox_その他の工事監理者_工事監理者_2_建築士事務所名_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+   Private WithEvents Label215 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents TextBox_その他の工事監理者_工事監理者_2_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+   Private WithEvents Label216 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents Label217 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents Label218 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents TextBox_その他の工事監理者_工事監理者_2_資格_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+   Private WithEvents Label219 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents Label220 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents Label221 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents TextBox_その他の工事監理者_工事監理者_2_建築士事務所名_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+   Private WithEvents Label222 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents Label223 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents TextBox_その他の工事監理者_工事監理者_2_所在地 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+   Private WithEvents Label224 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents TextBox_その他の工事監理者_工事監理者_2_工事と照合する設計図書 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+   Private WithEvents Line18 As GrapeCity.ActiveReports.SectionReportModel.Line
+   Private WithEvents Label225 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents Label226 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents Label227 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents Label228 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents Label229 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents Label230 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents TextBox_その他の工事監理者_工事監理者_3_電話番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+   Private WithEvents TextBox_その他の工事監理者_工事監理者_3_郵便番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+End Class
+End Namespace

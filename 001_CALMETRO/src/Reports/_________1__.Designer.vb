@@ -1,0 +1,73 @@
+Namespace Reports
+Partial Public Class 築造計画概要書_第1面
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents TextBox_その他の設計者_設計者_2_建築士事務所名_事務所名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label76 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_3_作成又は確認した設計図書 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label77 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label78 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label79 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label80 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label81 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label82 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_3_電話番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_3_所在地 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_3_郵便番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_3_建築士事務所名_事務所名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label196 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label197 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label198 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label199 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label200 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工事施工者_電話番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工事施工者_所在地 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工事施工者_郵便番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工事施工者_営業所名_営業所名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label202 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工事施工者_営業所名_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工事施工者_営業所名_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label203 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工事施工者_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label241 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label242 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label243 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line3 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label2 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label9 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label10 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line4 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label18 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label19 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line5 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label103 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label104 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label105 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_特定工程工事終了予定年月日_特定工程工事終了予定年月日_1_回数 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_特定工程工事終了予定年月日_特定工程工事終了予定年月日_2_回数 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label156 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label157 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_特定工程工事終了予定年月日_特定工程工事終了予定年月日_1_予定年月日 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_特定工程工事終了予定年月日_特定工程工事終了予定年月日_1_特定工程 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_特定工程工事終了予定年月日_特定工程工事終了予定年月日_2_特定工程 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label159 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line11 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line12 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label108 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line20 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents TextBox_許可等_許可等_1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_敷地の位置_地名地番 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_敷地の位置_住居表示 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工事着手予定年月日 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工事完了予定年月日 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents PageBreak1 As GrapeCity.ActiveReports.SectionReportModel.PageBreak
+    Private WithEvents Line13 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line14 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label120 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label122 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label123 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label124 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label125 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label118 As GrapeCity.ActiveReports.SectionReportModel.Label
+End Class
+End Namespace

@@ -1,0 +1,69 @@
+Namespace Reports
+Partial Public Class 完了検査申請書_第2面
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents Label215 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_2_作成又は確認した設計図書 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_2_電話番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_2_所在地 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_2_郵便番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_2_建築士事務所名_事務所名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_2_資格_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_2_資格_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label71 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_2_建築士事務所名_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_2_建築士事務所名_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label72 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_2_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label73 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label74 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label75 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_2_資格_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label83 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label84 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label85 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_2_建築士事務所名_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label86 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label87 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label216 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label217 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_3_作成又は確認した設計図書 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_3_電話番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_3_所在地 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_3_郵便番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_3_建築士事務所名_事務所名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_3_資格_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_3_資格_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label88 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_3_建築士事務所名_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_3_建築士事務所名_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label89 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_3_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label90 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label91 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label92 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_3_資格_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label93 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label94 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label95 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_3_建築士事務所名_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label96 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label97 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label218 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label219 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工事監理者_工事と照合する設計図書 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工事監理者_電話番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工事監理者_所在地 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工事監理者_郵便番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工事監理者_建築士事務所名_事務所名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工事監理者_資格_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工事監理者_資格_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label107 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工事監理者_建築士事務所名_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工事監理者_建築士事務所名_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label108 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工事監理者_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label109 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label110 As GrapeCity.ActiveReports.SectionReportModel.Label
+End Class
+End Namespace

@@ -1,0 +1,73 @@
+Namespace Reports
+Partial Public Class 建築計画概要書_第2面
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents Detail As GrapeCity.ActiveReports.SectionReportModel.Detail
+    Private WithEvents PageHeader As GrapeCity.ActiveReports.SectionReportModel.PageHeader
+    Private WithEvents PageFooter As GrapeCity.ActiveReports.SectionReportModel.PageFooter
+    Private WithEvents Label1 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label2 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line1 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label3 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label4 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line2 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line3 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label5 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_地名地番 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_住居表示 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_都市計画区域の内外の別等_都市計画区域内 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label6 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_都市計画区域の内外の別等_都市計画区域区分_市街化区域 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label7 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_都市計画区域の内外の別等_都市計画区域区分_市街化調整区域 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox6 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_都市計画区域の内外の別等_都市計画区域区分_区域区分非設定 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label8 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_都市計画区域の内外の別等_準都市計画区域内 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label9 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_都市計画区域の内外の別等_都市計画区域及び準都市計画区域外 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label10 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line4 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label11 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_防火地域_防火地域 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label12 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_防火地域_準防火地域 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label13 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_防火地域_指定なし As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label14 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line5 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label15 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line6 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label16 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label17 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label18 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_道路_敷地と接している部分の長さ As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_道路_幅員 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Line7 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label21 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label22 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label23 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_敷地面積_敷地面積1_1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_敷地面積_敷地面積1_3 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_敷地面積_敷地面積1_2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_敷地面積_敷地面積1_4 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label27 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label33 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_敷地面積_用途地域等1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label38 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label44 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label50 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label51 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_敷地面積_敷地面積の合計1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label53 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_敷地面積_敷地面積の合計2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label55 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_敷地面積_敷地に建築可能な延べ面積を敷地面積で除した数値 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label57 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_敷地面積_敷地に建築可能な建築面積を敷地面積で除した数値 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label59 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_敷地面積_備考 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Line8 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label60 As GrapeCity.ActiveReports.SectionReportModel.Label
+End Class
+End Namespace

@@ -1,0 +1,72 @@
+Namespace Reports
+Partial Public Class 建築計画概要書_第2面
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents TextBox_敷地面積_建築物の容積率3 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_敷地面積_建築物の容積率2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_敷地面積_建築物の容積率4 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label43 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_敷地面積_建築物の建ぺい率1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label161 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_敷地面積_建築物の建ぺい率3 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_敷地面積_建築物の建ぺい率2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_敷地面積_建築物の建ぺい率4 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label165 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label45 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label46 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label47 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label48 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築面積_建築面積_申請部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_建築面積_建築面積_申請以外の部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_建築面積_建築面積_合計 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label19 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line20 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label20 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label49 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label52 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label54 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox51 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox52 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox53 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label56 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label58 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label78 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label79 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_延べ面積_建築物全体_申請部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_延べ面積_建築物全体_申請以外の部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_延べ面積_建築物全体_合計 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label109 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label110 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label111 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label112 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_延べ面積_共同住宅の共用の廊下等の部分_申請部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_延べ面積_共同住宅の共用の廊下等の部分_申請以外の部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_延べ面積_共同住宅の共用の廊下等の部分_合計 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label116 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label117 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label118 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label119 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_延べ面積_自動車車庫等の部分_申請部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_延べ面積_自動車車庫等の部分_申請以外の部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_延べ面積_自動車車庫等の部分_合計 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label186 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label187 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label188 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label189 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_延べ面積_住宅の部分_申請部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_延べ面積_住宅の部分_申請以外の部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_延べ面積_住宅の部分_合計 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label80 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label82 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label83 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label108 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_延べ面積_地階の住宅の部分_申請部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_延べ面積_地階の住宅の部分_申請以外の部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_延べ面積_地階の住宅の部分_合計 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label113 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label114 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label115 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label120 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label121 As GrapeCity.ActiveReports.SectionReportModel.Label
+End Class
+End Namespace

@@ -1,0 +1,60 @@
+Namespace Reports
+Partial Public Class 確認申請書_工作物_第2面
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents TextBox_その他の設計者_設計者_1_資格_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label73 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label74 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label75 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label83 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label84 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_2_資格_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_2_資格_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label85 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_2_建築士事務所名_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_2_建築士事務所名_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label86 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_2_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label87 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label88 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label99 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_2_資格_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label100 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label101 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label102 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_2_建築士事務所名_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label106 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label107 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_3_資格_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_3_資格_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label109 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_3_建築士事務所名_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_3_建築士事務所名_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label110 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_3_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label111 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label112 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label113 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_3_資格_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label114 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label115 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label116 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_3_建築士事務所名_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label117 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label118 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_1_建築士事務所名_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工作物の概要_種類名称 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label90 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label119 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label120 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label121 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label122 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label123 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label124 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label125 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label126 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label127 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Shape4 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape3 As GrapeCity.ActiveReports.SectionReportModel.Shape
+End Class
+End Namespace

@@ -1,0 +1,76 @@
+Namespace Reports
+Partial Public Class 確認申請書_建築物_第2面
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents Label1 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line1 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label2 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label3 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label4 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label5 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label6 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label7 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label8 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築主_フリガナ As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_建築主_郵便番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_建築主_住所 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_建築主_電話番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_建築主_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Line2 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label9 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label10 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line3 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label11 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label12 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label13 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label19 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label20 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label21 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label22 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label23 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label24 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label25 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_代理者_電話番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_代理者_所在地 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_代理者_郵便番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_代理者_建築士事務所名_事務所名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label33 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line7 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label40 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label47 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line8 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line9 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label62 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label61 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line10 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line11 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label89 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label90 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label91 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label92 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label93 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label94 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label95 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label96 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label97 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label98 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label99 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label100 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label101 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label102 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label103 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label104 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label105 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label106 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label107 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label108 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_構造設備設計一級建築士である旨の表示をした者_建築士法第20条の2第1項の表示をした者_構造_設計_1_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_構造設備設計一級建築士である旨の表示をした者_建築士法第20条の2第1項の表示をした者_構造_設計_1_資格 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label109 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label110 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label111 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_構造設備設計一級建築士である旨の表示をした者_建築士法第20条の2第3項の表示をした者_構造_法適合_1_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_構造設備設計一級建築士である旨の表示をした者_建築士法第20条の2第3項の表示をした者_構造_法適合_1_資格 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label112 As GrapeCity.ActiveReports.SectionReportModel.Label
+End Class
+End Namespace

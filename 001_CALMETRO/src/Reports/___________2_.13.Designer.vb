@@ -1,0 +1,75 @@
+Namespace Reports
+Partial Public Class 確認申請書_建築物_第2面
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents Label113 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_構造設備設計一級建築士である旨の表示をした者_建築士法第20条の3第1項の表示をした者_設備_設計_1_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_構造設備設計一級建築士である旨の表示をした者_建築士法第20条の3第1項の表示をした者_設備_設計_1_資格 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label114 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label115 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label116 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label117 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label118 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label119 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label120 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label121 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label122 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label123 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label124 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label125 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label126 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label127 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label128 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label129 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label130 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label131 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築設備の設計に関し意見を聴いた者_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_建築設備の設計に関し意見を聴いた者_勤務先 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_建築設備の設計に関し意見を聴いた者_郵便番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_建築設備の設計に関し意見を聴いた者_所在地 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_建築設備の設計に関し意見を聴いた者_電話番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_建築設備の設計に関し意見を聴いた者_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label132 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line12 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label133 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line13 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line14 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line15 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label155 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line16 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label169 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line17 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line18 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line19 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents TextBox_備考 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_代理者_資格_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_代理者_資格_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label27 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_代理者_建築士事務所名_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_代理者_建築士事務所名_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label28 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_代理者_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label29 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label30 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label31 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_代理者_資格_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label32 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label209 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label210 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_代理者_建築士事務所名_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label211 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label212 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_設計者_作成又は確認した設計図書 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Line4 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label34 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label35 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label36 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label37 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label38 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label39 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label48 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_1_作成又は確認した設計図書 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label50 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label51 As GrapeCity.ActiveReports.SectionReportModel.Label
+End Class
+End Namespace

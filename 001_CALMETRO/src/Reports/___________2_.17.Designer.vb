@@ -1,0 +1,53 @@
+Imports GrapeCity.ActiveReports
+Imports GrapeCity.ActiveReports.Document.Section
+Namespace Reports
+Partial Public Class 確認申請書_建築物_第2面
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents TextBox_構造設備設計一級建築士である旨の表示をした者_建築士法第20条の3第1項の表示をした者_設備_設計_2_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_構造設備設計一級建築士である旨の表示をした者_建築士法第20条の3第1項の表示をした者_設備_設計_3_資格 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_構造設備設計一級建築士である旨の表示をした者_建築士法第20条の3第1項の表示をした者_設備_設計_3_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_構造設備設計一級建築士である旨の表示をした者_建築士法第20条の3第3項の表示をした者_設備_法適合_1_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_構造設備設計一級建築士である旨の表示をした者_建築士法第20条の3第3項の表示をした者_設備_法適合_1_資格 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_構造設備設計一級建築士である旨の表示をした者_建築士法第20条の3第3項の表示をした者_設備_法適合_2_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_構造設備設計一級建築士である旨の表示をした者_建築士法第20条の3第3項の表示をした者_設備_法適合_2_資格 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_構造設備設計一級建築士である旨の表示をした者_建築士法第20条の3第3項の表示をした者_設備_法適合_3_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_構造設備設計一級建築士である旨の表示をした者_建築士法第20条の3第3項の表示をした者_設備_法適合_3_資格 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の建築設備の設計に関し意見を聴いた者_建築設備の設計に関し意見を聴いた者_1_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の建築設備の設計に関し意見を聴いた者_建築設備の設計に関し意見を聴いた者_1_勤務先 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の建築設備の設計に関し意見を聴いた者_建築設備の設計に関し意見を聴いた者_1_郵便番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の建築設備の設計に関し意見を聴いた者_建築設備の設計に関し意見を聴いた者_1_所在地 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の建築設備の設計に関し意見を聴いた者_建築設備の設計に関し意見を聴いた者_1_電話番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の建築設備の設計に関し意見を聴いた者_建築設備の設計に関し意見を聴いた者_1_意見を聴いた設計図書 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の建築設備の設計に関し意見を聴いた者_建築設備の設計に関し意見を聴いた者_1_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の建築設備の設計に関し意見を聴いた者_建築設備の設計に関し意見を聴いた者_2_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の建築設備の設計に関し意見を聴いた者_建築設備の設計に関し意見を聴いた者_2_勤務先 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の建築設備の設計に関し意見を聴いた者_建築設備の設計に関し意見を聴いた者_2_郵便番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の建築設備の設計に関し意見を聴いた者_建築設備の設計に関し意見を聴いた者_2_電話番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の建築設備の設計に関し意見を聴いた者_建築設備の設計に関し意見を聴いた者_2_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の建築設備の設計に関し意見を聴いた者_建築設備の設計に関し意見を聴いた者_2_意見を聴いた設計図書 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の建築設備の設計に関し意見を聴いた者_建築設備の設計に関し意見を聴いた者_3_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の建築設備の設計に関し意見を聴いた者_建築設備の設計に関し意見を聴いた者_3_勤務先 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の建築設備の設計に関し意見を聴いた者_建築設備の設計に関し意見を聴いた者_3_郵便番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の建築設備の設計に関し意見を聴いた者_建築設備の設計に関し意見を聴いた者_3_所在地 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の建築設備の設計に関し意見を聴いた者_建築設備の設計に関し意見を聴いた者_3_電話番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の建築設備の設計に関し意見を聴いた者_建築設備の設計に関し意見を聴いた者_3_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の建築設備の設計に関し意見を聴いた者_建築設備の設計に関し意見を聴いた者_3_意見を聴いた設計図書 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の工事監理者_工事監理者_1_電話番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の工事監理者_工事監理者_1_所在地 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の工事監理者_工事監理者_1_郵便番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の工事監理者_工事監理者_1_建築士事務所名_事務所名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の工事監理者_工事監理者_1_資格_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の工事監理者_工事監理者_1_資格_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label206 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の工事監理者_工事監理者_1_建築士事務所名_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の工事監理者_工事監理者_1_建築士事務所名_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label207 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の工事監理者_工事監理者_1_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label208 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label213 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label214 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の工事監理者_工事監理者_1_資格_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label215 As GrapeCity.ActiveReports.SectionReportModel.Label
+End Class
+End Namespace

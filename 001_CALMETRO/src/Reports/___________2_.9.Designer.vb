@@ -1,0 +1,71 @@
+Namespace Reports
+Partial Public Class 確認申請書_工作物_第2面
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents TextBox_特定工程工事終了予定年月日_特定工程工事終了予定年月日_2_回数 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label156 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label157 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_特定工程工事終了予定年月日_特定工程工事終了予定年月日_1_予定年月日 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_特定工程工事終了予定年月日_特定工程工事終了予定年月日_2_予定年月日 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_特定工程工事終了予定年月日_特定工程工事終了予定年月日_1_特定工程 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_特定工程工事終了予定年月日_特定工程工事終了予定年月日_2_特定工程 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label159 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line11 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line12 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label108 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line20 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents TextBox_備考 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_敷地の位置_地名地番 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_敷地の位置_住居表示 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label93 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工作物の概要_番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label94 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label89 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工作物の概要_種類区分コード As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工作物の概要_高さ As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工作物の概要_構造 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label91 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工作物の概要_工事種別_新築 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工作物の概要_工事種別_増築 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label92 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工作物の概要_工事種別_改築 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label96 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工作物の概要_工事種別_その他 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label97 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工作物の概要_工事種別_工事種別_その他 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label98 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工作物の概要_その他必要な事項 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工事着手予定年月日 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_工事完了予定年月日 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents PageBreak1 As GrapeCity.ActiveReports.SectionReportModel.PageBreak
+    Private WithEvents Line13 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label95 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_設計者_資格_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_設計者_資格_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label41 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_設計者_建築士事務所名_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_設計者_建築士事務所名_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label42 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_設計者_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label43 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label44 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label45 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_設計者_資格_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label46 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label56 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label57 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_設計者_建築士事務所名_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label58 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label59 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_1_資格_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_1_資格_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label60 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_1_建築士事務所名_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_1_建築士事務所名_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label69 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_1_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label70 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label71 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label72 As GrapeCity.ActiveReports.SectionReportModel.Label
+End Class
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Reports
+Partial Public Class 確認申請書_建築物_第3面
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+End Class
+End Namespace

@@ -1,0 +1,7 @@
+Namespace Reports
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Public Class 確認申請書_建築物_第3面
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+End Class
+End Namespace

@@ -1,0 +1,74 @@
+Namespace Reports
+Partial Public Class 確認申請書_建築物_第4面
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents PageBreak1 As GrapeCity.ActiveReports.SectionReportModel.PageBreak
+    Private WithEvents Line21 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents TextBox_主要構造部_その他 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label172 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築基準法第21条及び第27条の規定の適用_その他 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label176 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築基準法第21条及び第27条の規定の適用_建築基準法第21条又は第27条の規定の適用を受けない As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label200 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_防火地域又は準防火地域における対策の状況_耐火建築物 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label201 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_防火地域又は準防火地域における対策の状況_準耐火建築物 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label202 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_防火地域又は準防火地域における対策の状況_建築基準法第61条の規定の適用を受けない As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label203 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築基準法第21条及び第27条の規定の適用_建築基準法施行令第109条の7第1項第1号に掲げる基準に適合する構造 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label204 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label205 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_主要構造部_耐火構造_防火上及び避難上支障がない主要構造部を有する場合 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label206 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label207 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label208 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label209 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label210 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label211 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label212 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label213 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label214 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label215 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_用途_区分7 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_用途_区分6 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_用途_区分8 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_用途_区分9 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_用途_区分10 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_用途_概要6 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_用途_概要7 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_用途_概要8 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_用途_概要9 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_用途_概要10 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label216 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label217 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label218 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label219 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label220 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label221 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label222 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label223 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label224 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label225 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label226 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label227 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label228 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label229 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label230 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label231 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label232 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label233 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label234 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label235 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_床面積_階別_階_16_階名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label236 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label237 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label238 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label239 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_床面積_階別_階_16_申請部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_16_申請以外の部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_16_合計 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label240 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label241 As GrapeCity.ActiveReports.SectionReportModel.Label
+End Class
+End Namespace

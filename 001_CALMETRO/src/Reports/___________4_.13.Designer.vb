@@ -1,0 +1,72 @@
+Namespace Reports
+Partial Public Class 確認申請書_建築物_第4面
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents Label242 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label243 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label244 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label245 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label246 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label247 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label248 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label249 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label250 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label251 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label252 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label253 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label254 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label255 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label256 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label257 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label258 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label259 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label260 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label261 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label262 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label263 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label264 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label265 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label266 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label267 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label268 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label269 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label270 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label271 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label272 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label273 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label274 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label275 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_床面積_階別_階_17_階名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_18_階名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_19_階名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_20_階名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_21_階名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_22_階名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_23_階名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_24_階名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_25_階名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_17_申請部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_18_申請部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_19_申請部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_20_申請部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_21_申請部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_22_申請部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_23_申請部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_24_申請部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_25_申請部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_17_申請以外の部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_18_申請以外の部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_19_申請以外の部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_20_申請以外の部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_21_申請以外の部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_22_申請以外の部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_23_申請以外の部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_24_申請以外の部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_25_申請以外の部分 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_17_合計 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_18_合計 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_19_合計 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_20_合計 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_床面積_階別_階_21_合計 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+End Class
+End Namespace

@@ -1,0 +1,71 @@
+Namespace Reports
+Partial Public Class 確認申請書_昇降機_第2面
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents TextBox_昇降機の概要_定格速度 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Line5 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label92 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label93 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_昇降機の概要_番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label94 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工事着手予定年月日 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Line12 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label98 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_工事完了予定年月日 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Line13 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line14 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label99 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_備考 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents PageBreak1 As GrapeCity.ActiveReports.SectionReportModel.PageBreak
+    Private WithEvents Line6 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label2 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label19 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label100 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_特定工程工事終了予定年月日_特定工程工事終了予定年月日_1_回数 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_特定工程工事終了予定年月日_特定工程工事終了予定年月日_2_回数 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label101 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label102 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_特定工程工事終了予定年月日_特定工程工事終了予定年月日_1_予定年月日 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_特定工程工事終了予定年月日_特定工程工事終了予定年月日_2_予定年月日 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_特定工程工事終了予定年月日_特定工程工事終了予定年月日_1_特定工程 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_特定工程工事終了予定年月日_特定工程工事終了予定日_2_特定工程 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label106 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line15 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents TextBox_設計者_資格_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_設計者_資格_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label41 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_設計者_建築士事務所名_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_設計者_建築士事務所名_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label42 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_設計者_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label43 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label44 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label45 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_設計者_資格_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label46 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label103 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label104 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_設計者_建築士事務所名_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label105 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label111 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_1_資格_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label56 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_1_建築士事務所名_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_1_建築士事務所名_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label57 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_1_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label58 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label59 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label60 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_1_資格_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label112 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label113 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label114 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_1_建築士事務所名_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label115 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label116 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_2_資格_建設業許可 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_2_資格_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label69 As GrapeCity.ActiveReports.SectionReportModel.Label
+End Class
+End Namespace

@@ -1,0 +1,4 @@
+Partial Class マスタ設定画面
+    Inherits CALMETRO.MasterControl
+
+End Class

@@ -1,0 +1,55 @@
+Partial Class 入力フォーム_棟概要
+    Inherits 入力フォーム_棟概要_Base
+
+    Friend WithEvents Button_用途区分選択_3 As NormalButton
+    Friend WithEvents Label_用途_区分_2 As NormalLabel
+    Friend WithEvents Button_用途区分選択_2 As NormalButton
+    Friend WithEvents Label_用途_区分_1 As NormalLabel
+    Friend WithEvents Label_主要構造部 As NormalLabel
+    Friend WithEvents Panel_主要構造部 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox_主要構造部_準耐火構造と同等の準耐火性能を有する構造_ロ_1 As NormalCheckBox
+    Friend WithEvents CheckBox_主要構造部_準耐火構造 As NormalCheckBox
+    Friend WithEvents CheckBox_主要構造部_建築基準法施行令第108条の3第1項第1号イ及びロに掲げる基準に適合する構造 As NormalCheckBox
+    Friend WithEvents CheckBox_主要構造部_耐火構造_防火上及び避難上支障がない主要構造部を有しない場合 As NormalCheckBox
+    Friend WithEvents CheckBox_主要構造部_準耐火構造と同等の準耐火性能を有する構造_ロ_2 As NormalCheckBox
+    Friend WithEvents Panel_居室の床の高さ As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_居室の床の高さ As NumberTextBox
+    Friend WithEvents Label_居室の床の高さ_単位 As NormalLabel
+    Friend WithEvents ComboBox_便所の種類 As NormalComboBox
+    Friend WithEvents Label_建築基準法第21条及び第27条の規定の適用 As NormalLabel
+    Friend WithEvents Label_防火地域又は準防火地域における対策の状況 As NormalLabel
+    Friend WithEvents Panel_建築基準法第21条及び第27条の規定の適用 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox_建築基準法第21条及び第27条の規定の適用_建築基準法施行令第110条第1号に掲げる基準に適合する構造 As NormalCheckBox
+    Friend WithEvents CheckBox_建築基準法第21条及び第27条の規定の適用_建築基準法第21条第1項ただし書に該当する建築物 As NormalCheckBox
+    Friend WithEvents CheckBox_建築基準法第21条及び第27条の規定の適用_建築基準法施行令第109条の5第1号に掲げる基準に適合する構造 As NormalCheckBox
+    Friend WithEvents Panel_防火地域又は準防火地域における対策の状況 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox_防火地域又は準防火地域における対策の状況_その他 As NormalCheckBox
+    Friend WithEvents CheckBox_防火地域又は準防火地域における対策の状況_準延焼防止建築物 As NormalCheckBox
+    Friend WithEvents CheckBox_防火地域又は準防火地域における対策の状況_延焼防止建築物 As NormalCheckBox
+    Friend WithEvents CheckBox_主要構造部_その他 As NormalCheckBox
+    Friend WithEvents CheckBox_建築基準法第21条及び第27条の規定の適用_建築基準法第21条又は第27条の規定の適用を受けない As NormalCheckBox
+    Friend WithEvents CheckBox_建築基準法第21条及び第27条の規定の適用_その他 As NormalCheckBox
+    Friend WithEvents CheckBox_防火地域又は準防火地域における対策の状況_建築基準法第61条の規定の適用を受けない As NormalCheckBox
+    Friend WithEvents CheckBox_防火地域又は準防火地域における対策の状況_準耐火建築物 As NormalCheckBox
+    Friend WithEvents CheckBox_防火地域又は準防火地域における対策の状況_耐火建築物 As NormalCheckBox
+    Friend WithEvents Panel_建築設備の種類 As System.Windows.Forms.Panel
+    Friend WithEvents Button_建築設備の種類_参照 As NormalButton
+    Friend WithEvents Button_建築設備の種類_登録 As NormalButton
+    Friend WithEvents CheckBox_主要構造部_耐火構造_防火上及び避難上支障がない主要構造部を有する場合 As NormalCheckBox
+    Friend WithEvents CheckBox_建築基準法第21条及び第27条の規定の適用_建築基準法施行令第109条の7第1項第1号に掲げる基準に適合する構造 As NormalCheckBox
+    Friend WithEvents Panel_区分_10 As System.Windows.Forms.Panel
+    Friend WithEvents Label_用途_区分_10 As NormalLabel
+    Friend WithEvents Button_用途区分選択_10 As NormalButton
+    Friend WithEvents TextBox_用途_区分_10 As NormalTextBox
+    Friend WithEvents Label_用途_区分_10_ヘッダ As NormalLabel
+    Friend WithEvents Panel_区分_9 As System.Windows.Forms.Panel
+    Friend WithEvents Label_用途_区分_9 As NormalLabel
+    Friend WithEvents Button_用途区分選択_9 As NormalButton
+    Friend WithEvents TextBox_用途_区分_9 As NormalTextBox
+    Friend WithEvents Label_用途_区分_9_ヘッダ As NormalLabel
+    Friend WithEvents Panel_区分_8 As System.Windows.Forms.Panel
+    Friend WithEvents Label_用途_区分_8 As NormalLabel
+    Friend WithEvents Button_用途区分選択_8 As NormalButton
+    Friend WithEvents TextBox_用途_区分_8 As NormalTextBox
+    Friend WithEvents Label_用途_区分_8_ヘッダ As NormalLabel
+End Class

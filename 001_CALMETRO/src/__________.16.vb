@@ -1,0 +1,4 @@
+Partial Public Class 入力フォーム_棟概要
+    Inherits 入力フォーム_棟概要_Base
+
+End Class

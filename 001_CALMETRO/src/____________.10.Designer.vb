@@ -1,0 +1,54 @@
+Partial Public Class 申請書作成画面_中間検査申請書_第三面
+    Inherits MasterControl
+
+    Friend WithEvents TabControl_中間検査申請書_第三面 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage_申請する工事の概要 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage_他の今回申請以前の中間検査 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage_他の今回申請以降の中間検査 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage_他の確認以降の軽微な変更の概要 As System.Windows.Forms.TabPage
+    Friend WithEvents Label_建築場所_設置場所又は築造場所 As CALMETRO.NormalLabel
+    Friend WithEvents TableLayoutPanel_建築場所_設置場所又は築造場所 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label_地名地番_郵便番号 As CALMETRO.NormalLabel
+    Friend WithEvents Label_建築場所_設置場所又は築造場所_住居表示 As CALMETRO.NormalLabel
+    Friend WithEvents Label_地名地番_都道府県 As CALMETRO.NormalLabel
+    Friend WithEvents Label_地名地番_区町村 As CALMETRO.NormalLabel
+    Friend WithEvents Label_地名地番_番地 As CALMETRO.NormalLabel
+    Friend WithEvents Label_住居表示_郵便番号 As CALMETRO.NormalLabel
+    Friend WithEvents Label_住居表示_都道府県 As CALMETRO.NormalLabel
+    Friend WithEvents Label_住居表示_区町村 As CALMETRO.NormalLabel
+    Friend WithEvents Label_住居表示_番地 As CALMETRO.NormalLabel
+    Friend WithEvents Label_建築場所_設置場所又は築造場所_地名地番 As CALMETRO.NormalLabel
+    Friend WithEvents Label_工事種別_ヘッダ As CALMETRO.NormalLabel
+    Friend WithEvents TableLayoutPanel_工事種別 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label_建築物の区分 As CALMETRO.NormalLabel
+    Friend WithEvents Label_工事種別_認証番号 As CALMETRO.NormalLabel
+    Friend WithEvents Label_工事種別 As CALMETRO.NormalLabel
+    Friend WithEvents TableLayoutPanel_確認済証番号等 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label_工事完了予定年月日 As CALMETRO.NormalLabel
+    Friend WithEvents Label_工事着手年月日 As CALMETRO.NormalLabel
+    Friend WithEvents Label_特定工程_ヘッダ As CALMETRO.NormalLabel
+    Friend WithEvents Label_検査対象床面積 As CALMETRO.NormalLabel
+    Friend WithEvents Label_特定工程 As CALMETRO.NormalLabel
+    Friend WithEvents Label_特定工程工事終了年月日 As CALMETRO.NormalLabel
+    Friend WithEvents Label_今回申請以前の中間検査 As CALMETRO.NormalLabel
+    Friend WithEvents DataGridView_今回申請以前の中間検査 As CALMETRO.NormalDataGridView
+    Friend WithEvents DataGridView_今回申請以降の中間検査 As CALMETRO.NormalDataGridView
+    Friend WithEvents Label_今回申請以降の中間検査 As CALMETRO.NormalLabel
+    Friend WithEvents Button_今回申請以降の中間検査 As CALMETRO.NormalButton
+    Friend WithEvents Button_今回申請以前の中間検査 As CALMETRO.NormalButton
+    Friend WithEvents Label_確認以降の軽微な変更の概要 As CALMETRO.NormalLabel
+    Friend WithEvents TableLayoutPanel_確認以降の軽微な変更の概要 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label_変更された設計図書の種類 As CALMETRO.NormalLabel
+    Friend WithEvents Label_変更の概要 As CALMETRO.NormalLabel
+    Friend WithEvents Button_他の確認以降の軽微な変更の概要 As CALMETRO.NormalButton
+    Friend WithEvents DataGridView_他の今回申請以前の中間検査 As CALMETRO.NormalDataGridView
+    Friend WithEvents DataGridView_他の今回申請以降の中間検査 As CALMETRO.NormalDataGridView
+    Friend WithEvents Label_確認済証番号 As CALMETRO.NormalLabel
+    Friend WithEvents Label_確認済証交付年月日 As CALMETRO.NormalLabel
+    Friend WithEvents Label_確認済証交付者 As CALMETRO.NormalLabel
+    Friend WithEvents Button_地名地番_住所検索 As CALMETRO.AddressSearchButton
+    Friend WithEvents TextBox_地名地番_郵便番号 As CALMETRO.NormalMaskedTextBox
+    Friend WithEvents ComboBox_地名地番_都道府県 As CALMETRO.NormalComboBox
+    Friend WithEvents TextBox_地名地番_市区郡 As CALMETRO.NormalTextBox
+    Friend WithEvents TextBox_工事種別_認証番号 As CALMETRO.NormalTextBox
+End Class

@@ -1,0 +1,51 @@
+Partial Public Class 申請書作成画面_確認申請書_建築物_第三面
+    Inherits CALMETRO.MasterControl
+
+    Friend WithEvents Label_延べ面積_自動車車庫等の部分_申請以外の部分 As CALMETRO.NormalLabel
+    Friend WithEvents Panel_延べ面積_自動車車庫等の部分 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_延べ面積_自動車車庫等の部分_申請部分 As 申請書_TextBox.NumberTextBox
+    Friend WithEvents Label_延べ面積_自動車車庫等の部分_申請部分 As CALMETRO.NormalLabel
+    Friend WithEvents TextBox_延べ面積_共同住宅又は老人ホーム等の共用の廊下等の部分_申請以外の部分 As 申請書_TextBox.NumberTextBox
+    Friend WithEvents Label_延べ面積_共同住宅又は老人ホーム等の共用の廊下等の部分_申請以外の部分 As CALMETRO.NormalLabel
+    Friend WithEvents Panel_延べ面積_共同住宅又は老人ホーム等の共用の廊下等の部分 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_延べ面積_共同住宅又は老人ホーム等の共用の廊下等の部分_申請部分 As 申請書_TextBox.NumberTextBox
+    Friend WithEvents Label_延べ面積_共同住宅又は老人ホーム等の共用の廊下等の部分_申請部分 As CALMETRO.NormalLabel
+    Friend WithEvents Label_延べ面積_建築物全体_合計_表示 As CALMETRO.NormalLabel
+    Friend WithEvents Label_延べ面積_建築物全体_合計_単位 As CALMETRO.NormalLabel
+    Friend WithEvents TextBox_延べ面積_延べ面積_合計 As 申請書_TextBox.NumberTextBox
+    Friend WithEvents Label_延べ面積_延べ面積_合計 As CALMETRO.NormalLabel
+    Friend WithEvents Panel_延べ面積計算 As System.Windows.Forms.Panel
+    Friend WithEvents Button_延べ面積計算 As CALMETRO.NormalButton
+    Friend WithEvents Button_容積率計算 As CALMETRO.NormalButton
+    Friend WithEvents Panel_延べ面積_容積率 As System.Windows.Forms.Panel
+    Friend WithEvents Label_延べ面積_容積率_単位 As CALMETRO.NormalLabel
+    Friend WithEvents Panel_延べ面積_備蓄倉庫の部分 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_延べ面積_備蓄倉庫の部分_申請部分 As 申請書_TextBox.NumberTextBox
+    Friend WithEvents Label_延べ面積_備蓄倉庫の部分_申請部分 As CALMETRO.NormalLabel
+    Friend WithEvents TextBox_延べ面積_備蓄倉庫の部分_申請以外の部分 As 申請書_TextBox.NumberTextBox
+    Friend WithEvents Label_延べ面積_備蓄倉庫の部分_申請以外の部分 As CALMETRO.NormalLabel
+    Friend WithEvents Label_延べ面積_備蓄倉庫の部分_合計_表示 As CALMETRO.NormalLabel
+    Friend WithEvents Label_延べ面積_備蓄倉庫の部分_合計_単位 As CALMETRO.NormalLabel
+    Friend WithEvents Panel_延べ面積_蓄電池の設置部分 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_延べ面積_蓄電池の設置部分_申請部分 As 申請書_TextBox.NumberTextBox
+    Friend WithEvents Label_延べ面積_蓄電池の設置部分_申請部分 As CALMETRO.NormalLabel
+    Friend WithEvents TextBox_延べ面積_蓄電池の設置部分_申請以外の部分 As 申請書_TextBox.NumberTextBox
+    Friend WithEvents Label_延べ面積_蓄電池の設置部分_申請以外の部分 As CALMETRO.NormalLabel
+    Friend WithEvents Label_延べ面積_蓄電池の設置部分_合計_表示 As CALMETRO.NormalLabel
+    Friend WithEvents Label_延べ面積_蓄電池の設置部分_合計_単位 As CALMETRO.NormalLabel
+    Friend WithEvents Panel_延べ面積_自家発電設備の設置部分 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_延べ面積_自家発電設備の設置部分_申請部分 As 申請書_TextBox.NumberTextBox
+    Friend WithEvents Label_延べ面積_自家発電設備の設置部分_申請部分 As CALMETRO.NormalLabel
+    Friend WithEvents TextBox_延べ面積_自家発電設備の設置部分_申請以外の部分 As 申請書_TextBox.NumberTextBox
+    Friend WithEvents Label_延べ面積_自家発電設備の設置部分_申請以外の部分 As CALMETRO.NormalLabel
+    Friend WithEvents Label_延べ面積_自家発電設備の設置部分_合計_表示 As CALMETRO.NormalLabel
+    Friend WithEvents Label_延べ面積_自家発電設備の設置部分_合計_単位 As CALMETRO.NormalLabel
+    Friend WithEvents Panel_延べ面積_貯水槽の設置部分 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_延べ面積_貯水槽の設置部分_申請部分 As 申請書_TextBox.NumberTextBox
+    Friend WithEvents Label_延べ面積_貯水槽の設置部分_申請部分 As CALMETRO.NormalLabel
+    Friend WithEvents TextBox_延べ面積_貯水槽の設置部分_申請以外の部分 As 申請書_TextBox.NumberTextBox
+    Friend WithEvents Label_延べ面積_貯水槽の設置部分_申請以外の部分 As CALMETRO.NormalLabel
+    Friend WithEvents Label_延べ面積_貯水槽の設置部分_合計_表示 As CALMETRO.NormalLabel
+    Friend WithEvents Label_延べ面積_貯水槽の設置部分_合計_単位 As CALMETRO.NormalLabel
+    Friend WithEvents Panel_延べ面積_住宅の部分_申請部分 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,57 @@
+Partial Class 申請書作成画面_完了検査申請書_第三面
+    Inherits MasterControl
+
+    Friend WithEvents Label_確認済証交付者 As NormalLabel
+    Friend WithEvents Label_確認済証番号 As NormalLabel
+    Friend WithEvents Label_確認済証交付年月日 As NormalLabel
+    Friend WithEvents Panel_検査対象床面積 As System.Windows.Forms.Panel
+    Friend WithEvents Label_検査対象床面積_M As NormalLabel
+    Friend WithEvents TextBox_検査対象床面積 As NumberTextBox
+    Friend WithEvents Label_検査経過 As NormalLabel
+    Friend WithEvents Panel_前回の中間検査申請書から反映 As System.Windows.Forms.Panel
+    Friend WithEvents Button_前回の中間検査申請書から反映 As NormalButton
+    Friend WithEvents DataGridView_検査経過 As NormalDataGridView
+    Friend WithEvents Button_他の検査経過 As NormalButton
+    Friend WithEvents Label_確認以降の軽微な変更の概要 As NormalLabel
+    Friend WithEvents TableLayoutPanel_確認以降の軽微な変更の概要 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label_変更された設計図書の種類 As NormalLabel
+    Friend WithEvents Label_変更の概要 As NormalLabel
+    Friend WithEvents Button_他の確認以降の軽微な変更の概要 As NormalButton
+    Friend WithEvents TextBox_備考 As NormalTextBox
+    Friend WithEvents TabPage_他の検査経過 As System.Windows.Forms.TabPage
+    Friend WithEvents DataGridView_他の検査経過 As NormalDataGridView
+    Friend WithEvents TabPage_他の確認以降の軽微な変更の概要 As System.Windows.Forms.TabPage
+    Friend WithEvents 入力フォーム_他の確認以降の軽微な変更 As 入力フォーム_他の確認以降の軽微な変更
+    Friend WithEvents Label_検査対象床面積 As NormalLabel
+    Friend WithEvents Label_ScrollEnd As System.Windows.Forms.Label
+    Friend WithEvents Panel_工事種別_建築物の区分 As System.Windows.Forms.Panel
+    Friend WithEvents Label_工事種別_建築物の区分_第 As NormalLabel
+    Friend WithEvents Label_工事種別_建築物の区分_号 As NormalLabel
+    Friend WithEvents ComboBox_工事種別_建築物の区分 As NormalComboBox
+    Friend WithEvents Panel_他の今回申請以前の中間検査 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButton_検査経過チェック_有 As NormalRadioButton
+    Friend WithEvents RadioButton_検査経過チェック_無 As NormalRadioButton
+    Friend WithEvents Panel_確認済証番号 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents TextBox_変更された設計図書の種類 As NormalTextBox
+    Friend WithEvents TextBox_変更の概要 As NormalTextBox
+    Friend WithEvents Panel_変更の概要_変更の概要 As System.Windows.Forms.Panel
+    Friend WithEvents Label_備考 As NormalLabel
+    Friend WithEvents Label_他の許可_認定等_最大入力件数 As NormalLabel
+    Friend WithEvents Panel_地名地番 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Button_地名地番の内容を住居表示にコピー As NormalButton
+    Friend WithEvents CheckBox_検査経過_特定工程マスタの内容を表示 As NormalCheckBox
+    Friend WithEvents ComboBox_検査経過_特定工程マスタグループ As NormalComboBox
+    Friend WithEvents LinkLabel_交付者について As System.Windows.Forms.LinkLabel
+    Friend WithEvents 申請する工事の概要_検査経過_検査機関 As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents 申請する工事の概要_検査経過_登録 As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents 申請する工事の概要_検査経過_和暦 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 他の検査経過_No As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 他の検査経過_検査機関 As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents 他の検査経過_登録 As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents 他の検査経過_和暦 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Label_変更された設計図書の種類_説明 As System.Windows.Forms.Label
+    Friend WithEvents Label_変更の概要_説明 As System.Windows.Forms.Label
+End Class

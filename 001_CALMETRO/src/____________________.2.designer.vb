@@ -1,0 +1,66 @@
+Partial Class 申請書作成画面_仮使用認定申請書_第二面
+    Inherits MasterControl
+
+    Friend WithEvents TabControl_仮使用認定申請書_第二面 As System.Windows.Forms.TabControl
+
+    Friend WithEvents TabPage_建築主_設置者又は築造主等の概要 As System.Windows.Forms.TabPage
+    Friend WithEvents FlowLayoutPanel_建築主等の概要 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents 入力フォーム_建築主 As 入力フォーム_建築主_設置者_築造主
+    Friend WithEvents 入力フォーム_代理者 As 入力フォーム_代理者_設計者_工事監理者
+    Friend WithEvents Label_備考 As NormalLabel
+    Friend WithEvents TabPage_他の建築主_設置者又は築造主 As System.Windows.Forms.TabPage
+    Friend WithEvents 入力フォーム_他の建築主 As 入力フォーム_他の建築主_設置者_築造主
+    Friend WithEvents Label_申請の理由 As NormalLabel
+    Friend WithEvents TextBox_申請の理由 As NormalTextBox
+    Friend WithEvents TextBox_備考 As NormalTextBox
+    Friend WithEvents FlowLayoutPanel_建築確認 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents RadioButton_建築確認更_検査機関_他機関 As NormalRadioButton
+    Friend WithEvents RadioButton_建築確認_検査機関_当機関 As NormalRadioButton
+    Friend WithEvents TableLayoutPanel_計画変更 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Panel_確認済証交付者 As System.Windows.Forms.Panel
+    Friend WithEvents Label_建築確認_確認済証交付者 As NormalLabel
+    Friend WithEvents TextBox_建築確認_確認済証交付者_機関名 As NormalTextBox
+    Friend WithEvents Panel_Base確認済証番号 As System.Windows.Forms.Panel
+    Friend WithEvents Label_建築確認_確認済証番号 As NormalLabel
+    Friend WithEvents Panel_確認済証番号 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents Label_建築確認_確認済証番号1 As NormalLabel
+    Friend WithEvents TextBox_建築確認_確認済証番号 As NormalTextBox
+    Friend WithEvents Label_建築確認_確認済証番号2 As NormalLabel
+    Friend WithEvents Panel_確認済証交付年月日 As System.Windows.Forms.Panel
+    Friend WithEvents Label_建築確認_確認済証交付年月日 As NormalLabel
+    Friend WithEvents JapaneseCalendarControl_建築確認_確認済証交付年月日 As JapaneseCalendarControl
+    Friend WithEvents Label_建築確認 As NormalLabel
+    Friend WithEvents TableLayoutPanel_設置する建築物又は工作物 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Panel_所在地 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_設置する建築物又は工作物_所在地_市区郡 As NormalTextBox
+    Friend WithEvents ComboBox_設置する建築物又は工作物_所在地_都道府県 As NormalComboBox
+    Friend WithEvents Label_設置する建築物又は工作物_市区郡 As NormalLabel
+    Friend WithEvents Label_設置する建築物又は工作物_所在地 As NormalLabel
+    Friend WithEvents Label_設置する建築物又は工作物_都道府県 As NormalLabel
+    Friend WithEvents TextBox_設置する建築物又は工作物_所在地_区町村 As NormalTextBox
+    Friend WithEvents TextBox_設置する建築物又は工作物_所在地_番地 As NormalTextBox
+    Friend WithEvents Label_設置する建築物又は工作物_番地 As NormalLabel
+    Friend WithEvents Label_設置する建築物又は工作物_区町村 As NormalLabel
+    Friend WithEvents Panel_設置する建築物又は工作物_郵便番号 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_設置する建築物又は工作物_郵便番号 As NormalMaskedTextBox
+    Friend WithEvents Label_設置する建築物または工作物_郵便番号 As NormalLabel
+    Friend WithEvents Button_設置する建築物又は工作物_住所検索 As AddressSearchButton
+    Friend WithEvents Panel_設置する建築物または工作物_名称のフリガナ As System.Windows.Forms.Panel
+    Friend WithEvents Label_設置する建築物又は工作物_名称フリガナ As NormalLabel
+    Friend WithEvents TextBox_設置する建築物又は工作物_名称フリガナ As NormalTextBox
+    Friend WithEvents Panel_設置する建築物または工作物_名称 As System.Windows.Forms.Panel
+    Friend WithEvents Label_設置する建築物又は工作物_名称 As NormalLabel
+    Friend WithEvents TextBox_設置する建築物又は工作物_名称 As NormalTextBox
+    Friend WithEvents Label_設置する建築物または工作物 As NormalLabel
+    Friend WithEvents TableLayoutPanel_敷地の位置 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Panel_敷地の位置_地名地番 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_敷地の位置_地名地番_郵便番号 As NormalMaskedTextBox
+    Friend WithEvents TextBox_敷地の位置_地名地番_市区郡 As NormalTextBox
+    Friend WithEvents Button_敷地の位置_地名地番_住所検索 As AddressSearchButton
+    Friend WithEvents ComboBox_敷地の位置_地名地番_都道府県 As NormalComboBox
+    Friend WithEvents Label_敷地の位置_地名地番_番地 As NormalLabel
+    Friend WithEvents TextBox_敷地の位置_地名地番_番地 As NormalTextBox
+    Friend WithEvents Label_敷地の位置_地名地番_市区郡 As NormalLabel
+    Friend WithEvents Label_敷地の位置_地名地番_都道府県 As NormalLabel
+    Friend WithEvents TextBox_敷地の位置_地名地番_区町村 As NormalTextBox
+End Class
