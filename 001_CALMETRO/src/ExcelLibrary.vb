@@ -11,11 +11,16 @@ Public Class ExcelLibrary
     Private xlBook As Microsoft.Office.Interop.Excel.Workbook
 
     ''' <summary>
-    ''' Only checks that Excel is registered under its ProgID and does not start it.
+    ''' Only checks that Excel is registered under its ProgID and does not start it. Without COM
+    ''' (Mono) the ProgID lookup is not implemented; there the Excel class that carries the ProgID is used.
     ''' </summary>
     Public Shared Function CanUseExcel() As Boolean
         ' 呼び出し元はExcelが使用可能かどうかを調べます
-        Return Type.GetTypeFromProgID("Excel.Application") IsNot Nothing
+        Try
+            Return Type.GetTypeFromProgID("Excel.Application") IsNot Nothing
+        Catch ex As NotImplementedException
+            Return GetType(Excel.Application).IsDefined(GetType(ProgIdAttribute), False)
+        End Try
     End Function
 
     Public Sub ExcelOpen(FilePath As String)
@@ -35,9 +40,9 @@ Public Class ExcelLibrary
             ret = r.Value.ToString()
         End If
         ' Every COM object taken from the workbook is released so that Excel can exit after Quit.
-        Marshal.ReleaseComObject(r)
+        If Marshal.IsComObject(r) Then Marshal.ReleaseComObject(r)
         r = Nothing
-        Marshal.ReleaseComObject(xlSheet)
+        If Marshal.IsComObject(xlSheet) Then Marshal.ReleaseComObject(xlSheet)
         Return ret
     End Function
 
@@ -46,8 +51,8 @@ Public Class ExcelLibrary
         Dim xlSheet As Excel.Worksheet = xlBook.Worksheets(sheet)
         Dim r As Excel.Range = xlSheet.Range(address)
         r.Value = cellValue
-        Marshal.ReleaseComObject(r)
-        Marshal.ReleaseComObject(xlSheet)
+        If Marshal.IsComObject(r) Then Marshal.ReleaseComObject(r)
+        If Marshal.IsComObject(xlSheet) Then Marshal.ReleaseComObject(xlSheet)
     End Sub
 
     Public Sub CellCheck(ByVal sheet As String, ByVal address As String, ByVal checked As Boolean)
@@ -61,17 +66,17 @@ Public Class ExcelLibrary
             If TypeOf chk.OLEFormat.Object Is Excel.CheckBox Then
                 Dim c As Excel.CheckBox = chk.OLEFormat.Object
                 c.Value = If(checked, 1, 0)
-                Marshal.ReleaseComObject(c)
-                Marshal.ReleaseComObject(chk)
+                If Marshal.IsComObject(c) Then Marshal.ReleaseComObject(c)
+                If Marshal.IsComObject(chk) Then Marshal.ReleaseComObject(chk)
                 chk = Nothing
                 Exit For
             End If
-            Marshal.ReleaseComObject(chk)
+            If Marshal.IsComObject(chk) Then Marshal.ReleaseComObject(chk)
             chk = Nothing
         Next
-        Marshal.ReleaseComObject(r)
+        If Marshal.IsComObject(r) Then Marshal.ReleaseComObject(r)
         r = Nothing
-        Marshal.ReleaseComObject(xlSheet)
+        If Marshal.IsComObject(xlSheet) Then Marshal.ReleaseComObject(xlSheet)
         xlSheet = Nothing
     End Sub
 
@@ -92,10 +97,10 @@ Public Class ExcelLibrary
             xlBook.SaveAs(fileName)
         End If
         xlBook.Close()
-        Marshal.ReleaseComObject(xlBook)
+        If Marshal.IsComObject(xlBook) Then Marshal.ReleaseComObject(xlBook)
         xlBook = Nothing
         xlApp.Quit()
-        Marshal.ReleaseComObject(xlApp)
+        If Marshal.IsComObject(xlApp) Then Marshal.ReleaseComObject(xlApp)
         xlApp = Nothing
     End Sub
 
@@ -104,10 +109,10 @@ Public Class ExcelLibrary
         ' With alerts off, Close discards unsaved changes without asking.
         xlApp.DisplayAlerts = False
         xlBook.Close()
-        Marshal.ReleaseComObject(xlBook)
+        If Marshal.IsComObject(xlBook) Then Marshal.ReleaseComObject(xlBook)
         xlBook = Nothing
         xlApp.Quit()
-        Marshal.ReleaseComObject(xlApp)
+        If Marshal.IsComObject(xlApp) Then Marshal.ReleaseComObject(xlApp)
         xlApp = Nothing
     End Sub
 

@@ -18,7 +18,7 @@ Public Class IndexFileController
         If Not File.Exists(_filePath) Then
             'インデックスファイルが存在しない場合、XMLドキュメントを新規に作成します。
             _doc = New XDocument()
-            _doc.Add(New XElement("申請書インデックス"))
+            _doc.Add(New XElement("申請書一覧"))
         Else
             _doc = XDocument.Load(_filePath)
         End If

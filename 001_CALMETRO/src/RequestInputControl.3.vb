@@ -20,8 +20,7 @@ Partial Public Class RequestInputControl
             If CType(Me._申請書, Entity.申請書).基本情報.新規フラグ = True Then
                 Dim indexFilePath = AppSettings.GetIndexFilePath
                 If System.IO.File.Exists(indexFilePath) Then
-                    ' A 物件 element without an ID attribute makes .Value throw here.
-                    Dim DoCount = System.Xml.Linq.XElement.Load(indexFilePath).Elements("物件").Where(Function(db) db.Attribute("ID").Value = 申請書.基本情報.物件ID).Count
+                    Dim DoCount = System.Xml.Linq.XElement.Load(indexFilePath).Elements("物件").Where(Function(db) db.<物件ID>.Value = 申請書.基本情報.物件ID).Count
                     If DoCount = 0 Then
                         Button_一覧に戻る.Enabled = False
                     End If
@@ -40,29 +39,29 @@ Partial Public Class RequestInputControl
                 Dim d = CType(Me._申請書, Entity.申請書).基本情報.申請書種別
                 ' Both confirmation kinds delegate 確認申請業務. A plan change also delegates
                 ' 計画変更確認申請業務.
-                If d = CALMETRO.Entity.基本情報.申請書種別.確認申請書 OrElse d = CALMETRO.Entity.基本情報.申請書種別.計画変更確認申請書 Then
+                If d = GlobalConst.申請書種別.確認申請書 OrElse d = GlobalConst.申請書種別.計画変更確認申請書 Then
 
-                    If (CType(Me._申請書, Entity.申請書).基本情報.申請書種別 = Entity.基本情報.申請書種別.確認申請書) Then
+                    If (CType(Me._申請書, Entity.申請書).基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書) Then
                         CType(Me._申請書, Entity.申請書).委任状.委任する業務.確認申請業務 = True
-                    ElseIf (CType(Me._申請書, Entity.申請書).基本情報.申請書種別 = Entity.基本情報.申請書種別.計画変更確認申請書) Then
+                    ElseIf (CType(Me._申請書, Entity.申請書).基本情報.申請書種別 = GlobalConst.申請書種別.計画変更確認申請書) Then
                         CType(Me._申請書, Entity.申請書).委任状.委任する業務.確認申請業務 = True
                         CType(Me._申請書, Entity.申請書).委任状.委任する業務.計画変更確認申請業務 = True
                     End If
                     '計画変更確認申請の場合に計画変更第一面の検査機関の設定を行う。
-                    If (CType(Me._申請書, Entity.申請書).基本情報.申請書種別 = Entity.基本情報.申請書種別.計画変更確認申請書) Then
+                    If (CType(Me._申請書, Entity.申請書).基本情報.申請書種別 = GlobalConst.申請書種別.計画変更確認申請書) Then
                         ' DirectCast requires _申請書 to be the concrete type matching 区分. A mismatch
                         ' throws InvalidCastException.
                         Dim 計画変更 As Entity.計画変更
                         Select Case CType(Me._申請書, Entity.申請書).基本情報.区分
-                            Case Entity.基本情報.区分.建築物
+                            Case GlobalConst.区分.建築物
                                 計画変更 = DirectCast(Me._申請書, Entity.申請書_確認申請書_建築物).確認申請書_建築物.第一面.計画変更
-                            Case Entity.基本情報.区分.建築設備_昇降機
+                            Case GlobalConst.区分.昇降機
                                 計画変更 = DirectCast(Me._申請書, Entity.申請書_確認申請書_昇降機).確認申請書_昇降機.第一面.計画変更
-                            Case Entity.基本情報.区分.工作物_法第88条第1項
+                            Case GlobalConst.区分.工作物
                                 計画変更 = DirectCast(Me._申請書, Entity.申請書_確認申請書_工作物).確認申請書_工作物.第一面.計画変更
-                            Case Entity.基本情報.区分.工作物_法第88条第2項
+                            Case GlobalConst.区分.工作物２
                                 計画変更 = DirectCast(Me._申請書, Entity.申請書_確認申請書_工作物2).確認申請書_工作物2.第一面.計画変更
-                            Case Entity.基本情報.区分.建築設備_昇降機以外
+                            Case GlobalConst.区分.昇降機以外の建築設備
                                 計画変更 = DirectCast(Me._申請書, Entity.申請書_確認申請書_昇降機以外の建築設備).確認申請書_昇降機以外の建築設備.第一面.計画変更
                             Case Else
                                 計画変更 = Nothing
@@ -73,7 +72,7 @@ Partial Public Class RequestInputControl
                             計画変更.確認済証交付者_機関名 = AppSettings.UserConfig.Organization
                         End If
                     End If
-                ElseIf d = CALMETRO.Entity.基本情報.申請書種別.中間検査申請書 Then
+                ElseIf d = GlobalConst.申請書種別.中間検査申請書 Then
                     CType(Me._申請書, Entity.申請書).委任状.委任する業務.中間検査申請業務 = True
                     With DirectCast(Me._申請書, Entity.申請書_中間検査申請書)
                         .中間検査申請書.第二面.備考.建築物の名称又は工作物の名称又は工事名 = CType(Me._申請書, Entity.申請書).基本情報.物件名
@@ -88,19 +87,19 @@ Partial Public Class RequestInputControl
                         ' Only the checkbox matching 区分 is set. An unlisted 区分 leaves all of them
                         ' unset.
                         Select Case d2
-                            Case Entity.基本情報.区分.建築物
+                            Case GlobalConst.区分.建築物
                                 .中間検査申請書.第一面.検査を申請する建築物等.建築物 = True
-                            Case Entity.基本情報.区分.建築設備_昇降機
+                            Case GlobalConst.区分.昇降機
                                 .中間検査申請書.第一面.検査を申請する建築物等.建築設備_昇降機 = True
-                            Case Entity.基本情報.区分.工作物_法第88条第1項
+                            Case GlobalConst.区分.工作物
                                 .中間検査申請書.第一面.検査を申請する建築物等.工作物_法第88条第1項 = True
-                            Case Entity.基本情報.区分.工作物_法第88条第2項
+                            Case GlobalConst.区分.工作物２
                                 .中間検査申請書.第一面.検査を申請する建築物等.工作物_法第88条第2項 = True
-                            Case Entity.基本情報.区分.建築設備_昇降機以外
+                            Case GlobalConst.区分.昇降機以外の建築設備
                                 .中間検査申請書.第一面.検査を申請する建築物等.建築設備_昇降機以外 = True
                         End Select
                     End With
-                ElseIf d = CALMETRO.Entity.基本情報.申請書種別.完了検査申請書 Then
+                ElseIf d = GlobalConst.申請書種別.完了検査申請書 Then
                     CType(Me._申請書, Entity.申請書).委任状.委任する業務.完了検査申請業務 = True
                     With DirectCast(Me._申請書, Entity.申請書_完了検査申請書)
                         .完了検査申請書.第二面.備考.建築物の名称又は工作物の名称又は工事名 = CType(Me._申請書, Entity.申請書).基本情報.物件名
@@ -110,19 +109,19 @@ Partial Public Class RequestInputControl
                         End If
                         Dim d2 = CType(Me._申請書, Entity.申請書).基本情報.区分
                         Select Case d2
-                            Case Entity.基本情報.区分.建築物
+                            Case GlobalConst.区分.建築物
                                 .完了検査申請書.第一面.検査を申請する建築物等.建築物 = True
-                            Case Entity.基本情報.区分.建築設備_昇降機
+                            Case GlobalConst.区分.昇降機
                                 .完了検査申請書.第一面.検査を申請する建築物等.建築設備_昇降機 = True
-                            Case Entity.基本情報.区分.工作物_法第88条第1項
+                            Case GlobalConst.区分.工作物
                                 .完了検査申請書.第一面.検査を申請する建築物等.工作物_法第88条第1項 = True
-                            Case Entity.基本情報.区分.工作物_法第88条第2項
+                            Case GlobalConst.区分.工作物２
                                 .完了検査申請書.第一面.検査を申請する建築物等.工作物_法第88条第2項 = True
-                            Case Entity.基本情報.区分.建築設備_昇降機以外
+                            Case GlobalConst.区分.昇降機以外の建築設備
                                 .完了検査申請書.第一面.検査を申請する建築物等.建築設備_昇降機以外 = True
                         End Select
                     End With
-                ElseIf d = CALMETRO.Entity.基本情報.申請書種別.仮使用認定申請書 Then
+                ElseIf d = GlobalConst.申請書種別.仮使用認定申請書 Then
                     CType(Me._申請書, Entity.申請書).委任状.委任する業務.仮使用認定申請業務 = True
                     With DirectCast(Me._申請書, Entity.申請書_仮使用認定申請書)
                         .仮使用認定申請書.第二面.建築確認.検査機関 = If(AppSettings.GetCapsNetEnabled, GlobalConst.検査機関.他機関.ToString("D"), GlobalConst.検査機関.当機関.ToString("D"))
@@ -131,40 +130,38 @@ Partial Public Class RequestInputControl
                         End If
                         Dim d2 = CType(Me._申請書, Entity.申請書).基本情報.区分
                         Select Case d2
-                            Case Entity.基本情報.区分.建築物
+                            Case GlobalConst.区分.建築物
                                 .仮使用認定申請書.第一面.検査を申請する建築物等.建築物 = True
-                            Case Entity.基本情報.区分.建築設備_昇降機
+                            Case GlobalConst.区分.昇降機
                                 .仮使用認定申請書.第一面.検査を申請する建築物等.建築設備_昇降機 = True
-                            Case Entity.基本情報.区分.工作物_法第88条第1項
+                            Case GlobalConst.区分.工作物
                                 .仮使用認定申請書.第一面.検査を申請する建築物等.工作物_法第88条第1項 = True
-                            Case Entity.基本情報.区分.工作物_法第88条第2項
+                            Case GlobalConst.区分.工作物２
                                 .仮使用認定申請書.第一面.検査を申請する建築物等.工作物_法第88条第2項 = True
-                            Case Entity.基本情報.区分.建築設備_昇降機以外
+                            Case GlobalConst.区分.昇降機以外の建築設備
                                 .仮使用認定申請書.第一面.検査を申請する建築物等.建築設備_昇降機以外 = True
                         End Select
                     End With
                 End If
                 ' Unlike the button check above, this does not test that the index file exists. If
                 ' the file is missing, XElement.Load throws and the error path is taken.
-                xd = System.Xml.Linq.XElement.Load(AppSettings.GetIndexFilePath).Elements("物件").Where(Function(db) db.Attribute("ID").Value = CType(Me._申請書, Entity.申請書).基本情報.物件ID)
+                xd = System.Xml.Linq.XElement.Load(AppSettings.GetIndexFilePath).Elements("物件").Where(Function(db) db.<物件ID>.Value = CType(Me._申請書, Entity.申請書).基本情報.物件ID)
 
                 '前回のデータを読み込み
                 Dim 区分 = CType(Me._申請書, Entity.申請書).基本情報.区分
-                ' Completion inspection takes an earlier plan-change or intermediate record of the
-                ' same 区分 whose 完了検査番号 matches 改築_増築_検査番号. Record IDs are 区分 * 1000 + the 申請書.ID
-                ' value, so 区分 2 with ID 5 gives 2005. Matches are sorted descending by the 本申請フラグ
-                ' text and then by the ID text. Both compare as strings, so "999" would sort above
-                ' "1000".
-                If CType(Me._申請書, Entity.申請書).基本情報.申請書種別 = Entity.基本情報.申請書種別.完了検査申請書 Then
-                    前回データxd = xd.Elements(GlobalConst.Get区分名(区分)).Elements("申請書").Where(Function(db) (db.Attribute("ID").Value = (区分 * 1000 + Entity.申請書.ID.計画変更確認申請書) OrElse (db.Attribute("ID").Value = (区分 * 1000 + Entity.申請書.ID.中間検査申請書))) AndAlso db.<完了検査番号>.Value = Me._申請書.基本情報.改築_増築_検査番号).Select(Function(db) db).OrderByDescending(Function(db) db.<本申請フラグ>.Value).ThenByDescending(Function(db) db.Attribute("ID").Value).FirstOrDefault
-                ElseIf CType(Me._申請書, Entity.申請書).基本情報.申請書種別 = Entity.基本情報.申請書種別.仮使用認定申請書 Then
-                    前回データxd = xd.Elements(GlobalConst.Get区分名(区分)).Elements("申請書").Where(Function(db) db.Attribute("ID").Value = (区分 * 1000 + Entity.申請書.ID.仮使用認定申請書) AndAlso db.<仮使用認定番号>.Value = Me._申請書.基本情報.仮使用認定番号).Select(Function(db) db).OrderByDescending(Function(db) db.<本申請フラグ>.Value).ThenByDescending(Function(db) db.Attribute("ID").Value).FirstOrDefault
-                ElseIf CType(Me._申請書, Entity.申請書).基本情報.申請書種別 = Entity.基本情報.申請書種別.計画変更確認申請書 Then
-                    前回データxd = xd.Elements(GlobalConst.Get区分名(区分)).Elements("申請書").Where(Function(db) db.Attribute("ID").Value = (区分 * 1000 + Entity.申請書.ID.計画変更確認申請書) AndAlso db.<確認済証番号>.Value = Me._申請書.基本情報.計画変更_一連の番号).Select(Function(db) db).OrderByDescending(Function(db) db.<本申請フラグ>.Value).ThenByDescending(Function(db) db.Attribute("ID").Value).FirstOrDefault
-                ElseIf CType(Me._申請書, Entity.申請書).基本情報.申請書種別 = Entity.基本情報.申請書種別.中間検査申請書 Then
-                    前回データxd = xd.Elements(GlobalConst.Get区分名(区分)).Elements("申請書").Where(Function(db) db.Attribute("ID").Value = (区分 * 1000 + Entity.申請書.ID.計画変更確認申請書) AndAlso db.<確認済証番号>.Value = Me._申請書.基本情報.計画変更_一連の番号).Select(Function(db) db).OrderByDescending(Function(db) db.<本申請フラグ>.Value).ThenByDescending(Function(db) db.Attribute("ID").Value).FirstOrDefault
-                ElseIf CType(Me._申請書, Entity.申請書).基本情報.申請書種別 = Entity.基本情報.申請書種別.確認申請書 Then
-                    If 区分 = Entity.基本情報.区分.建築物 Then
+                ' Completion inspection takes an earlier plan-change or intermediate application of the
+                ' same 区分 in the index (by 申請書種別). Matches are sorted descending by 申請書ID, so the
+                ' newest comes first.
+                If CType(Me._申請書, Entity.申請書).基本情報.申請書種別 = GlobalConst.申請書種別.完了検査申請書 Then
+                    前回データxd = xd.Elements(GlobalConst.Get区分名(区分)).Elements("申請書").Where(Function(db) (db.<申請書種別>.Value = GlobalConst.申請書種別.計画変更確認申請書 OrElse (db.<申請書種別>.Value = GlobalConst.申請書種別.中間検査申請書))).Select(Function(db) db).OrderByDescending(Function(db) db.<本申請フラグ>.Value).ThenByDescending(Function(db) db.<申請書ID>.Value).FirstOrDefault
+                ElseIf CType(Me._申請書, Entity.申請書).基本情報.申請書種別 = GlobalConst.申請書種別.仮使用認定申請書 Then
+                    前回データxd = xd.Elements(GlobalConst.Get区分名(区分)).Elements("申請書").Where(Function(db) db.<申請書種別>.Value = GlobalConst.申請書種別.仮使用認定申請書).Select(Function(db) db).OrderByDescending(Function(db) db.<本申請フラグ>.Value).ThenByDescending(Function(db) db.<申請書ID>.Value).FirstOrDefault
+                ElseIf CType(Me._申請書, Entity.申請書).基本情報.申請書種別 = GlobalConst.申請書種別.計画変更確認申請書 Then
+                    前回データxd = xd.Elements(GlobalConst.Get区分名(区分)).Elements("申請書").Where(Function(db) db.<申請書種別>.Value = GlobalConst.申請書種別.計画変更確認申請書).Select(Function(db) db).OrderByDescending(Function(db) db.<本申請フラグ>.Value).ThenByDescending(Function(db) db.<申請書ID>.Value).FirstOrDefault
+                ElseIf CType(Me._申請書, Entity.申請書).基本情報.申請書種別 = GlobalConst.申請書種別.中間検査申請書 Then
+                    前回データxd = xd.Elements(GlobalConst.Get区分名(区分)).Elements("申請書").Where(Function(db) db.<申請書種別>.Value = GlobalConst.申請書種別.計画変更確認申請書).Select(Function(db) db).OrderByDescending(Function(db) db.<本申請フラグ>.Value).ThenByDescending(Function(db) db.<申請書ID>.Value).FirstOrDefault
+                ElseIf CType(Me._申請書, Entity.申請書).基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書 Then
+                    If 区分 = GlobalConst.区分.建築物 Then
                         ' HasExectingGenre reporting a plan-change, intermediate or completion
                         ' record for the building leaves 前回データxd as Nothing, and no prompt
                         ' appears. Otherwise a building confirmation borrows the first
@@ -173,20 +170,20 @@ Partial Public Class RequestInputControl
                             HasExectingGenre(xd, GlobalConst.区分.建築物, GlobalConst.申請書種別.中間検査申請書) OrElse
                             HasExectingGenre(xd, GlobalConst.区分.建築物, GlobalConst.申請書種別.完了検査申請書) Then
                         Else
-                            前回データxd = xd.Elements(GlobalConst.Get区分名(Entity.基本情報.区分.工作物_法第88条第1項)).Elements("申請書").Where(Function(db) db.Attribute("ID").Value = (Entity.基本情報.区分.工作物_法第88条第1項 * 1000 + Entity.申請書.ID.確認申請書)).Select(Function(db) db).FirstOrDefault
+                            前回データxd = xd.Elements(GlobalConst.Get区分名(GlobalConst.区分.工作物)).Elements("申請書").Where(Function(db) db.<申請書種別>.Value = GlobalConst.申請書種別.確認申請書).Select(Function(db) db).FirstOrDefault
                         End If
                     End If
                     ' This mirrors the building case in the other direction. A 工作物 confirmation
-                    ' borrows the building confirmation, and falls back to the 確認申請書_建築物2 record
+                    ' borrows the building confirmation, and falls back to the building plan-change record
                     ' when none is found. Other 区分 values never get an earlier record here.
-                    If 区分 = Entity.基本情報.区分.工作物_法第88条第1項 Then
+                    If 区分 = GlobalConst.区分.工作物 Then
                         If HasExectingGenre(xd, GlobalConst.区分.工作物, GlobalConst.申請書種別.計画変更確認申請書) OrElse
                            HasExectingGenre(xd, GlobalConst.区分.工作物, GlobalConst.申請書種別.中間検査申請書) OrElse
                            HasExectingGenre(xd, GlobalConst.区分.工作物, GlobalConst.申請書種別.完了検査申請書) Then
                         Else
-                            前回データxd = xd.Elements(GlobalConst.Get区分名(Entity.基本情報.区分.建築物)).Elements("申請書").Where(Function(db) db.Attribute("ID").Value = (Entity.基本情報.区分.建築物 * 1000 + Entity.申請書.ID.確認申請書)).Select(Function(db) db).FirstOrDefault
+                            前回データxd = xd.Elements(GlobalConst.Get区分名(GlobalConst.区分.建築物)).Elements("申請書").Where(Function(db) db.<申請書種別>.Value = GlobalConst.申請書種別.確認申請書).Select(Function(db) db).FirstOrDefault
                             If 前回データxd Is Nothing Then
-                                前回データxd = xd.Elements(GlobalConst.Get区分名(Entity.基本情報.区分.建築物)).Elements("申請書").Where(Function(db) db.Attribute("ID").Value = (Entity.基本情報.区分.建築物 * 1000 + Entity.申請書.ID.確認申請書_建築物2)).Select(Function(db) db).OrderByDescending(Function(db) db.<本申請フラグ>.Value).ThenByDescending(Function(db) db.Attribute("ID").Value).FirstOrDefault
+                                前回データxd = xd.Elements(GlobalConst.Get区分名(GlobalConst.区分.建築物)).Elements("申請書").Where(Function(db) db.<申請書種別>.Value = GlobalConst.申請書種別.計画変更確認申請書).Select(Function(db) db).OrderByDescending(Function(db) db.<本申請フラグ>.Value).ThenByDescending(Function(db) db.<申請書ID>.Value).FirstOrDefault
                             End If
                         End If
                     End If
@@ -211,26 +208,26 @@ Partial Public Class RequestInputControl
 
                 ' This runs after the optional load, so the 物件名 written here is the last value set
                 ' for these fields. Lift-only equipment and other-equipment 区分 are not copied.
-                If CType(Me._申請書, Entity.申請書).基本情報.申請書種別 = Entity.基本情報.申請書種別.確認申請書 OrElse CType(Me._申請書, Entity.申請書).基本情報.申請書種別 = Entity.基本情報.申請書種別.計画変更確認申請書 Then
+                If CType(Me._申請書, Entity.申請書).基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書 OrElse CType(Me._申請書, Entity.申請書).基本情報.申請書種別 = GlobalConst.申請書種別.計画変更確認申請書 Then
                     '建築物の場合最終に作成された基本情報の物件名を参照する。
-                    If CType(Me._申請書, Entity.申請書).基本情報.区分 = Entity.基本情報.区分.建築物 Then
+                    If CType(Me._申請書, Entity.申請書).基本情報.区分 = GlobalConst.区分.建築物 Then
                         DirectCast(Me._申請書, Entity.申請書_確認申請書_建築物).確認申請書_建築物.第二面.備考.建築物の名称又は工事名 = CType(Me._申請書, Entity.申請書).基本情報.物件名
-                    ElseIf CType(Me._申請書, Entity.申請書).基本情報.区分 = Entity.基本情報.区分.工作物_法第88条第1項 Then
+                    ElseIf CType(Me._申請書, Entity.申請書).基本情報.区分 = GlobalConst.区分.工作物 Then
                         DirectCast(Me._申請書, Entity.申請書_確認申請書_工作物).確認申請書_工作物.第二面.備考.工作物の名称又は工事名 = CType(Me._申請書, Entity.申請書).基本情報.物件名
-                    ElseIf CType(Me._申請書, Entity.申請書).基本情報.区分 = Entity.基本情報.区分.工作物_法第88条第2項 Then
+                    ElseIf CType(Me._申請書, Entity.申請書).基本情報.区分 = GlobalConst.区分.工作物２ Then
                         DirectCast(Me._申請書, Entity.申請書_確認申請書_工作物2).確認申請書_工作物2.第二面.備考.工作物の名称又は工事名 = CType(Me._申請書, Entity.申請書).基本情報.物件名
                     End If
                 End If
             End If
 
-            If CType(Me._申請書, Entity.申請書).基本情報.申請書種別 = Entity.基本情報.申請書種別.中間検査申請書 Then
+            If CType(Me._申請書, Entity.申請書).基本情報.申請書種別 = GlobalConst.申請書種別.中間検査申請書 Then
                 ' The fourth-sheet screen is created only to build its entity list and is disposed
                 ' right after. This runs on every open of an intermediate application.
                 With New 申請書作成画面_中間検査申請書_第四面(CType(Me._申請書, Entity.申請書_中間検査申請書))
                     .CreateEntityList()
                     .Dispose()
                 End With
-            ElseIf CType(Me._申請書, Entity.申請書).基本情報.申請書種別 = Entity.基本情報.申請書種別.完了検査申請書 Then
+            ElseIf CType(Me._申請書, Entity.申請書).基本情報.申請書種別 = GlobalConst.申請書種別.完了検査申請書 Then
                 ' This is the same entity-list step for completion applications.
                 With New 申請書作成画面_完了検査申請書_第四面(CType(Me._申請書, Entity.申請書_完了検査申請書))
                     .CreateEntityList()

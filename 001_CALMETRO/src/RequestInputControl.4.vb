@@ -27,10 +27,9 @@ Partial Public Class RequestInputControl
     Private Function HasExectingGenre(currentBuild As IEnumerable(Of XElement), _
         区分 As GlobalConst.区分, _
         種別 As GlobalConst.申請書種別) As Boolean
-        ' Every 申請書 element under the 区分 element must have a 書式 attribute, or this throws. If the
-        ' 区分 element is absent, the result is False.
+        ' If the 区分 element is absent, the result is False.
         Return currentBuild.Elements(Get区分名(区分)).Elements(XName.Get("申請書")) _
-            .Where(Function(currentXE) CommonTools.ValInt(currentXE.Attribute(XName.Get("書式")).Value) = 種別).Any
+            .Where(Function(currentXE) CommonTools.ValInt(currentXE.<申請書種別>.Value) = 種別).Any
     End Function
 
     Private Sub Button_メインメニューへ_Click(sender As System.Object, e As System.EventArgs) Handles Button_メインメニューへ.Click
@@ -442,10 +441,10 @@ Partial Public Class RequestInputControl
             Me.SaveEntityToXml(保存先パス, messageCaption, True, 申請書)
 
 
-            ' Map pictures are handled only for 新築 and 変更完成 in these three 区分. _SaveEntity must be
+            ' Map pictures are handled only for 確認申請書 and 計画変更確認申請書 in these three 区分. _SaveEntity must be
             ' the same concrete type as 申請書, or the CType throws.
-            If (申請書.基本情報.申請書種別 = GlobalConst.申請書種別.新築 _
-                OrElse 申請書.基本情報.申請書種別 = GlobalConst.申請書種別.変更完成) _
+            If (申請書.基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書 _
+                OrElse 申請書.基本情報.申請書種別 = GlobalConst.申請書種別.計画変更確認申請書) _
                 AndAlso 申請書.基本情報.区分 = GlobalConst.区分.建築物 Then
                 'ファイルの移動が発生した場合に一時ファイルＯＦＦ
 
@@ -458,8 +457,8 @@ Partial Public Class RequestInputControl
                 PictFileDel(基本情報.建築計画概要書.見取図_配置図.配置図.ファイル名, _
                             SaveBase.建築計画概要書.見取図_配置図.配置図.ファイル名)
 
-            ElseIf (申請書.基本情報.申請書種別 = GlobalConst.申請書種別.新築 _
-                    OrElse 申請書.基本情報.申請書種別 = GlobalConst.申請書種別.変更完成) _
+            ElseIf (申請書.基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書 _
+                    OrElse 申請書.基本情報.申請書種別 = GlobalConst.申請書種別.計画変更確認申請書) _
                     AndAlso 申請書.基本情報.区分 = GlobalConst.区分.工作物 Then
                 'ファイルの移動が発生した場合に一時ファイルＯＦＦ
 
@@ -472,9 +471,9 @@ Partial Public Class RequestInputControl
                 PictFileDel(基本情報.築造計画概要書.見取図_配置図.配置図.ファイル名, _
                             SaveBase.築造計画概要書.見取図_配置図.配置図.ファイル名)
 
-            ElseIf (申請書.基本情報.申請書種別 = GlobalConst.申請書種別.新築 _
-                    OrElse 申請書.基本情報.申請書種別 = GlobalConst.申請書種別.変更完成) _
-                    AndAlso 申請書.基本情報.区分 = GlobalConst.区分.工作物2 Then
+            ElseIf (申請書.基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書 _
+                    OrElse 申請書.基本情報.申請書種別 = GlobalConst.申請書種別.計画変更確認申請書) _
+                    AndAlso 申請書.基本情報.区分 = GlobalConst.区分.工作物２ Then
                 'ファイルの移動が発生した場合に一時ファイルＯＦＦ
 
                 Dim 基本情報 = CType(申請書, Entity.申請書_確認申請書_工作物2)
@@ -589,7 +588,7 @@ Partial Public Class RequestInputControl
                                             見取図_配置図 = CType(_SaveEntity, Entity.申請書_確認申請書_建築物).建築計画概要書.見取図_配置図
                                         ElseIf _申請書.基本情報.区分 = GlobalConst.区分.工作物 Then
                                             見取図_配置図 = CType(_SaveEntity, Entity.申請書_確認申請書_工作物).築造計画概要書.見取図_配置図
-                                        ElseIf _申請書.基本情報.区分 = GlobalConst.区分.工作物2 Then
+                                        ElseIf _申請書.基本情報.区分 = GlobalConst.区分.工作物２ Then
                                             見取図_配置図 = CType(_SaveEntity, Entity.申請書_確認申請書_工作物2).築造計画概要書.見取図_配置図
                                         End If
 

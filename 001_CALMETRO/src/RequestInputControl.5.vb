@@ -14,7 +14,7 @@ Partial Public Class RequestInputControl
     ''' 物件情報を更新します。
     ''' </summary>
     ''' <remarks></remarks>
-    Public Sub Update物件インデックス() Implements 物件更新IF.Update物件インデックス    'クレーム修正 【千葉】物件情報が更新できない
+    Public Sub Update物件インデックス()    'クレーム修正 【千葉】物件情報が更新できない
 
         Dim doc As XDocument
         Dim fname As String = AppSettings.GetFilePath_物件インデックス()
@@ -204,7 +204,7 @@ Partial Public Class RequestInputControl
             ' Same rule for the single 工事終了届 entry; the element axis reads the first match.
             Dim element = doc.Elements(XName.Get("検査予定一覧", "")).Elements(XName.Get("検査予定", "")).Where(Function(tb) tb.@申請書ID = 申請書.基本情報.申請書ID _
                                                                                       And tb.<区分>.Value = 区分 _
-                                                                                      And (tb.<業務>.Value = GlobalConst.Get検査業務名(GlobalConst.既存申請種別.工事終了届)))
+                                                                                      And (tb.<業務>.Value = GlobalConst.Get検査業務名(GlobalConst.申請書種別.完了検査申請書)))
 
             If Not element Is Nothing AndAlso element.Count > 0 Then
                 If .工事完了予定年月日 <> ValDate(element.<予定年月日>.Value.ToString) Then
@@ -241,9 +241,9 @@ SKIP:
                 工程チェック = CType(申請書, Entity.申請書_確認申請書_昇降機).確認申請書_昇降機.第二面.特定工程工事終了予定年月日チェック
             Case GlobalConst.区分.工作物
                 工程チェック = CType(申請書, Entity.申請書_確認申請書_工作物).確認申請書_工作物.第二面.特定工程工事終了予定年月日チェック
-            Case GlobalConst.区分.工作物2
+            Case GlobalConst.区分.工作物２
                 工程チェック = CType(申請書, Entity.申請書_確認申請書_工作物2).確認申請書_工作物2.第二面.特定工程工事終了予定年月日チェック
-            Case GlobalConst.区分.建築設備等
+            Case GlobalConst.区分.昇降機以外の建築設備
                 工程チェック = CType(申請書, Entity.申請書_確認申請書_昇降機以外の建築設備).確認申請書_昇降機以外の建築設備.第二面.特定工程工事終了予定年月日チェック
         End Select
 
@@ -259,7 +259,7 @@ SKIP:
                 element.Add(New XElement("申請区分", 申請書.基本情報.申請区分))
                 element.Add(New XElement("申請書種別", 申請書.基本情報.申請書種別))        'クレーム対応
 
-                element.Add(New XElement("業務", GlobalConst.Get検査業務名(GlobalConst.既存申請種別.工事中間検査)))
+                element.Add(New XElement("業務", GlobalConst.Get検査業務名(GlobalConst.申請書種別.中間検査申請書)))
 
                 element.Add(New XElement("番号", entity_特定工程工事終了予定年月日.番号.Value.ToString))
                 element.Add(New XElement("予定年月日", entity_特定工程工事終了予定年月日.予定年月日.Value.ToString("yyyyMMdd")))
@@ -284,7 +284,7 @@ SKIP:
             element.Add(New XElement("申請区分", 申請書.基本情報.申請区分))
             element.Add(New XElement("申請書種別", 申請書.基本情報.申請書種別))        'クレーム対応
 
-            element.Add(New XElement("業務", GlobalConst.Get検査業務名(GlobalConst.既存申請種別.工事終了届)))
+            element.Add(New XElement("業務", GlobalConst.Get検査業務名(GlobalConst.申請書種別.完了検査申請書)))
             element.Add(New XElement("番号"))
             element.Add(New XElement("予定年月日", 申請書.検査予定インデックス.工事完了予定年月日.Value.ToString("yyyyMMdd")))
             element.Add(New XElement("表示期限日", 申請書.検査予定インデックス.表示期限日.Value.ToString("yyyyMMdd")))

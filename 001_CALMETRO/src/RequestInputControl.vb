@@ -18,7 +18,7 @@ Partial Public Class RequestInputControl
         End Set
     End Property
 
-    Public ReadOnly Property 物件ID As String
+    Public ReadOnly Property 物件ID As String Implements 物件更新IF.物件ID
         Get
             ' Throws if 申請書 has been set to Nothing. The field starts as a new instance and is not
             ' checked here.
@@ -30,7 +30,6 @@ Partial Public Class RequestInputControl
 
 
 #Region "定数"
-    Public Const WM_SETREDRAW As Integer = &HB '選択した行の列の色が変わることを修正
 
     ''' <summary>
     ''' Passed as wParam with WM_SETREDRAW: 0 stops the control from redrawing, 1 lets it redraw
@@ -79,7 +78,7 @@ Partial Public Class RequestInputControl
     ''' <summary>
     ''' 物件検索Infoの		
     ''' </summary>
-    Public Sub InitializeEntity(entity As 申請書) Implements 物件更新IF.InitializeEntity
+    Public Sub InitializeEntity(entity As 申請書)
         _申請書 = entity
 
         If _申請書.基本情報.新規フラグ = False Then

@@ -203,9 +203,9 @@ Public Class お知らせ画面
                                 AndAlso (tb.<予定年月日>.Value <= DateAdd(DateInterval.Day, days, DefaultDate).ToString("yyyyMMdd")) _
                                 Order By tb.<申請日>.Value Descending, tb.<作成日>.Value Descending
 
-                ' This yields at most one 電気 row per group, the one with the earliest 予定年月日.
+                ' This yields at most one 中間検査 row per group, the one with the earliest 予定年月日.
                 xResults = From tb In xTmpItem.GroupTable _
-                           Where (tb.<業務>.Value = GlobalConst.Get検査業務名(検査業務.電気)) _
+                           Where (tb.<業務>.Value = GlobalConst.Get検査業務名(GlobalConst.申請書種別.中間検査申請書)) _
                            AndAlso (tb.<申請書ID>.Value = xApplications(0).<申請書ID>.Value) _
                            AndAlso (tb.<表示期限日>.Value >= DefaultDate.ToString("yyyyMMdd")) _
                            AndAlso (tb.<予定年月日>.Value <= DateAdd(DateInterval.Day, days, DefaultDate).ToString("yyyyMMdd")) _
@@ -242,10 +242,10 @@ Public Class お知らせ画面
 
                 End If
 
-                ' This is a second, separate row for the 物件情報管理事務所 schedule of the same
+                ' This is a second, separate row for the 完了検査 schedule of the same
                 ' application, so a group can add up to two rows.
                 xResults = From tb In xTmpItem.GroupTable _
-                           Where (tb.<業務>.Value = GlobalConst.Get検査業務名(検査業務.物件情報管理事務所)) _
+                           Where (tb.<業務>.Value = GlobalConst.Get検査業務名(GlobalConst.申請書種別.完了検査申請書)) _
                            AndAlso (tb.<申請書ID>.Value = xApplications(0).<申請書ID>.Value) _
                            AndAlso (tb.<表示期限日>.Value >= DefaultDate.ToString("yyyyMMdd")) _
                            AndAlso (tb.<予定年月日>.Value <= DateAdd(DateInterval.Day, days, DefaultDate).ToString("yyyyMMdd")) _

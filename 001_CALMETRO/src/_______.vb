@@ -4,9 +4,9 @@ Partial Public Class マスタ設定画面
 #Region "イベント"
 
     ''' <summary>
-    ''' There is no Handles clause here, so this runs only if it is attached with AddHandler.
+    ''' 画面表示時に入力規則を設定し、選択中のタブのマスタを読み込む。
     ''' </summary>
-    Private Sub MasterUserControl_Load(ByVal sender As System.Object, ByVal e As EventArgs)
+    Private Sub MasterUserControl_Load(ByVal sender As System.Object, ByVal e As EventArgs) Handles Me.Load
         ' Any exception in this block goes to OnError and skips every remaining step, including
         ' DataRead and the _TabIndex setting.
         Try

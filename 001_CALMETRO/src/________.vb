@@ -219,11 +219,11 @@ Public Class メニュー選択画面
         Dim nextdays = DateTime.Now.AddDays(AppSettings.UserConfig.InformationHighlightDays).ToString("yyyyMMdd")
         Dim tgtXml = XElement.Load(tgtFile)
         Dim bukkenXml = XElement.Load(bukkenFile)
-        ' Lists inspection entries whose 申請書ID matches a 物件 entry, joined on 物件ID, that is still
-        ' within its display deadline, is due by nextdays and has the notice flag "1".
+        ' Lists inspection entries that are still within their display deadline and due by
+        ' nextdays, joined on 物件ID to a 物件 entry whose notice flag is "1".
         Dim kenList = From tb In tgtXml.Elements("検査予定")
-                      Where (From subtb1 In bukkenXml.Elements("物件")
-                             Join subtb2 In tgtXml.Elements("検査予定") On subtb1.Elements("物件ID").Value Equals subtb2.Elements("物件ID").Value
+                      Where (From subtb1 In tgtXml.Elements("検査予定")
+                             Join subtb2 In bukkenXml.Elements("物件") On subtb1.Elements("物件ID").Value Equals subtb2.Elements("物件ID").Value
                              Where subtb1.Elements("表示期限日").Value >= today.ToString("yyyyMMdd") AndAlso
                                  subtb1.Elements("予定年月日").Value <= nextdays AndAlso
                                  subtb2.Elements("お知らせ表示フラグ").Value = "1"

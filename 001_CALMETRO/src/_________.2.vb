@@ -58,7 +58,7 @@ Public Class 入力フォーム_表紙
             Me.JapaneseCalendarControl_申請日.SetValue(.申請日)
             ' Sections are only ever made visible in this method, never hidden again.
             If 申請区分 = GlobalConst.申請区分.計画通知 Then
-                If 申請書種別 = GlobalConst.申請書種別.仮使用認定申請 Then
+                If 申請書種別 = GlobalConst.申請書種別.仮使用認定申請書 Then
                     Label_申請日.Text = "　申請日"
                 Else
                     Label_申請日.Text = "　通知日"
@@ -71,7 +71,7 @@ Public Class 入力フォーム_表紙
             Me.入力フォーム_申請者.申請書 = Me._申請書
             Me.入力フォーム_申請者.SetValues(.申請者)
 
-            If 申請書種別 = GlobalConst.申請書種別.計画の通知 OrElse 申請書種別 = GlobalConst.申請書種別.計画変更 Then
+            If 申請書種別 = GlobalConst.申請書種別.確認申請書 OrElse 申請書種別 = GlobalConst.申請書種別.計画変更確認申請書 Then
                 ' The designer section is shown only when 区分 is 建築物.
                 If 区分 = GlobalConst.区分.建築物 Then
                     Panel_設計者.Visible = True
@@ -79,7 +79,7 @@ Public Class 入力フォーム_表紙
                     TextBox_設計者_氏名.Text = .設計者.氏名
                 End If
 
-                If 申請書種別 = GlobalConst.申請書種別.計画変更 Then
+                If 申請書種別 = GlobalConst.申請書種別.計画変更確認申請書 Then
                     FlowLayoutPanel_計画変更.Visible = True
                     '項目の表示
                     If .計画変更.検査機関 = GlobalConst.検査機関.当機関.ToString("D") Then
@@ -104,7 +104,7 @@ Public Class 入力フォーム_表紙
                         LinkLabel_交付者について.Visible = False
                     End If
                 End If
-            ElseIf 申請書種別 = GlobalConst.申請書種別.完了検査申請 OrElse 申請書種別 = GlobalConst.申請書種別.中間検査申請 Then
+            ElseIf 申請書種別 = GlobalConst.申請書種別.完了検査申請書 OrElse 申請書種別 = GlobalConst.申請書種別.中間検査申請書 Then
                 Panel_工事監理者.Visible = True
                 TextBox_工事監理者_会社名.Text = .工事監理者.建築士事務所名_事務所名
                 TextBox_工事監理者_氏名.Text = .工事監理者.氏名
@@ -112,9 +112,9 @@ Public Class 入力フォーム_表紙
                 Panel_検査を申請する建築物等.Visible = True
                 ' The 法第88条第2項 option is shown only for 中間検査申請. Set検査を申請する建築物等 may still check it
                 ' while it is hidden.
-                Me.RadioButton_検査を申請する建築物等_工作物_法第８８条第２項.Visible = If(申請書種別 = GlobalConst.申請書種別.中間検査申請, True, False)
+                Me.RadioButton_検査を申請する建築物等_工作物_法第８８条第２項.Visible = If(申請書種別 = GlobalConst.申請書種別.中間検査申請書, True, False)
                 Set検査を申請する建築物等(表紙)
-            ElseIf 申請書種別 = GlobalConst.申請書種別.仮使用認定申請 Then
+            ElseIf 申請書種別 = GlobalConst.申請書種別.仮使用認定申請書 Then
                 Panel_検査を申請する建築物等.Visible = True
                 ' 仮使用認定申請 reuses the inspection panel and changes only its heading.
                 Me.Label_検査を申請する建築物等.Text = " 仮使用の認定を申請する建築物等"

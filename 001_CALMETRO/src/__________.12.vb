@@ -2,8 +2,12 @@ Partial Public Class 入力フォーム_棟概要
     Inherits 入力フォーム_棟概要_Base
 
     '共通項目
-    Public Property 番号 As Integer?
-    Public Property 独立部分の数 As Integer?
+    ''' <summary>棟番号（この棟の番号。第五面、第六面の棟番号と対応する）</summary>
+    Public ReadOnly Property 棟番号 As Integer?
+        Get
+            Return Me.番号
+        End Get
+    End Property
 
 
     ''' <summary>更新</summary>
@@ -158,7 +162,7 @@ Partial Public Class 入力フォーム_棟概要
                 ' A row is matched to a saved entry by both 階種別 and 階番号. Find returns only the
                 ' first match, so a duplicate pair in the record is ignored. A row with no match
                 ' keeps whatever StoriesChange put in it.
-                Dim l_A0001 As CALMETRO.Entity.確認申請書_建築物_建築物別概要_床面積_階 = .床面積.階別.Find(Function(p) p.階種別 = c_A0002 AndAlso p.階番号 = c_A0001)
+                Dim l_A0001 As CALMETRO.Entity.確認申請書_建築物_建築物別概要_床面積_階 = .床面積.階別.Find(Function(p) p.階種別 = c_A0002 AndAlso p.番号 = c_A0001)
 
                 If l_A0001 IsNot Nothing Then
                     ' A missing 統合 flag is shown as unchecked.

@@ -144,7 +144,7 @@ Partial Public Class 入力フォーム_棟概要
                 ' An empty 階種別 cell makes ToString throw; rows already processed keep their new
                 ' values.
                 Dim txtStoreyType = dtRow.Cells("床面積_階種別").Value.ToString
-                Dim usage = lstStorey.Where(Function(p) p.階種別 = txtStoreyType AndAlso p.階番号 = intStorey).Select(Function(p) p.用途別床面積).FirstOrDefault()
+                Dim usage = lstStorey.Where(Function(p) p.階種別 = txtStoreyType AndAlso p.番号 = intStorey).Select(Function(p) p.用途別床面積).FirstOrDefault()
                 If Not usage Is Nothing Then
                     ' Sums the ten usage areas of the first matching entry and counts missing ones
                     ' as 0. For example, 120.5, Nothing and 30, with the rest missing, gives

@@ -76,13 +76,13 @@ Public Class 入力フォーム_申請者
     End Property
 
 
-    Public Event 建築主の内容を一括反映 As Action
-    Public Event その他の申請者を入力 As Action
+    Public Event_建築主の内容を一括反映 As Action
+    Public Event_その他の申請者を入力 As Action
 
     Private Sub Button_建築主の内容を一括反映_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_建築主の内容を一括反映.Click
         ' Handler exceptions go to OnError instead of escaping the Click event.
         Try
-            RaiseEvent 建築主の内容を一括反映()
+            If Event_建築主の内容を一括反映 IsNot Nothing Then Event_建築主の内容を一括反映.Invoke()
         Catch ex As Exception
             OnError(ex, True)
         End Try
@@ -90,7 +90,7 @@ Public Class 入力フォーム_申請者
 
     Private Sub Button_その他の申請者を入力_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_その他の申請者を入力.Click
         Try
-            RaiseEvent その他の申請者を入力()
+            If Event_その他の申請者を入力 IsNot Nothing Then Event_その他の申請者を入力.Invoke()
         Catch ex As Exception
             OnError(ex, True)
         End Try

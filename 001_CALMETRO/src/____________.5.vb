@@ -112,11 +112,11 @@ Public Class 申請書新規作成ダイアログ
 
                 ' 材料変更に伴い印刷する帳票の種類が変わるため、リストを動的に切り替える
                 Select Case Convert.ToInt32(ComboBox_申請区分.SelectedValue.ToString)
-                    Case Struct.申請区分.ERI
+                    Case GlobalConst.申請区分.建築確認
                         ' 申請区分がNさのとき
                         ComboBox_申請書種別.SetListDataSource("申請書種別")
                         ComboBox_申請書種別.SelectedIndex = -1
-                    Case Struct.申請区分.Nさ計画通知
+                    Case GlobalConst.申請区分.計画通知
                         ' 申請区分がNさ計画通知のとき
                         ComboBox_申請書種別.SetListDataSource("申請書種別_計画通知")
                         ComboBox_申請書種別.SelectedIndex = -1
@@ -195,7 +195,7 @@ Public Class 申請書新規作成ダイアログ
                 '新規物件フラグがFalseのとき
 
                 '申請書の重複チェック
-                If 申請書種別 = Struct.申請書種別.申請書 OrElse (申請書種別 = Struct.申請書種別.設備竣工報告書 AndAlso intKind <> Struct.区分.認定 AndAlso intKind <> Struct.区分.変更) Then
+                If 申請書種別 = GlobalConst.申請書種別.確認申請書 Then
                     If db.Check申請書(_物件ID, 申請区分, intKind, 申請書種別) Then
                         MessageBox.Show(String.Format("{0}の複数作成は出来ません。", ComboBox_申請書種別.Text), Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                         Exit Sub

@@ -37,7 +37,7 @@ Partial Public Class 申請書データ読込ダイアログ
             ' This check must run before any tab is removed. The key lookup returns Nothing for a
             ' page no longer in the collection, and setting Enabled on it would throw. The Excel
             ' tab is only disabled here, so it stays visible.
-            If System.Type.GetTypeFromProgID("Excel.Application") Is Nothing Then
+            If Not ExcelLibrary.CanUseExcel() Then
                 TabControl.TabPages(TabPage_EXCEL読込.Name).Enabled = False
             End If
             If _呼出元 = 2 Then

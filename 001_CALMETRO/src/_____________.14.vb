@@ -19,7 +19,7 @@ Partial Public Class 申請書データ読込ダイアログ
     ''' <param name="myDoc">読込んだXmlデータ</param>
     ''' <param name="readCALMETRO">ERIRCTからの呼び出しなのか、個別アプリで申請書を上書きする場合なのか判定する（ERIRCTならTrueが入る）</param>
     ''' <param name="importMode">TRUEなら取組</param>
-    Public Sub ReadXml(ByVal myDoc As XElement, Optional ByVal readCALMETRO As Boolean = False, Optional importMode As Boolean = False, Optional isNewImport As Boolean = False)
+    Public Overloads Sub ReadXml(ByVal myDoc As XElement, Optional ByVal readCALMETRO As Boolean = False, Optional importMode As Boolean = False, Optional isNewImport As Boolean = False)
         ' The kind, form type and schema version are read before the 基本情報 element is removed
         ' below, because after that removal they can no longer be read from myDoc.
         Dim pBuilding As String = Get区分名(ValInt(myDoc.<基本情報>.<区分>.Value))
@@ -77,7 +77,7 @@ Partial Public Class 申請書データ読込ダイアログ
                         infoBuilding = CType(_申請書, 申請書_確認申請書_建築物).確認申請書_建築物.第二面.備考.建築物の名称又は工事名
                     ElseIf _申請書.基本情報.区分 = 区分.工作物 Then
                         infoBuilding = CType(_申請書, 申請書_確認申請書_工作物).確認申請書_工作物.第二面.備考.工作物の名称又は工事名
-                    ElseIf _申請書.基本情報.区分 = 区分.工作物Ⅱ Then
+                    ElseIf _申請書.基本情報.区分 = 区分.工作物２ Then
                         infoBuilding = CType(_申請書, 申請書_確認申請書_工作物2).確認申請書_工作物2.第二面.備考.工作物の名称又は工事名
                     End If
                 End If
@@ -108,8 +108,8 @@ Partial Public Class 申請書データ読込ダイアログ
                         myDoc.Elements("確認申請書_建築物").<第六面>.<建築物独立部分別概要>.<備考>.<変更概要>.Remove()
                     ElseIf _申請書.基本情報.区分 = 区分.昇降機 OrElse
                         _申請書.基本情報.区分 = 区分.工作物 OrElse
-                        _申請書.基本情報.区分 = 区分.工作物Ⅱ OrElse
-                        _申請書.基本情報.区分 = 区分.昇降機以外 Then
+                        _申請書.基本情報.区分 = 区分.工作物２ OrElse
+                        _申請書.基本情報.区分 = 区分.昇降機以外の建築設備 Then
                         '変更不可なものは読み込み対象から外す
                         myDoc.Descendants("第二面").Elements("備考").Elements("変更概要").Remove()
                     End If
@@ -123,7 +123,7 @@ Partial Public Class 申請書データ読込ダイアログ
                         CType(_申請書, 申請書_確認申請書_建築物).確認申請書_建築物.第二面.備考.建築物の名称又は工事名 = infoBuilding
                     ElseIf _申請書.基本情報.区分 = 区分.工作物 Then
                         CType(_申請書, 申請書_確認申請書_工作物).確認申請書_工作物.第二面.備考.工作物の名称又は工事名 = infoBuilding
-                    ElseIf _申請書.基本情報.区分 = 区分.工作物Ⅱ Then
+                    ElseIf _申請書.基本情報.区分 = 区分.工作物２ Then
                         CType(_申請書, 申請書_確認申請書_工作物2).確認申請書_工作物2.第二面.備考.工作物の名称又は工事名 = infoBuilding
                     End If
                 ElseIf isNewImport Then
@@ -131,7 +131,7 @@ Partial Public Class 申請書データ読込ダイアログ
                         CType(_申請書, 申請書_確認申請書_建築物).確認申請書_建築物.第二面.備考.建築物の名称又は工事名 = _申請書.基本情報.物件名
                     ElseIf _申請書.基本情報.区分 = 区分.工作物 Then
                         CType(_申請書, 申請書_確認申請書_工作物).確認申請書_工作物.第二面.備考.工作物の名称又は工事名 = _申請書.基本情報.物件名
-                    ElseIf _申請書.基本情報.区分 = 区分.工作物Ⅱ Then
+                    ElseIf _申請書.基本情報.区分 = 区分.工作物２ Then
                         CType(_申請書, 申請書_確認申請書_工作物2).確認申請書_工作物2.第二面.備考.工作物の名称又は工事名 = _申請書.基本情報.物件名
                     End If
                 End If
@@ -156,7 +156,7 @@ Partial Public Class 申請書データ読込ダイアログ
                 ElseIf _申請書.基本情報.区分 = 区分.工作物 Then
                     sHKATHPath = CType(_申請書, 申請書_確認申請書_工作物).築造計画概要書.見取図_配置図.付近見取図.ファイル名
                     sHTHPath = CType(_申請書, 申請書_確認申請書_工作物).築造計画概要書.見取図_配置図.配置図.ファイル名
-                ElseIf _申請書.基本情報.区分 = 区分.工作物Ⅱ Then
+                ElseIf _申請書.基本情報.区分 = 区分.工作物２ Then
                     sHKATHPath = CType(_申請書, 申請書_確認申請書_工作物2).築造計画概要書.見取図_配置図.付近見取図.ファイル名
                     sHTHPath = CType(_申請書, 申請書_確認申請書_工作物2).築造計画概要書.見取図_配置図.配置図.ファイル名
                 End If
@@ -218,7 +218,7 @@ Partial Public Class 申請書データ読込ダイアログ
                     CType(_申請書, 申請書_確認申請書_工作物).築造計画概要書.見取図_配置図.付近見取図.一時ファイルフラグ = fThumbnailDeleteFlg1
                     CType(_申請書, 申請書_確認申請書_工作物).築造計画概要書.見取図_配置図.配置図.ファイル名 = tempFname2
                     CType(_申請書, 申請書_確認申請書_工作物).築造計画概要書.見取図_配置図.配置図.一時ファイルフラグ = fThumbnailDeleteFlg2
-                ElseIf _申請書.基本情報.区分 = 区分.工作物Ⅱ Then
+                ElseIf _申請書.基本情報.区分 = 区分.工作物２ Then
                     CType(_申請書, 申請書_確認申請書_工作物2).築造計画概要書.見取図_配置図.付近見取図.ファイル名 = tempFname1
                     CType(_申請書, 申請書_確認申請書_工作物2).築造計画概要書.見取図_配置図.付近見取図.一時ファイルフラグ = fThumbnailDeleteFlg1
                     CType(_申請書, 申請書_確認申請書_工作物2).築造計画概要書.見取図_配置図.配置図.ファイル名 = tempFname2
@@ -451,9 +451,9 @@ Partial Public Class 申請書データ読込ダイアログ
                                         keikakuHenkou = CType(_申請書, 申請書_確認申請書_昇降機).確認申請書_昇降機.第一面.計画変更
                                     ElseIf builds = 区分.工作物 Then
                                         keikakuHenkou = CType(_申請書, 申請書_確認申請書_工作物).確認申請書_工作物.第一面.計画変更
-                                    ElseIf builds = 区分.工作物Ⅱ Then
+                                    ElseIf builds = 区分.工作物２ Then
                                         keikakuHenkou = CType(_申請書, 申請書_確認申請書_工作物2).確認申請書_工作物2.第一面.計画変更
-                                    ElseIf builds = 区分.昇降機以外 Then
+                                    ElseIf builds = 区分.昇降機以外の建築設備 Then
                                         keikakuHenkou = CType(_申請書, 申請書_確認申請書_昇降機以外の建築設備).確認申請書_昇降機以外の建築設備.第一面.計画変更
                                     Else
                                         keikakuHenkou = Nothing
@@ -476,9 +476,9 @@ Partial Public Class 申請書データ読込ダイアログ
                                 mydocre.中間検査申請書.第一面.検査を申請する建築物等.建築設備_昇降機 = True
                             ElseIf builds = 区分.工作物 Then
                                 mydocre.中間検査申請書.第一面.検査を申請する建築物等.工作物_法第88条第1項 = True
-                            ElseIf builds = 区分.工作物Ⅱ Then
+                            ElseIf builds = 区分.工作物２ Then
                                 mydocre.中間検査申請書.第一面.検査を申請する建築物等.工作物_法第88条第2項 = True
-                            ElseIf builds = 区分.昇降機以外 Then
+                            ElseIf builds = 区分.昇降機以外の建築設備 Then
                                 mydocre.中間検査申請書.第一面.検査を申請する建築物等.建築設備_昇降機以外 = True
                             End If
                             mydocre.中間検査申請書.第三面.検査機関 = CInt(GlobalConst.検査機関.当機関).ToString("D")
@@ -498,9 +498,9 @@ Partial Public Class 申請書データ読込ダイアログ
                                 mydocre.完了検査申請書.第一面.検査を申請する建築物等.建築設備_昇降機 = True
                             ElseIf builds = 区分.工作物 Then
                                 mydocre.完了検査申請書.第一面.検査を申請する建築物等.工作物_法第88条第1項 = True
-                            ElseIf builds = 区分.工作物Ⅱ Then
+                            ElseIf builds = 区分.工作物２ Then
                                 mydocre.完了検査申請書.第一面.検査を申請する建築物等.工作物_法第88条第2項 = True
-                            ElseIf builds = 区分.昇降機以外 Then
+                            ElseIf builds = 区分.昇降機以外の建築設備 Then
                                 mydocre.完了検査申請書.第一面.検査を申請する建築物等.建築設備_昇降機以外 = True
                             End If
                             mydocre.完了検査申請書.第三面.検査機関 = CInt(GlobalConst.検査機関.当機関).ToString("D")
@@ -518,9 +518,9 @@ Partial Public Class 申請書データ読込ダイアログ
                                 mydocre.仮使用認定申請書.第一面.検査を申請する建築物等.建築設備_昇降機 = True
                             ElseIf builds = 区分.工作物 Then
                                 mydocre.仮使用認定申請書.第一面.検査を申請する建築物等.工作物_法第88条第1項 = True
-                            ElseIf builds = 区分.工作物Ⅱ Then
+                            ElseIf builds = 区分.工作物２ Then
                                 mydocre.仮使用認定申請書.第一面.検査を申請する建築物等.工作物_法第88条第2項 = True
-                            ElseIf builds = 区分.昇降機以外 Then
+                            ElseIf builds = 区分.昇降機以外の建築設備 Then
                                 mydocre.仮使用認定申請書.第一面.検査を申請する建築物等.建築設備_昇降機以外 = True
                             End If
                             mydocre.仮使用認定申請書.第二面.建築確認.検査機関 = CInt(GlobalConst.検査機関.当機関).ToString("D")

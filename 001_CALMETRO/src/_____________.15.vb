@@ -333,4 +333,65 @@ Partial Public Class 申請書データ読込ダイアログ
         End With
     End Sub
 
+#Region "検索条件"
+    ' The functions below take one 物件 element of the 物件インデックス (one per application: 物件ID, 物件名,
+    ' 区分, 申請書ID, 申請区分, 申請書種別, 最終更新日, ...).
+
+    ''' <summary>物件の並び順キー（最終更新日）</summary>
+    Private Function 物件並び順キー(x As XElement) As String
+        Return x.<最終更新日>.Value
+    End Function
+
+    ''' <summary>検索対象判定：開いている申請書と同じ区分の、別の申請書であること</summary>
+    Private Function 検索対象判定(x As XElement) As Boolean
+        Return CommonTools.ValInt(x.<区分>.Value) = _申請書.基本情報.区分 AndAlso x.<申請書ID>.Value <> _申請書.基本情報.申請書ID
+    End Function
+
+    ''' <summary>読込対象判定：開いている申請書と同じ申請区分（建築確認/計画通知）であること</summary>
+    Private Function 読込対象判定(x As XElement) As Boolean
+        Return GlobalConst.Get申請区分(x.<申請区分>.Value) = GlobalConst.Get申請区分(_申請書.基本情報.申請区分)
+    End Function
+
+    ''' <summary>確認申請書・計画変更確認申請書への読込：確認申請書か計画変更確認申請書であること</summary>
+    Private Function 読込対象判定_種別1_4(x As XElement) As Boolean
+        Dim 種別 As Integer = CommonTools.ValInt(x.<申請書種別>.Value)
+        Return 種別 = GlobalConst.申請書種別.確認申請書 OrElse 種別 = GlobalConst.申請書種別.計画変更確認申請書
+    End Function
+
+    ''' <summary>
+    ''' 中間検査申請書・完了検査申請書への読込：確認申請書、計画変更確認申請書、または中間検査申請書から開いている種別までであること
+    ''' （中間検査申請書は完了検査申請書を読み込まない）
+    ''' </summary>
+    Private Function 読込対象判定_種別2_3(x As XElement) As Boolean
+        Dim 種別 As Integer = CommonTools.ValInt(x.<申請書種別>.Value)
+        Return 読込対象判定_種別1_4(x) OrElse (種別 >= GlobalConst.申請書種別.中間検査申請書 AndAlso 種別 <= _申請書.基本情報.申請書種別)
+    End Function
+
+    ''' <summary>複写対象判定：工事監理の状況を持つ中間検査申請書か完了検査申請書であること</summary>
+    Private Function 複写対象判定(x As XElement) As Boolean
+        Dim 種別 As Integer = CommonTools.ValInt(x.<申請書種別>.Value)
+        Return 種別 = GlobalConst.申請書種別.中間検査申請書 OrElse 種別 = GlobalConst.申請書種別.完了検査申請書
+    End Function
+
+    ''' <summary>複写データ判定：申請書データファイル（DataPath\物件ID\区分名\申請書ID.xml）が存在すること</summary>
+    Private Function 複写データ判定(x As XElement) As Boolean
+        Return File.Exists(Path.Combine(AppSettings.UserConfig.DataPath, x.<物件ID>.Value, GlobalConst.Get区分名(CommonTools.ValInt(x.<区分>.Value)), x.<申請書ID>.Value & ".xml"))
+    End Function
+
+    ''' <summary>物件グループキー（物件ID）。一つの物件からは一件だけを一覧に出す。</summary>
+    Private Function 物件グループキー(x As XElement) As String
+        Return x.<物件ID>.Value
+    End Function
+
+    ''' <summary>複写する申請書の並び順キー：完了検査申請書を中間検査申請書より優先し、同じ種別では最終更新日の新しいもの</summary>
+    Private Function 複写並び順キー(x As XElement) As String
+        Return x.<申請書種別>.Value & x.<最終更新日>.Value
+    End Function
+
+    ''' <summary>読み込む申請書の並び順キー：開いている申請書と同じ種別を優先し、次に最終更新日の新しいもの</summary>
+    Private Function 読込並び順キー(x As XElement) As String
+        Return If(CommonTools.ValInt(x.<申請書種別>.Value) = _申請書.基本情報.申請書種別, "1", "0") & x.<最終更新日>.Value
+    End Function
+#End Region
+
 End Class

@@ -43,30 +43,30 @@ Partial Public Class 申請書データ読込ダイアログ
 
             '【確認済】変更管理台帳_No.35:[読込：添付ファイル選択]：申請ファイルの内容が正しくない場合、申請書種別を指定すべき
             '           該当の申請書種別のファイルであるかチェックを行うよう修正 2013/4/4
-            If _申請書.基本情報.申請書種別 = 申請書種別_制度概要.確認 Then
+            If _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書 Then
                 '申請書種別：確認の場合、申請書種別：確認以外はエラー
-                If 申請書種別 <> 申請書種別_制度概要.確認 Then
+                If 申請書種別 <> GlobalConst.申請書種別.確認申請書 Then
                     ' Each open type accepts files of its own stage or an earlier one. 確認 takes
                     ' only 確認, 確認検査 adds itself, 中間検査 adds itself, and 完了検査 accepts all four.
                     ' Other open types are not checked here.
                     MessageBox.Show("指定したファイルの申請書が読み込み対象ではありません。" & vbCrLf & "確認申請書のファイルのみ読み込むことができます。", Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Exit Sub
                 End If
-            ElseIf _申請書.基本情報.申請書種別 = 申請書種別_制度概要.確認検査 Then
+            ElseIf _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.計画変更確認申請書 Then
                 '申請書種別：確認検査の場合、申請書種別：確認または確認検査以外はエラー
-                If 申請書種別 <> 申請書種別_制度概要.確認 AndAlso 申請書種別 <> 申請書種別_制度概要.確認検査 Then
+                If 申請書種別 <> GlobalConst.申請書種別.確認申請書 AndAlso 申請書種別 <> GlobalConst.申請書種別.計画変更確認申請書 Then
                     MessageBox.Show("指定したファイルの申請書が読み込み対象ではありません。" & vbCrLf & "確認申請書のファイルのみ読み込むことができます。", Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Exit Sub
                 End If
-            ElseIf _申請書.基本情報.申請書種別 = 申請書種別_制度概要.中間検査 Then
+            ElseIf _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.中間検査申請書 Then
                 '申請書種別：中間検査の場合、申請書種別：確認または確認検査または中間検査以外はエラー
-                If 申請書種別 <> 申請書種別_制度概要.確認 AndAlso 申請書種別 <> 申請書種別_制度概要.確認検査 AndAlso 申請書種別 <> 申請書種別_制度概要.中間検査 Then
+                If 申請書種別 <> GlobalConst.申請書種別.確認申請書 AndAlso 申請書種別 <> GlobalConst.申請書種別.計画変更確認申請書 AndAlso 申請書種別 <> GlobalConst.申請書種別.中間検査申請書 Then
                     MessageBox.Show("指定したファイルの申請書が読み込み対象ではありません。" & vbCrLf & "確認申請書又は中間検査申請書のファイルのみ読み込むことができます。", Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Exit Sub
                 End If
-            ElseIf _申請書.基本情報.申請書種別 = 申請書種別_制度概要.完了検査 Then
+            ElseIf _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.完了検査申請書 Then
                 '申請書種別：完了検査の場合、申請書種別：確認または確認検査または中間検査または完了検査以外はエラー
-                If 申請書種別 <> 申請書種別_制度概要.確認 AndAlso 申請書種別 <> 申請書種別_制度概要.確認検査 AndAlso 申請書種別 <> 申請書種別_制度概要.中間検査 AndAlso 申請書種別 <> 申請書種別_制度概要.完了検査 Then
+                If 申請書種別 <> GlobalConst.申請書種別.確認申請書 AndAlso 申請書種別 <> GlobalConst.申請書種別.計画変更確認申請書 AndAlso 申請書種別 <> GlobalConst.申請書種別.中間検査申請書 AndAlso 申請書種別 <> GlobalConst.申請書種別.完了検査申請書 Then
                     MessageBox.Show("指定したファイルの申請書が読み込み対象ではありません。" & vbCrLf & "確認申請書又は中間検査申請書又は完了検査申請書のファイルのみ読み込むことができます。", Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Exit Sub
                 End If
@@ -180,11 +180,11 @@ Partial Public Class 申請書データ読込ダイアログ
             ' Confirmation-type applications take the Excel data straight into the open
             ' application. Every other type first reads it into a separate entity, turns that into
             ' XML and merges it through an import definition.
-            If (Me._申請書.基本情報.申請書種別 = 申請書種別_制度概要.確認) OrElse (Me._申請書.基本情報.申請書種別 = 申請書種別_制度概要.確認検査) Then
+            If (Me._申請書.基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書) OrElse (Me._申請書.基本情報.申請書種別 = GlobalConst.申請書種別.計画変更確認申請書) Then
                 ReadExcel(defineReader, Me._申請書)
 
                 ' 読み込んだ値(null/Nothing かどうか)で「定格速度_上昇下降速度が異なる」を制御する
-                If Me._申請書.基本情報.区分 = 区分_制度概要.昇降機 Then
+                If Me._申請書.基本情報.区分 = GlobalConst.区分.昇降機 Then
                     ' This cast holds only while the 昇降機 category always means a 申請書_確認申請書_昇降機
                     ' entity. Any other entity raises InvalidCastException, which is caught below.
                     Dim 昇降機 = DirectCast(CObj(Me._申請書), 申請書_確認申請書_昇降機).確認申請書_昇降機.第二面
@@ -255,11 +255,11 @@ Partial Public Class 申請書データ読込ダイアログ
                         ' An intermediate inspection workbook goes straight into an intermediate
                         ' application. A completion application gets it through the 中間検査 entity
                         ' and the 完了検査_中間検査取込 definition.
-                        If Me._申請書.基本情報.申請書種別 = 申請書種別_制度概要.中間検査 Then
+                        If Me._申請書.基本情報.申請書種別 = GlobalConst.申請書種別.中間検査申請書 Then
                             ReadExcel(defineReader, Me._申請書)
                             DecisionProgress(DataCodeEnum.中間検査, False, Nothing)
                             InputProgressCheck(DataCodeEnum.中間検査)
-                        ElseIf Me._申請書.基本情報.申請書種別 = 申請書種別_制度概要.完了検査 Then
+                        ElseIf Me._申請書.基本情報.申請書種別 = GlobalConst.申請書種別.完了検査申請書 Then
                             Dim excelEntity As Object
                             excelEntity = Type.GetType("CALMETRO.Entity.申請書_中間検査申請書").GetConstructor(Type.EmptyTypes).Invoke(Nothing)
 

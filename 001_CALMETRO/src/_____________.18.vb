@@ -136,7 +136,7 @@ Partial Public Class 申請書データ読込ダイアログ
             End If
 
             Dim wksTemplate As XElement = rootElement.Elements.First
-            For Each entity In list
+            For Each entity As Object In list
                 Dim wksElement = New XElement(wksTemplate)
                 rootElement.Add(wksElement)
 

@@ -53,12 +53,12 @@ Partial Public Class 申請書データ読込ダイアログ
         Dim xelm As XElement = XElement.Load(indexPath)
         Dim actresults = From actitem In xelm.Elements("物件")
                          Where
-                           ActFrem.isLike(actitem.Elements("物件名"), bukken) _
-                       AndAlso ActFrem.isLike(actitem.Elements("建築主名"), kentikubutsunushimei) _
-                       AndAlso ActFrem.isLike(actitem.Elements("地名地番_都道府県"), todoufuken) _
-                       AndAlso ActFrem.isLike(actitem.Elements("地名地番_市区郡"), shikugun) _
-                       AndAlso ActFrem.isLike(actitem.Elements("代理者_氏名"), dairinin) _
-                       AndAlso ActFrem.isLike(actitem.Elements("設計者_申請_氏名"), setukeisya) _
+                           (actitem.Elements("物件名").Value Like bukken) _
+                       AndAlso (actitem.Elements("建築主名").Value Like kentikubutsunushimei) _
+                       AndAlso (actitem.Elements("地名地番_都道府県").Value Like todoufuken) _
+                       AndAlso (actitem.Elements("地名地番_市区郡").Value Like shikugun) _
+                       AndAlso (actitem.Elements("代理者_氏名").Value Like dairinin) _
+                       AndAlso (actitem.Elements("設計者_申請_氏名").Value Like setukeisya) _
                      Select actitem
         Me.SearchEnergySavingDataGridView.Rows.Clear()
         If actresults IsNot Nothing Then

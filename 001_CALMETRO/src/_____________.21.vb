@@ -39,11 +39,11 @@ Partial Public Class 申請書データ読込ダイアログ
                 要素.Name = 要素.Name.LocalName
             Next
 
-            Dim 申請書_ABSパス As String = Path.Combine(Util.AppSettings.GetTemplatePath, "確認申請書_建築物_申プロ取込.xml")
+            Dim 申請書_ABSパス As String = Path.Combine(AppSettings.GetTemplatePath, "確認申請書_建築物_申プロ取込.xml")
             Dim 定義XML = XElement.Load(申請書_ABSパス)
 
             Dim 申請書_確認申請書_建築物 As New Entity.申請書_確認申請書_建築物
-            Util.ReadXmlWithDefine_申プロ(申請書_確認申請書_建築物, 申プロデータ, 定義XML, String.Empty)
+            ReadXmlWithDefine_申プロ(申請書_確認申請書_建築物, 申プロデータ, 定義XML, String.Empty)
 
             Dim 確認申請書_建築物 As Entity.確認申請書_建築物 = 申請書_確認申請書_建築物.確認申請書_建築物
 

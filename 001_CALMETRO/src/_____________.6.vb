@@ -307,7 +307,7 @@ Partial Public Class 申プロデータ読込ダイアログ
             If Me.Panel_第六面_建築物の構造.Visible Then
                 For Each dgvr As DataGridViewRow In Me.DataGridView_第六面_建築物の構造.Rows
                     ' The number cell holds two parts joined by a hyphen, for example "2-1"
-                    ' selects 第六面番号 2 and 第1小項目番号 1. Value.ToString() throws on an empty cell, and
+                    ' selects 棟番号 2 and 番号 1. Value.ToString() throws on an empty cell, and
                     ' a value without a hyphen leaves no second element, so either case ends in
                     ' the catch below.
                     Dim 番号array As String() = dgvr.Cells(Me.Column_第六面_建築物の構造_番号.Name).Value.ToString().Split("-"c)
@@ -315,7 +315,7 @@ Partial Public Class 申プロデータ読込ダイアログ
                     Dim number2 As Integer = Convert.ToInt32(番号array(1))
 
                     ' Both numbers must match the same entry.
-                    With _申請書_確認申請書_建築物.確認申請書_建築物.第六面.First(Function(c) c.第六面番号 = number1 AndAlso c.第1小項目番号 = number2)
+                    With _申請書_確認申請書_建築物.確認申請書_建築物.第六面.First(Function(c) c.棟番号 = number1 AndAlso c.番号 = number2)
                         .建築物の高さ等.構造_主要 = Convert.ToString(dgvr.Cells(Me.Column_第六面_建築物の構造_主要構造.Name).Value)
                         .建築物の高さ等.構造_一部 = Convert.ToString(dgvr.Cells(Me.Column_第六面_建築物の構造_一部構造.Name).Value)
                     End With

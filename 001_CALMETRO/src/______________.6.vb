@@ -38,7 +38,7 @@ Public Class 入力フォーム_住宅部分の概要
         ' The blank first item lets an empty Text select "no number". Both ClearButton_Click and
         ' GetValues rely on this.
         Me.ComboBox_番号.Items.Add(String.Empty)
-        For Each entity In entityList
+        For Each entity As 建築工事届_一の建築物ごとの内容 In entityList
             ' Empty records are not offered as numbers.
             If Not entity.IsEmpty Then
                 Me.ComboBox_番号.Items.Add(entity.番号)

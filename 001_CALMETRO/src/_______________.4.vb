@@ -180,7 +180,7 @@ Public Class 申請書作成画面_中間検査申請書
             With .その他の建築主_設置者又は築造主
                 ' Only non-empty entries that have a number are checked, because the number is
                 ' part of the message path.
-                For Each data In .Where(Function(p) Not p.IsEmpty AndAlso p.番号.HasValue)
+                For Each data As Entity.建築主_設置者_築造主 In .Where(Function(p) Not p.IsEmpty AndAlso p.番号.HasValue)
                     If data.住所_都道府県 = "海外" Then
                         If Not String.IsNullOrEmpty(data.電話番号) AndAlso Not Regex.IsMatch(data.電話番号, "^(\+[0-9]{1,3}-)?[0-9-]{0,15}$") Then
                             errorMessages.AppendLine(String.Format("{0}はXX-XXXX-XXXXのように入力してください。国番号を含める場合は+XX-XX-XXXX-XXXXのように入力してください。", "中間検査申請書/第二面/その他の建築主_設置者又は築造主/建築主_設置者又は築造主(" & data.番号.Value.ToString & ")/電話番号"))
@@ -210,7 +210,7 @@ Public Class 申請書作成画面_中間検査申請書
 
             '今回申請以前の中間検査
             If .今回申請以前の中間検査チェック = "1" Then
-                For Each data In .今回申請以前の中間検査
+                For Each data As Entity.中間検査申請書_第三面_今回申請以前の中間検査 In .今回申請以前の中間検査
                     If data.検査機関 = GlobalConst.検査機関.当機関.ToString("D") Then
                         '検査機関が自機関の場合は交付年月と交付者の検証を行う
                         If entityKanri.IsAlternated(data.交付年月日, data.中間検査合格証交付者) Then

@@ -25,7 +25,7 @@ Public Class 申請書作成画面_見取図_配置図
     ''' <summary>
     ''' プレビューイベント
     ''' </summary>
-    Public Event Preview As Action(Of Func(Of String, SectionDocument), GlobalConst.申請書出力種別)
+    Public Event_Preview As Action(Of Func(Of String, SectionDocument), GlobalConst.申請書出力種別)
 
     ''' <summary>
     ''' コンストラクタ
@@ -335,7 +335,7 @@ Public Class 申請書作成画面_見取図_配置図
         Try
             ' GetReport is handed over as a callback, and the subscriber supplies the XML path.
             ' With no subscriber nothing happens.
-            RaiseEvent Preview(New Func(Of String, SectionDocument)(AddressOf GetReport), _出力帳票)
+            If Event_Preview IsNot Nothing Then Event_Preview.Invoke(New Func(Of String, SectionDocument)(AddressOf GetReport), _出力帳票)
         Catch ex As Exception
             OnError(ex, True)
         End Try

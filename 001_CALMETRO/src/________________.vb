@@ -149,7 +149,7 @@ Public Class 建築設備の種類複数選択ダイアログ
                 '順番通りに並べ直す
                 For i As Integer = 0 To Me._selectedItemList.Count - 1
                     ' Values come out in tick order; ticking B and then A gives "B、A".
-                    Dim str As String = Me._selectedItemList.Values.Cast(Of Object)(i).ToString
+                    Dim str As String = Me._selectedItemList.Values.Cast(Of Object)()(i).ToString
 
                     If i = 0 Then
                         Me._selectedItemValue = str

@@ -32,13 +32,13 @@ Partial Public Class 印刷ダイアログ_確認申請書_建築物
         ' adds only one item.
         If CheckList_確認申請書_建築物.Any(Function(p As NormalCheckBox) p.Checked) Then
             ' The saved project XML is loaded only when a confirmation-application page is ticked,
-            ' and on every such call. A value of exactly "4" picks the small-building variant. If
+            ' and on every such call. A value of exactly "4" (計画変更確認申請書) picks 計画変更確認申請書. If
             ' the element is missing, Value is Nothing and the standard form is used. A missing or
             ' malformed file throws here.
             Dim 申請書種別 As GlobalConst.申請書出力種別 =
                                If(XElement.Load(Me._xmlPath).<基本情報>.<申請書種別>.Value = Convert.ToString(4),
-                                GlobalConst.申請書出力種別.確認申請書_建築物_4号,
-                                GlobalConst.申請書出力種別.確認申請書_建築物)
+                                GlobalConst.申請書出力種別.計画変更確認申請書,
+                                GlobalConst.申請書出力種別.確認申請書)
             ret.Add(申請書種別)
         End If
 
@@ -77,8 +77,7 @@ Partial Public Class 印刷ダイアログ_確認申請書_建築物
     ''' <param name="outputPath">出力先パス</param>
     ''' <remarks></remarks>
     Protected Overrides Sub OutputOtherFile(outputPath As String)
-        ' This reads no checkbox, so the construction notice does not depend on the pages ticked
-        ' in this dialog.
-        Me.Output_建築工事届(outputPath)
+        ' Only the 建築工事届 checkbox decides this; the pages ticked in this dialog do not.
+        If Me.CheckBox_建築工事届.Checked Then Me.Output_建築工事届(outputPath)
     End Sub
 End Class

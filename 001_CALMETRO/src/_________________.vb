@@ -147,4 +147,108 @@ Partial Public Class 印刷ダイアログ_確認申請書_建築物
         Next
         Return False
     End Function
+
+    ''' <summary>
+    ''' クリックイベント　確認申請書（各面と選択可能な別紙を連動）
+    ''' </summary>
+    Private Sub CheckBox_確認申請書_建築物_Click(sender As Object, e As EventArgs) Handles CheckBox_確認申請書_建築物.Click
+        Try
+            Dim check As Boolean = Me.CheckBox_確認申請書_建築物.Checked
+            CheckedChange(check, Me.CheckBox_確認申請書_建築物_第一面, Me.CheckBox_確認申請書_建築物_第二面, Me.CheckBox_確認申請書_建築物_第三面, Me.CheckBox_確認申請書_建築物_第四面, _
+                          Me.CheckBox_確認申請書_建築物_第五面, Me.CheckBox_確認申請書_建築物_第六面, Me.CheckBox_確認申請書_建築物_昇降機の概要)
+            CheckedChange(check, 確認申請書_第二面_別紙)
+            CheckedChange(check, Me.CheckBox_確認申請書_建築物_別紙_他の許可認定等, Me.CheckBox_確認申請書_建築物_別紙_他の特定工程工事終了予定年月日, Me.CheckBox_確認申請書_建築物_別紙_他の床面積)
+        Catch ex As Exception
+            OnError(ex, True)
+        End Try
+    End Sub
+
+    ''' <summary>クリックイベント　確認申請書第二面（チェック時に第二面の別紙も選択）</summary>
+    Private Sub CheckBox_確認申請書_建築物_第二面_Click(sender As Object, e As EventArgs) Handles CheckBox_確認申請書_建築物_第二面.Click
+        Try
+            If Me.CheckBox_確認申請書_建築物_第二面.Checked Then CheckedChange(True, 確認申請書_第二面_別紙)
+        Catch ex As Exception
+            OnError(ex, True)
+        End Try
+    End Sub
+
+    ''' <summary>クリックイベント　確認申請書第三面（チェック時に第三面の別紙も選択）</summary>
+    Private Sub CheckBox_確認申請書_建築物_第三面_Click(sender As Object, e As EventArgs) Handles CheckBox_確認申請書_建築物_第三面.Click
+        Try
+            If Me.CheckBox_確認申請書_建築物_第三面.Checked Then CheckedChange(True, Me.CheckBox_確認申請書_建築物_別紙_他の許可認定等, Me.CheckBox_確認申請書_建築物_別紙_他の特定工程工事終了予定年月日)
+        Catch ex As Exception
+            OnError(ex, True)
+        End Try
+    End Sub
+
+    ''' <summary>クリックイベント　確認申請書第四面（チェック時に別紙（他の床面積）も選択）</summary>
+    Private Sub CheckBox_確認申請書_建築物_第四面_Click(sender As Object, e As EventArgs) Handles CheckBox_確認申請書_建築物_第四面.Click
+        Try
+            If Me.CheckBox_確認申請書_建築物_第四面.Checked Then CheckedChange(True, Me.CheckBox_確認申請書_建築物_別紙_他の床面積)
+        Catch ex As Exception
+            OnError(ex, True)
+        End Try
+    End Sub
+
+    ''' <summary>クリックイベント　建築計画概要書（各面と選択可能な別紙を連動）</summary>
+    Private Sub CheckBox_建築計画概要書_Click(sender As Object, e As EventArgs) Handles CheckBox_建築計画概要書.Click
+        Try
+            Dim check As Boolean = Me.CheckBox_建築計画概要書.Checked
+            CheckedChange(check, Me.CheckBox_建築計画概要書_第一面, Me.CheckBox_建築計画概要書_第二面, Me.CheckBox_建築計画概要書_第三面)
+            CheckedChange(check, 建築計画概要書_第一面_別紙)
+            CheckedChange(check, Me.CheckBox_建築計画概要書_別紙_他の許可認定等, Me.CheckBox_建築計画概要書_別紙_他の特定工程工事終了予定年月日)
+        Catch ex As Exception
+            OnError(ex, True)
+        End Try
+    End Sub
+
+    ''' <summary>クリックイベント　建築計画概要書第一面（チェック時に第一面の別紙も選択）</summary>
+    Private Sub CheckBox_建築計画概要書_第一面_Click(sender As Object, e As EventArgs) Handles CheckBox_建築計画概要書_第一面.Click
+        Try
+            If Me.CheckBox_建築計画概要書_第一面.Checked Then CheckedChange(True, 建築計画概要書_第一面_別紙)
+        Catch ex As Exception
+            OnError(ex, True)
+        End Try
+    End Sub
+
+    ''' <summary>クリックイベント　建築計画概要書第二面（チェック時に第二面の別紙も選択）</summary>
+    Private Sub CheckBox_建築計画概要書_第二面_Click(sender As Object, e As EventArgs) Handles CheckBox_建築計画概要書_第二面.Click
+        Try
+            If Me.CheckBox_建築計画概要書_第二面.Checked Then CheckedChange(True, Me.CheckBox_建築計画概要書_別紙_他の許可認定等, Me.CheckBox_建築計画概要書_別紙_他の特定工程工事終了予定年月日)
+        Catch ex As Exception
+            OnError(ex, True)
+        End Try
+    End Sub
+
+    ''' <summary>クリックイベント　委任状（チェック時に別紙（その他の委任者）も選択）</summary>
+    Private Sub CheckBox_委任状_Click(sender As Object, e As EventArgs) Handles CheckBox_委任状.Click
+        Try
+            If Me.CheckBox_委任状.Checked Then CheckedChange(True, Me.CheckBox_委任状_別紙_その他の委任者)
+        Catch ex As Exception
+            OnError(ex, True)
+        End Try
+    End Sub
+
+    ''' <summary>確認申請書第二面の別紙</summary>
+    Private ReadOnly Property 確認申請書_第二面_別紙 As NormalCheckBox()
+        Get
+            Return {Me.CheckBox_確認申請書_建築物_別紙_他の建築主, Me.CheckBox_確認申請書_建築物_別紙_その他の設計者, Me.CheckBox_確認申請書_建築物_別紙_構造設備設計一級建築士である旨の表示をしたもの, _
+                    Me.CheckBox_確認申請書_建築物_別紙_その他の建築設備の設計に関し意見を聴いた者, Me.CheckBox_確認申請書_建築物_別紙_その他の工事監理者, Me.CheckBox_確認申請書_建築物_別紙_他の工事施工者}
+        End Get
+    End Property
+
+    ''' <summary>建築計画概要書第一面の別紙</summary>
+    Private ReadOnly Property 建築計画概要書_第一面_別紙 As NormalCheckBox()
+        Get
+            Return {Me.CheckBox_建築計画概要書_別紙_他の建築主, Me.CheckBox_建築計画概要書_別紙_その他の設計者, Me.CheckBox_建築計画概要書_別紙_構造設備設計一級建築士である旨の表示をした者, _
+                    Me.CheckBox_建築計画概要書_別紙_その他の建築設備の設計に関し意見を聴いた者, Me.CheckBox_建築計画概要書_別紙_その他の工事監理者, Me.CheckBox_建築計画概要書_別紙_他の工事施工者}
+        End Get
+    End Property
+
+    ''' <summary>連動チェック：選択可能（Enabled）なチェックボックスだけを check にします。</summary>
+    Private Sub CheckedChange(ByVal check As Boolean, ByVal ParamArray boxes() As NormalCheckBox)
+        For Each box As NormalCheckBox In boxes
+            If box.Enabled Then box.Checked = check
+        Next
+    End Sub
 End Class

@@ -488,9 +488,8 @@ Public Class 申請書作成画面_確認申請書_工作物2_第二面
             GetValues_築造主等の概要()
 
             If Event_Preview IsNot Nothing Then
-                ' 申請書種別 1 previews as a confirmation application. Every other value previews as a
-                ' plan notice.
-                Event_Preview.Invoke(AddressOf GetReport, If(申請書_確認申請書_工作物2.基本情報.申請書種別 = 1, GlobalConst.申請書出力種別.確認申請書, GlobalConst.申請書出力種別.計画通知書))
+                ' 申請書種別 1 (確認申請書) previews as 確認申請書; any other value as 計画変更確認申請書.
+                Event_Preview.Invoke(AddressOf GetReport, If(申請書_確認申請書_工作物2.基本情報.申請書種別 = 1, GlobalConst.申請書出力種別.確認申請書, GlobalConst.申請書出力種別.計画変更確認申請書))
             End If
 
         Catch ex As Exception

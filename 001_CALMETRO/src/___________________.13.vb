@@ -449,7 +449,7 @@ Partial Public Class 申請書作成画面_完了検査申請書_第三面
                     Dim publisher As String
                     Dim tempDate As Date
                     If gridRow.Cells(交付年月日).Value IsNot Nothing AndAlso
-                        Util.CommonTools.DateTryParse(gridRow.Cells(交付年月日).Value.ToString, tempDate) Then
+                        CommonTools.DateTryParse(gridRow.Cells(交付年月日).Value.ToString, tempDate) Then
                         publisher = kikan.Get発行者名(tempDate)
                     Else
                         publisher = AppSettings.UserConfig.Representative
@@ -508,7 +508,7 @@ Partial Public Class 申請書作成画面_完了検査申請書_第三面
                     Dim kikan = New CALMETRO.Entity.検査機関
 
                     Dim tempDate As Date
-                    If gridRow.Cells(e.ColumnIndex).Value IsNot Nothing AndAlso Util.CommonTools.DateTryParse(gridRow.Cells(e.ColumnIndex).Value.ToString, tempDate) Then
+                    If gridRow.Cells(e.ColumnIndex).Value IsNot Nothing AndAlso CommonTools.DateTryParse(gridRow.Cells(e.ColumnIndex).Value.ToString, tempDate) Then
                         gridRow.Cells(中間検査合格証交付者).Value =
                             String.Concat(AppSettings.UserConfig.Organization, " ", kikan.Get発行者名(tempDate))
 
@@ -527,7 +527,7 @@ Partial Public Class 申請書作成画面_完了検査申請書_第三面
                     Dim kikan = New CALMETRO.Entity.検査機関
 
                     Dim tempDate As Date
-                    If gridRow.Cells(e.ColumnIndex).Value IsNot Nothing AndAlso Util.CommonTools.DateTryParse(gridRow.Cells(e.ColumnIndex).Value.ToString, tempDate) Then
+                    If gridRow.Cells(e.ColumnIndex).Value IsNot Nothing AndAlso CommonTools.DateTryParse(gridRow.Cells(e.ColumnIndex).Value.ToString, tempDate) Then
                         gridRow.Cells(中間検査合格証交付者).Value =
                             String.Concat(AppSettings.UserConfig.Organization, " ", kikan.Get発行者名(tempDate))
 
@@ -541,7 +541,7 @@ Partial Public Class 申請書作成画面_完了検査申請書_第三面
                     CType(sender, DataGridView).CurrentCell IsNot Nothing AndAlso
                     gridRow.Cells(e.ColumnIndex).Value IsNot Nothing Then
 
-                    Dim temp回数 As String = Util.CommonTools.ReplaceMask(gridRow.Cells(e.ColumnIndex).Value.ToString, Const回数mask)
+                    Dim temp回数 As String = CommonTools.ReplaceMask(gridRow.Cells(e.ColumnIndex).Value.ToString, Const回数mask)
                     If String.IsNullOrEmpty(temp回数) Then
                         CType(sender, DataGridView).Rows(e.RowIndex).Cells(e.ColumnIndex).Value = String.Empty
                     Else

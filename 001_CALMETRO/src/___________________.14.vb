@@ -2,6 +2,7 @@ Imports GrapeCity.ActiveReports.Document.Section
 
 Partial Public Class 申請書作成画面_完了検査申請書_第三面
     Inherits MasterControl
+    Private Const vbIdeographicSpace As String = "　" '全角スペース
 
     '確認済証を出した機関チェック
     Private Sub RadioButton_検査機関_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton_検査機関_確認済証を当機関から受けた.CheckedChanged

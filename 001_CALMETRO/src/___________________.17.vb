@@ -64,6 +64,8 @@ Public Class プレビューダイアログ
             ' them.
             Me.ActiveReportsViewer.Toolbar.ToolStrip.Items(0).Text = "印刷"
             Me.ActiveReportsViewer.Toolbar.ToolStrip.Items(0).DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.ImageAndText
+            'PDF出力ボタン
+            Me.ActiveReportsViewer.Toolbar.ToolStrip.Items.Add("PDF出力", Nothing, AddressOf ExportPdfButtonClick)
 
         Catch ex As Exception
             Me.OnError(ex, True)

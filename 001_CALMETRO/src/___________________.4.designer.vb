@@ -1537,7 +1537,7 @@ Partial Class 申請書作成画面_中間検査申請書_第三面
         '
         Me.申請する工事の概要_今回申請以前の中間検査_回数.HeaderText = "回数"
         Me.申請する工事の概要_今回申請以前の中間検査_回数.ImeMode = System.Windows.Forms.ImeMode.Alpha
-        Me.申請する工事の概要_今回申請以前の中間検査_回数.Mask = CALMETRO.Const回数mask
+        Me.申請する工事の概要_今回申請以前の中間検査_回数.Mask = Const回数mask
         Me.申請する工事の概要_今回申請以前の中間検査_回数.Name = "申請する工事の概要_今回申請以前の中間検査_回数"
         Me.申請する工事の概要_今回申請以前の中間検査_回数.Width = 50
         '
@@ -1734,7 +1734,7 @@ Partial Class 申請書作成画面_中間検査申請書_第三面
         '
         Me.申請する工事の概要_今回申請以降の中間検査_回数.HeaderText = "回数"
         Me.申請する工事の概要_今回申請以降の中間検査_回数.ImeMode = System.Windows.Forms.ImeMode.Alpha
-        Me.申請する工事の概要_今回申請以降の中間検査_回数.Mask = CALMETRO.Const回数mask
+        Me.申請する工事の概要_今回申請以降の中間検査_回数.Mask = Const回数mask
         Me.申請する工事の概要_今回申請以降の中間検査_回数.Name = "申請する工事の概要_今回申請以降の中間検査_回数"
         Me.申請する工事の概要_今回申請以降の中間検査_回数.Width = 50
         '
@@ -2078,7 +2078,7 @@ Partial Class 申請書作成画面_中間検査申請書_第三面
         Me.他の今回申請以前の中間検査_回数.DefaultCellStyle = DataGridViewCellStyle37
         Me.他の今回申請以前の中間検査_回数.HeaderText = "回数"
         Me.他の今回申請以前の中間検査_回数.ImeMode = System.Windows.Forms.ImeMode.Alpha
-        Me.他の今回申請以前の中間検査_回数.Mask = CALMETRO.Const回数mask
+        Me.他の今回申請以前の中間検査_回数.Mask = Const回数mask
         Me.他の今回申請以前の中間検査_回数.Name = "他の今回申請以前の中間検査_回数"
         Me.他の今回申請以前の中間検査_回数.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
         Me.他の今回申請以前の中間検査_回数.Width = 50
@@ -2221,7 +2221,7 @@ Partial Class 申請書作成画面_中間検査申請書_第三面
         Me.他の今回申請以降の中間検査_回数.DefaultCellStyle = DataGridViewCellStyle45
         Me.他の今回申請以降の中間検査_回数.HeaderText = "回数"
         Me.他の今回申請以降の中間検査_回数.ImeMode = System.Windows.Forms.ImeMode.Alpha
-        Me.他の今回申請以降の中間検査_回数.Mask = CALMETRO.Const回数mask
+        Me.他の今回申請以降の中間検査_回数.Mask = Const回数mask
         Me.他の今回申請以降の中間検査_回数.Name = "他の今回申請以降の中間検査_回数"
         Me.他の今回申請以降の中間検査_回数.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
         Me.他の今回申請以降の中間検査_回数.Width = 50

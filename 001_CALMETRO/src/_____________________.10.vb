@@ -123,8 +123,8 @@ Partial Public Class 申請書作成画面_確認申請書_建築物_第三面
     Private Sub Button_プレビュー_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_プレビュー.Click
         Try
             Save_建築物及びその敷地に関する事項()
-            ' Output type is 制限適合確認 only when 申請書種別 is 1. Every other value gives 申請不要証明.
-            RaiseEvent Event_Preview(AddressOf GetReport, If(_申請書_確認申請書_建築物.基本情報.申請書種別 = 1, GlobalConst.申請書出力種別.制限適合確認, GlobalConst.申請書出力種別.申請不要証明))
+            ' 申請書種別 1 (確認申請書) previews as 確認申請書; any other value as 計画変更確認申請書.
+            If Event_Preview IsNot Nothing Then Event_Preview.Invoke(AddressOf GetReport, If(_申請書_確認申請書_建築物.基本情報.申請書種別 = 1, GlobalConst.申請書出力種別.確認申請書, GlobalConst.申請書出力種別.計画変更確認申請書))
         Catch ex As Exception
             OnError(ex, True)
         End Try

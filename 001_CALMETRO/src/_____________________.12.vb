@@ -324,8 +324,8 @@ Public Class 申請書作成画面_確認申請書_建築物_第二面
             Save_建築主等の概要()
 
             If Event_Preview IsNot Nothing Then
-                ' A 申請書種別 of 1 prints as an application. Any other value prints as a notification.
-                Event_Preview(AddressOf GetReport, If(Me.申請書_確認申請書_建築物.基本情報.申請書種別 = 1, GlobalConst.申請書出力種別.申請書, GlobalConst.申請書出力種別.届出書))
+                ' 申請書種別 1 (確認申請書) previews as 確認申請書; any other value as 計画変更確認申請書.
+                Event_Preview(AddressOf GetReport, If(Me.申請書_確認申請書_建築物.基本情報.申請書種別 = 1, GlobalConst.申請書出力種別.確認申請書, GlobalConst.申請書出力種別.計画変更確認申請書))
             End If
 
         Catch ex As Exception

@@ -24,7 +24,7 @@ Public Class 申請書作成画面_確認申請書_昇降機_第二面
 
         ' The change-summary fields are hidden in the designer and appear only for plan-change
         ' applications.
-        If Me.申請書_確認申請書_昇降機.基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書_計画変更 Then
+        If Me.申請書_確認申請書_昇降機.基本情報.申請書種別 = GlobalConst.申請書種別.計画変更確認申請書 Then
             Me.Label_変更概要.Visible = True
             Me.TextBox_変更概要.Visible = True
             Me.TextBox_備考.Margin = New Padding(6, 0, 3, 10)
@@ -417,8 +417,8 @@ Public Class 申請書作成画面_確認申請書_昇降機_第二面
             Me.GetValues_設置者等の概要()
             ' With no handler attached, the preview button only collects values.
             If Event_Preview IsNot Nothing Then
-                ' Only 確認申請書_計画 maps to the 計画 output type; every other form type prints as 通常.
-                Event_Preview.Invoke(AddressOf GetReport, If(申請書_確認申請書_昇降機.基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書_計画, GlobalConst.申請書出力種別.計画, GlobalConst.申請書出力種別.通常))
+                ' 計画変更確認申請書 previews as 計画変更確認申請書; every other form type as 確認申請書.
+                Event_Preview.Invoke(AddressOf GetReport, If(申請書_確認申請書_昇降機.基本情報.申請書種別 = GlobalConst.申請書種別.計画変更確認申請書, GlobalConst.申請書出力種別.計画変更確認申請書, GlobalConst.申請書出力種別.確認申請書))
             End If
 
         Catch ex As Exception

@@ -349,15 +349,15 @@ Public Class 申請書作成画面_確認申請書_工作物_第二面
 
 #Region "Preview"
 
-    Public Event Preview As Action(Of Func(Of String, GrapeCity.ActiveReports.Document.SectionDocument), GlobalConst.申請書出力種別)
+    Public Event_Preview As Action(Of Func(Of String, GrapeCity.ActiveReports.Document.SectionDocument), GlobalConst.申請書出力種別)
     Private Sub Button_プレビュー_Click(sender As System.Object, e As System.EventArgs) Handles Button_プレビュー.Click
         Try
             ' The main tab's Leave may not have fired yet, so its controls are read into the
             ' entity first. Without this, the preview would print stale values.
             Call GetValues_築造主等の概要()
 
-            ' A 申請書種別 of 1 previews as 正本; every other value previews as 副本.
-            RaiseEvent Preview(AddressOf GetReport, If(申請書_確認申請書_工作物.基本情報.申請書種別 = 1, GlobalConst.申請書出力種別.正本, GlobalConst.申請書出力種別.副本))
+            ' 申請書種別 1 (確認申請書) previews as 確認申請書; any other value as 計画変更確認申請書.
+            If Event_Preview IsNot Nothing Then Event_Preview.Invoke(AddressOf GetReport, If(申請書_確認申請書_工作物.基本情報.申請書種別 = 1, GlobalConst.申請書出力種別.確認申請書, GlobalConst.申請書出力種別.計画変更確認申請書))
 
         Catch ex As Exception
             OnError(ex, True)

@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports CALMETRO.Entity
 Imports GrapeCity.ActiveReports
 Imports GrapeCity.ActiveReports.Document
-Imports CALMETRO.Entity.GlobalConst
+Imports CALMETRO.GlobalConst
 Imports CALMETRO.CommonTools
 Imports System.Text
 
@@ -12,7 +12,7 @@ Public Class 申請書作成画面_確認申請書_建築物_第六面
     Private _申請書_確認申請書_建築物 As 申請書_確認申請書_建築物
     Private _CurrentIndex As Integer?
     '印刷処理
-    Public Event Event_Preview As Action(Of Func(Of String, SectionDocument), 申請書出力種別)
+    Public Event_Preview As Action(Of Func(Of String, SectionDocument), 申請書出力種別)
 
     Public Property 申請書_確認申請書_建築物() As 申請書_確認申請書_建築物
         Get
@@ -450,7 +450,7 @@ Public Class 申請書作成画面_確認申請書_建築物_第六面
             _申請書_確認申請書_建築物.確認申請書_建築物.第六面 = 入力フォーム_建築物独立部分概要.GetValues()
             ' GetReport is handed over as a callback, and the receiver of Event_Preview supplies
             ' the XML file path.
-            RaiseEvent Event_Preview(AddressOf GetReport, 申請書出力種別.確認申請書)
+            If Event_Preview IsNot Nothing Then Event_Preview.Invoke(AddressOf GetReport, 申請書出力種別.確認申請書)
         Catch ex As Exception
             OnError(ex, True)
         End Try

@@ -90,18 +90,18 @@ Public Class 印刷ダイアログ_確認申請書_昇降機以外の建築設�
             ' cases.
             Dim rp As GrapeCity.ActiveReports.SectionReport = Nothing
             Select Case applKbn
-                Case GlobalConst.申請区分_Enum.確認申請
+                Case GlobalConst.申請区分.建築確認
                     Select Case applType
-                        Case GlobalConst.申請書種別_Enum.確認申請書_昇降機以外
+                        Case GlobalConst.申請書種別.確認申請書
                             rp = New Reports.確認申請書_昇降機以外の建築設備_第1面
-                        Case GlobalConst.申請書種別_Enum.計画変更確認申請書_昇降機以外
+                        Case GlobalConst.申請書種別.計画変更確認申請書
                             rp = New Reports.計画変更確認申請書_昇降機以外の建築設備_第1面
                     End Select
-                Case GlobalConst.申請区分_Enum.完了検査申請
+                Case GlobalConst.申請区分.計画通知
                     Select Case applType
-                        Case GlobalConst.申請書種別_Enum.確認申請書_昇降機以外
+                        Case GlobalConst.申請書種別.確認申請書
                             rp = New Reports.計画通知書_昇降機以外の建築設備_第1面
-                        Case GlobalConst.申請書種別_Enum.計画変更確認申請書_昇降機以外
+                        Case GlobalConst.申請書種別.計画変更確認申請書
                             rp = New Reports.計画変更通知書_昇降機以外の建築設備_第1面
                     End Select
             End Select
@@ -168,7 +168,7 @@ Public Class 印刷ダイアログ_確認申請書_昇降機以外の建築設�
         ' group.
         If base_checks1.Any(Function(p) p.Checked) Then
             Dim type As GlobalConst.申請書出力種別 =
-                If(XElement.Load(Me._xmlPath).<基本情報>.<申請書種別>.Value = Convert.ToString(GlobalConst.申請書種別_Enum.計画変更確認申請書_昇降機以外), 2, 1)
+                If(XElement.Load(Me._xmlPath).<基本情報>.<申請書種別>.Value = Convert.ToString(CInt(GlobalConst.申請書種別.計画変更確認申請書)), 2, 1)
             ret.Add(type)
         End If
 

@@ -113,9 +113,8 @@ Public Class 申請書作成画面_確認申請書_昇降機以外の建築設�
             Me.申請書_確認申請書_昇降機以外の建築設備.確認申請書_昇降機以外の建築設備.第一面.その他の申請者 = 入力フォーム_その他の申請者.GetValues()
 
             If Event_Preview IsNot Nothing Then
-                ' 申請書種別 1 shows the form on screen; any other value, including 4, sends it to
-                ' print.
-                Event_Preview(AddressOf GetReport, If(_申請書_確認申請書_昇降機以外の建築設備.基本情報.申請書種別 = 1, 申請書出力種別.表示, 申請書出力種別.印刷))
+                ' 申請書種別 1 (確認申請書) previews as 確認申請書; any other value as 計画変更確認申請書.
+                Event_Preview(AddressOf GetReport, If(_申請書_確認申請書_昇降機以外の建築設備.基本情報.申請書種別 = 1, GlobalConst.申請書出力種別.確認申請書, GlobalConst.申請書出力種別.計画変更確認申請書))
             End If
 
         Catch ex As Exception

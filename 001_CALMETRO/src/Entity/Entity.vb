@@ -1339,9 +1339,9 @@ Namespace Entity
 
 #Region "プロパティ"
         ''' <summary>番号</summary>
-        Public Property 番号 As Integer? Implements IIndexable.Index
+        Public Property 番号 As Integer? Implements IIndexable.番号
             Get
-                ' This is the IIndexable.Index implementation. It is nullable, so an unnumbered
+                ' This is the IIndexable.番号 implementation. It is nullable, so an unnumbered
                 ' entry returns Nothing here, not zero.
                 Return _番号
             End Get
@@ -1400,7 +1400,7 @@ Namespace Entity
 
         ''' <summary>空の内容かどうか確認する</summary>
         ''' <returns>空ならtrue</returns>
-        Public Function IsEmpty() As Boolean
+        Public Function IsEmpty() As Boolean Implements IIndexable.IsEmpty
             ' 番号 is not checked, so an entry with only its index set still counts as empty. A
             ' string counts as empty only when it is Nothing or "", so a single space makes the
             ' entry non-empty. 日付 counts as content as soon as it has any value.

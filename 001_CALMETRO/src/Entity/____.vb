@@ -146,7 +146,7 @@ Public Class 検査機関
         If issueDate Is Nothing OrElse String.IsNullOrEmpty(checkName) Then
             Return False
         End If
-        For Each entity In Get発行者リスト()
+        For Each entity As 検査機関_発行者 In Get発行者リスト()
             ' Substring match, so checkName may carry the 役職 and spacing of 発行者名 and still match
             ' an entry.
             If checkName.Contains(entity.姓) AndAlso checkName.Contains(entity.名) Then

@@ -249,7 +249,7 @@ Namespace Entity
         ''' since String.IsNullOrEmpty does not trim. These fields start as Nothing rather than "",
         ''' and this test treats both the same way.
         ''' </summary>
-        Public Function IsEmpty() As Boolean
+        Public Function IsEmpty() As Boolean Implements IIndexable.IsEmpty
 
             If (String.IsNullOrEmpty(Me.氏名) AndAlso
                 String.IsNullOrEmpty(Me.営業所名_建築士事務所名) AndAlso
@@ -369,7 +369,7 @@ Namespace Entity
         ''' Same rule as the builder check, with 営業所名 in place of 営業所名_建築士事務所名. 番号 is ignored here
         ''' too, and text made only of spaces counts as filled.
         ''' </summary>
-        Public Function IsEmpty() As Boolean
+        Public Function IsEmpty() As Boolean Implements IIndexable.IsEmpty
 
             If (String.IsNullOrEmpty(Me.氏名) AndAlso
                 String.IsNullOrEmpty(Me.営業所名) AndAlso
@@ -488,7 +488,7 @@ Namespace Entity
         ''' Field for field the same test as the builder row. When a field is added to or dropped
         ''' from one of these lists, the others need to be compared with it.
         ''' </summary>
-        Public Function IsEmpty() As Boolean
+        Public Function IsEmpty() As Boolean Implements IIndexable.IsEmpty
 
             If (String.IsNullOrEmpty(Me.氏名) AndAlso
                 String.IsNullOrEmpty(Me.営業所名_建築士事務所名) AndAlso
@@ -724,7 +724,7 @@ Namespace Entity
         ''' be Nothing, or this throws NullReferenceException. A floor area or cost of 0 has a
         ''' value, so it makes the row non-empty.
         ''' </summary>
-        Public Function IsEmpty() As Boolean
+        Public Function IsEmpty() As Boolean Implements IIndexable.IsEmpty
 
             ' Each flag test reads "Nothing or False", so an unticked box stored either way leaves
             ' the row empty. 木造 = True on its own is enough to return False.
@@ -1282,7 +1282,7 @@ Namespace Entity
         ''' non-Nothing. If a setter stored Nothing in one, this call throws NullReferenceException
         ''' instead of answering.
         ''' </summary>
-        Public Function IsEmpty() As Boolean
+        Public Function IsEmpty() As Boolean Implements IIndexable.IsEmpty
 
             ' A zero counts as filled here. 戸数1 = 0 or a floor area of 0 has a value, so either
             ' one makes the row non-empty. Every Boolean? flag counts as blank both when Nothing

@@ -33,7 +33,7 @@ Public Class 工事施工者
     ''' <summary>
     ''' クリア判定
     ''' </summary>
-    Public Function IsEmpty() As Boolean
+    Public Function IsEmpty() As Boolean Implements IIndexable.IsEmpty
         ' A row with no name, or with only the placeholder NotSet, is empty only if every other
         ' text field is null or empty. 番号 and the four flags are never checked.
         If String.IsNullOrEmpty(氏名) OrElse 氏名 = NotSet Then

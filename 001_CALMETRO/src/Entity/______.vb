@@ -92,7 +92,7 @@ Public Class 工作物の概要
     ''' a row holding only totals still counts as empty. Each nested If has to pass before True is
     ''' returned. Any set value drops through to the final False.
     ''' </summary>
-    Public Function IsEmpty() As Boolean
+    Public Function IsEmpty() As Boolean Implements IIndexable.IsEmpty
         ' Strings are empty when Nothing or "". A lone space counts as input.
         If String.IsNullOrEmpty(Me.種類区分コード) AndAlso String.IsNullOrEmpty(Me.種類名称) AndAlso String.IsNullOrEmpty(Me.用途区分コード) AndAlso String.IsNullOrEmpty(Me.用途名称) Then
             If Not Me.高さ.HasValue AndAlso String.IsNullOrEmpty(Me.構造) Then
@@ -199,7 +199,7 @@ Public Class 工作物の概要2
     ''' Mirrors 工作物の概要.IsEmpty, minus the 種類 and 構造 checks this class does not have. 番号 and the two
     ''' totals are ignored here as well. Keep both methods in step when adding fields.
     ''' </summary>
-    Public Function IsEmpty() As Boolean
+    Public Function IsEmpty() As Boolean Implements IIndexable.IsEmpty
         ' Nothing and "" both count as empty. Whitespace counts as input.
         If String.IsNullOrEmpty(Me.用途区分コード) AndAlso String.IsNullOrEmpty(Me.用途名称) Then
             If Not Me.高さ.HasValue Then

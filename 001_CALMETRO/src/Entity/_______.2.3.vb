@@ -18,6 +18,11 @@ Public Class 申請書_確認申請書_建築物
     Public Property 建築計画概要書 As New 建築計画概要書
 
     ''' <summary>
+    '''建築工事届
+    '''</summary>
+    Public Property 建築工事届 As New 建築工事届
+
+    ''' <summary>
     ''' Wires the three index views kept in fields inherited from 申請書. Each view reads this form
     ''' live on every get.
     ''' </summary>

@@ -112,6 +112,7 @@ Namespace Entity
 #End Region
 
 #Region "様式７−三面"
+#If False Then
     ''' <summary>
     ''' Third-face data for the interim inspection form. Its strings start as String.Empty, except
     ''' 検査経過チェック and 検査経過_特定工程マスタグループ, which have no initializer and start as Nothing. Dates, the
@@ -228,6 +229,7 @@ Namespace Entity
         ''' <remarks></remarks>
         Public Property 備考 As String = String.Empty
     End Class
+#End If
 
     ''' <summary>
     ''' 建築場所、設置場所又は築造場所

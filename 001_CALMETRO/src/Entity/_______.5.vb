@@ -20,7 +20,7 @@ Public Class 昇降機の概要
     Public Property その他必要な事項() As String = String.Empty
     Public Property 認証番号() As String = String.Empty
 
-    Public Function IsEmpty() As Boolean
+    Public Function IsEmpty() As Boolean Implements IIndexable.IsEmpty
 
         ' 種別選択, 用途選択 and 定格速度_DN are not checked. Convert.ToBoolean turns Nothing into False, so
         ' an unset flag and False both count as empty.

@@ -380,7 +380,7 @@ Namespace Entity
         ''' "", so " " counts as filled. 回数 = 0 also counts as filled, because only HasValue is
         ''' tested.
         ''' </summary>
-        Public Function IsEmpty() As Boolean
+        Public Function IsEmpty() As Boolean Implements IIndexable.IsEmpty
             Return String.IsNullOrEmpty(Me.検査機関) AndAlso Not 回数.HasValue AndAlso String.IsNullOrEmpty(特定工程) _
                 AndAlso String.IsNullOrEmpty(中間検査合格証交付者) AndAlso String.IsNullOrEmpty(中間検査合格証番号) AndAlso
         Not 交付年月日.HasValue
@@ -433,7 +433,7 @@ Namespace Entity
         ''' The same rule applied to three fields. For example, 回数 = Nothing, 特定工程 = "" and
         ''' 特定工程工事終了予定年月日 = Nothing give True even when 番号 = 3.
         ''' </summary>
-        Public Function IsEmpty() As Boolean
+        Public Function IsEmpty() As Boolean Implements IIndexable.IsEmpty
             Return Not 回数.HasValue AndAlso String.IsNullOrEmpty(特定工程) AndAlso Not 特定工程工事終了予定年月日.HasValue
         End Function
     End Class

@@ -278,7 +278,7 @@ Namespace Entity
         ''' <value></value>
         ''' <returns></returns>
         ''' <remarks></remarks>
-        Public Property 番号 As Integer? Implements IIndexable.Index
+        Public Property 番号 As Integer? Implements IIndexable.番号
 
         ''' <summary>
         ''' 棟番号
@@ -286,7 +286,7 @@ Namespace Entity
         ''' <value></value>
         ''' <returns></returns>
         ''' <remarks></remarks>
-        Public Property 棟番号 As Integer? Implements IIndexable.Bldg
+        Public Property 棟番号 As Integer?
 
         ''' <summary>
         ''' 独立部分の名称
@@ -294,7 +294,7 @@ Namespace Entity
         ''' <value></value>
         ''' <returns></returns>
         ''' <remarks></remarks>
-        Public Property 独立部分の名称 As String = String.Empty Implements IIndexable.Key
+        Public Property 独立部分の名称 As String = String.Empty
 
         ''' <summary>
         ''' 延べ面積
@@ -302,7 +302,7 @@ Namespace Entity
         ''' <value></value>
         ''' <returns></returns>
         ''' <remarks></remarks>
-        Public Property 延べ面積 As Decimal? Implements IIndexable.Value
+        Public Property 延べ面積 As Decimal?
 
         ''' <summary>
         ''' 削除フラグ
@@ -310,7 +310,7 @@ Namespace Entity
         ''' <value></value>
         ''' <returns></returns>
         ''' <remarks></remarks>
-        Public Property 削除フラグ As Boolean? Implements IIndexable.IsDeleted
+        Public Property 削除フラグ As Boolean?
 
 
         ''' <summary>
@@ -327,7 +327,7 @@ Namespace Entity
         ''' </summary>
         ''' <returns></returns>
         ''' <remarks></remarks>
-        Public Function IsEmpty() As Boolean
+        Public Function IsEmpty() As Boolean Implements IIndexable.IsEmpty
             ' Returns True only when every field listed below is unfilled. A string counts as
             ' unfilled only when it is Nothing or "", so a single space counts as input. Numbers
             ' count as unfilled only when Nothing, so a stored 0 in 延べ面積 or 階数_地下 makes the record

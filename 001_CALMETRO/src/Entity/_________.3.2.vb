@@ -1,7 +1,7 @@
 Namespace Entity
     Public Class 建築工事届_建築主
         Implements IIndexable
-        Public Property 番号 As Nullable(Of Integer)
+        Public Property 番号 As Nullable(Of Integer) Implements IIndexable.番号
 
         Public Property 会社名 As String
         Public Property 氏名 As String
@@ -17,7 +17,7 @@ Namespace Entity
         ''' True only when all eight text fields are Nothing or empty. 番号 is ignored, so a numbered
         ''' but blank entry counts as empty, and whitespace counts as content.
         ''' </summary>
-        Public Function IsEmpty() As Boolean
+        Public Function IsEmpty() As Boolean Implements IIndexable.IsEmpty
             Return (String.IsNullOrEmpty(会社名) AndAlso
                     String.IsNullOrEmpty(氏名) AndAlso
                     String.IsNullOrEmpty(郵便番号) AndAlso

@@ -18,7 +18,7 @@ Public Class 確認申請書_建築物_建築物の階別概要
     ''' <summary>
     ''' 番号
     ''' </summary>
-    Public Property 番号 As Nullable(Of Integer)
+    Public Property 番号 As Nullable(Of Integer) Implements IIndexable.番号
     Public Property 棟番号 As Nullable(Of Integer)
     Public Property 階種別 As String = String.Empty
     Public Property 階 As String = String.Empty
@@ -145,7 +145,7 @@ End Class
 Public Class 確認申請書_建築物_建築物別概要
     Implements IIndexable
 
-    Public Property 番号 As Nullable(Of Integer)
+    Public Property 番号 As Nullable(Of Integer) Implements IIndexable.番号
     Public Property 棟名 As String = String.Empty
     Public Property 独立部分の数 As Nullable(Of Integer)
     Public Property 用途 As New 確認申請書_建築物_建築物別概要_用途

@@ -50,7 +50,7 @@ Public Class 工事監理の状況
     ''' 番号 and 項目名 are not checked, so a row with only a number and an item name still counts as
     ''' empty. A value made only of spaces counts as entered, because IsNullOrEmpty does not trim.
     ''' </summary>
-    Public Function IsEmpty() As Boolean
+    Public Function IsEmpty() As Boolean Implements IIndexable.IsEmpty
         Return String.IsNullOrEmpty(_確認を行った部位_材料の種類等) _
             AndAlso String.IsNullOrEmpty(_照合内容) _
             AndAlso String.IsNullOrEmpty(_照合を行った設計図書) _

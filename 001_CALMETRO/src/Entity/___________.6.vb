@@ -99,7 +99,7 @@ Public Class 建築主_設置者_築造主
     ''' </summary>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public Function IsEmpty() As Boolean
+    Public Function IsEmpty() As Boolean Implements IIndexable.IsEmpty
         ' True only when all ten string fields are Nothing or "". 番号 and the three Boolean flags
         ' are not checked. Whitespace counts as entered, so 電話番号 = " " makes this False. Any new
         ' string property must be added here, or a record holding only that field is treated as

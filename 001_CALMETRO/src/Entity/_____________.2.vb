@@ -15,7 +15,7 @@ Public Class 特定工程工事終了予定年月日
     ''' <summary>
     ''' クリア判定
     ''' </summary>
-    Public Function IsEmpty() As Boolean
+    Public Function IsEmpty() As Boolean Implements IIndexable.IsEmpty
         ' Empty only when 回数, 予定年月日 and 特定工程 are all unset. 番号 and 表示期限日 are not checked.
         If 回数.HasValue Then Return False
         If 予定年月日.HasValue Then Return False

@@ -208,7 +208,7 @@ Public Class 代理者_設計者_工事監理者
     ''' <remarks></remarks>
     Public Property 設備設計資格番号() As String = String.Empty
 
-    Public Function IsEmpty() As Boolean
+    Public Function IsEmpty() As Boolean Implements IIndexable.IsEmpty
         ' Any real 氏名 makes the record non-empty, whatever the other fields hold. Only a blank or
         ' 未定 name falls through to the field-by-field check.
         If String.IsNullOrEmpty(氏名) OrElse 氏名 = NotSet Then

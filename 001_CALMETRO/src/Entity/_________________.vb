@@ -24,7 +24,7 @@ Public Class 建築設備の設計に関し意見を聴いた者
     ''' All ten text fields must be null or empty. 番号 and the three flags are ignored, so a row with
     ''' only a flag set still counts as empty. Unlike 工事施工者, there is no placeholder name.
     ''' </summary>
-    Public Function IsEmpty() As Boolean
+    Public Function IsEmpty() As Boolean Implements IIndexable.IsEmpty
         Return (String.IsNullOrEmpty(氏名)) _
                 AndAlso (String.IsNullOrEmpty(勤務先)) _
                 AndAlso (String.IsNullOrEmpty(郵便番号)) _

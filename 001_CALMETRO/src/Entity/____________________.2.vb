@@ -37,7 +37,7 @@ End Class
 <Serializable()> _
 Public Class 確認申請書_建築物_建築物別概要_床面積_階
     Implements IIndexable
-    Public Property 番号() As Nullable(Of Integer)
+    Public Property 番号() As Nullable(Of Integer) Implements IIndexable.番号
     Public Property 統合() As Nullable(Of Boolean)
     Public Property 階種別() As String = String.Empty
     Public Property 階名() As String = String.Empty
@@ -50,7 +50,7 @@ Public Class 確認申請書_建築物_建築物別概要_床面積_階
     ''' True only when 階名 is blank and neither area has a value. 合計, 番号, 階種別 and the flags are
     ''' ignored, and a stored 0 counts as a value.
     ''' </summary>
-    Public Function IsEmpty() As Boolean
+    Public Function IsEmpty() As Boolean Implements IIndexable.IsEmpty
         Return String.IsNullOrEmpty(_階名) AndAlso Not _申請部分.HasValue AndAlso Not _申請以外の部分.HasValue
     End Function
 End Class

@@ -71,7 +71,7 @@ Public Class 構造設備設計一級建築士である旨の表示をした者_
     ''' <summary>
     ''' 氏名・資格がともに未入力かどうかを返します
     ''' </summary>
-    Public Function IsEmpty() As Boolean
+    Public Function IsEmpty() As Boolean Implements IIndexable.IsEmpty
         ' True only when both name and qualification are Nothing or "". Whitespace counts as
         ' input. 番号 is not considered.
         Return String.IsNullOrEmpty(Me.氏名) AndAlso String.IsNullOrEmpty(Me.資格)

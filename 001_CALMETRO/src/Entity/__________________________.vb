@@ -15,7 +15,7 @@ Namespace Entity
     ''' <summary>
     ''' Only 申請区分 and 申請機関 decide emptiness. 構造計算適合性判定の申請 and 構造計算適合性判定機関 are ignored.
     ''' </summary>
-    Public Function IsEmpty() As Boolean
+    Public Function IsEmpty() As Boolean Implements IIndexable.IsEmpty
         Return String.IsNullOrEmpty(申請区分) _
             AndAlso String.IsNullOrEmpty(申請機関)
     End Function

@@ -17,7 +17,7 @@ Namespace Entity
     ''' Only 提出区分 and 提出機関 decide emptiness. A row with only 提出不要理由 or the other text fields filled
     ''' still counts as empty.
     ''' </summary>
-    Public Function IsEmpty() As Boolean
+    Public Function IsEmpty() As Boolean Implements IIndexable.IsEmpty
         Return String.IsNullOrEmpty(提出区分) _
             AndAlso String.IsNullOrEmpty(提出機関)
     End Function

@@ -1,6 +1,6 @@
 Namespace Reports
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Public Class 中間検査申請書_第1面
+Partial Public Class 中間検査申請書_第1面
     Inherits GrapeCity.ActiveReports.SectionReport
 
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)

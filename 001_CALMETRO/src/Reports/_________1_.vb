@@ -1,5 +1,5 @@
 Namespace Reports
-Public Class 中間検査申請書_第1面
+Partial Public Class 中間検査申請書_第1面
 
     Private Sub Detail_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.Format
 

@@ -11,37 +11,6 @@ Partial Public Class 中間検査申請書_第3面
 
     Private WithEvents PageBreak1 As GrapeCity.ActiveReports.SectionReportModel.PageBreak
     Private WithEvents Line14 As GrapeCity.ActiveReports.SectionReportModel.Line
-    Private Property TextBox_工事種別_工事種別_新築 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_工事種別_工事種別_増築 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_工事種別_工事種別_改築 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_工事種別_工事種別_移転 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_工事種別_工事種別_建築設備の設置 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_工事種別_工事種別_大規模の修繕 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_工事種別_工事種別_大規模の模様替 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_建築場所_設置場所又は築造場所_地名地番 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_建築場所_設置場所又は築造場所_住居表示 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_確認済証番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_確認済証交付年月日 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_確認済証交付者 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_工事着手年月日 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_工事完了予定年月日 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_今回申請以前の中間検査_今回申請以前の中間検査_1_交付年月日 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_今回申請以前の中間検査_今回申請以前の中間検査_1_回数 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_今回申請以前の中間検査_今回申請以前の中間検査_2_回数 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_今回申請以前の中間検査_今回申請以前の中間検査_2_交付年月日 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_今回申請以前の中間検査_今回申請以前の中間検査_2_特定工程 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_今回申請以前の中間検査_今回申請以前の中間検査_2_中間検査合格証交付者 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_今回申請以前の中間検査_今回申請以前の中間検査_1_中間検査合格証番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_今回申請以前の中間検査_今回申請以前の中間検査_1_中間検査合格証交付者 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_今回申請以前の中間検査_今回申請以前の中間検査_1_特定工程 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_今回申請以前の中間検査_今回申請以前の中間検査_2_中間検査合格証番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_今回申請以降の中間検査_今回申請以降の中間検査_1_特定工程工事終了予定年月日 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_今回申請以降の中間検査_今回申請以降の中間検査_2_特定工程工事終了予定年月日 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_今回申請以降の中間検査_今回申請以降の中間検査_2_回数 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_今回申請以降の中間検査_今回申請以降の中間検査_1_特定工程 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_今回申請以降の中間検査_今回申請以降の中間検査_1_回数 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_今回申請以降の中間検査_今回申請以降の中間検査_2_特定工程 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_特定工程_特定工程工事終了年月日 As GrapeCity.ActiveReports.SectionReportModel.TextBox
 
 #Region " イベント "
 

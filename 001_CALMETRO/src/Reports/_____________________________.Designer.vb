@@ -1,6 +1,7 @@
 Namespace Reports
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class 中間検査申請書_別紙_他の建築主_設置者又は築造主等の概要
+    Inherits GrapeCity.ActiveReports.SectionReport
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
     'Windows フォーム デザイナーを使用して変更できます。  

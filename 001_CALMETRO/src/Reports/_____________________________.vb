@@ -21,8 +21,8 @@ Public Class 中間検査申請書_別紙_他の建築主_設置者又は築造�
         ' DataSource must be an XMLDataSource, or this assignment throws.
         objXDS = Me.DataSource
 
-        Fm_郵便番号 = SpaceTrim(TextBox_郵便番号)
-        Fm_電話番号 = SpaceTrim(TextBox_電話番号)
+        SpaceTrim(TextBox_郵便番号)
+        SpaceTrim(TextBox_電話番号)
 
         ' The two-space separator is always added, even when one part is empty.
         TextBox_フリガナ.Text = NothingToEmpty(objXDS.Field("会社名のフリガナ")) & "  " & NothingToEmpty(objXDS.Field("氏名のフリガナ"))

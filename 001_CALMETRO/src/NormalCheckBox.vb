@@ -1,0 +1,6 @@
+''' <summary>
+''' 標準チェックボックス
+''' </summary>
+Public Class NormalCheckBox
+    Inherits CheckBox
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' 標準カレンダー（カレンダーダイアログで使用）
+''' </summary>
+Public Class NormalMonthCalendar
+    Inherits MonthCalendar
+End Class

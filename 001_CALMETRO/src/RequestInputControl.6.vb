@@ -1,0 +1,219 @@
+Partial Public Class RequestInputControl
+    Inherits MasterControl
+    Implements 物件更新IF
+
+#Region "プレビュー・印刷"
+
+    ''' <summary>
+    ''' 各入力画面のプレビュー（Event_Preview）。申請書を一時XMLに書き出し、画面の帳票をプレビューダイアログに表示します。
+    ''' </summary>
+    ''' <param name="getReport">XMLファイルパスから帳票を作成する関数</param>
+    ''' <param name="outputType">帳票の申請書出力種別（PDFファイル名に使用）</param>
+    Public Sub PreviewPage(getReport As Func(Of String, GrapeCity.ActiveReports.Document.SectionDocument), outputType As GlobalConst.申請書出力種別)
+        Dim path = AppSettings.GetTempFilePath()
+        Try
+            SaveEntityToXml(path, String.Empty, False, 申請書)
+            Using dialog As New プレビューダイアログ(getReport(path), AppSettings.GetPdfFileName(path, outputType))
+                dialog.ShowDialog(Me)
+            End Using
+        Finally
+            IO.File.Delete(path)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 申請書の種類の印刷ダイアログを作成種別（書面／電子）で表示します。印刷ダイアログのない申請書では何もしません。
+    ''' </summary>
+    Private Sub 印刷ダイアログ表示(outputType As GlobalConst.申請書作成種別)
+        Dim path = AppSettings.GetTempFilePath()
+        SaveEntityToXml(path, String.Empty, False, 申請書)
+        Dim dialog As 印刷ダイアログ = Nothing
+        If 申請書.基本情報.申請書種別 = GlobalConst.申請書種別.仮使用認定申請書 Then
+            dialog = New 印刷ダイアログ_仮使用認定申請書(outputType, path)
+        ElseIf 申請書.基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書 OrElse 申請書.基本情報.申請書種別 = GlobalConst.申請書種別.計画変更確認申請書 Then
+            Select Case 申請書.基本情報.区分
+                Case GlobalConst.区分.建築物
+                    dialog = New 印刷ダイアログ_確認申請書_建築物(outputType, path)
+                Case GlobalConst.区分.昇降機
+                    dialog = New 印刷ダイアログ_確認申請書_昇降機(outputType, path)
+                Case GlobalConst.区分.昇降機以外の建築設備
+                    dialog = New 印刷ダイアログ_確認申請書_昇降機以外の建築設備(outputType, path)
+            End Select
+        End If
+        If dialog IsNot Nothing Then
+            Using dialog
+                dialog.ShowDialog(Me)
+            End Using
+        End If
+        IO.File.Delete(path)
+    End Sub
+
+    ''' <summary>書面申請書等作成・電子申請書等作成ボタン：整合性チェックでエラーがなければ印刷ダイアログを表示します。</summary>
+    Private Sub Button_申請書等作成_Click(sender As Object, e As EventArgs) Handles Button_書面申請書等作成.Click, Button_電子申請書等作成.Click
+        Try
+            Dim outputType = If(sender Is Button_電子申請書等作成, GlobalConst.申請書作成種別.電子申請書等作成, GlobalConst.申請書作成種別.書面申請書等作成)
+            ' エラーがある場合は整合性チェックエラーダイアログの「作成」から印刷ダイアログを表示する
+            If Not 整合性チェック(outputType) Then
+                印刷ダイアログ表示(outputType)
+            End If
+        Catch ex As Exception
+            OnError(ex, True)
+        End Try
+    End Sub
+
+#End Region
+
+#Region "整合性チェック"
+
+    ''' <summary>
+    ''' 申請書ごとの追加の整合性チェック（各申請書の画面でオーバーライドします）。
+    ''' </summary>
+    ''' <returns>エラーがある場合 True</returns>
+    Protected Overridable Function 追加整合性チェック(errorMessages As System.Text.StringBuilder, warningMessages As System.Text.StringBuilder, createFlag As Boolean) As Boolean
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' 整合性チェック（ValidateManager）のメッセージのうち、入力不要の項目に入力がある旨（「～が入力されています。」）は確認メッセージに移します。
+    ''' </summary>
+    Private Sub 整合性チェック_メッセージ変換(errorMessages As System.Text.StringBuilder, warningMessages As System.Text.StringBuilder)
+        Dim 入力あり = String.Format(Messages.Werning028, String.Empty)
+        Dim lines = errorMessages.ToString().Split({Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries)
+        errorMessages.Clear()
+        For Each line In lines
+            If line.EndsWith(入力あり) Then
+                warningMessages.AppendLine(line)
+            Else
+                errorMessages.AppendLine(line)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' メッセージの項目（書類名/第○面/…）が入力される画面のメニュー行を返します。見つからない場合は -1。
+    ''' </summary>
+    ''' <param name="message">整合性チェックのメッセージ（1行）</param>
+    Private Function getRowIndex(message As String) As Integer
+        Dim rows = Me.ControlMenuDataGridView.Rows
+        ' 書類名（建築計画概要書、委任状など）のタイトル行があればその下から、なければ先頭から探す
+        Dim start As Integer = 0
+        For i As Integer = 0 To rows.Count - 1
+            If rows(i).Cells("タイトル").Value IsNot Nothing AndAlso rows(i).Cells("タイトル").Value.ToString.Trim = message.Split("/"c)(0) Then start = i
+        Next
+        ' メッセージ中で最初に現れる画面名（「第四面～第五面」は第四面・第五面）の行
+        Dim result As Integer = -1
+        Dim position As Integer = Integer.MaxValue
+        For i As Integer = start + 1 To rows.Count - 1
+            If rows(i).Cells("タイトル").Value IsNot Nothing Then Exit For
+            For Each 画面名 In rows(i).Cells("入力画面").Value.ToString.Replace("・", "_").Split("～"c)
+                Dim p = message.IndexOf(画面名)
+                If p >= 0 AndAlso p < position Then
+                    result = i
+                    position = p
+                End If
+            Next
+        Next
+        Return result
+    End Function
+
+#End Region
+
+#Region "保存データ"
+
+    ''' <summary>
+    ''' 保存時点の申請書の複製（_SaveEntity）を作成します。
+    ''' </summary>
+    Private Sub CreateClone()
+        Dim path = AppSettings.GetTempFilePath()
+        SaveEntityToXml(path, String.Empty, False, 申請書)
+        _SaveEntity = Activator.CreateInstance(申請書.GetType())
+        SetXmlToEntity(XDocument.Load(path).Element("申請書"), _SaveEntity, False)
+        IO.File.Delete(path)
+    End Sub
+
+    ''' <summary>
+    ''' 前回保存時の画像ファイルが保存後の申請書で使われていない場合、削除します。
+    ''' </summary>
+    ''' <param name="fileName">保存後の画像ファイル名</param>
+    ''' <param name="saveFileName">前回保存時の画像ファイル名</param>
+    Private Sub PictFileDel(fileName As String, saveFileName As String)
+        If Not String.IsNullOrEmpty(saveFileName) AndAlso saveFileName <> fileName AndAlso IO.File.Exists(saveFileName) Then
+            IO.File.Delete(saveFileName)
+        End If
+    End Sub
+
+#End Region
+
+#Region "申請書データ読込・削除"
+
+    ''' <summary>申請書データ読込ボタン：読み込んだ内容で表示中の画面を作り直します。</summary>
+    Private Sub Button_申請書データ読込_Click(sender As Object, e As EventArgs) Handles Button_申請書データ読込.Click
+        Try
+            Using dialog As New 申請書データ読込ダイアログ(申請書)
+                dialog.ShowDialog(Me)
+                If dialog.ChangeInfo Then
+                    ControlMenuCellClick(1, _prevRowIndex)
+                End If
+            End Using
+        Catch ex As Exception
+            OnError(ex, True)
+        End Try
+    End Sub
+
+    ''' <summary>申請書データ削除ボタン：申請書データと各インデックスの登録を削除し、一覧に戻ります。</summary>
+    Private Sub Button_申請書データ削除_Click(sender As Object, e As EventArgs) Handles Button_申請書データ削除.Click
+        Try
+            Dim messageCaption As String = "申請書データ削除"
+            If MessageBox.Show(String.Format(Messages.Question005, String.Concat(申請書.基本情報.物件名, Environment.NewLine, GlobalConst.Get区分名(申請書.基本情報.区分.Value), " ",
+                                GlobalConst.Get申請書種別名(申請書.基本情報.申請区分.Value, 申請書.基本情報.申請書種別.Value))),
+                               messageCaption, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then
+                Return
+            End If
+
+            Dim 申請書ID As String = 申請書.基本情報.申請書ID
+            Dim 保存先パス As String = AppSettings.GetDataFilePath(申請書.基本情報)
+            If IO.File.Exists(保存先パス) AndAlso CommonTools.CheckFileWriting(保存先パス) = False Then
+                MessageBox.Show(String.Format(Messages.Werning016, "削除"), messageCaption, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                Return
+            End If
+            '申請書データ（<申請書ID>.xml）と見取図・配置図（<申請書ID>_付近見取図.* 等）
+            If IO.Directory.Exists(IO.Path.GetDirectoryName(保存先パス)) Then
+                For Each fileName In IO.Directory.GetFiles(IO.Path.GetDirectoryName(保存先パス), 申請書ID & "*")
+                    IO.File.Delete(fileName)
+                Next
+            End If
+
+            '申請書インデックス（申請書のなくなった区分も削除）
+            Dim fControler As New IndexFileController()
+            Dim element申請書 = fControler.Get申請書(申請書ID)
+            If element申請書 IsNot Nothing Then
+                Dim element区分 = element申請書.Parent
+                element申請書.Remove()
+                If Not element区分.Elements("申請書").Any Then element区分.Remove()
+                fControler.Save()
+            End If
+            '物件インデックス・検査予定インデックス
+            For Each fname In {AppSettings.GetFilePath_物件インデックス(), AppSettings.GetFilePath_検査予定インデックス()}
+                If IO.File.Exists(fname) Then
+                    Dim doc = XDocument.Load(fname)
+                    doc.Root.Elements().Where(Function(x) x.Elements("申請書ID").Value = 申請書ID).Remove()
+                    doc.Save(fname)
+                End If
+            Next
+
+            MessageBox.Show(Messages.Information009, messageCaption, MessageBoxButtons.OK, MessageBoxIcon.Information)
+
+            '一覧に戻る（未保存の新規物件はメインメニューへ）
+            If Button_一覧に戻る.Enabled Then
+                Button_一覧に戻る_Click(sender, e)
+            Else
+                Button_メインメニューへ_Click(sender, e)
+            End If
+        Catch ex As Exception
+            OnError(ex, True)
+        End Try
+    End Sub
+
+#End Region
+
+End Class
