@@ -8,7 +8,7 @@ packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //'
 runner="$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 status=0
 for dll in tests/*/bin/Debug/net48/*.Tests.dll; do
-    xvfb-run -a mono "$runner" "$dll" -noshadow -xml "tests/result-$(basename "$dll" .dll).xml" || status=1
+    xvfb-run -a mono "$runner" "$dll" -noshadow -parallel none -xml "tests/result-$(basename "$dll" .dll).xml" || status=1
 done
 python3 - <<'PY'
 import glob, xml.etree.ElementTree as ET

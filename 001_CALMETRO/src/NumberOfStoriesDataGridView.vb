@@ -132,12 +132,12 @@ Public Class NumberOfStoriesDataGridView
                     If Me(_Number1Column.Index, e.RowIndex).Value Is Nothing OrElse Not Decimal.TryParse(Me(_Number1Column.Index, e.RowIndex).Value.ToString(), input_value1) Then
                         Me(_Number1Column.Index, e.RowIndex).Value = String.Empty
                     Else
-                        Me(_Number1Column.Index, e.RowIndex).Value = input_value1.ToString(CELL_FORMAT)
+                        If Not input_value1.ToString(CELL_FORMAT).Equals(Me(_Number1Column.Index, e.RowIndex).Value) Then Me(_Number1Column.Index, e.RowIndex).Value = input_value1.ToString(CELL_FORMAT)
                     End If
                     If Me(_Number2Column.Index, e.RowIndex).Value Is Nothing OrElse Not Decimal.TryParse(Me(_Number2Column.Index, e.RowIndex).Value.ToString(), input_value2) Then
                         Me(_Number2Column.Index, e.RowIndex).Value = String.Empty
                     Else
-                        Me(_Number2Column.Index, e.RowIndex).Value = input_value2.ToString(CELL_FORMAT)
+                        If Not input_value2.ToString(CELL_FORMAT).Equals(Me(_Number2Column.Index, e.RowIndex).Value) Then Me(_Number2Column.Index, e.RowIndex).Value = input_value2.ToString(CELL_FORMAT)
                     End If
                     ' TryParse leaves 0 on failure, so an empty side adds nothing: 12.5 and
                     ' empty give a row total of 12.5. The total stays empty only when both

@@ -466,7 +466,7 @@ Public Class オプションダイアログ
                             ' Stored file paths are rewritten as absolute paths under the current
                             ' data folder. They point to where the files will be after the copy
                             ' below, not to the temp folder.
-                            Dim newFilePath As String = String.Format("{0}\{1}\{2}\{3}", AppSettings.UserConfig.DataPath, newPropertyId, oldApplicationTypeName, newFileName)
+                            Dim newFilePath As String = System.IO.Path.Combine(AppSettings.UserConfig.DataPath, newPropertyId, oldApplicationTypeName, newFileName)
 
                             fileNode.Value = newFilePath
                         Next

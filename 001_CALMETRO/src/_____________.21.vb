@@ -230,7 +230,10 @@ Partial Public Class 申請書データ読込ダイアログ
 
             ' Only the 確認申請書_建築物 part is replaced. If _申請書 is not that type, the cast throws and
             ' the error goes to OnError.
+            ' The 申請日 (and 計画通知番号) of the open application are kept, as in the other tabs.
+            SaveRequestDay()
             CType(CObj(Me._申請書), Entity.申請書_確認申請書_建築物).確認申請書_建築物 = 申請書_確認申請書_建築物.確認申請書_建築物
+            RewriteRequestDay()
             Me._ChangeInfo = True
 
             Me.Close()

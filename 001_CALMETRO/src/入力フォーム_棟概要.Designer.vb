@@ -372,9 +372,8 @@ Partial Class 入力フォーム_棟概要
         Dim x As Integer = 3
         For Each ctrl As Control In {Me.Button_階上移動, Me.Button_階下移動, Me.Button_階削除, Me.Button_床面積_第五面の内容を反映}
             ctrl.Location = New Point(x, 209)
-            ctrl.AutoSize = True
             Me.Panel_床面積.Controls.Add(ctrl)
-            x += ctrl.PreferredSize.Width + 6
+            x += ctrl.Width + 6
         Next
         x = 3
         For Each ctrl As Control In {Me.Label_床面積_合計, Me.TextBox_床面積_申請部分_合計, Me.TextBox_床面積_申請以外の部分_合計, Me.TextBox_床面積_合計}
@@ -407,12 +406,16 @@ Partial Class 入力フォーム_棟概要
             .FlowDirection = FlowDirection.TopDown
             .WrapContents = False
             .AutoScroll = True
+            .AutoSize = True
+            .AutoSizeMode = AutoSizeMode.GrowAndShrink
         End With
         '
         '入力フォーム_棟概要
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoSize = True
+        Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.Controls.Add(Me.FlowLayoutPanel_棟概要)
         Me.Name = "入力フォーム_棟概要"
         Me.Size = New System.Drawing.Size(650, 600)
@@ -424,7 +427,8 @@ Partial Class 入力フォーム_棟概要
     Private Shared Function NewControl(Of TC As {Control, New})(ByVal name As String, Optional ByVal text As String = Nothing) As TC
         Dim ctrl As New TC With {.Name = name}
         If text IsNot Nothing Then ctrl.Text = text
-        If TypeOf ctrl Is Label OrElse TypeOf ctrl Is CheckBox OrElse TypeOf ctrl Is RadioButton OrElse TypeOf ctrl Is Button Then ctrl.AutoSize = True
+        If TypeOf ctrl Is Label OrElse TypeOf ctrl Is CheckBox OrElse TypeOf ctrl Is RadioButton Then ctrl.AutoSize = True
+        If TypeOf ctrl Is Button Then ctrl.Width = Math.Max(75, TextRenderer.MeasureText(text, ctrl.Font).Width + 16)
         Return ctrl
     End Function
 
@@ -432,9 +436,10 @@ Partial Class 入力フォーム_棟概要
     Private Shared Sub PlaceRow(ByVal panel As Panel, ByVal ParamArray controls() As Control)
         Dim x As Integer = 3
         For Each ctrl As Control In controls
+            If ctrl.AutoSize AndAlso Not TypeOf ctrl Is TextBoxBase Then ctrl.Size = ctrl.PreferredSize
             ctrl.Location = New Point(x, 3)
             panel.Controls.Add(ctrl)
-            x += If(ctrl.AutoSize, ctrl.PreferredSize.Width, ctrl.Width) + 3
+            x += ctrl.Width + 3
         Next
         panel.Size = New Size(Math.Max(x, 200), 29)
         panel.Margin = New Padding(0)
@@ -444,9 +449,10 @@ Partial Class 入力フォーム_棟概要
     Private Shared Sub PlaceStack(ByVal panel As Panel, ByVal ParamArray controls() As Control)
         Dim y As Integer = 3
         For Each ctrl As Control In controls
+            If ctrl.AutoSize Then ctrl.Size = ctrl.PreferredSize
             ctrl.Location = New Point(3, y)
             panel.Controls.Add(ctrl)
-            y += If(ctrl.AutoSize, ctrl.PreferredSize.Height, ctrl.Height) + 3
+            y += ctrl.Height + 3
         Next
         panel.Size = New Size(620, y)
     End Sub

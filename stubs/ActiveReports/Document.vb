@@ -5,6 +5,8 @@ Imports System.Drawing.Printing
 Imports System.Windows.Forms
 Imports GrapeCity.ActiveReports.Document.Section
 
+<Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("CALMETRO.Tests")>
+
 Namespace GrapeCity.ActiveReports.Document
 
     ''' <summary>Pages of one or more report runs; Pages.AddRange appends another document's pages.</summary>

@@ -1122,6 +1122,7 @@ Partial Public Class 建築計画概要書_第1面
         '
         Me.PageBreak2.Height = 0.01!
         Me.PageBreak2.Left = 0!
+        Me.PageBreak2.Top = 21.786017!
         Me.PageBreak2.Name = "PageBreak2"
         Me.PageBreak2.Width = 8.267717!
         '
@@ -1129,6 +1130,7 @@ Partial Public Class 建築計画概要書_第1面
         '
         Me.PageBreak3.Height = 0.01!
         Me.PageBreak3.Left = 0!
+        Me.PageBreak3.Top = 32.679025!
         Me.PageBreak3.Name = "PageBreak3"
         Me.PageBreak3.Width = 8.267717!
         '
@@ -1532,6 +1534,7 @@ Partial Public Class 建築計画概要書_第1面
         '
         Me.PageBreak1.Height = 0.01!
         Me.PageBreak1.Left = 0!
+        Me.PageBreak1.Top = 10.893008!
         Me.PageBreak1.Name = "PageBreak1"
         Me.PageBreak1.Width = 8.267717!
         '

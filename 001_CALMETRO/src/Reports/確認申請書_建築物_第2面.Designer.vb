@@ -2073,6 +2073,7 @@ Partial Public Class 確認申請書_建築物_第2面
         '
         Me.PageBreak1.Height = 0.01!
         Me.PageBreak1.Left = 0!
+        Me.PageBreak1.Top = 10.888842!
         Me.PageBreak1.Name = "PageBreak1"
         Me.PageBreak1.Width = 8.267717!
         '
@@ -2080,6 +2081,7 @@ Partial Public Class 確認申請書_建築物_第2面
         '
         Me.PageBreak2.Height = 0.01!
         Me.PageBreak2.Left = 0!
+        Me.PageBreak2.Top = 21.777683!
         Me.PageBreak2.Name = "PageBreak2"
         Me.PageBreak2.Width = 8.267717!
         '

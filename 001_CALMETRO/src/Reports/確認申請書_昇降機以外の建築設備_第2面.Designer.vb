@@ -814,6 +814,7 @@ Partial Public Class 確認申請書_昇降機以外の建築設備_第2面
         '
         Me.PageBreak1.Height = 0.01!
         Me.PageBreak1.Left = 0!
+        Me.PageBreak1.Top = 10.880508!
         Me.PageBreak1.Name = "PageBreak1"
         Me.PageBreak1.Width = 8.267717!
         '

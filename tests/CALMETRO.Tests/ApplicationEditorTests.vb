@@ -1,0 +1,366 @@
+Imports System.Reflection
+Imports CALMETRO.Entity
+
+''' <summary>
+''' 申請書作成画面 (RequestInputControl の各種別) のジョブを、メインメニューが開くのと同じ経路で試すテスト。
+''' データフォルダは一時フォルダに向け、メッセージボックスはタイマーで答える。
+''' </summary>
+Public Class ApplicationEditorTests
+    Implements IDisposable
+
+    Private ReadOnly _dir As String
+    Private ReadOnly _main As メインメニュー
+    Private ReadOnly _timer As New Timer With {.Interval = 50}
+    ''' <summary>表示されたメッセージボックスの本文</summary>
+    Private ReadOnly _messages As New List(Of String)
+
+    Public Sub New()
+        TestAppData.Use()
+        _dir = TestAppData.NewFolder()
+        AppSettings.UserConfig.DataPath = _dir
+        AppSettings.CopyInitialDataFiles()
+        AddHandler _timer.Tick, AddressOf AnswerMessageBox
+        _timer.Start()
+        _main = New メインメニュー()
+        _main.Show()
+        Application.DoEvents()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _timer.Stop()
+        _main.Dispose()
+    End Sub
+
+    ''' <summary>開いているメッセージボックス (Mono の MessageBoxForm) の本文を記録し、「はい」(OK) で閉じる。</summary>
+    Private Sub AnswerMessageBox(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name <> "MessageBoxForm" Then Continue For
+            _messages.Add(String.Join(" ", f.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).
+                Where(Function(fi) fi.FieldType Is GetType(String)).Select(Function(fi) CStr(fi.GetValue(f)))))
+            f.DialogResult = DialogResult.Yes
+        Next
+    End Sub
+
+    ''' <summary>Private/Protected のメンバー (WithEvents コントロールなど) を名前で取り出す。</summary>
+    Private Shared Function M(o As Object, name As String) As Object
+        Dim t = o.GetType()
+        Do While t IsNot Nothing
+            Dim p = t.GetProperty(name, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.DeclaredOnly)
+            If p IsNot Nothing Then Return p.GetValue(o)
+            Dim fi = t.GetField(name, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.DeclaredOnly)
+            If fi IsNot Nothing Then Return fi.GetValue(o)
+            t = t.BaseType
+        Loop
+        Throw New MissingMemberException(o.GetType().Name, name)
+    End Function
+
+    Private Shared Function Invoke(o As Object, name As String, ParamArray args() As Object) As Object
+        Dim t = o.GetType()
+        Do While t IsNot Nothing
+            Dim mi = t.GetMethod(name, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.DeclaredOnly)
+            If mi IsNot Nothing Then Return mi.Invoke(o, args)
+            t = t.BaseType
+        Loop
+        Throw New MissingMethodException(o.GetType().Name, name)
+    End Function
+
+    ''' <summary>コントロールの木から型の最初のものを探す。</summary>
+    Private Shared Function Find(Of T As Control)(root As Control) As T
+        For Each c As Control In root.Controls
+            If TypeOf c Is T Then Return DirectCast(c, T)
+            Dim r = Find(Of T)(c)
+            If r IsNot Nothing Then Return r
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>メインメニュー.NewRequestOpen と同じ基本情報で、新しい申請書の画面を開く。</summary>
+    Private Function OpenNew(種別 As Integer, 区分 As Integer) As RequestInputControl
+        Dim id = Date.Now.ToString("yyyyMMddHHmmssfff")
+        _main.MasterPanelChange(New 申請書_基本情報 With {.新規フラグ = True, .物件ID = id, .物件名 = "テスト物件", .申請書ID = id, .申請区分 = 1, .区分 = 区分, .申請書種別 = 種別, .バージョン = GlobalConst.ApplicationVersion})
+        Application.DoEvents()
+        Return DirectCast(_main.MasterPanel.Controls(0), RequestInputControl)
+    End Function
+
+    Private Function Page(ctl As RequestInputControl) As Control
+        Return DirectCast(M(ctl, "InputPanel"), Panel).Controls(0)
+    End Function
+
+    Private Function ShowPage(ctl As RequestInputControl, code As Integer) As Control
+        ' メニューをクリックしたときと同じく、フォーカスが移ってから (開いていたページの Leave) ページを替える
+        DirectCast(M(ctl, "ControlMenuDataGridView"), Control).Focus()
+        ctl.GridMenuButton_Click(code)
+        Application.DoEvents()
+        Return Page(ctl)
+    End Function
+
+    Private Sub Click(o As Object, name As String)
+        Dim b = DirectCast(M(o, name), Button)
+        ' ボタンのあるタブを開く (ユーザーがタブを選んでから押すのと同じ)
+        Dim c As Control = b
+        Do While c IsNot Nothing
+            If TypeOf c Is TabPage Then DirectCast(c.Parent, TabControl).SelectedTab = DirectCast(c, TabPage)
+            c = c.Parent
+        Loop
+        Application.DoEvents()
+        b.PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>申請書種別, 区分, 開くメニューコード (注意事項 PDF と URL を除く)</summary>
+    Private Shared ReadOnly Types As Integer()() = {
+        New Integer() {1, 1, 11, 12, 13, 16, 31, 41}, New Integer() {1, 2, 11, 12, 41}, New Integer() {1, 3, 11, 12, 41},
+        New Integer() {1, 4, 11, 12, 21, 41}, New Integer() {1, 5, 11, 12, 41}, New Integer() {4, 1, 11, 12, 13, 41},
+        New Integer() {2, 1, 11, 12, 13, 14, 21}, New Integer() {3, 1, 11, 12, 13, 14, 21}, New Integer() {5, 1, 11, 12, 21}}
+
+    Private Function Current() As RequestInputControl
+        Return DirectCast(_main.MasterPanel.Controls(0), RequestInputControl)
+    End Function
+
+    ''' <summary>OnError が出したメッセージ (例外の本文)</summary>
+    Private Function Errors() As String
+        Return String.Join(vbLf, _messages.Where(Function(s) s.Contains("Exception") OrElse s.Contains("Object reference") OrElse s.Contains("cast") OrElse s.Contains("index")))
+    End Function
+
+    ''' <summary>ユーザーの入力と同じく、フォーカスを移して値を入れる。</summary>
+    Private Sub Type(page As Control, name As String, value As String)
+        Dim c = DirectCast(M(page, name), Control)
+        c.Focus()
+        c.Text = value
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>保存ボタンへフォーカスを移して (ページの Leave で入力が申請書に移る) 保存する。</summary>
+    Private Sub Save(ctl As RequestInputControl)
+        DirectCast(M(ctl, "Button_保存"), Control).Focus()
+        Click(ctl, "Button_保存")
+    End Sub
+
+    <Fact>
+    Public Sub 新規作成ダイアログで各種別の申請書を作り全ページを開いて保存する()
+        For Each t In Types
+            Dim filler As EventHandler = Sub()
+                                             Dim d = Application.OpenForms.OfType(Of 申請書新規作成ダイアログ).FirstOrDefault()
+                                             If d Is Nothing OrElse d.Tag IsNot Nothing Then Return
+                                             d.Tag = True
+                                             d.TextBox_物件名.Text = "物件" & t(0) & t(1)
+                                             d.ComboBox_申請区分.SelectedValue = 1
+                                             d.ComboBox_区分.SelectedValue = t(1)
+                                             d.ComboBox_申請書種別.SelectedValue = t(0)
+                                             d.NewButton.PerformClick()
+                                         End Sub
+            AddHandler _timer.Tick, filler
+            _main.NewRequestOpen()
+            RemoveHandler _timer.Tick, filler
+            Dim ctl = Current()
+            Assert.Equal({t(0), t(1)}, {ctl.申請書.基本情報.申請書種別.Value, ctl.申請書.基本情報.区分.Value})
+            Assert.True(ctl.申請書.基本情報.新規フラグ)
+            For Each code In t.Skip(2)
+                Assert.StartsWith("申請書作成画面_", ShowPage(ctl, code).GetType().Name)
+            Next
+            Save(ctl)
+            Assert.True(File.Exists(AppSettings.GetDataFilePath(ctl.申請書.基本情報)))
+        Next
+        Assert.Equal("", Errors())
+    End Sub
+
+    <Fact>
+    Public Sub 入力して保存し一覧から開き直すと同じ値で開く()
+        Dim ctl = OpenNew(1, 1)
+        Type(ShowPage(ctl, 13), "TextBox_地名地番_市区郡", "テスト市")
+        Save(ctl)
+        Dim info = ctl.申請書.基本情報
+        Assert.Contains("テスト市", File.ReadAllText(AppSettings.GetDataFilePath(info)))
+        Assert.Contains(info.物件ID, File.ReadAllText(AppSettings.GetIndexFilePath()))
+        Assert.Contains(info.物件ID, File.ReadAllText(AppSettings.GetFilePath_物件インデックス()))
+
+        Click(ctl, "Button_一覧に戻る")
+        Application.DoEvents()
+        Dim list = Find(Of 申請書一覧画面)(_main)
+        Dim grid = DirectCast(M(list, "RequestDataGridView"), DataGridView)
+        Invoke(list, "RequestDataGridView_CellClick", grid, New DataGridViewCellEventArgs(grid.Columns("選択").Index, grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("申請書ID").Value) = info.申請書ID).Index))
+        Application.DoEvents()
+        Dim again = Current()
+        Assert.False(again.申請書.基本情報.新規フラグ)
+        Assert.Equal("テスト市", DirectCast(M(ShowPage(again, 13), "TextBox_地名地番_市区郡"), Control).Text)
+        Assert.Equal("", Errors())
+    End Sub
+
+    <Fact>
+    Public Sub 整合性チェックは必須の未入力を報告しそのページを開く()
+        Dim ctl = OpenNew(1, 1)
+        ShowPage(ctl, 41)
+        Click(ctl, "Button_書面申請書等作成")
+        Dim dlg = Application.OpenForms.OfType(Of 整合性チェックエラーダイアログ).Single()
+        Dim first = dlg.WarningMessageTextBox.Lines(0)
+        dlg.Close()
+        Assert.Equal("第一面/申請日が入力されていません。", first)
+        Assert.IsType(Of 申請書作成画面_確認申請書_建築物_第一面)(Page(ctl))
+        Assert.Equal("", Errors())
+    End Sub
+
+    ''' <summary>次に開くモーダルダイアログ T を action で操作する (タイマーから)。</summary>
+    Private Sub OnDialog(Of T As Form)(action As Action(Of T), Optional typeName As String = Nothing)
+        Dim handler As EventHandler = Nothing
+        handler = Sub()
+                      Dim d = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(f) typeName Is Nothing OrElse f.GetType().Name = typeName)
+                      If d Is Nothing OrElse Not d.Visible Then Return
+                      RemoveHandler _timer.Tick, handler
+                      action(d)
+                  End Sub
+        AddHandler _timer.Tick, handler
+    End Sub
+
+    <Fact>
+    Public Sub 第三面で住所をコピーし面積と率を計算し棟を作る()
+        Dim ctl = OpenNew(1, 1)
+        Dim p3 = ShowPage(ctl, 13)
+        DirectCast(M(p3, "ComboBox_地名地番_都道府県"), ComboBox).SelectedIndex = 3
+        Type(p3, "TextBox_地名地番_市区郡", "甲市")
+        Type(p3, "TextBox_地名地番_区町村", "乙町")
+        Click(p3, "Button_地名地番の内容を住居表示にコピー")
+        Assert.Equal({3, "甲市", "乙町"}, {DirectCast(M(p3, "ComboBox_住居表示_都道府県"), ComboBox).SelectedIndex, DirectCast(M(p3, "TextBox_住居表示_市区郡"), Control).Text, DirectCast(M(p3, "TextBox_住居表示_区町村"), Control).Text})
+
+        Type(p3, "TextBox_敷地面積_敷地面積_1_1", "200")
+        Type(p3, "TextBox_建築面積_建築面積_申請部分", "120")
+        Type(p3, "TextBox_延べ面積_建築物全体_申請部分", "300")
+        Click(p3, "Button_建ぺい率計算")
+        Click(p3, "Button_延べ面積計算")
+        Click(p3, "Button_容積率計算")
+        Assert.Equal({"60.00", "300.00", "150.00"}, {"TextBox_建築面積_建ぺい率", "TextBox_延べ面積_延べ面積_合計", "TextBox_延べ面積_容積率"}.Select(Function(n) DirectCast(M(p3, n), Control).Text))
+
+        Type(p3, "TextBox_建築物の数_申請に係る建築物の数", "3")
+        Click(p3, "Button_棟情報を新規作成")
+        Assert.Equal(3, DirectCast(ctl.申請書, 申請書_確認申請書_建築物).確認申請書_建築物.第四面.Count)
+        Assert.Equal("", Errors())
+    End Sub
+
+    <Fact>
+    Public Sub 第四面で棟をコピーし移動し削除する()
+        Dim ctl = OpenNew(1, 1)
+        Dim p3 = ShowPage(ctl, 13)
+        Type(p3, "TextBox_建築物の数_申請に係る建築物の数", "3")
+        Click(p3, "Button_棟情報を新規作成")
+        Dim 棟 = DirectCast(ctl.申請書, 申請書_確認申請書_建築物).確認申請書_建築物.第四面
+        For Each b In 棟
+            b.棟名 = "棟" & b.番号
+        Next
+        Dim p4 = ShowPage(ctl, 14)
+        Dim grid = DirectCast(M(p4, "DataGridView_棟入力"), DataGridView)
+        grid.CurrentCell = grid.Rows(0).Cells("棟入力_棟名")
+        Click(p4, "Button_棟下移動")
+        Assert.Equal({"棟2", "棟1", "棟3"}, 棟.OrderBy(Function(b) b.番号).Select(Function(b) b.棟名))
+        grid.CurrentCell = grid.Rows(2).Cells("棟入力_棟名")
+        Click(p4, "Button_棟削除")
+        Assert.Equal({"棟2", "棟1"}, 棟.OrderBy(Function(b) b.番号).Select(Function(b) b.棟名))
+        Assert.Equal(2, grid.Rows.Count)
+        OnDialog(Of 棟情報をコピーダイアログ)(Sub(d)
+                                                d.ComboBox_コピー元.SelectedIndex = 1
+                                                d.ComboBox_コピー先_From.SelectedIndex = 2
+                                                d.CopyButton.PerformClick()
+                                            End Sub)
+        Click(p4, "Button_棟コピー")
+        Assert.Equal({"棟2", "棟2"}, DirectCast(ctl.申請書, 申請書_確認申請書_建築物).確認申請書_建築物.第四面.Select(Function(b) b.棟名))
+
+        Invoke(p4, "GridButtonClick", 0)
+        Application.DoEvents()
+        Dim form = Find(Of 入力フォーム_棟概要)(p4)
+        Type(form, "TextBox_階数_地階を除く階数", "3")
+        Click(form, "Button_階情報を新規作成")
+        Dim 階別 = Function() DirectCast(ctl.申請書, 申請書_確認申請書_建築物).確認申請書_建築物.第四面(0).床面積.階別
+        Dim floors = DirectCast(M(form, "DataGridView_床面積"), DataGridView)
+        Assert.Equal(3, 階別().Count)
+        floors.CurrentCell = floors.Rows(0).Cells("床面積_階名")
+        Click(form, "Button_階削除")
+        Assert.Equal(2, 階別().Count)
+        Assert.Equal("", Errors())
+    End Sub
+
+    <Fact>
+    Public Sub 用途区分を選択ダイアログから選ぶ()
+        Dim ctl = OpenNew(1, 1)
+        Dim p3 = ShowPage(ctl, 13)
+        Type(p3, "TextBox_建築物の数_申請に係る建築物の数", "1")
+        Click(p3, "Button_棟情報を新規作成")
+        Dim p4 = ShowPage(ctl, 14)
+        Invoke(p4, "GridButtonClick", 0)
+        Application.DoEvents()
+        Dim form = Find(Of 入力フォーム_棟概要)(p4)
+        Dim first = XElement.Load(AppSettings.GetFilePath_選択リスト()).Element("建築物_用途区分_名称").Elements().First()
+        OnDialog(Of 用途区分選択ダイアログ)(Sub(d) Invoke(d, "DataGridView_用途区分_CellContentClick", d.DataGridView_用途区分, New DataGridViewCellEventArgs(d.ButtonColumn_選択.Index, 1)))
+        Click(form, "Button_用途区分選択_1")
+        Assert.Equal({first.@ID, first.Value}, {"Label_用途_区分_1", "TextBox_用途_区分_1"}.Select(Function(n) DirectCast(M(form, n), Control).Text))
+        Assert.Equal("", Errors())
+    End Sub
+
+    <Fact>
+    Public Sub 郵便番号から住所を検索して入れる()
+        Dim p3 = ShowPage(OpenNew(1, 1), 13)
+        Type(p3, "TextBox_地名地番_郵便番号", "1000001")
+        Click(p3, "Button_地名地番_住所検索")
+        Assert.Equal({"東京都", "千代田区", "千代田"}, {"ComboBox_地名地番_都道府県", "TextBox_地名地番_市区郡", "TextBox_地名地番_区町村"}.Select(Function(n) DirectCast(M(p3, n), Control).Text))
+        Assert.Equal("", Errors())
+    End Sub
+
+    <Fact>
+    Public Sub 委任状に申請書の地名地番と代理者をコピーする()
+        Dim ctl = OpenNew(1, 1)
+        Dim p3 = ShowPage(ctl, 13)
+        Type(p3, "TextBox_地名地番_市区郡", "甲市")
+        Type(p3, "TextBox_地名地番_区町村", "乙町")
+        DirectCast(ctl.申請書, 申請書_確認申請書_建築物).確認申請書_建築物.第二面.代理者.氏名 = "代理 太郎"
+        Dim form = Find(Of 入力フォーム_委任状)(ShowPage(ctl, 41))
+        Click(form, "Button_申請書の地名地番の内容をコピー")
+        Click(form, "Button_申請書の代理者の内容をコピー")
+        Assert.Equal({"甲市乙町", "代理 太郎"}, {form.TextBox_敷地の地名地番.Text, form.TextBox_委任先_氏名.Text})
+        Assert.Equal("", Errors())
+    End Sub
+
+    ''' <summary>挿入 (ファイル選択ダイアログは自動操作できないので、挿入が申請書に残す一時ファイルから) の画像が、保存でデータフォルダへ移る。</summary>
+    <Fact>
+    Public Sub 見取図の一時画像を保存でデータフォルダへ移す()
+        Dim ctl = OpenNew(1, 1)
+        ShowPage(ctl, 31)
+        Dim temp = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".png")
+        Using bmp As New Drawing.Bitmap(8, 8)
+            bmp.Save(temp, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Dim map = DirectCast(ctl.申請書, 申請書_確認申請書_建築物).建築計画概要書.見取図_配置図.付近見取図
+        map.ファイル名 = temp
+        map.一時ファイルフラグ = True
+        Save(ctl)
+        Dim saved = Path.Combine(Path.GetDirectoryName(AppSettings.GetDataFilePath(ctl.申請書.基本情報)), ctl.申請書.基本情報.申請書ID & "_付近見取図.png")
+        Assert.Equal({True, False}, {File.Exists(saved), File.Exists(temp)})
+        Assert.Equal(saved, map.ファイル名)
+        Assert.Contains(saved, File.ReadAllText(AppSettings.GetDataFilePath(ctl.申請書.基本情報)))
+        Assert.Equal("", Errors())
+    End Sub
+
+    <Fact>
+    Public Sub 建ぺい率は敷地面積が無ければ出さず二段目の敷地面積で切り上げて出す()
+        Dim p3 = ShowPage(OpenNew(1, 1), 13)
+        Dim ratio = DirectCast(M(p3, "TextBox_建築面積_建ぺい率"), Control)
+        Type(p3, "TextBox_建築面積_建築面積_申請部分", "120.55")
+        Click(p3, "Button_建ぺい率計算")
+        Assert.Equal("", ratio.Text)
+        Assert.Contains(_messages, Function(m) m.Contains("敷地面積が設定されていない為"))
+        Type(p3, "TextBox_敷地面積_敷地面積_1_1", "200")
+        Type(p3, "TextBox_敷地面積_敷地面積_2_1", "150")
+        Click(p3, "Button_建ぺい率計算")
+        Assert.Equal("80.37", ratio.Text)
+    End Sub
+
+    <Fact>
+    Public Sub 整合性チェックはエラーを警告より先に示しエラーのページを開く()
+        Dim ctl = OpenNew(1, 1)
+        Type(ShowPage(ctl, 13), "TextBox_建築物の数_申請に係る建築物の数", "2")
+        ShowPage(ctl, 41)
+        Click(ctl, "Button_電子申請書等作成")
+        Dim dlg = Application.OpenForms.OfType(Of 整合性チェックエラーダイアログ).Single()
+        Dim errorText = dlg.ErrorMessageTextBox.Text
+        dlg.Close()
+        Assert.Contains("第三面/建築物の数/申請に係る建築物の数で第四面を作成した数と現在の数が一致していません。", errorText)
+        Assert.IsType(Of 申請書作成画面_確認申請書_建築物_第三面)(Page(ctl))
+    End Sub
+
+End Class
