@@ -3,6 +3,8 @@
 set -u
 cd "$(dirname "$0")/.."
 export MONO_IOMAP=all
+# テストの利用者フォルダ (AppData) は一時フォルダにする
+export XDG_CONFIG_HOME=$(mktemp -d)
 dotnet build CALMETRO.slnx -v q -nologo || exit 1
 packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
 runner="$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"

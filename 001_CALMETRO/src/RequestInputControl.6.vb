@@ -132,6 +132,20 @@ Partial Public Class RequestInputControl
     End Sub
 
     ''' <summary>
+    ''' 入力チェック：申請書を保存時点の複製（_SaveEntity）と比べ、変更があれば InputInfo を True にします。
+    ''' </summary>
+    Public Overrides Sub InputCheck()
+        Dim xml = Function(entity As Object)
+                      Dim path = AppSettings.GetTempFilePath()
+                      SaveEntityToXml(path, String.Empty, False, entity)
+                      Dim text = IO.File.ReadAllText(path)
+                      IO.File.Delete(path)
+                      Return text
+                  End Function
+        InputInfo = (xml(申請書) <> xml(_SaveEntity))
+    End Sub
+
+    ''' <summary>
     ''' 前回保存時の画像ファイルが保存後の申請書で使われていない場合、削除します。
     ''' </summary>
     ''' <param name="fileName">保存後の画像ファイル名</param>

@@ -1,0 +1,172 @@
+Imports System.Reflection
+Imports CALMETRO.Entity
+
+''' <summary>
+''' 申請書作成画面 (RequestInputControl) をメインメニューで開いて試すテストの土台。データフォルダと出力先は一時フォルダ。
+''' メッセージボックスは本文を記録して _answer で閉じ、_actions に決めたダイアログにはそのメッセージループで操作を行って閉じる。
+''' </summary>
+Public MustInherit Class ApplicationScreenTest
+    Implements IDisposable
+
+    Protected ReadOnly _main As メインメニュー
+    Protected ReadOnly _out As String
+    ''' <summary>表示されたメッセージボックスの本文</summary>
+    Protected ReadOnly _messages As New List(Of String)
+    ''' <summary>メッセージボックスへの答え</summary>
+    Protected _answer As DialogResult = DialogResult.Yes
+    ''' <summary>開いたダイアログ（型）に行う操作</summary>
+    Protected ReadOnly _actions As New Dictionary(Of Type, Action(Of Form))
+    Private _failure As Exception
+    Private ReadOnly _timer As New Timer With {.Interval = 50}
+    Private ReadOnly _done As New HashSet(Of Form)
+
+    Protected Sub New()
+        TestAppData.Use()
+        AppSettings.UserConfig.DataPath = TestAppData.NewFolder()
+        AppSettings.CopyInitialDataFiles()
+        _out = TestAppData.NewFolder()
+        AppSettings.UserConfig.DefaultOutputPath = _out
+        AddHandler _timer.Tick, AddressOf Answer
+        _timer.Start()
+        _main = New メインメニュー()
+        _main.Show()
+        Application.DoEvents()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _timer.Stop()
+        _main.Dispose()
+    End Sub
+
+    Private Sub Answer(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not f.Visible OrElse _done.Contains(f) Then Continue For
+            If f.GetType().Name = "MessageBoxForm" Then
+                _done.Add(f)
+                _messages.Add(String.Join(" ", f.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).
+                    Where(Function(fi) fi.FieldType Is GetType(String)).Select(Function(fi) CStr(fi.GetValue(f)))))
+                f.DialogResult = _answer
+                Continue For
+            End If
+            Dim act = _actions.Where(Function(p) p.Key.IsInstanceOfType(f)).Select(Function(p) p.Value).FirstOrDefault()
+            If act Is Nothing Then Continue For
+            _done.Add(f)
+            f.BeginInvoke(New Action(Sub()
+                                         Try
+                                             act(f)
+                                         Catch ex As Exception
+                                             _failure = ex
+                                         Finally
+                                             If Not f.IsDisposed AndAlso f.Visible AndAlso f.DialogResult = DialogResult.None Then f.Close()
+                                         End Try
+                                     End Sub))
+        Next
+    End Sub
+
+    ''' <summary>ダイアログの操作中に起きた例外を投げ直す。</summary>
+    Protected Sub Rethrow()
+        If _failure IsNot Nothing Then Throw New Exception("in a dialog", _failure)
+    End Sub
+
+    ''' <summary>表示中の画面</summary>
+    Protected Function Current() As Control
+        Return _main.MasterPanel.Controls(0)
+    End Function
+
+    ''' <summary>
+    ''' メインメニュー.NewRequestOpen と同じ基本情報で新しい申請書の画面を開き、第一面（fill の入れる項目を持たないので、保存前の Leave で
+    ''' 書き戻さないページ）に替えてから fill で申請書に入力して保存する。
+    ''' </summary>
+    Protected Function Saved(種別 As Integer, 区分 As Integer, Optional fill As Action(Of Object) = Nothing) As RequestInputControl
+        Dim id = Date.Now.ToString("yyyyMMddHHmmssfff")
+        _main.MasterPanelChange(New 申請書_基本情報 With {.新規フラグ = True, .物件ID = "B" & id, .物件名 = "印刷邸", .申請書ID = id, .申請区分 = 1, .区分 = 区分, .申請書種別 = 種別, .バージョン = GlobalConst.ApplicationVersion})
+        Application.DoEvents()
+        Dim ctl = DirectCast(Current(), RequestInputControl)
+        ctl.GridMenuButton_Click(11)
+        Application.DoEvents()
+        fill?.Invoke(ctl.申請書)
+        Click(ctl, "Button_保存")
+        Assert.True(File.Exists(AppSettings.GetDataFilePath(ctl.申請書.基本情報)))
+        Return ctl
+    End Function
+
+    ''' <summary>画面のボタンを押す（ボタンにフォーカスが移り、開いているページの Leave で入力が申請書に移る）。</summary>
+    Protected Shared Sub Click(screen As Control, button As String)
+        Dim b = DirectCast(screen.Controls.Find(button, True)(0), Button)
+        b.Focus()
+        b.PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>ユーザーのクリックと同じく Click を起こす（チェックボックスは切り替わる。タブの奥のボタンも押せる）。</summary>
+    Protected Shared Sub ClickOn(control As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+    End Sub
+End Class
+
+''' <summary>申請書作成画面の申請書データ削除・申請書データ読込と、保存していない入力の確認のテスト。</summary>
+Public Class RequestInputControlTests
+    Inherits ApplicationScreenTest
+
+    <Fact>
+    Public Sub 申請書データ削除は確かめてからデータと索引の登録を消し一覧に戻る()
+        Dim ctl = Saved(1, 1)
+        Dim id = ctl.申請書.基本情報.申請書ID, data = AppSettings.GetDataFilePath(ctl.申請書.基本情報)
+        Dim map = Path.Combine(Path.GetDirectoryName(data), id & "_付近見取図.png")
+        File.WriteAllText(map, "")
+        Dim listed = Function() {AppSettings.GetIndexFilePath(), AppSettings.GetFilePath_物件インデックス()}.Select(Function(f) XElement.Load(f).Descendants("申請書ID").Any(Function(x) x.Value = id))
+        _answer = DialogResult.No
+        Click(ctl, "Button_申請書データ削除")
+        Console.WriteLine("MSG " & String.Join("||", _messages) & " count=" & _main.MasterPanel.Controls.Count)
+        Assert.Equal({True, True, True, True}, {File.Exists(data), File.Exists(map)}.Concat(listed()))
+        Assert.Same(ctl, Current())
+
+        _answer = DialogResult.Yes
+        Click(ctl, "Button_申請書データ削除")
+        Assert.Equal({False, False, False, False}, {File.Exists(data), File.Exists(map)}.Concat(listed()))
+        Assert.Contains(_messages, Function(m) m.Contains(Messages.Information009))
+        Assert.IsType(Of 申請書一覧画面)(DirectCast(Current(), メニュー選択画面).BodyPanel.Controls(0))
+    End Sub
+
+    <Fact>
+    Public Sub 申請書データ読込は開いている申請書に申請ファイルを読み込みページに示す()
+        Dim ctl = Saved(1, 1)
+        Dim file = Path.Combine(_out, "読込元.calmetro")
+        Dim xml = XElement.Load(AppSettings.GetDataFilePath(ctl.申請書.基本情報))
+        xml.<確認申請書_建築物>.<第二面>.<建築主>.<氏名>.Value = "読込 太郎"
+        xml.Save(file)
+        Dim page = ctl.Controls.Find("InputPanel", True)(0)
+        ctl.GridMenuButton_Click(12)
+        Application.DoEvents()
+        _actions(GetType(申請書データ読込ダイアログ)) = Sub(f)
+                                                      Dim d = DirectCast(f, 申請書データ読込ダイアログ)
+                                                      d.TextBox_申請ファイル読込.Text = file
+                                                      ClickOn(d.TakingButton_申請ファイル読込)
+                                                  End Sub
+        Click(ctl, "Button_申請書データ読込")
+        Rethrow()
+        Assert.Equal("読込 太郎", DirectCast(ctl.申請書, 申請書_確認申請書_建築物).確認申請書_建築物.第二面.建築主.氏名)
+        Assert.Equal("読込 太郎", page.Controls(0).Controls.Find("入力フォーム_建築主", True)(0).Controls.Find("TextBox_氏名", True)(0).Text)
+    End Sub
+
+    <Fact>
+    Public Sub 保存していない入力があれば画面を離れる前に破棄を確かめる()
+        Dim ctl = Saved(1, 1)
+        ctl.GridMenuButton_Click(12)
+        Application.DoEvents()
+        Dim name = ctl.Controls.Find("入力フォーム_建築主", True)(0).Controls.Find("TextBox_氏名", True)(0)
+        name.Focus()
+        name.Text = "未保存 太郎"
+        _answer = DialogResult.No
+        Click(ctl, "Button_メインメニューへ")
+        Assert.Same(ctl, Current())
+        Assert.Contains("変更された情報があります。保存せずに破棄しますか？", _messages.Last())
+
+        _answer = DialogResult.Yes
+        Click(ctl, "Button_保存")
+        _messages.Clear()
+        Click(ctl, "Button_メインメニューへ")
+        Assert.IsType(Of メニュー選択画面)(Current())
+        Assert.Empty(_messages)
+    End Sub
+End Class
