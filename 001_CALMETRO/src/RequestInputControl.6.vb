@@ -217,8 +217,8 @@ Partial Public Class RequestInputControl
 
             MessageBox.Show(Messages.Information009, messageCaption, MessageBoxButtons.OK, MessageBoxIcon.Information)
 
-            '一覧に戻る（未保存の新規物件はメインメニューへ）
-            If Button_一覧に戻る.Enabled Then
+            '一覧に戻る（未保存の新規物件と、物件インデックスに申請書の残らない物件はメインメニューへ）
+            If Button_一覧に戻る.Enabled AndAlso XElement.Load(AppSettings.GetFilePath_物件インデックス()).Elements("物件").Any(Function(x) x.<物件ID>.Value = 申請書.基本情報.物件ID) Then
                 Button_一覧に戻る_Click(sender, e)
             Else
                 Button_メインメニューへ_Click(sender, e)

@@ -412,13 +412,14 @@ Public Class ExchangeTests
     End Sub
 
     <Fact>
-    Public Sub 物件データのエクスポートはロック中は断りインポートは物件IDと申請書IDを振り直して同一物件リストを出す()
+    Public Sub 物件データのエクスポートとインポートはロック中は断りインポートは物件IDと申請書IDを振り直して同一物件リストを出す()
         Dim e = 申請書作成("全データ物件", 1)
         Dim target As String = Path.Combine(_dir, "all.rctexp")
         Dim 新物件ID As String = Date.Now.ToString("yyyyMMdd") & "900001"
         Using main = 起動()
             main.frameChange(New 申請書一覧画面(e.基本情報.物件ID))
             オプション(main, Sub(d) Click(d.Button_物件データ保存先_物件データエクスポート))
+            オプション(main, Sub(d) Click(d.Button_物件データ保存先_物件データインポート))
             Assert.False(File.Exists(target))
             main.frameChange(New 物件検索画面)
             _ui.Files.Enqueue(target)
@@ -429,7 +430,8 @@ Public Class ExchangeTests
             Assert.Equal(2, same.同一物件数)
             same.Close()
         End Using
-        Assert.Equal({"現在編集中の物件が存在します。" & vbCrLf & "編集中の物件はオプションダイアログの物件ロック解除画面より確認可能です。", "エクスポートが完了しました。"}, _ui.Messages.Take(2))
+        Dim locked = "現在編集中の物件が存在します。" & vbCrLf & "編集中の物件はオプションダイアログの物件ロック解除画面より確認可能です。"
+        Assert.Equal({locked, locked, "エクスポートが完了しました。"}, _ui.Messages.Take(3))
         Dim 新物件 = 索引("申請書インデックス.xml").<物件>.Single(Function(x) x.<物件ID>.Value = 新物件ID)
         Dim 新申請書ID = 新物件.<建築物>.<申請書>.<申請書ID>.Value
         Assert.Equal({"全データ物件", 新物件ID}, {新物件.<物件名>.Value, 新申請書ID})

@@ -74,12 +74,12 @@ Public MustInherit Class ApplicationScreenTest
     End Function
 
     ''' <summary>
-    ''' メインメニュー.NewRequestOpen と同じ基本情報で新しい申請書の画面を開き、第一面（fill の入れる項目を持たないので、保存前の Leave で
+    ''' メインメニュー.NewRequestOpen と同じ基本情報で（物件ID を与えればその物件に）新しい申請書の画面を開き、第一面（fill の入れる項目を持たないので、保存前の Leave で
     ''' 書き戻さないページ）に替えてから fill で申請書に入力して保存する。
     ''' </summary>
-    Protected Function Saved(種別 As Integer, 区分 As Integer, Optional fill As Action(Of Object) = Nothing) As RequestInputControl
+    Protected Function Saved(種別 As Integer, 区分 As Integer, Optional fill As Action(Of Object) = Nothing, Optional 物件ID As String = Nothing) As RequestInputControl
         Dim id = Date.Now.ToString("yyyyMMddHHmmssfff")
-        _main.MasterPanelChange(New 申請書_基本情報 With {.新規フラグ = True, .物件ID = "B" & id, .物件名 = "印刷邸", .申請書ID = id, .申請区分 = 1, .区分 = 区分, .申請書種別 = 種別, .バージョン = GlobalConst.ApplicationVersion})
+        _main.MasterPanelChange(New 申請書_基本情報 With {.新規フラグ = True, .物件ID = If(物件ID, "B" & id), .物件名 = "印刷邸", .申請書ID = id, .申請区分 = 1, .区分 = 区分, .申請書種別 = 種別, .バージョン = GlobalConst.ApplicationVersion})
         Application.DoEvents()
         Dim ctl = DirectCast(Current(), RequestInputControl)
         ctl.GridMenuButton_Click(11)
@@ -108,24 +108,32 @@ End Class
 Public Class RequestInputControlTests
     Inherits ApplicationScreenTest
 
+    ''' <summary>物件に申請書が残れば申請書一覧画面に、残らなければメインメニュー（物件検索画面）に戻る。</summary>
     <Fact>
     Public Sub 申請書データ削除は確かめてからデータと索引の登録を消し一覧に戻る()
-        Dim ctl = Saved(1, 1)
+        Dim first = Saved(1, 1).申請書.基本情報
+        Dim ctl = Saved(1, 2, 物件ID:=first.物件ID)
         Dim id = ctl.申請書.基本情報.申請書ID, data = AppSettings.GetDataFilePath(ctl.申請書.基本情報)
         Dim map = Path.Combine(Path.GetDirectoryName(data), id & "_付近見取図.png")
         File.WriteAllText(map, "")
-        Dim listed = Function() {AppSettings.GetIndexFilePath(), AppSettings.GetFilePath_物件インデックス()}.Select(Function(f) XElement.Load(f).Descendants("申請書ID").Any(Function(x) x.Value = id))
+        Dim listed = Function(申請書ID As String) {AppSettings.GetIndexFilePath(), AppSettings.GetFilePath_物件インデックス()}.Select(Function(f) XElement.Load(f).Descendants("申請書ID").Any(Function(x) x.Value = 申請書ID))
         _answer = DialogResult.No
         Click(ctl, "Button_申請書データ削除")
-        Console.WriteLine("MSG " & String.Join("||", _messages) & " count=" & _main.MasterPanel.Controls.Count)
-        Assert.Equal({True, True, True, True}, {File.Exists(data), File.Exists(map)}.Concat(listed()))
+        Assert.Equal({True, True, True, True}, {File.Exists(data), File.Exists(map)}.Concat(listed(id)))
         Assert.Same(ctl, Current())
 
         _answer = DialogResult.Yes
         Click(ctl, "Button_申請書データ削除")
-        Assert.Equal({False, False, False, False}, {File.Exists(data), File.Exists(map)}.Concat(listed()))
+        Assert.Equal({False, False, False, False}, {File.Exists(data), File.Exists(map)}.Concat(listed(id)))
+        Assert.Equal({True, True}, listed(first.申請書ID))
         Assert.Contains(_messages, Function(m) m.Contains(Messages.Information009))
         Assert.IsType(Of 申請書一覧画面)(DirectCast(Current(), メニュー選択画面).BodyPanel.Controls(0))
+
+        _main.MasterPanelChange(first)
+        Application.DoEvents()
+        Click(Current(), "Button_申請書データ削除")
+        Assert.False(File.Exists(AppSettings.GetDataFilePath(first)))
+        Assert.IsType(Of 物件検索画面)(DirectCast(Current(), メニュー選択画面).BodyPanel.Controls(0))
     End Sub
 
     <Fact>
