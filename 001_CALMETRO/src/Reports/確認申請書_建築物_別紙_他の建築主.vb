@@ -6,10 +6,15 @@ Namespace Reports
 Public Class 確認申請書_建築物_別紙_他の建築主
 
 	Private Sub GroupHeader1_Format(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupHeader1.Format
-		Dim Kikan As New CALMETRO.Entity.検査機関
-
-		TextBox_検査機関名_確認申請書_建築物_別紙建築主様式.Text = Kikan.確認申請書_建築物_別紙建築主様式
+		TextBox_検査機関名_確認申請書_建築物_別紙建築主様式.Text = 様式名(New CALMETRO.Entity.検査機関)
 	End Sub
+
+	''' <summary>
+	''' 見出しに出す検査機関の様式名。建築計画概要書の別紙は同じ様式でこれだけが違う。
+	''' </summary>
+	Protected Overridable Function 様式名(ByVal Kikan As CALMETRO.Entity.検査機関) As String
+		Return Kikan.確認申請書_建築物_別紙建築主様式
+	End Function
 
   Private Sub Detail_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.Format
 		Dim ds As XMLDataSource = CType(DataSource, XMLDataSource)
