@@ -34,13 +34,15 @@ Public Class ExchangeTests
     End Sub
 
 #Region "テストデータと操作"
-    ''' <summary>テンプレートから申請書（建築物）を作り、データフォルダと3つのインデックスに保存する。</summary>
-    Private Function 申請書作成(物件名 As String, 申請書種別 As Integer, Optional 物件ID As String = Nothing, Optional 申請区分 As Integer = 1, Optional 申請日 As Date = #4/1/2020#) As Entity.申請書
+    ''' <summary>テンプレートから申請書（区分の指定がなければ建築物）を作り、入力を済ませてデータフォルダと3つのインデックスに保存する。</summary>
+    Private Function 申請書作成(物件名 As String, 申請書種別 As Integer, Optional 物件ID As String = Nothing, Optional 申請区分 As Integer = 1, Optional 申請日 As Date = #4/1/2020#,
+                           Optional 区分 As Integer = 1, Optional 入力 As Action(Of Entity.申請書) = Nothing) As Entity.申請書
         _seq += 1
         Dim id As String = (20200101000000L + _seq).ToString()
-        Dim e As Entity.申請書 = If(申請書種別 = 2, New Entity.申請書_中間検査申請書, CType(New Entity.申請書_確認申請書_建築物, Entity.申請書))
+        Dim 型名 As String = If(申請書種別 = 1 OrElse 申請書種別 = 4, "確認申請書_" & GlobalConst.Get区分名(区分), GlobalConst.Get申請書種別名(1, 申請書種別))
+        Dim e As Entity.申請書 = DirectCast(Activator.CreateInstance(GetType(Entity.申請書).Assembly.GetType("CALMETRO.Entity.申請書_" & 型名)), Entity.申請書)
         e.基本情報 = New Entity.申請書_基本情報 With {.新規フラグ = True, .物件ID = If(物件ID, id), .物件名 = 物件名, .申請書ID = id, .申請区分 = 申請区分,
-            .区分 = 1, .申請書種別 = 申請書種別, .バージョン = GlobalConst.ApplicationVersion, .作成日 = Date.Now, .更新日 = Date.Now}
+            .区分 = 区分, .申請書種別 = 申請書種別, .バージョン = GlobalConst.ApplicationVersion, .作成日 = Date.Now, .更新日 = Date.Now}
         If TypeOf e Is Entity.申請書_確認申請書_建築物 Then
             With DirectCast(e, Entity.申請書_確認申請書_建築物)
                 .確認申請書_建築物.第一面.申請日 = 申請日
@@ -54,6 +56,7 @@ Public Class ExchangeTests
             End With
         End If
         If TypeOf e Is Entity.申請書_中間検査申請書 Then DirectCast(e, Entity.申請書_中間検査申請書).中間検査申請書.第一面.申請日 = 申請日
+        If 入力 IsNot Nothing Then 入力(e)
         Directory.CreateDirectory(Path.GetDirectoryName(AppSettings.GetDataFilePath(e.基本情報)))
         Using ric As New RequestInputControl
             ric.InitializeEntity(e)
@@ -106,8 +109,8 @@ Public Class ExchangeTests
     End Function
 
     ''' <summary>申請書データ読込ダイアログで操作し、読み込んだかを返す。</summary>
-    Private Function 読込(e As Entity.申請書, action As Action(Of 申請書データ読込ダイアログ)) As Boolean
-        Using dialog As New 申請書データ読込ダイアログ(e)
+    Private Function 読込(e As Entity.申請書, action As Action(Of 申請書データ読込ダイアログ), Optional 呼出元 As Integer = 1) As Boolean
+        Using dialog As New 申請書データ読込ダイアログ(e, 呼出元)
             _ui.OnShown(Of 申請書データ読込ダイアログ)(action)
             dialog.ShowDialog()
             Return dialog.ChangeInfo
@@ -283,6 +286,81 @@ Public Class ExchangeTests
         With DirectCast(e, Entity.申請書_中間検査申請書).中間検査申請書
             Assert.Equal({"建築 太郎", "代理 花子"}, {.第二面.建築主_設置者又は築造主.氏名, .第二面.代理者.氏名})
             Assert.Equal(#5/1/2020#, .第一面.申請日.Value)
+        End With
+    End Sub
+
+    <Fact>
+    Public Sub 他物件選択は昇降機の確認申請書を昇降機の定義ファイルで中間検査申請書に写す()
+        申請書作成("昇降機元", 1, 区分:=2, 入力:=Sub(s)
+                                                 With DirectCast(s, Entity.申請書_確認申請書_昇降機).確認申請書_昇降機.第二面
+                                                     .設置者.氏名 = "設置 一郎"
+                                                     .設置する建築物または工作物.所在地_都道府県 = "大阪府"
+                                                 End With
+                                             End Sub)
+        Dim e = 申請書作成("昇降機先", 2, 区分:=2)
+        Assert.True(読込(e, Sub(d)
+                              Click(d.SerchButton)
+                              ClickCell(d.SearchDataGridView, d.選択.Name, 0)
+                          End Sub))
+        With DirectCast(e, Entity.申請書_中間検査申請書).中間検査申請書
+            Assert.Equal({"設置 一郎", "大阪府"}, {.第二面.建築主_設置者又は築造主.氏名, .第三面.建築場所_設置場所又は築造場所.地名地番.都道府県})
+        End With
+    End Sub
+
+    ''' <summary>中間検査申請書の建築主、確認済証番号、地名地番と工事監理の状況を入力する。</summary>
+    Private Shared Sub 中間入力(s As Entity.申請書)
+        With DirectCast(s, Entity.申請書_中間検査申請書).中間検査申請書
+            .第二面.建築主_設置者又は築造主.氏名 = "中間 建築主"
+            .第三面.確認済証番号 = "確認第123号"
+            .第三面.建築場所_設置場所又は築造場所.地名地番.都道府県 = "京都府"
+            .第四面.工事監理の状況.Add(New Entity.工事監理の状況 With {.番号 = 1, .項目名 = "基礎配筋"})
+        End With
+    End Sub
+
+    <Fact>
+    Public Sub 他物件選択は別物件の中間検査申請書を定義ファイルで完了検査申請書に写す()
+        申請書作成("中間元", 2, 入力:=AddressOf 中間入力)
+        Dim e = 申請書作成("完了先", 3)
+        Assert.True(読込(e, Sub(d)
+                              Click(d.SerchButton)
+                              ClickCell(d.SearchDataGridView, d.選択.Name, 0)
+                          End Sub))
+        With DirectCast(e, Entity.申請書_完了検査申請書).完了検査申請書
+            Assert.Equal({"中間 建築主", "基礎配筋"}, {.第二面.建築主_設置者又は築造主.氏名, .第四面.工事監理の状況.Single().項目名})
+        End With
+    End Sub
+
+    <Fact>
+    Public Sub 中間検査申請書の他物件から工事監理の状況を複写は完了検査申請書の第四面だけを写す()
+        申請書作成("完了元", 3, 入力:=Sub(s)
+                                         With DirectCast(s, Entity.申請書_完了検査申請書).完了検査申請書
+                                             .第二面.建築主_設置者又は築造主.氏名 = "完了 建築主"
+                                             .第四面.工事監理の状況.Add(New Entity.工事監理の状況 With {.番号 = 1, .項目名 = "屋根防水"})
+                                             .第四面.備考 = "完了の備考"
+                                         End With
+                                     End Sub)
+        Dim e = 申請書作成("複写先", 2, 入力:=AddressOf 中間入力)
+        Assert.True(読込(e, Sub(d)
+                              Click(d.SerchButton)
+                              ClickCell(d.SearchDataGridView, d.選択.Name, 0)
+                          End Sub, 2))
+        With DirectCast(e, Entity.申請書_中間検査申請書).中間検査申請書
+            Assert.Equal({"屋根防水", "完了の備考", "中間 建築主"}, {.第四面.工事監理の状況.Single().項目名, .第四面.備考, .第二面.建築主_設置者又は築造主.氏名})
+        End With
+    End Sub
+
+    <Fact>
+    Public Sub 申請ファイル読込は中間検査申請書を定義ファイルで仮使用認定申請書に写す()
+        Dim src = 申請書作成("仮使用元", 2, 入力:=AddressOf 中間入力)
+        Dim file = Path.Combine(_dir, "chukan.calmetro")
+        IO.File.Copy(AppSettings.GetDataFilePath(src.基本情報), file)
+        Dim e = 申請書作成("仮使用先", 5)
+        Assert.True(読込(e, Sub(d)
+                              d.TextBox_申請ファイル読込.Text = file
+                              Click(d.TakingButton_申請ファイル読込)
+                          End Sub))
+        With DirectCast(e, Entity.申請書_仮使用認定申請書).仮使用認定申請書.第二面
+            Assert.Equal({"確認第123号", "京都府"}, {.建築確認.確認済証番号, .敷地の位置.地名地番.都道府県})
         End With
     End Sub
 
