@@ -46,9 +46,10 @@ Namespace GrapeCity.ActiveReports.Document
                                               last = If(some, Math.Min(pd.PrinterSettings.ToPage, Pages.Count) - 1, Pages.Count - 1)
                                           End Sub
                 AddHandler pd.PrintPage, Sub(s, e)
-                                             e.Graphics.PageUnit = GraphicsUnit.Pixel
-                                             e.Graphics.TranslateTransform(-e.PageSettings.HardMarginX * e.Graphics.DpiX / 100, -e.PageSettings.HardMarginY * e.Graphics.DpiY / 100)
-                                             If index <= last Then Pages(index).Draw(e.Graphics, e.Graphics.DpiX)
+                                             ' in points: Mono's GDI+ misplaces text drawn in any other unit
+                                             e.Graphics.PageUnit = GraphicsUnit.Point
+                                             e.Graphics.TranslateTransform(-e.PageSettings.HardMarginX * 72 / 100, -e.PageSettings.HardMarginY * 72 / 100)
+                                             If index <= last Then Pages(index).Draw(e.Graphics, 72)
                                              index += 1
                                              e.HasMorePages = index <= last
                                          End Sub
@@ -78,7 +79,7 @@ Namespace GrapeCity.ActiveReports.Document.Section
             Me.Height = height
         End Sub
 
-        ''' <summary>Draws the page on pixel units; scale = pixels per inch.</summary>
+        ''' <summary>Draws the page; scale = units of g per inch (pixels on screen, points on a printer).</summary>
         Friend Sub Draw(g As Graphics, scale As Single)
             For Each it In Items
                 Dim r As New RectangleF(it.X * scale, it.Y * scale, it.W * scale, it.H * scale)
