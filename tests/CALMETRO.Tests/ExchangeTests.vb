@@ -375,6 +375,37 @@ Public Class ExchangeTests
     End Sub
 
     <Fact>
+    Public Sub EXCEL読込は旧作成プログラムの建築物のEXCELファイルを定義ファイルで中間検査申請書に写す()
+        Dim e = 申請書作成("EXCEL物件", 2)
+        Dim book As New NPOI.HSSF.UserModel.HSSFWorkbook()
+        For Each c In {("建築主等の概要", 4, 1, "KE"), ("建築主等の概要", 9, 3, "旧 建築主"), ("建築物及びその敷地に関する事項", 2, 1, "SV08"), ("建築物及びその敷地に関する事項", 6, 3, "■")}
+            Dim sheet = If(book.GetSheet(c.Item1), book.CreateSheet(c.Item1))
+            sheet.CreateRow(c.Item2 - 1).CreateCell(c.Item3 - 1).SetCellValue(c.Item4)
+        Next
+        Dim file = Path.Combine(_dir, "FD0001.xls")
+        Using fs As New FileStream(file, FileMode.Create) : book.Write(fs) : End Using
+        Assert.True(読込(e, Sub(d)
+                              d.TextBox_EXCEL読込.Text = file
+                              Click(d.TakingButton_EXCEL読込)
+                          End Sub))
+        With DirectCast(e, Entity.申請書_中間検査申請書).中間検査申請書
+            Assert.Equal("旧 建築主", .第二面.建築主_設置者又は築造主.氏名)
+            Assert.True(.第三面.工事種別.工事種別.新築)
+        End With
+    End Sub
+
+    <Fact>
+    Public Sub 前回の申請書の読込は同じ物件の建築物の確認申請書を定義ファイルで工作物の確認申請書に写す()
+        Dim src = 申請書作成("区分をまたぐ物件", 1)
+        Dim e As New Entity.申請書_確認申請書_工作物
+        e.基本情報 = New Entity.申請書_基本情報 With {.物件ID = src.基本情報.物件ID, .物件名 = "区分をまたぐ物件", .申請書ID = "20300101000000", .申請区分 = 1, .区分 = 3, .申請書種別 = 1}
+        Using d As New 申請書データ読込ダイアログ(e)
+            d.ReadXml(AppSettings.GetDataFilePath(src.基本情報), False, False)
+        End Using
+        Assert.Equal({"建築 太郎", "東京都"}, {e.確認申請書_工作物.第二面.築造主.氏名, e.確認申請書_工作物.第二面.敷地の位置.地名地番.都道府県})
+    End Sub
+
+    <Fact>
     Public Sub 申請書データ読込の各タブは読み込めないファイルを断って申請書を変えない()
         Dim e = 申請書作成("断る物件", 1)
         Dim 中間 = Zip作成("chukan.rctexp", "c.xml", 保存データ(申請書作成("中間の物件", 2)).ToString())
