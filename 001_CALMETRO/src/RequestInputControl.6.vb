@@ -22,7 +22,8 @@ Partial Public Class RequestInputControl
     End Sub
 
     ''' <summary>
-    ''' 申請書の種類の印刷ダイアログを作成種別（書面／電子）で表示します。印刷ダイアログのない申請書では何もしません。
+    ''' 申請書の種類の印刷ダイアログを作成種別（書面／電子）で表示します。印刷ダイアログのない申請書（工作物・工作物２・中間検査・完了検査）は、
+    ''' その帳票をプレビューダイアログ（印刷・PDF出力）に表示します。
     ''' </summary>
     Private Sub 印刷ダイアログ表示(outputType As GlobalConst.申請書作成種別)
         Dim path = AppSettings.GetTempFilePath()
@@ -44,9 +45,81 @@ Partial Public Class RequestInputControl
             Using dialog
                 dialog.ShowDialog(Me)
             End Using
+        Else
+            Using preview As New プレビューダイアログ(帳票作成(path), AppSettings.GetPdfFileName(path, GlobalConst.申請書出力種別.複合))
+                preview.ShowDialog(Me)
+            End Using
         End If
         IO.File.Delete(path)
     End Sub
+
+    ''' <summary>
+    ''' 印刷ダイアログのない申請書の帳票を、保存したXMLから各面のプレビュー・印刷ダイアログと同じ帳票と順序（申請書、築造計画概要書、委任状）で作成し、
+    ''' 一つの文書にまとめます。第一面は申請区分・申請書種別で選び、別紙は主たる面に載らない者・行があるときだけ加えます。
+    ''' </summary>
+    ''' <param name="path">申請書データ（保存済みXML）のパス</param>
+    Private Function 帳票作成(path As String) As GrapeCity.ActiveReports.Document.SectionDocument
+        Dim doc As New GrapeCity.ActiveReports.Document.SectionDocument
+        Dim xml As New Xml.XmlDocument
+        xml.Load(path)
+        ' レポートを recordXPath のデータで実行し、そのページを加える（recordXPath の件数が minCount に満たない別紙は加えない）
+        Dim add = Sub(report As GrapeCity.ActiveReports.SectionReport, recordXPath As String, minCount As Integer)
+                      If xml.SelectNodes(recordXPath).Count < minCount Then Return
+                      report.DataSource = New GrapeCity.ActiveReports.Data.XMLDataSource(path, recordXPath)
+                      report.Run()
+                      doc.Pages.AddRange(report.Document.Pages)
+                  End Sub
+        Dim 計画通知 As Boolean = (申請書.基本情報.申請区分 = GlobalConst.申請区分.計画通知)
+        Select Case 申請書.基本情報.申請書種別
+            Case GlobalConst.申請書種別.中間検査申請書
+                add(If(計画通知, DirectCast(New Reports.特定工程工事終了通知書_第1面, GrapeCity.ActiveReports.SectionReport), New Reports.中間検査申請書_第1面), "//中間検査申請書/第一面", 0)
+                add(New Reports.中間検査申請書_第2面, "//中間検査申請書/第二面", 0)
+                add(New Reports.中間検査申請書_別紙_他の建築主_設置者又は築造主等の概要, "//中間検査申請書/第二面/その他の建築主_設置者又は築造主/建築主_設置者又は築造主", 1)
+                add(New Reports.中間検査申請書_別紙_その他の設計者, "//中間検査申請書/第二面/その他の設計者/設計者", 4)
+                add(New Reports.中間検査申請書_別紙_その他の建築設備の工事監理に関し意見を聴いた者, "//中間検査申請書/第二面/その他の建築設備の工事監理に関し意見を聴いた者/建築設備の工事監理に関し意見を聴いた者", 4)
+                add(New Reports.中間検査申請書_別紙_その他の工事監理者, "//中間検査申請書/第二面/その他の工事監理者/工事監理者", 4)
+                add(New Reports.中間検査申請書_別紙_他の工事施工者, "//中間検査申請書/第二面/その他の工事施工者/工事施工者", 1)
+                add(New Reports.中間検査申請書_第3面, "//中間検査申請書/第三面", 0)
+                add(New Reports.中間検査申請書_別紙_今回申請以前の中間検査, "//中間検査申請書/第三面[今回申請以前の中間検査チェック='1']/今回申請以前の中間検査/今回申請以前の中間検査", 3)
+                add(New Reports.中間検査申請書_別紙_今回申請以降の中間検査, "//中間検査申請書/第三面[今回申請以降の中間検査チェック='1']/今回申請以降の中間検査/今回申請以降の中間検査", 3)
+                add(New Reports.中間検査申請書_別紙_確認以降の軽微な変更の概要, "//中間検査申請書/第三面/その他の確認以降の軽微な変更の概要/確認以降の軽微な変更の概要", 1)
+                add(New Reports.中間検査申請書_第4面, "//中間検査申請書/第四面/工事監理の状況/工事監理の状況", 0)
+            Case GlobalConst.申請書種別.完了検査申請書
+                add(If(計画通知, DirectCast(New Reports.工事完了通知書_第1面, GrapeCity.ActiveReports.SectionReport), New Reports.完了検査申請書_第1面), "//完了検査申請書/第一面", 0)
+                add(New Reports.完了検査申請書_第2面, "//完了検査申請書/第二面", 0)
+                add(New Reports.完了検査申請書_別紙_他の建築主_設置者又は築造主等の概要, "//完了検査申請書/第二面/その他の建築主_設置者又は築造主/建築主_設置者又は築造主", 1)
+                add(New Reports.完了検査申請書_別紙_その他の設計者, "//完了検査申請書/第二面/その他の設計者/設計者", 4)
+                add(New Reports.完了検査申請書_別紙_その他の建築設備の工事監理に関し意見を聴いた者, "//完了検査申請書/第二面/その他の建築設備の工事監理に関し意見を聴いた者/建築設備の工事監理に関し意見を聴いた者", 4)
+                add(New Reports.完了検査申請書_別紙_その他の工事監理者, "//完了検査申請書/第二面/その他の工事監理者/工事監理者", 4)
+                add(New Reports.完了検査申請書_別紙_他の工事施工者, "//完了検査申請書/第二面/その他の工事施工者/工事施工者", 1)
+                add(New Reports.完了検査申請書_第3面, "//完了検査申請書/第三面", 0)
+                add(New Reports.完了検査申請書_別紙_検査経過, "//完了検査申請書/第三面[検査経過チェック='1']/検査経過/検査経過", 3)
+                add(New Reports.完了検査申請書_別紙_確認以降の軽微な変更の概要, "//完了検査申請書/第三面/その他の確認以降の軽微な変更の概要/確認以降の軽微な変更の概要", 1)
+                add(New Reports.完了検査申請書_第4面, "//完了検査申請書/第四面/工事監理の状況/工事監理の状況", 0)
+            Case Else
+                ' 工作物・工作物２：第一面・第二面（別紙を含む）と築造計画概要書は各面のプレビューと同じ帳票
+                If 申請書.基本情報.区分 = GlobalConst.区分.工作物 Then
+                    Dim 工作物 = DirectCast(申請書, Entity.申請書_確認申請書_工作物)
+                    Using 第一面 As New 申請書作成画面_確認申請書_工作物_第一面(工作物), 第二面 As New 申請書作成画面_確認申請書_工作物_第二面(工作物)
+                        doc.Pages.AddRange(第一面.GetReport(path).Pages)
+                        doc.Pages.AddRange(第二面.GetReport(path).Pages)
+                    End Using
+                ElseIf 申請書.基本情報.区分 = GlobalConst.区分.工作物２ Then
+                    Dim 工作物2 = DirectCast(申請書, Entity.申請書_確認申請書_工作物2)
+                    Using 第一面 As New 申請書作成画面_確認申請書_工作物2_第一面(工作物2), 第二面 As New 申請書作成画面_確認申請書_工作物2_第二面(工作物2),
+                          概要書 As New 申請書作成画面_見取図_配置図(工作物2.築造計画概要書.見取図_配置図, GlobalConst.申請書出力種別.築造計画概要書, Nothing)
+                        doc.Pages.AddRange(第一面.GetReport(path).Pages)
+                        doc.Pages.AddRange(第二面.GetReport(path).Pages)
+                        doc.Pages.AddRange(概要書.GetReport(path).Pages)
+                    End Using
+                End If
+        End Select
+        '委任状（別紙を含む）は委任状の画面のプレビューと同じ帳票
+        Using 委任状 As New 申請書作成画面_委任状(申請書)
+            doc.Pages.AddRange(委任状.GetReport(path).Pages)
+        End Using
+        Return doc
+    End Function
 
     ''' <summary>書面申請書等作成・電子申請書等作成ボタン：整合性チェックでエラーがなければ印刷ダイアログを表示します。</summary>
     Private Sub Button_申請書等作成_Click(sender As Object, e As EventArgs) Handles Button_書面申請書等作成.Click, Button_電子申請書等作成.Click

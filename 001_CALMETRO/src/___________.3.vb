@@ -198,7 +198,7 @@ Public Class 申請書作成画面_委任状
         End If
     End Sub
 
-    Private Function GetReport(filePath As String) As SectionDocument
+    Friend Function GetReport(filePath As String) As SectionDocument
         Dim rpt1 As New SectionDocument()
         Dim rpt As New Reports.委任状()
         rpt.DataSource = New XMLDataSource(filePath, "//委任状")

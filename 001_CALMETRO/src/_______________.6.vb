@@ -345,7 +345,7 @@ Public Class 申請書作成画面_見取図_配置図
     ''' </summary>
     ''' <param name="filePath">レポートにバインドするXMLファイルパス</param>
     ''' <returns>ReportオブジェクトのSectionDocumentオブジェクト</returns>
-    Private Function GetReport(ByVal filePath As String) As SectionDocument
+    Friend Function GetReport(ByVal filePath As String) As SectionDocument
         Dim report As New SectionDocument
         ' Any other 出力帳票 value returns an empty SectionDocument.
         If _出力帳票 = GlobalConst.申請書出力種別.建築計画概要書 Then

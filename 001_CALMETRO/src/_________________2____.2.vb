@@ -500,7 +500,7 @@ Public Class 申請書作成画面_確認申請書_工作物2_第二面
     ''' <summary>
     ''' PDF化用にレポート作成処理呼び出し
     ''' </summary>
-    Private Function GetReport(ByVal filePath As String) As GrapeCity.ActiveReports.Document.SectionDocument
+    Friend Function GetReport(ByVal filePath As String) As GrapeCity.ActiveReports.Document.SectionDocument
         Dim result As New GrapeCity.ActiveReports.Document.SectionDocument
         '第二面
         Dim report_第2面 As New Reports.確認申請書_工作物2_第2面

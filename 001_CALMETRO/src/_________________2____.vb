@@ -113,7 +113,7 @@ Public Class 申請書作成画面_確認申請書_工作物2_第一面
         End Try
     End Sub
 
-    Private Function GetReport(filePath As String) As SectionDocument
+    Friend Function GetReport(filePath As String) As SectionDocument
         Dim 申請区分 As Int32? = _申請書_確認申請書_工作物2.基本情報.申請区分
         Dim 申請書種別 As Int32? = _申請書_確認申請書_工作物2.基本情報.申請書種別
 

@@ -100,7 +100,7 @@ Public Class 申請書作成画面_確認申請書_工作物_第一面
     End Sub
 
     Public Event_Preview As Action(Of Func(Of String, GrapeCity.ActiveReports.Document.SectionDocument), GlobalConst.申請書出力種別)
-    Private Function GetReport(ByVal filePath As String) As GrapeCity.ActiveReports.Document.SectionDocument
+    Friend Function GetReport(ByVal filePath As String) As GrapeCity.ActiveReports.Document.SectionDocument
         Dim 申請区分 = _申請書_確認申請書_工作物.基本情報.申請区分
         Dim 申請書種別 = _申請書_確認申請書_工作物.基本情報.申請書種別
 

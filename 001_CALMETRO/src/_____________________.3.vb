@@ -370,7 +370,7 @@ Public Class 申請書作成画面_確認申請書_工作物_第二面
     ''' contractors, and finally specific processes. Each extra sheet reads its own node path from
     ''' the same XML file.
     ''' </summary>
-    Private Function GetReport(filePath As String) As GrapeCity.ActiveReports.Document.SectionDocument
+    Friend Function GetReport(filePath As String) As GrapeCity.ActiveReports.Document.SectionDocument
         Dim report As New GrapeCity.ActiveReports.Document.SectionDocument
 
         Dim S2Report As New Reports.確認申請書_工作物_第2面

@@ -15,8 +15,13 @@ Public Class PrintTests
     ''' 申請書には必須エラーが残るので、プログラムのとおり整合性チェックエラーダイアログで「作成」し、警告に「進む」と答える。
     ''' </summary>
     Private Sub ViaButton(ctl As RequestInputControl, button As String, act As Action(Of 印刷ダイアログ))
+        ViaButton(ctl, button, GetType(印刷ダイアログ), Sub(f) act(DirectCast(f, 印刷ダイアログ)))
+    End Sub
+
+    ''' <summary>書面／電子申請書等作成ボタンから整合性チェックエラーダイアログの「作成」で dialog の型のダイアログを開き、開いている間に act を行う。</summary>
+    Private Sub ViaButton(ctl As RequestInputControl, button As String, dialog As Type, act As Action(Of Form))
         _actions(GetType(確認メッセージダイアログ)) = Sub(f) f.DialogResult = DialogResult.Yes
-        _actions(GetType(印刷ダイアログ)) = Sub(f) act(DirectCast(f, 印刷ダイアログ))
+        _actions(dialog) = act
         Click(ctl, button)
         Dim check = Application.OpenForms.OfType(Of 整合性チェックエラーダイアログ).Single()
         check.CreateCheckBox.Checked = True
@@ -43,6 +48,14 @@ Public Class PrintTests
         _actions(GetType(プレビューダイアログ)) = Sub(f) pages = DirectCast(f, プレビューダイアログ).ActiveReportsViewer.Document.Pages.Count
         dialog.PreviewButton.PerformClick()
         Return pages
+    End Function
+
+    ''' <summary>印刷ダイアログのない申請書で、ボタンから開くプレビューダイアログの頁の文字（開かなければ Nothing）。</summary>
+    Private Function PreviewText(ctl As RequestInputControl, button As String) As String
+        Dim text As String = Nothing
+        ViaButton(ctl, button, GetType(プレビューダイアログ),
+                  Sub(f) text = String.Join(vbLf, DirectCast(f, プレビューダイアログ).ActiveReportsViewer.Document.Pages.SelectMany(Function(p) p.Items).Select(Function(i) i.Text)))
+        Return text
     End Function
 
     ''' <summary>PDF の文字（スタンドインの PdfExport は各行を UTF-16 の16進で Tj に書く）と頁数。</summary>
@@ -127,6 +140,31 @@ Public Class PrintTests
         Assert.DoesNotContain("乙野花子", before.Text)
         Assert.Contains("乙野花子", after.Text)
         Assert.Equal(before.Pages + 1, after.Pages)
+    End Sub
+
+    <Fact>
+    Public Sub 中間検査申請書の作成は申請書と委任状の頁をプレビューに示す()
+        Dim ctl = Saved(2, 1, Sub(a)
+                                  a.中間検査申請書.第二面.工事施工者.氏名 = "中間施工"
+                                  a.委任状.委任先.氏名 = "委任先一郎"
+                              End Sub)
+        Dim text = PreviewText(ctl, "Button_書面申請書等作成")
+        Assert.Contains("中間施工", text)
+        Assert.Contains("委任先一郎", text)
+    End Sub
+
+    <Fact>
+    Public Sub 完了検査申請書の作成は申請書の頁をプレビューに示す()
+        Dim ctl = Saved(3, 1, Sub(a) a.完了検査申請書.第二面.工事施工者.氏名 = "完了施工")
+        Assert.Contains("完了施工", PreviewText(ctl, "Button_電子申請書等作成"))
+    End Sub
+
+    <Fact>
+    Public Sub 工作物と工作物2の作成は申請書の頁をプレビューに示す()
+        Dim ctl = Saved(1, 3, Sub(a) a.確認申請書_工作物.第二面.築造主.氏名 = "築造一郎")
+        Assert.Contains("築造一郎", PreviewText(ctl, "Button_書面申請書等作成"))
+        ctl = Saved(1, 4, Sub(a) a.確認申請書_工作物2.第二面.築造主.氏名 = "築造二郎")
+        Assert.Contains("築造二郎", PreviewText(ctl, "Button_電子申請書等作成"))
     End Sub
 
     <Fact>
