@@ -55,7 +55,7 @@ Public Class CustomMasterDataGridView
     End Sub
 
     ''' <summary>
-    ''' 主キーに列を加える（重複不可、保存時に必須）。次の DataRead から有効。
+    ''' 主キーに列を加える（保存時に必須）。DataTable に一意制約は置かない（空の新規行が空のレコードと重なり例外になる）。
     ''' </summary>
     ''' <param name="column">列名（XML の要素名）</param>
     Public Sub AddPrimaryKey(ByVal column As String)
@@ -100,7 +100,6 @@ Public Class CustomMasterDataGridView
             column.DefaultValue = BlankValue(column.ColumnName)
         Next
         If table.Rows.Count = 0 Then table.Rows.Add(table.NewRow())
-        table.PrimaryKey = _primaryKeys.Select(Function(name) table.Columns(name)).ToArray()
         ds.AcceptChanges()
         _rowDeleted = False
         Me.DataSource = ds
@@ -173,6 +172,23 @@ Public Class CustomMasterDataGridView
         Catch ex As Exception
             ErrorCatch.ErrorCall(ex, True)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' 新規行に入ったとき。Mono のグリッドは追加中の行（AddNew）の扱いが崩れる（AddNew を二度呼ぶ、直前の行の入力を取り消す、
+    ''' 確定で行を二重に表示する）ので、Mono では空のレコードをすぐテーブルに加え、その行を現在の行にする（UserAddedRow は通知しない）。
+    ''' </summary>
+    Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
+        Dim table As DataTable = TryCast(MyBase.DataSource, DataTable)
+        If table Is Nothing OrElse Type.GetType("Mono.Runtime") Is Nothing Then
+            MyBase.OnUserAddedRow(e)
+            Return
+        End If
+        Dim column As Integer = Me.CurrentCell.ColumnIndex
+        Me.AllowUserToAddRows = False
+        table.Rows.Add(table.NewRow())
+        Me.AllowUserToAddRows = True
+        Me.CurrentCell = Me(column, Me.NewRowIndex - 1)
     End Sub
 
     Private Function IsEditedRow(ByVal row As DataGridViewRow) As Boolean

@@ -417,6 +417,22 @@ Public Class MenuTests
     End Sub
 
     <Fact>
+    Public Sub MasterSettings_AddARow_AndSave()
+        Dim data = MenuData.NewData()
+        Using main = MenuData.ShowMainMenu(), m As New Modals(DialogResult.OK)
+            MenuData.Menu(main).MasterUserButton.PerformClick()
+            Dim master = DirectCast(MenuData.Body(main), マスタ設定画面)
+            Dim grid = master.BuildingOwnerDataGridView
+            grid.CurrentCell = grid("建築主_氏名", 1)          ' 空のレコードの下の新規行に入って入力する
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = "二郎"
+            master.BuildingOwnerSaveButton.PerformClick()
+            Assert.Equal({"マスタ設定"}, m.Seen)
+            Assert.Equal({"", "二郎"}, MenuData.Read(data, "マスタデータ_建築主_設置者_築造主.xml").<建築主>.<氏名>.Select(Function(x) x.Value))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub MasterPickers_ReturnTheChosenEntries()
         Dim data = MenuData.NewData()
         File.WriteAllText(Path.Combine(data, "マスタデータ_屋根.xml"), "<マスタ情報><屋根マスタ><屋根>瓦</屋根></屋根マスタ><屋根マスタ><屋根/></屋根マスタ><屋根マスタ><屋根>スレート</屋根></屋根マスタ></マスタ情報>")
