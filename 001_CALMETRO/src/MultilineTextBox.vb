@@ -155,7 +155,8 @@ Public Class MultilineTextBox
     Public Function LineCount() As Integer
         ' This is always at least 1, even for empty text. Text ending in a line break also counts
         ' the empty line after it, so "a" followed by a break gives 2.
-        Return (GetLineFromCharIndex(TextLength) + 1)
+        ' Mono の GetLineFromCharIndex は行を 1 から数えるので、先頭の行番号を引いて数える
+        Return (GetLineFromCharIndex(TextLength) - GetLineFromCharIndex(0) + 1)
     End Function
 
 

@@ -498,11 +498,11 @@ Public Class MenuTests
             dlg.Button_お知らせ表示設定_保存.PerformClick()
             dlg.OptionTab.SelectedTab = dlg.TabPage_委任状本文
             dlg.RadioButton_委任状本文変更_有.Checked = True
-            dlg.TextBox_委任状本文.Text = "一" & vbCrLf & "二"
+            dlg.TextBox_委任状本文.Text = "一" & vbCrLf & "二" & vbCrLf & "三"           ' 3行まで
             dlg.Button_委任状本文_保存.PerformClick()
 
             Dim c = config()
-            Assert.Equal({other, "サンプル確認検査機関", "代表", "30", "5", "一" & vbCrLf & "二"},
+            Assert.Equal({other, "サンプル確認検査機関", "代表", "30", "5", "一" & vbCrLf & "二" & vbCrLf & "三"},
                          {c.<DefaultOutputPath>.Value, c.<Organization>.Value, c.<Representative>.Value, c.<InformationDisplayDays>.Value, c.<InformationHighlightDays>.Value, c.<ProxyText>.Value.Replace(vbLf, vbCrLf).Replace(vbCr & vbCrLf, vbCrLf)})
             Assert.Equal({"オプション", "オプション", "オプション", "オプション"}, m.Seen.Take(4))
         End Using
