@@ -381,7 +381,7 @@ Public Class オプションダイアログ
             ' so the date-based candidate is kept.
             Dim maxPropertyId As String = (From x As XElement In currentApplicationIdxDoc.XPathSelectElements("//物件ID") Select x.Value).Max
 
-            If newPropertyId < maxPropertyId Then
+            If newPropertyId <= maxPropertyId Then
                 ' If the largest existing ID is 12345678900005, numbering starts at
                 ' 12345678900006, so imported IDs never repeat an existing one.
                 newPropertyId = (Convert.ToInt64(maxPropertyId) + 1).ToString
@@ -391,7 +391,7 @@ Public Class オプションダイアログ
             Dim new申請書ID As String = baseDate.ToString("yyyyMMdd") & "900001"
             Dim max申請書ID As String = (From x As XElement In currentApplicationIdxDoc.XPathSelectElements("//申請書ID") Select x.Value).Max
 
-            If new申請書ID < max申請書ID Then
+            If new申請書ID <= max申請書ID Then
                 new申請書ID = (Convert.ToInt64(max申請書ID) + 1).ToString
             End If
 

@@ -443,6 +443,25 @@ Public Class ExchangeTests
     End Sub
 
     <Fact>
+    Public Sub 物件データを同じ日に2度インポートすると2度目は最大のIDの続きを振る()
+        申請書作成("二度取込物件", 1)
+        Dim target As String = Path.Combine(_dir, "all.rctexp")
+        Dim 日付 As String = Date.Now.ToString("yyyyMMdd")
+        Using main = 起動()
+            _ui.Files.Enqueue(target)
+            オプション(main, Sub(d) Click(d.Button_物件データ保存先_物件データエクスポート))
+            For i = 1 To 2
+                _ui.Files.Enqueue(target)
+                オプション(main, Sub(d) Click(d.Button_物件データ保存先_物件データインポート))
+                Application.OpenForms.OfType(Of 同一物件リストダイアログ).Single().Close()
+            Next
+        End Using
+        Dim 取込物件 = 索引("申請書インデックス.xml").<物件>.Where(Function(x) x.<物件ID>.Value.StartsWith(日付))
+        Assert.Equal({日付 & "900001", 日付 & "900002"}, 取込物件.Select(Function(x) x.<物件ID>.Value))
+        Assert.Equal({日付 & "900001", 日付 & "900002"}, 取込物件.Select(Function(x) x.<建築物>.<申請書>.<申請書ID>.Value))
+    End Sub
+
+    <Fact>
     Public Sub 郵便番号CSV取込はShift_JISのCSVを郵便番号データに変え取込対象がなければ断る()
         Dim csv As String = Path.Combine(_dir, "KEN_ALL.CSV")
         Dim empty As String = Path.Combine(_dir, "empty.csv")
