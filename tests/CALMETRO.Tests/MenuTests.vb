@@ -417,6 +417,28 @@ Public Class MenuTests
     End Sub
 
     <Fact>
+    Public Sub MasterSettings_AddARow_AndSave()
+        Dim data = MenuData.NewData()
+        File.WriteAllText(Path.Combine(data, "マスタデータ_特定工程.xml"), "<マスタ情報><特定工程マスタ><グループ>A棟</グループ><特定工程>基礎</特定工程></特定工程マスタ></マスタ情報>")
+        Using main = MenuData.ShowMainMenu(), m As New Modals(DialogResult.OK)
+            MenuData.Menu(main).MasterUserButton.PerformClick()
+            Dim master = DirectCast(MenuData.Body(main), マスタ設定画面)
+            Dim grid = master.BuildingOwnerDataGridView
+            grid.CurrentCell = grid("建築主_氏名", 1)          ' 空のレコードの下の新規行に入って入力する
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = "二郎"
+            master.BuildingOwnerSaveButton.PerformClick()
+            Assert.Equal({"マスタ設定"}, m.Seen)
+            Assert.Equal({"", "二郎"}, MenuData.Read(data, "マスタデータ_建築主_設置者_築造主.xml").<建築主>.<氏名>.Select(Function(x) x.Value))
+            Dim process = master.SpecificProcessDataGridView
+            DirectCast(process.Parent.Parent, TabControl).SelectedTab = DirectCast(process.Parent, TabPage)
+            Application.DoEvents()
+            process.CurrentCell = process("特定工程_特定工程", 1)     ' 特定工程の新規行はグループの選択肢を持つ (UserAddedRow)
+            Assert.True(DirectCast(process("特定工程_グループ", 1), DataGridViewComboBoxCell).Items.Contains("A棟"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub MasterPickers_ReturnTheChosenEntries()
         Dim data = MenuData.NewData()
         File.WriteAllText(Path.Combine(data, "マスタデータ_屋根.xml"), "<マスタ情報><屋根マスタ><屋根>瓦</屋根></屋根マスタ><屋根マスタ><屋根/></屋根マスタ><屋根マスタ><屋根>スレート</屋根></屋根マスタ></マスタ情報>")
@@ -482,11 +504,11 @@ Public Class MenuTests
             dlg.Button_お知らせ表示設定_保存.PerformClick()
             dlg.OptionTab.SelectedTab = dlg.TabPage_委任状本文
             dlg.RadioButton_委任状本文変更_有.Checked = True
-            dlg.TextBox_委任状本文.Text = "一" & vbCrLf & "二"
+            dlg.TextBox_委任状本文.Text = "一" & vbCrLf & "二" & vbCrLf & "三"           ' 3行まで
             dlg.Button_委任状本文_保存.PerformClick()
 
             Dim c = config()
-            Assert.Equal({other, "サンプル確認検査機関", "代表", "30", "5", "一" & vbCrLf & "二"},
+            Assert.Equal({other, "サンプル確認検査機関", "代表", "30", "5", "一" & vbCrLf & "二" & vbCrLf & "三"},
                          {c.<DefaultOutputPath>.Value, c.<Organization>.Value, c.<Representative>.Value, c.<InformationDisplayDays>.Value, c.<InformationHighlightDays>.Value, c.<ProxyText>.Value.Replace(vbLf, vbCrLf).Replace(vbCr & vbCrLf, vbCrLf)})
             Assert.Equal({"オプション", "オプション", "オプション", "オプション"}, m.Seen.Take(4))
         End Using
