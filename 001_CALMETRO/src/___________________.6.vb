@@ -97,7 +97,8 @@ Partial Public Class 申請書作成画面_中間検査申請書_第三面
             ' e.Row is the fresh blank row for new records, so the row the user just started is
             ' one above it. The combo items are loaded into the blank row so they are ready when
             ' it is used.
-            Me.GridCreateNoColumn(Me.DataGridView_他の今回申請以前の中間検査, e.Row.Index - 1, 他の今回申請以前の中間検査_No.Name)
+            ' Mono は新規行を表示するとき (上に行が無くても) UserAddedRow を起こすので、上の行があるときだけ番号を振る
+            If e.Row.Index > 0 Then Me.GridCreateNoColumn(Me.DataGridView_他の今回申請以前の中間検査, e.Row.Index - 1, 他の今回申請以前の中間検査_No.Name)
             他の今回申請以前の中間検査_AddedRow(e.Row.Index)
         Catch ex As Exception
             Call OnError(ex, True)
@@ -106,16 +107,17 @@ Partial Public Class 申請書作成画面_中間検査申請書_第三面
 
     Private Sub 他の今回申請以前の中間検査_AddedRow(rowIndex As Integer)
         With Me.DataGridView_他の今回申請以前の中間検査
+            ' セルは DirectCast で渡す (ByRef 引数にそのまま渡すと呼出し後に Cells(名前) へ書き戻され、Mono では同じセルが行に挿入されて列がずれる)
             ' With the master box checked, items come from the process master group chosen in the
             ' combo box; otherwise the plain 特定工程 list is used.
             If Me.CheckBox_今回申請以前の中間検査_特定工程マスタの内容を表示.Checked Then
                 Me.DataGridView_他の今回申請以前の中間検査.SpecificProcessItemsAdd(
-                .Rows(rowIndex).Cells(他の今回申請以前の中間検査_特定工程.Name),
+                DirectCast(.Rows(rowIndex).Cells(他の今回申請以前の中間検査_特定工程.Name), CustumDataGridViewComboBoxCell),
                 SpecificType.中間検査,
                 Me.ComboBox_今回申請以前の中間検査_特定工程マスタグループ.Text)
             Else
                 Me.DataGridView_他の今回申請以前の中間検査.CellComboBoxItemsAdd("特定工程",
-                .Rows(rowIndex).Cells(他の今回申請以前の中間検査_特定工程.Name))
+                DirectCast(.Rows(rowIndex).Cells(他の今回申請以前の中間検査_特定工程.Name), CustumDataGridViewComboBoxCell))
             End If
 
             ' Once the grid holds more than 97 rows, the new-record row is switched off, so users
@@ -140,7 +142,8 @@ Partial Public Class 申請書作成画面_中間検査申請書_第三面
 
     Private Sub DataGridView_他の今回申請以降の中間検査_UserAddedRow(sender As Object, e As DataGridViewRowEventArgs) Handles DataGridView_他の今回申請以降の中間検査.UserAddedRow
         Try
-            Me.GridCreateNoColumn(Me.DataGridView_他の今回申請以降の中間検査, e.Row.Index - 1, 他の今回申請以降の中間検査_No.Name)
+            ' Mono は新規行を表示するとき (上に行が無くても) UserAddedRow を起こすので、上の行があるときだけ番号を振る
+            If e.Row.Index > 0 Then Me.GridCreateNoColumn(Me.DataGridView_他の今回申請以降の中間検査, e.Row.Index - 1, 他の今回申請以降の中間検査_No.Name)
             他の今回申請以降の中間検査_AddedRow(e.Row.Index)
         Catch ex As Exception
             Call OnError(ex, True)
@@ -149,14 +152,15 @@ Partial Public Class 申請書作成画面_中間検査申請書_第三面
 
     Private Sub 他の今回申請以降の中間検査_AddedRow(rowIndex As Integer)
         With Me.DataGridView_他の今回申請以降の中間検査
+            ' セルは DirectCast で渡す (ByRef 引数にそのまま渡すと呼出し後に Cells(名前) へ書き戻され、Mono では同じセルが行に挿入されて列がずれる)
             If Me.CheckBox_今回申請以降の中間検査_特定工程マスタの内容を表示.Checked Then
                 Me.DataGridView_他の今回申請以降の中間検査.SpecificProcessItemsAdd(
-                .Rows(rowIndex).Cells(他の今回申請以降の中間検査_特定工程.Name),
+                DirectCast(.Rows(rowIndex).Cells(他の今回申請以降の中間検査_特定工程.Name), CustumDataGridViewComboBoxCell),
                 SpecificType.中間検査,
                 Me.ComboBox_今回申請以降の中間検査_特定工程マスタグループ.Text)
             Else
                 Me.DataGridView_他の今回申請以降の中間検査.CellComboBoxItemsAdd("特定工程",
-                .Rows(rowIndex).Cells(他の今回申請以降の中間検査_特定工程.Name))
+                DirectCast(.Rows(rowIndex).Cells(他の今回申請以降の中間検査_特定工程.Name), CustumDataGridViewComboBoxCell))
             End If
 
             If .Rows.Count > 97 Then

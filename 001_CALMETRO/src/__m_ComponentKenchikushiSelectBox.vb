@@ -99,7 +99,8 @@ Partial Public Class 申請書作成画面_完了検査申請書_第三面
         Try
 
             '行追加ボタン先のcombobox生成とcheckBox未チェック状態なら特定工程テキスト表示
-            Me.GridCreateNoColumn(Me.DataGridView_他の検査経過, e.Row.Index - 1, 他の検査経過_No.Name)
+            ' Mono は新規行を表示するとき (上に行が無くても) UserAddedRow を起こすので、上の行があるときだけ番号を振る
+            If e.Row.Index > 0 Then Me.GridCreateNoColumn(Me.DataGridView_他の検査経過, e.Row.Index - 1, 他の検査経過_No.Name)
 
             Me.他の検査経過_AddedRow(e.Row.Index)
 

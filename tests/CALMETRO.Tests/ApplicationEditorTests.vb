@@ -294,6 +294,17 @@ Public Class ApplicationEditorTests
     End Sub
 
     <Fact>
+    Public Sub 中間と完了の第三面で他の中間検査と他の検査経過のタブを開く()
+        For Each t In {({2, "TabPage_他の今回申請以前の中間検査"}), ({3, "TabPage_他の検査経過"})}
+            Dim tab = DirectCast(M(ShowPage(OpenNew(CInt(t(0)), 1), 13), CStr(t(1))), TabPage)
+            DirectCast(tab.Parent, TabControl).SelectedTab = tab
+            Application.DoEvents()
+            Assert.False(tab.IsDisposed)
+        Next
+        Assert.Equal("", Errors())
+    End Sub
+
+    <Fact>
     Public Sub 郵便番号から住所を検索して入れる()
         Dim p3 = ShowPage(OpenNew(1, 1), 13)
         Type(p3, "TextBox_地名地番_郵便番号", "1000001")
