@@ -210,13 +210,14 @@ Partial Public Class 申請書作成画面_中間検査申請書_第三面
                             If DirectCast(sender, DataGridView).CurrentCell IsNot Nothing Then
                                 If targetRow.Cells(e.ColumnIndex).Value IsNot Nothing Then
                                     Dim Str As String = CommonTools.ReplaceMask(targetRow.Cells(e.ColumnIndex).Value.ToString, Const回数mask)
+                                    ' Mono は同じ値を書いても CellValueChanged を起こすので、値が変わるときだけ書く
                                     If String.IsNullOrEmpty(Str) Then
-                                        DirectCast(sender, DataGridView).Rows(e.RowIndex).Cells(e.ColumnIndex).Value = String.Empty
+                                        If targetRow.Cells(e.ColumnIndex).Value.ToString <> String.Empty Then DirectCast(sender, DataGridView).Rows(e.RowIndex).Cells(e.ColumnIndex).Value = String.Empty
                                     Else
                                         ' Convert.ToInt32 drops leading zeros, so a remaining "05"
                                         ' becomes 第5回. Text that is not a number throws
                                         ' FormatException, which the Catch passes to OnError.
-                                        DirectCast(sender, DataGridView).Rows(e.RowIndex).Cells(e.ColumnIndex).Value = "第" & Convert.ToInt32(Str).ToString & "回"
+                                        If targetRow.Cells(e.ColumnIndex).Value.ToString <> "第" & Convert.ToInt32(Str).ToString & "回" Then DirectCast(sender, DataGridView).Rows(e.RowIndex).Cells(e.ColumnIndex).Value = "第" & Convert.ToInt32(Str).ToString & "回"
                                     End If
                                 End If
                             End If
@@ -252,10 +253,11 @@ Partial Public Class 申請書作成画面_中間検査申請書_第三面
                             If DirectCast(sender, DataGridView).CurrentCell IsNot Nothing Then
                                 If targetRow.Cells(e.ColumnIndex).Value IsNot Nothing Then
                                     Dim Str As String = CommonTools.ReplaceMask(targetRow.Cells(e.ColumnIndex).Value.ToString, Const回数mask)
+                                    ' Mono は同じ値を書いても CellValueChanged を起こすので、値が変わるときだけ書く
                                     If String.IsNullOrEmpty(Str) Then
-                                        DirectCast(sender, DataGridView).Rows(e.RowIndex).Cells(e.ColumnIndex).Value = String.Empty
+                                        If targetRow.Cells(e.ColumnIndex).Value.ToString <> String.Empty Then DirectCast(sender, DataGridView).Rows(e.RowIndex).Cells(e.ColumnIndex).Value = String.Empty
                                     Else
-                                        DirectCast(sender, DataGridView).Rows(e.RowIndex).Cells(e.ColumnIndex).Value = "第" & Convert.ToInt32(Str).ToString & "回"
+                                        If targetRow.Cells(e.ColumnIndex).Value.ToString <> "第" & Convert.ToInt32(Str).ToString & "回" Then DirectCast(sender, DataGridView).Rows(e.RowIndex).Cells(e.ColumnIndex).Value = "第" & Convert.ToInt32(Str).ToString & "回"
                                     End If
                                 End If
                             End If

@@ -305,6 +305,23 @@ Public Class ApplicationEditorTests
     End Sub
 
     <Fact>
+    Public Sub 中間検査の第三面で確認申請書から選択すると特定工程が今回申請以降の中間検査に入る()
+        Dim kakunin = OpenNew(1, 1)
+        DirectCast(kakunin.申請書, 申請書_確認申請書_建築物).確認申請書_建築物.第三面.特定工程工事終了予定年月日.Add(New 特定工程工事終了予定年月日 With {.番号 = 1, .回数 = 1, .特定工程 = "基礎工事"})
+        Save(kakunin)
+        Dim info = kakunin.申請書.基本情報
+        _main.MasterPanelChange(New 申請書_基本情報 With {.新規フラグ = True, .物件ID = info.物件ID, .物件名 = info.物件名, .申請書ID = info.申請書ID & "2", .申請区分 = 1, .区分 = 1, .申請書種別 = 2, .バージョン = GlobalConst.ApplicationVersion})
+        Application.DoEvents()
+        Dim p3 = ShowPage(Current(), 13)
+        DirectCast(M(p3, "RadioButton_今回申請以降の中間検査チェック_有"), RadioButton).Checked = True
+        OnDialog(Of 中間検査選択ダイアログ)(Sub(d) Invoke(d, "SearchDataGridView_CellContentClick", d.SearchDataGridView, New DataGridViewCellEventArgs(d.Column選択.Index, 0)))
+        Click(p3, "Button_確認申請書から選択")
+        Dim row = DirectCast(M(p3, "DataGridView_今回申請以降の中間検査"), DataGridView).Rows(0)
+        Assert.Equal({"第1回", "基礎工事"}, {row.Cells("申請する工事の概要_今回申請以降の中間検査_回数").Value, row.Cells("申請する工事の概要_今回申請以降の中間検査_特定工程").Value})
+        Assert.Equal("", Errors())
+    End Sub
+
+    <Fact>
     Public Sub 郵便番号から住所を検索して入れる()
         Dim p3 = ShowPage(OpenNew(1, 1), 13)
         Type(p3, "TextBox_地名地番_郵便番号", "1000001")
