@@ -265,8 +265,8 @@ Public Class 入力フォーム_他の特定工程
 
             With DataGridView_他の特定工程
                 ' With 出力開始 = 1, typing into the first row gives Rows.Count = 2, so row 0 gets 番号
-                ' 1.
-                .Rows(nRow - 1).Cells(番号.Name).Value = nRow + 出力開始 - 1
+                ' 1. Mono は新規行を表示するとき (上に行が無くても) UserAddedRow を起こすので、上の行があるときだけ番号を振る
+                If nRow > 0 Then .Rows(nRow - 1).Cells(番号.Name).Value = nRow + 出力開始 - 1
 
                 Dim cell1 As NormalDataGridView.CustumDataGridViewComboBoxCell = .Rows(nRow).Cells(特定工程.Name)
 

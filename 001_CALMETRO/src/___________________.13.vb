@@ -542,9 +542,10 @@ Partial Public Class 申請書作成画面_完了検査申請書_第三面
                     gridRow.Cells(e.ColumnIndex).Value IsNot Nothing Then
 
                     Dim temp回数 As String = CommonTools.ReplaceMask(gridRow.Cells(e.ColumnIndex).Value.ToString, Const回数mask)
+                    ' Mono は同じ値を書いても CellValueChanged を起こすので、値が変わるときだけ書く
                     If String.IsNullOrEmpty(temp回数) Then
-                        CType(sender, DataGridView).Rows(e.RowIndex).Cells(e.ColumnIndex).Value = String.Empty
-                    Else
+                        If gridRow.Cells(e.ColumnIndex).Value.ToString <> String.Empty Then CType(sender, DataGridView).Rows(e.RowIndex).Cells(e.ColumnIndex).Value = String.Empty
+                    ElseIf gridRow.Cells(e.ColumnIndex).Value.ToString <> "第" & Convert.ToInt32(temp回数).ToString & "回" Then
 
                         CType(sender, DataGridView).Rows(e.RowIndex).Cells(e.ColumnIndex).Value =
                                 "第" & Convert.ToInt32(temp回数).ToString & "回"
