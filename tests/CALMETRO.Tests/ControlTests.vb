@@ -29,6 +29,24 @@ Public Class ControlTests
         End Using
     End Sub
 
+    ''' <summary>A click right of an empty NormalMaskedTextBox's mask (a postal code box) leaves the caret where the typed digits are taken.</summary>
+    <Fact>
+    Public Sub MaskedTextBoxTakesKeysAfterAClickRightOfItsText()
+        Using form As New Form, box As New NormalMaskedTextBox With {.Mask = "000-0000", .Width = 100}
+            form.Controls.Add(box)
+            form.Show()
+            Dim click As New MouseEventArgs(MouseButtons.Left, 1, 95, 5, 0)
+            For Each name In {"OnMouseDown", "OnMouseUp"}
+                GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {click})
+            Next
+            Dim onKeyPress = GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance)
+            For Each c In "1234567"
+                onKeyPress.Invoke(box, {New KeyPressEventArgs(c)})
+            Next
+            Assert.Equal("123-4567", box.Text)
+        End Using
+    End Sub
+
     ''' <summary>JapaneseCalendarControl shows a date in its era and turns an era date typed in back into a Date.</summary>
     <Fact>
     Public Sub JapaneseCalendarTurnsEraDatesIntoDatesAndBack()
