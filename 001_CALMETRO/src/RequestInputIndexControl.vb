@@ -88,11 +88,12 @@ Public Class RequestInputIndexControl(Of T As {Entity.IIndexable, New})
 
 #Region "外部公開メソッド"
     ''' <summary>
-    ''' 表示中の入力フォームの値を反映して、番号順に返す。
+    ''' 表示中の入力フォームの値を反映して、番号順に返す（入力データのリストそのもの。変更はResetControlsで表示される）。
     ''' </summary>
     Public Overridable Function GetValues() As List(Of T)
         Me.SaveCurrentFormValues()
-        Return Me._entityList.OrderBy(Function(p) p.番号).ToList()
+        Me._entityList = Me._entityList.OrderBy(Function(p) p.番号).ToList()
+        Return Me._entityList
     End Function
 
     ''' <summary>
