@@ -133,14 +133,16 @@ Partial Public Class RequestInputControl
 
     ''' <summary>
     ''' 入力チェック：申請書を保存時点の複製（_SaveEntity）と比べ、変更があれば InputInfo を True にします。
+    ''' 複製は XML から読むので空文字列の項目が Nothing になる：空の要素は空文字列の要素と同じに扱います。
     ''' </summary>
     Public Overrides Sub InputCheck()
         Dim xml = Function(entity As Object)
                       Dim path = AppSettings.GetTempFilePath()
                       SaveEntityToXml(path, String.Empty, False, entity)
-                      Dim text = IO.File.ReadAllText(path)
+                      Dim doc = XDocument.Load(path)
                       IO.File.Delete(path)
-                      Return text
+                      doc.Descendants().Where(Function(x) x.IsEmpty).ToList().ForEach(Sub(x) x.Value = String.Empty)
+                      Return doc.ToString()
                   End Function
         InputInfo = (xml(申請書) <> xml(_SaveEntity))
     End Sub

@@ -426,6 +426,8 @@ Public Class メインメニュー
         If TypeOf (CheckControl) Is マスタ設定画面 Then
             result = DirectCast(CheckControl, マスタ設定画面).InputInfo
         ElseIf TypeOf (CheckControl) Is RequestInputControl Then
+            ' 開いているページの入力はページの Leave で申請書に移るので、メニューへフォーカスを移してから比べる
+            DirectCast(CheckControl, RequestInputControl).ControlMenuDataGridView.Focus()
             result = DirectCast(CheckControl, RequestInputControl).InputInfo
         Else
             result = False

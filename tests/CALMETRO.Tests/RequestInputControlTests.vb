@@ -157,14 +157,20 @@ Public Class RequestInputControlTests
         Assert.Equal("読込 太郎", page.Controls(0).Controls.Find("入力フォーム_建築主", True)(0).Controls.Find("TextBox_氏名", True)(0).Text)
     End Sub
 
-    <Fact>
-    Public Sub 保存していない入力があれば画面を離れる前に破棄を確かめる()
+    ''' <summary>保存した申請書の第二面で建築主の氏名を入力したままの画面（保存していない入力がある）。</summary>
+    Private Function TypeUnsavedName() As RequestInputControl
         Dim ctl = Saved(1, 1)
         ctl.GridMenuButton_Click(12)
         Application.DoEvents()
         Dim name = ctl.Controls.Find("入力フォーム_建築主", True)(0).Controls.Find("TextBox_氏名", True)(0)
         name.Focus()
         name.Text = "未保存 太郎"
+        Return ctl
+    End Function
+
+    <Fact>
+    Public Sub 保存していない入力があれば画面を離れる前に破棄を確かめる()
+        Dim ctl = TypeUnsavedName()
         _answer = DialogResult.No
         Click(ctl, "Button_メインメニューへ")
         Assert.Same(ctl, Current())
@@ -176,5 +182,69 @@ Public Class RequestInputControlTests
         Click(ctl, "Button_メインメニューへ")
         Assert.IsType(Of メニュー選択画面)(Current())
         Assert.Empty(_messages)
+    End Sub
+
+    ''' <summary>保存した申請書を開き直してページを見ただけなら（空の文字列の項目があっても）、画面を離れるときに破棄を確かめない。</summary>
+    <Fact>
+    Public Sub 開き直した申請書は入力しなければ破棄を確かめない()
+        Dim ctl = Saved(1, 2)
+        ctl.GridMenuButton_Click(12)
+        Click(ctl, "Button_保存")
+        _main.MasterPanelChange(ctl.申請書.基本情報)
+        Application.DoEvents()
+        Dim again = DirectCast(Current(), RequestInputControl)
+        again.GridMenuButton_Click(12)
+        _messages.Clear()
+        Click(again, "Button_メインメニューへ")
+        Assert.Empty(_messages)
+        Assert.IsType(Of メニュー選択画面)(Current())
+    End Sub
+
+    ''' <summary>開いているページに入力してすぐファイル→終了を選んでも、破棄を確かめる（「いいえ」で画面に残る）。</summary>
+    <Fact>
+    Public Sub 入力してすぐ終了すると破棄を確かめる()
+        Dim ctl = TypeUnsavedName()
+        _answer = DialogResult.No
+        _main.EndMenuItem.PerformClick()
+        Application.DoEvents()
+        Assert.Contains(_messages, Function(m) m.Contains("変更された情報があります。保存せずに破棄しますか？"))
+        Assert.Same(ctl, Current())
+    End Sub
+
+    ''' <summary>昇降機 第二面 複数台設置の機種概要のコピー：番号1の概要を2～3へコピーすると画面に示され、保存される。</summary>
+    <Fact>
+    Public Sub 昇降機の概要のコピーは画面に示され保存される()
+        Dim ctl = Saved(1, 2, Sub(a) DirectCast(a, 申請書_確認申請書_昇降機).確認申請書_昇降機.第二面.昇降機の概要.種別 = "EV1")
+        ctl.GridMenuButton_Click(12)
+        Application.DoEvents()
+        _actions(GetType(コピーダイアログ(Of 昇降機の概要))) = Sub(f)
+                                                             Dim d = DirectCast(f, コピーダイアログ(Of 昇降機の概要))
+                                                             d.ComboBox_コピー元.SelectedItem = 1
+                                                             d.ComboBox_コピー先_From.SelectedItem = 2
+                                                             d.ComboBox_コピー先_To.SelectedItem = 3
+                                                             d.CopyButton.PerformClick()
+                                                         End Sub
+        Dim button = DirectCast(ctl.Controls.Find("CopyOutlineButton", True)(0), Button)
+        DirectCast(button.Parent.Parent, TabControl).SelectedTab = DirectCast(button.Parent, TabPage)
+        Application.DoEvents()
+        Click(ctl, "CopyOutlineButton")
+        Rethrow()
+        Dim forms = ctl.Controls.Find("入力フォーム_複数台設置の機種概要", True)(0).Controls.Find("TextBox_種別", True)
+        Assert.Equal({"EV1", "EV1"}, forms.Take(2).Select(Function(c) c.Text).ToArray())
+        Click(ctl, "Button_保存")
+        Assert.Equal({"2:EV1", "3:EV1"}, DirectCast(ctl.申請書, 申請書_確認申請書_昇降機).確認申請書_昇降機.第二面.その他の昇降機の概要.Select(Function(o) o.番号 & ":" & o.種別).ToArray())
+    End Sub
+
+    ''' <summary>他の建築主のタブを開いただけなら、空の入力フォーム（郵便番号のマスクだけ）は建築主として保存しない。</summary>
+    <Fact>
+    Public Sub 他の建築主のタブを開くだけでは空の建築主を保存しない()
+        Dim ctl = Saved(1, 1)
+        ctl.GridMenuButton_Click(12)
+        Application.DoEvents()
+        Dim tab = DirectCast(ctl.Controls.Find("TabPage_他の建築主", True)(0), TabPage)
+        DirectCast(tab.Parent, TabControl).SelectedTab = tab
+        Application.DoEvents()
+        Click(ctl, "Button_保存")
+        Assert.Empty(DirectCast(ctl.申請書, 申請書_確認申請書_建築物).確認申請書_建築物.第二面.その他の建築主)
     End Sub
 End Class
