@@ -866,7 +866,8 @@ Public Class NormalDataGridView
             ByVal rowIndex As Integer, ByVal initialFormattedValue As Object, _
             ByVal dataGridViewCellStyle As DataGridViewCellStyle)
 
-            MyBase.InitializeEditingControl( _
+            ' Mono の DataGridViewTextBoxCell は自前のテキストボックスを編集コントロールに差し替えるため、Mono では呼ばない
+            If Type.GetType("Mono.Runtime") Is Nothing Then MyBase.InitializeEditingControl( _
                 rowIndex, initialFormattedValue, dataGridViewCellStyle)
 
             '編集コントロールとして使用するコントロールを適切な形にキャスト
@@ -1046,8 +1047,8 @@ Public Class NormalDataGridView
             ByVal selectAll As Boolean) _
             Implements IDataGridViewEditingControl.PrepareEditingControlForEdit
 
-            ' 特に何もしない
-            ' ※ここに初期化処理などを書いても良い
+            ' Mono のグリッドは編集コントロールにフォーカスを移さないため、入力欄にフォーカスを移す
+            Me.CalendarJpTextBox.Focus()
         End Sub
 
         Public ReadOnly Property RepositionEditingControlOnValueChange() As Boolean _

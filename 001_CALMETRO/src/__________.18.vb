@@ -309,7 +309,7 @@ Public Class 入力フォーム_階概要
                 If cellValue IsNot Nothing Then
                     Dim formatted As Decimal
                     If Decimal.TryParse(cellValue.ToString(), formatted) Then
-                        row.Cells(e.ColumnIndex).Value = formatted.ToString("0.00")
+                        If Not formatted.ToString("0.00").Equals(cellValue) Then row.Cells(e.ColumnIndex).Value = formatted.ToString("0.00")
 
                     Else
                         row.Cells(e.ColumnIndex).Value = String.Empty

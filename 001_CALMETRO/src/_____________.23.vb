@@ -227,7 +227,7 @@ Public Class 入力フォーム_他の特定工程
                     Else
                         ' Convert.ToInt32 drops leading zeros, so a remaining "07" becomes "第7回".
                         ' A non-numeric remainder throws and ends in OnError.
-                        dgvc.Value = "第" & Convert.ToInt32(mask_string).ToString & "回"
+                        If Not ("第" & Convert.ToInt32(mask_string).ToString & "回").Equals(dgvc.Value) Then dgvc.Value = "第" & Convert.ToInt32(mask_string).ToString & "回"
                     End If
 
                 Case 工事終了予定日.Name

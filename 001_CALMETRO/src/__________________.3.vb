@@ -119,7 +119,7 @@ Public Class 入力フォーム_特定工程終了予定年月日
                     If String.IsNullOrEmpty(tmp) Then
                         currentCell.Value = String.Empty
                     Else
-                        currentCell.Value = "第" + Convert.ToInt32(tmp).ToString + "回"
+                        If Not ("第" + Convert.ToInt32(tmp).ToString + "回").Equals(currentCell.Value) Then currentCell.Value = "第" + Convert.ToInt32(tmp).ToString + "回"
                     End If
                 Case Me.工事終了予定日.Name
                     ' Entering a date into an empty 回数 defaults it to the row number, so row index

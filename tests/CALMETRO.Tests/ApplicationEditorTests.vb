@@ -363,4 +363,51 @@ Public Class ApplicationEditorTests
         Assert.IsType(Of 申請書作成画面_確認申請書_建築物_第三面)(Page(ctl))
     End Sub
 
+    <Fact>
+    Public Sub 階概要で用途別床面積を入れ階コピーし適用すると第五面に入る()
+        Dim ctl = OpenNew(1, 1)
+        Type(ShowPage(ctl, 13), "TextBox_建築物の数_申請に係る建築物の数", "1")
+        Click(Page(ctl), "Button_棟情報を新規作成")
+        Dim p4 = ShowPage(ctl, 14)
+        Invoke(p4, "GridButtonClick", 0)
+        Application.DoEvents()
+        Dim form = Find(Of 入力フォーム_棟概要)(p4)
+        Type(form, "TextBox_階数_地階を除く階数", "2")
+        Click(form, "Button_階情報を新規作成")
+        OnDialog(Of 階概要入力ダイアログ)(Sub(d)
+                                          Dim floor = Function() DirectCast(d.入力フォーム_他の階概要.InputFlowLayoutPanel.Controls(0), 入力フォーム_階概要)
+                                          floor().DataGridView_用途別床面積.Rows(0).Cells("Column_床面積").Value = "80"
+                                          OnDialog(Of 階情報をコピーダイアログ)(Sub(c)
+                                                                               c.ComboBox_コピー元.SelectedIndex = 1
+                                                                               c.ComboBox_コピー先_From.SelectedIndex = 2
+                                                                               c.CopyButton.PerformClick()
+                                                                           End Sub)
+                                          ' タイマーの Tick の中ではタイマーが止まるので、コピーダイアログはメッセージから開く
+                                          d.BeginInvoke(Sub()
+                                                            Click(floor(), "Button_階コピー")
+                                                            Click(floor(), "Button_適用")
+                                                        End Sub)
+                                      End Sub)
+        Invoke(form, "GridButtonClick", 0)
+        Assert.Equal({80D, 80D}, DirectCast(ctl.申請書, 申請書_確認申請書_建築物).確認申請書_建築物.第五面.Select(Function(f) f.用途別床面積.床面積1.GetValueOrDefault()))
+        Assert.Equal("", Errors())
+    End Sub
+
+    <Fact>
+    Public Sub 特定工程の工事終了予定日を日付の編集コントロールで入れて保存すると検査予定に入る()
+        Dim ctl = OpenNew(1, 1)
+        Dim form = Find(Of 入力フォーム_特定工程終了予定年月日)(ShowPage(ctl, 13))
+        Dim grid = DirectCast(M(form, "DataGridView_特定工程工事終了予定年月日"), DataGridView)
+        grid.Focus()
+        grid.CurrentCell = grid.Rows(0).Cells(DirectCast(M(form, "工事終了予定日"), DataGridViewColumn).Index)
+        grid.BeginEdit(True)
+        Dim box = DirectCast(M(grid.EditingControl, "CalendarJpTextBox"), Control)
+        Assert.True(box.Focused)
+        box.Text = Date.Today.AddDays(2).ToString("yyyy/MM/dd")
+        grid.EndEdit()
+        Save(ctl)
+        Assert.Contains("<業務>中間検査", File.ReadAllText(AppSettings.GetFilePath_検査予定インデックス()))
+        Assert.Equal("", Errors())
+    End Sub
+
 End Class
