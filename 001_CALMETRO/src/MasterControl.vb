@@ -39,4 +39,28 @@ Public Class MasterControl
     End If
 
   End Sub
+
+  ''' <summary>
+  ''' Mono の TableLayoutPanel は自動スケーリングで Absolute の列幅・行高を変えない（.NET は変える）ため、
+  ''' このフォームの表（入れ子のフォームの表はそのフォームが行う）の Absolute の列幅・行高に同じ倍率を掛ける。
+  ''' </summary>
+  Protected Overrides Sub ScaleControl(ByVal factor As SizeF, ByVal specified As BoundsSpecified)
+    MyBase.ScaleControl(factor, specified)
+    If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso specified <> BoundsSpecified.Location Then ScaleTableStyles(Me, factor)
+  End Sub
+
+  Private Shared Sub ScaleTableStyles(ByVal parent As Control, ByVal factor As SizeF)
+    For Each c As Control In parent.Controls
+      If TypeOf c Is ContainerControl Then Continue For
+      If TypeOf c Is TableLayoutPanel Then
+        For Each cs As ColumnStyle In DirectCast(c, TableLayoutPanel).ColumnStyles
+          If cs.SizeType = SizeType.Absolute Then cs.Width *= factor.Width
+        Next
+        For Each rs As RowStyle In DirectCast(c, TableLayoutPanel).RowStyles
+          If rs.SizeType = SizeType.Absolute Then rs.Height *= factor.Height
+        Next
+      End If
+      ScaleTableStyles(c, factor)
+    Next
+  End Sub
 End Class

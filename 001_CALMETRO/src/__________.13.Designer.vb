@@ -100,7 +100,7 @@ Partial Class 入力フォーム_申請者
         Me.TableLayoutPanel_申請者.ColumnCount = 3
         Me.TableLayoutPanel_申請者.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 100.0!))
         Me.TableLayoutPanel_申請者.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 100.0!))
-        Me.TableLayoutPanel_申請者.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle)
+        Me.TableLayoutPanel_申請者.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 394.0!))
         Me.TableLayoutPanel_申請者.Controls.Add(Me.Panel1, 0, 0)
         Me.TableLayoutPanel_申請者.Controls.Add(Me.Panel2, 0, 1)
         Me.TableLayoutPanel_申請者.Location = New System.Drawing.Point(0, 0)

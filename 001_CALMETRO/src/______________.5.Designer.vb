@@ -93,7 +93,7 @@ Partial Class 入力フォーム_昇降機の概要
         Me.TableLayoutPanel_昇降機の概要.ColumnCount = 3
         Me.TableLayoutPanel_昇降機の概要.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 100.0!))
         Me.TableLayoutPanel_昇降機の概要.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 100.0!))
-        Me.TableLayoutPanel_昇降機の概要.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle)
+        Me.TableLayoutPanel_昇降機の概要.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 452.0!))
         Me.TableLayoutPanel_昇降機の概要.Controls.Add(Me.Panel_積載荷重, 0, 3)
         Me.TableLayoutPanel_昇降機の概要.Controls.Add(Me.Panel_最大定員, 0, 4)
         Me.TableLayoutPanel_昇降機の概要.Controls.Add(Me.Panel_その他必要な事項, 0, 6)

@@ -219,7 +219,7 @@ Partial Class 申請書作成画面_中間検査申請書_第二面
         Me.TableLayoutPanel_備考.CellBorderStyle = System.Windows.Forms.TableLayoutPanelCellBorderStyle.[Single]
         Me.TableLayoutPanel_備考.ColumnCount = 2
         Me.TableLayoutPanel_備考.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 250.0!))
-        Me.TableLayoutPanel_備考.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
+        Me.TableLayoutPanel_備考.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 424.0!))
         Me.TableLayoutPanel_備考.Controls.Add(Me.Panel_備考_備考, 0, 1)
         Me.TableLayoutPanel_備考.Controls.Add(Me.Panel1, 0, 0)
         Me.TableLayoutPanel_備考.Location = New System.Drawing.Point(3, 40)

@@ -410,4 +410,13 @@ Public Class ApplicationEditorTests
         Assert.Equal("", Errors())
     End Sub
 
+    <Fact>
+    Public Sub 第一面の申請者と第二面の建築主の下の段の入力欄が枠の中に見える()
+        Dim ctl = OpenNew(1, 1)
+        Dim box = DirectCast(M(Find(Of 入力フォーム_申請者)(ShowPage(ctl, 11)), "TextBox_氏名"), Control)
+        Assert.True(box.Parent.ClientRectangle.Contains(box.Bounds), box.Bounds.ToString() & " / " & box.Parent.ClientRectangle.ToString())
+        box = DirectCast(M(Find(Of 入力フォーム_建築主_設置者_築造主)(ShowPage(ctl, 12)), "TextBox_住所_番地"), Control)
+        Assert.True(box.Parent.ClientRectangle.Contains(box.Bounds), box.Bounds.ToString() & " / " & box.Parent.ClientRectangle.ToString())
+    End Sub
+
 End Class
