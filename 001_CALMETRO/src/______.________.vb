@@ -223,7 +223,8 @@ Partial Public Class 入力フォーム_他の許可_認定等
         Try
             ' e.Row is the new blank row. The row the user just started is the one before it.
             ' For example, with 出力開始 = 11 and e.Row.Index = 3, row index 2 is numbered 13.
-            Me.DataGridView_他の許可_認定等.Rows(e.Row.Index - 1).Cells(Me.番号.Name).Value = e.Row.Index + Me.出力開始 - 1
+            ' Mono は新規行を表示するとき (上に行が無くても) UserAddedRow を起こすので、上の行があるときだけ番号を振る
+            If e.Row.Index > 0 Then Me.DataGridView_他の許可_認定等.Rows(e.Row.Index - 1).Cells(Me.番号.Name).Value = e.Row.Index + Me.出力開始 - 1
 
             '選択された場所が99件の許可の場合
             If Me.DataGridView_他の許可_認定等.Rows.Count > (Me.出力限界 - (Me.出力開始 - 1)) Then

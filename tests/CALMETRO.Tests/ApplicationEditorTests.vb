@@ -294,8 +294,8 @@ Public Class ApplicationEditorTests
     End Sub
 
     <Fact>
-    Public Sub 他の中間検査と他の検査経過と他の特定工程のタブを開く()
-        For Each t In {({2, "TabPage_他の今回申請以前の中間検査"}), ({3, "TabPage_他の検査経過"}), ({1, "TabPage_他の特定工程"})}
+    Public Sub 他の中間検査_他の検査経過_他の特定工程_他の許可認定等のタブを開く()
+        For Each t In {({2, "TabPage_他の今回申請以前の中間検査"}), ({3, "TabPage_他の検査経過"}), ({1, "TabPage_他の特定工程"}), ({1, "TabPage_他の許可_認定等"})}
             Dim tab = DirectCast(M(ShowPage(OpenNew(CInt(t(0)), 1), 13), CStr(t(1))), TabPage)
             DirectCast(tab.Parent, TabControl).SelectedTab = tab
             Application.DoEvents()
