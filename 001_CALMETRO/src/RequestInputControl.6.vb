@@ -207,13 +207,30 @@ Partial Public Class RequestInputControl
     ''' <summary>
     ''' 入力チェック：申請書を保存時点の複製（_SaveEntity）と比べ、変更があれば InputInfo を True にします。
     ''' 複製は XML から読むので空文字列の項目が Nothing になる：空の要素は空文字列の要素と同じに扱います。
+    ''' 入力なしでページを離れても書き戻される値（外したままのチェックボックスの False、番号のほかに入力のない一覧の行）は未入力と同じに扱います。
     ''' </summary>
     Public Overrides Sub InputCheck()
+        Dim unchecked As Action(Of XElement, Object) = Nothing
+        unchecked = Sub(parent, entity)
+                        For Each x In parent.Elements()
+                            Dim p = entity.GetType().GetProperty(x.Name.LocalName)
+                            Dim v = If(p Is Nothing, Nothing, p.GetValue(entity, Nothing))
+                            If TypeOf v Is Boolean AndAlso Not CBool(v) Then
+                                x.Value = String.Empty
+                            ElseIf TypeOf v Is IList Then
+                                x.Elements().Zip(DirectCast(v, IList).Cast(Of Object)(), Function(e, o) Tuple.Create(e, o)).ToList().ForEach(Sub(t) unchecked(t.Item1, t.Item2))
+                            ElseIf v IsNot Nothing AndAlso TypeOf v IsNot String AndAlso Not v.GetType().IsValueType Then
+                                unchecked(x, v)
+                            End If
+                        Next
+                    End Sub
         Dim xml = Function(entity As Object)
                       Dim path = AppSettings.GetTempFilePath()
                       SaveEntityToXml(path, String.Empty, False, entity)
                       Dim doc = XDocument.Load(path)
                       IO.File.Delete(path)
+                      unchecked(doc.Root, entity)
+                      doc.Descendants().Where(Function(x) x.Element("番号") IsNot Nothing AndAlso x.Descendants().All(Function(d) d.HasElements OrElse d.Name = "番号" OrElse d.Value = String.Empty)).ToList().Remove()
                       doc.Descendants().Where(Function(x) x.IsEmpty).ToList().ForEach(Sub(x) x.Value = String.Empty)
                       Return doc.ToString()
                   End Function

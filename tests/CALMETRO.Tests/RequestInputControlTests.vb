@@ -200,6 +200,21 @@ Public Class RequestInputControlTests
         Assert.IsType(Of メニュー選択画面)(Current())
     End Sub
 
+    ''' <summary>保存のあと初めて開くページ（外したままのチェックボックス、空の一覧の行）を見て回っただけなら、画面を離れるときに破棄を確かめない。</summary>
+    <Fact>
+    Public Sub 保存のあとページを見て回っただけなら破棄を確かめない()
+        Dim ctl = Saved(1, 1)
+        For Each code In {12, 13, 16, 31, 41}
+            ctl.Controls.Find("ControlMenuDataGridView", True)(0).Focus()
+            ctl.GridMenuButton_Click(code)
+            Application.DoEvents()
+        Next
+        _messages.Clear()
+        Click(ctl, "Button_メインメニューへ")
+        Assert.Empty(_messages)
+        Assert.IsType(Of メニュー選択画面)(Current())
+    End Sub
+
     ''' <summary>開いているページに入力してすぐファイル→終了を選んでも、破棄を確かめる（「いいえ」で画面に残る）。</summary>
     <Fact>
     Public Sub 入力してすぐ終了すると破棄を確かめる()
