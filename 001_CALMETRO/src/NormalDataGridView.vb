@@ -1060,6 +1060,12 @@ Public Class NormalDataGridView
 
 #End Region
 
+        ' Mono のグリッドは編集を始めたキーを入力欄でなく編集コントロール自身に送るため、入力欄に渡す
+        Protected Overrides Sub OnKeyPress(ByVal e As KeyPressEventArgs)
+            MyBase.OnKeyPress(e)
+            If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso Not Char.IsControl(e.KeyChar) Then Me.CalendarJpTextBox.SelectedText = e.KeyChar
+        End Sub
+
         ' 値がセットされた時にValueChangedイベントを発生させる
         Protected Overrides Sub OnTextChanged(ByVal e As System.EventArgs)
             Try

@@ -125,4 +125,24 @@ Public Class ControlTests
             Assert.Equal({"3:委任 三郎", "13:委任 十三"}, index.GetValues().Select(Function(v) v.番号 & ":" & v.氏名).ToArray())
         End Using
     End Sub
+
+    ''' <summary>A date typed straight onto a selected date cell keeps its first key, which the grid sends to the date editor itself (WM_KEYDOWN, WM_CHAR).</summary>
+    <Fact>
+    Public Sub DateCellTypedOntoTheSelectedCellKeepsItsFirstKey()
+        Using form As New Form
+            Dim grid As New NormalDataGridView
+            grid.Columns.Add(New NormalDataGridView.CustumDataGridViewDatePickerColumn)
+            form.Controls.Add(grid)
+            form.Show()
+            grid.Focus()
+            grid.CurrentCell = grid.Rows(0).Cells(0)
+            Dim processKey = GetType(DataGridView).GetMethod("ProcessKeyEventArgs", BindingFlags.NonPublic Or BindingFlags.Instance)
+            processKey.Invoke(grid, {Message.Create(grid.Handle, &H100, New IntPtr(Keys.D2), IntPtr.Zero)})
+            processKey.Invoke(grid, {Message.Create(grid.Handle, &H102, New IntPtr(AscW("2"c)), IntPtr.Zero)})
+            DirectCast(grid.EditingControl, NormalDataGridView.CustumDataGridViewDatetimePickerEditingControl).CalendarJpTextBox.SelectedText = "022/3/4"
+            grid.EndEdit()
+
+            Assert.Equal(CommonTools.DateNormalFormat(#3/4/2022#), grid.Rows(0).Cells(0).Value)
+        End Using
+    End Sub
 End Class
