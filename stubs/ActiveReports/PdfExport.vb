@@ -59,7 +59,12 @@ Namespace GrapeCity.ActiveReports.Export.Pdf.Section
                                 Dim lw = Ems(lines(k)) * fs
                                 Dim lx = If(it.Align = StringAlignment.Center, x + (w - lw) / 2, If(it.Align = StringAlignment.Far, x + w - lw, x))
                                 Dim hex = String.Concat(lines(k).Select(Function(c) AscW(c).ToString("X4")))
-                                sb.AppendFormat("BT /F1 {0} Tf {1} {2} Td <{3}> Tj ET" & vbLf, N(fs), N(lx), N(y - top - k * lh - fs * 0.88F), hex)
+                                Dim by = y - top - k * lh - fs * 0.88F
+                                sb.AppendFormat("BT /F1 {0} Tf {1} {2} Td <{3}> Tj ET" & vbLf, N(fs), N(lx), N(by), hex)
+                                ' strike-through / underline, as GDI+ draws them from the font style on the printed page
+                                For Each dy In {If(it.Font.Strikeout, 0.3F, 0), If(it.Font.Underline, -0.1F, 0)}.Where(Function(v) v <> 0)
+                                    sb.AppendFormat("{0} RG {1} w [] 0 d {2} {3} m {4} {3} l S" & vbLf, Rgb(it.Color), N(fs / 16), N(lx), N(by + dy * fs), N(lx + lw))
+                                Next
                             Next
                         Case ItemKind.Line, ItemKind.Rect
                             sb.AppendFormat("{0} RG {1} w [{2}] 0 d ", Rgb(it.Color), N(Math.Max(it.Weight, 0.5F)),
