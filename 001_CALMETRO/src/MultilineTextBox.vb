@@ -155,8 +155,12 @@ Public Class MultilineTextBox
     Public Function LineCount() As Integer
         ' This is always at least 1, even for empty text. Text ending in a line break also counts
         ' the empty line after it, so "a" followed by a break gives 2.
-        ' Mono の GetLineFromCharIndex は行を 1 から数えるので、先頭の行番号を引いて数える
-        Return (GetLineFromCharIndex(TextLength) - GetLineFromCharIndex(0) + 1)
+        Return LineOf(TextLength)
+    End Function
+
+    ' Mono の GetLineFromCharIndex は行を 1 から数えるので、先頭の行番号を引いて 1 から数える
+    Private Function LineOf(index As Integer) As Integer
+        Return GetLineFromCharIndex(index) - GetLineFromCharIndex(0) + 1
     End Function
 
 
@@ -168,7 +172,7 @@ Public Class MultilineTextBox
     Public Function CurrentLine() As Integer
         ' GetLineFromCharIndex counts wrapped display lines, so with word wrap this is not a count
         ' of line breaks.
-        Return GetLineFromCharIndex(SelectionStart) + 1
+        Return LineOf(SelectionStart)
     End Function
 
 
@@ -179,7 +183,7 @@ Public Class MultilineTextBox
     ''' <remarks></remarks>
     Public Function EndCurrentLine() As Integer
         ' Equals CurrentLine unless the selection crosses a line.
-        Return GetLineFromCharIndex(SelectionStart + SelectionLength) + 1
+        Return LineOf(SelectionStart + SelectionLength)
     End Function
 
 

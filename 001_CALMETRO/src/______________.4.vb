@@ -69,7 +69,7 @@ Partial Public Class 入力フォーム_工事監理の状況
             TextBox_照合結果.Font = _originalFont
 
             ' テキストボックスの高さを行数に応じて変更
-            Dim lineHeight As Integer = CommonTools.ValInt(_originalFont.GetHeight())
+            Dim lineHeight As Integer = CInt(_originalFont.GetHeight())
             ' Adds one line of height on top of the configured rows. E.g. with a 12 px line and
             ' 240 rows this gives 2892 px. The six columns must stay the same height so that they
             ' scroll together.
@@ -175,8 +175,8 @@ TextBox_照合内容.RowsMoveUp, TextBox_確認を行った.RowsMoveUp
 
             If iMaxIndex < PanelScrollPoint() Then
                 Panel_その他.AutoScrollPosition = _
-                    New System.Drawing.Point(0, (iMaxIndex * CommonTools.ValInt(_originalFont.GetHeight())) _
-                                             - (CommonTools.ValInt(_originalFont.GetHeight()) * 2))
+                    New System.Drawing.Point(0, (iMaxIndex * CInt(_originalFont.GetHeight())) _
+                                             - (CInt(_originalFont.GetHeight()) * 2))
                 ' Stores the position the panel actually applied rather than the requested value.
                 _ScrollPosition = Math.Abs(Panel_その他.AutoScrollPosition.Y)
             End If
@@ -209,7 +209,7 @@ TextBox_照合内容.RowsMoveDown, TextBox_確認を行った.RowsMoveDown
             If iMaxIndex > PanelScrollPoint() - 2 + _PanelRows - 1 Then
 
                 Panel_その他.AutoScrollPosition = _
-                    New System.Drawing.Point(0, (iMaxIndex + 1 - _PanelRows) * CommonTools.ValInt(_originalFont.GetHeight()))
+                    New System.Drawing.Point(0, (iMaxIndex + 1 - _PanelRows) * CInt(_originalFont.GetHeight()))
                 _ScrollPosition = Math.Abs(Panel_その他.AutoScrollPosition.Y)
             End If
 
@@ -285,8 +285,8 @@ TextBox_照合内容.MouseDown, TextBox_確認を行った.MouseDown
 
             If iMaxIndex <= PanelScrollPoint() Then
                 Panel_その他.AutoScrollPosition = _
-                    New System.Drawing.Point(0, (iMaxIndex * CommonTools.ValInt(_originalFont.GetHeight())) _
-                                             - (CommonTools.ValInt(_originalFont.GetHeight()) * 2))
+                    New System.Drawing.Point(0, (iMaxIndex * CInt(_originalFont.GetHeight())) _
+                                             - (CInt(_originalFont.GetHeight()) * 2))
                 _ScrollPosition = Math.Abs(Panel_その他.AutoScrollPosition.Y)
             End If
 
@@ -315,12 +315,12 @@ TextBox_照合内容.MouseDown, TextBox_確認を行った.MouseDown
 
         If iMaxIndex <= PanelScrollPoint() Then
             Panel_その他.AutoScrollPosition = _
-                New System.Drawing.Point(0, (iMaxIndex * CommonTools.ValInt(_originalFont.GetHeight())) _
-                                         - (CommonTools.ValInt(_originalFont.GetHeight()) * 2))
+                New System.Drawing.Point(0, (iMaxIndex * CInt(_originalFont.GetHeight())) _
+                                         - (CInt(_originalFont.GetHeight()) * 2))
             _ScrollPosition = Math.Abs(Panel_その他.AutoScrollPosition.Y)
         ElseIf iMaxIndex > PanelScrollPoint() - 2 + _PanelRows - 1 Then
             Panel_その他.AutoScrollPosition = _
-                New System.Drawing.Point(0, (iMaxIndex + 1 - _PanelRows) * CommonTools.ValInt(_originalFont.GetHeight()))
+                New System.Drawing.Point(0, (iMaxIndex + 1 - _PanelRows) * CInt(_originalFont.GetHeight()))
             _ScrollPosition = Math.Abs(Panel_その他.AutoScrollPosition.Y)
         End If
     End Sub

@@ -447,4 +447,21 @@ Public Class ApplicationEditorTests
         Assert.True(box.Parent.ClientRectangle.Contains(box.Bounds), box.Bounds.ToString() & " / " & box.Parent.ClientRectangle.ToString())
     End Sub
 
+    ''' <summary>中間検査申請書 第四面 工事監理の状況: 30 行目で打つとパネルがカーソルの行まで下がり、パネルの一番上に見える行で打つとその上の行が見えるまで上がる。</summary>
+    <Fact>
+    Public Sub 工事監理の状況のパネルは打つ行に付いて上下する()
+        Dim box = DirectCast(ShowPage(OpenNew(2, 1), 14), 入力フォーム_工事監理の状況).TextBox_確認を行った
+        Dim panel = DirectCast(box.Parent, Panel)
+        Dim press = Sub() GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {New KeyPressEventArgs("0"c)})
+        box.Focus()
+        box.Text = String.Join(vbCrLf, Enumerable.Range(1, 30))
+        box.SelectionStart = box.TextLength
+        press()
+        Dim down = panel.AutoScrollPosition.Y
+        box.SelectionStart = box.GetCharIndexFromPosition(New Drawing.Point(1, 1 - box.Top))
+        press()
+        Assert.True(down < 0 AndAlso panel.AutoScrollPosition.Y > down, down & " -> " & panel.AutoScrollPosition.Y)
+        Assert.Equal("", Errors())
+    End Sub
+
 End Class
