@@ -22,6 +22,8 @@ Public Class CustomMasterDataGridView
     Private _rowDeleted As Boolean
     '表示中のマスタデータ
     Private _dataSet As DataSet
+    'Mono で新規行に入ったときに加えたレコード（入力がなければ保存しない）
+    Private ReadOnly _addedRows As New List(Of DataRow)
 
     ''' <summary>
     ''' マスタデータのファイルパス
@@ -102,6 +104,7 @@ Public Class CustomMasterDataGridView
         If table.Rows.Count = 0 Then table.Rows.Add(table.NewRow())
         ds.AcceptChanges()
         _rowDeleted = False
+        _addedRows.Clear()
         Me.DataSource = ds
     End Sub
 
@@ -112,6 +115,10 @@ Public Class CustomMasterDataGridView
         Me.EndEdit()
         If Me.CurrentRow IsNot Nothing AndAlso Not Me.CurrentRow.IsNewRow Then Me.BindingContext(MyBase.DataSource).EndCurrentEdit()
         Dim ds As DataSet = CType(Me.DataSource, DataSet)
+        For Each added As DataRow In _addedRows.Where(Function(r) r.RowState = DataRowState.Added AndAlso r.Table.Columns.Cast(Of DataColumn)().All(Function(c) r.IsNull(c) OrElse Equals(r(c), BlankValue(c.ColumnName)))).ToList()
+            Me.CurrentCell = Nothing      ' 現在の行のまま除くと Mono は新規行に移り、またレコードを加える
+            added.Table.Rows.Remove(added)
+        Next
         For Each row As DataRow In ds.Tables(Me.XmlTableName).Rows
             For Each column As DataColumn In row.Table.Columns
                 If row.IsNull(column) Then row(column) = BlankValue(column.ColumnName)
@@ -177,6 +184,7 @@ Public Class CustomMasterDataGridView
     ''' <summary>
     ''' 新規行に入ったとき。Mono のグリッドは追加中の行（AddNew）の扱いが崩れる（AddNew を二度呼ぶ、直前の行の入力を取り消す、
     ''' 確定で行を二重に表示する）ので、Mono では空のレコードをすぐテーブルに加え、その行を現在の行にして UserAddedRow を通知する。
+    ''' 何も入力されなかったそのレコードは、.NET の追加中の行と同じく保存しない（DataWrite）。
     ''' </summary>
     Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
         Dim table As DataTable = TryCast(MyBase.DataSource, DataTable)
@@ -187,12 +195,38 @@ Public Class CustomMasterDataGridView
         Dim column As Integer = Me.CurrentCell.ColumnIndex
         Me.AllowUserToAddRows = False
         table.Rows.Add(table.NewRow())
+        _addedRows.Add(table.Rows(table.Rows.Count - 1))
         Me.AllowUserToAddRows = True
         Me.CurrentCell = Me(column, Me.NewRowIndex - 1)
         ' Mono の OnUserAddedRow は AddNew も行うので、UserAddedRow のハンドラーだけを呼ぶ
         Dim handler = TryCast(Events(GetType(DataGridView).GetField("UserAddedRowEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)), DataGridViewRowEventHandler)
         If handler IsNot Nothing Then handler(Me, New DataGridViewRowEventArgs(Me.CurrentRow))
     End Sub
+
+    ''' <summary>
+    ''' Mono のチェックボックスセルは TrueValue/FalseValue を見ない（"1" を空欄と表示し、チェックを "True" と書く）ので、Mono では読み替えるセルにする
+    ''' </summary>
+    Protected Overrides Sub OnColumnAdded(e As DataGridViewColumnEventArgs)
+        Dim check = TryCast(e.Column, DataGridViewCheckBoxColumn)
+        If check IsNot Nothing AndAlso Type.GetType("Mono.Runtime") IsNot Nothing Then check.CellTemplate = New MonoCheckBoxCell With {.TrueValue = check.TrueValue, .FalseValue = check.FalseValue}
+        MyBase.OnColumnAdded(e)
+    End Sub
+
+    Private Class MonoCheckBoxCell
+        Inherits DataGridViewCheckBoxCell
+
+        ' Mono のセルは値が Boolean のときだけチェックを表示する
+        Protected Overrides Function GetValue(rowIndex As Integer) As Object
+            Dim value As Object = MyBase.GetValue(rowIndex)
+            Return If(Me.TrueValue Is Nothing OrElse TypeOf value Is Boolean, value, Equals(value, Me.TrueValue))
+        End Function
+
+        ' 確定したチェックを TrueValue/FalseValue で書く
+        Public Overrides Function ParseFormattedValue(formattedValue As Object, cellStyle As DataGridViewCellStyle, formattedValueTypeConverter As ComponentModel.TypeConverter, valueTypeConverter As ComponentModel.TypeConverter) As Object
+            If Me.TrueValue Is Nothing OrElse Not TypeOf formattedValue Is Boolean Then Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
+            Return If(CBool(formattedValue), Me.TrueValue, Me.FalseValue)
+        End Function
+    End Class
 
     Private Function IsEditedRow(ByVal row As DataGridViewRow) As Boolean
         Return _modeColumn IsNot Nothing AndAlso CommonTools.ValInt(row.Cells(_modeColumn.Index).Value) = 1

@@ -514,4 +514,42 @@ Public Class MenuTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub MasterSettings_TicksShowAndSaveAs1And0_AndTheTickedPersonIsListedByTheMasterPicker()
+        Dim data = MenuData.NewData()
+        File.WriteAllText(Path.Combine(data, "マスタデータ_代理者_設計者_工事監理者.xml"), "<マスタ情報><代理者等><氏名>一郎</氏名><建築物>1</建築物></代理者等><代理者等><氏名>二郎</氏名><建築物>0</建築物></代理者等></マスタ情報>")
+        Using main = MenuData.ShowMainMenu(), m As New Modals(DialogResult.OK)
+            MenuData.Menu(main).MasterUserButton.PerformClick()
+            Dim master = DirectCast(MenuData.Body(main), マスタ設定画面)
+            master.BuildingMasterTab.SelectedIndex = 1
+            Application.DoEvents()
+            Dim grid = master.BuildingAgentDataGridView
+            Assert.Equal(True, grid("代理者_建築物", 0).FormattedValue)          ' 1 はチェックありと表示
+            For Each row In {0, 1}                                                 ' 一郎を外し、二郎にチェック
+                grid.CurrentCell = grid("代理者_建築物", row)
+                MenuData.ClickCell(grid, "代理者_建築物", row)
+            Next
+            master.BuildingAgentSaveButton.PerformClick()
+            Assert.Equal({"0", "1"}, MenuData.Read(data, "マスタデータ_代理者_設計者_工事監理者.xml").<代理者等>.<建築物>.Select(Function(x) x.Value))
+        End Using
+        Using picker As New マスタ参照ダイアログ(GlobalConst.マスタ種別.代理者_設計者_工事監理者, 1)
+            picker.Show()
+            Assert.Equal({"二郎　"}, picker.MasterDataGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MasterSettings_ANewRowNobodyTypedInto_IsNotSaved()
+        Dim data = MenuData.NewData()
+        File.WriteAllText(Path.Combine(data, "マスタデータ_建築主_設置者_築造主.xml"), "<マスタ情報><建築主><氏名>一郎</氏名></建築主></マスタ情報>")
+        Using main = MenuData.ShowMainMenu(), m As New Modals(DialogResult.OK)
+            MenuData.Menu(main).MasterUserButton.PerformClick()
+            Dim master = DirectCast(MenuData.Body(main), マスタ設定画面)
+            Dim grid = master.BuildingOwnerDataGridView
+            grid.CurrentCell = grid("建築主_氏名", 1)                              ' 新規行に入るだけ
+            master.BuildingOwnerSaveButton.PerformClick()
+            Assert.Equal({"一郎"}, MenuData.Read(data, "マスタデータ_建築主_設置者_築造主.xml").<建築主>.<氏名>.Select(Function(x) x.Value))
+        End Using
+    End Sub
+
 End Class
