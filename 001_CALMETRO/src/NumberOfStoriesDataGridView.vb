@@ -290,13 +290,14 @@ Public Class NumberOfStoriesDataGridView
             End If
             ' The property button of a merged row is hidden by drawing its text in the
             ' background colour; OnCellClick ignores it on such rows. The colour saved here is
-            ' restored on non-merged rows.
+            ' restored on non-merged rows; until one is saved (Empty) they keep the inherited colour
+            ' (Mono draws text in Color.Empty invisible).
             If (Me.Rows(e.RowIndex).Cells(e.ColumnIndex).OwningColumn.CellType Is GetType(DataGridViewButtonCell)) Then
                 If CommonTools.ValBoolean(Me.Rows(e.RowIndex).Cells(_IntegrationColumn.Name).Value) Then
                     _DefaultForeColor = e.CellStyle.ForeColor
                     e.CellStyle.ForeColor = e.CellStyle.BackColor
                     e.CellStyle.SelectionForeColor = e.CellStyle.BackColor
-                Else
+                ElseIf Not _DefaultForeColor.IsEmpty Then
                     e.CellStyle.ForeColor = _DefaultForeColor
                     e.CellStyle.SelectionForeColor = _DefaultForeColor
                 End If

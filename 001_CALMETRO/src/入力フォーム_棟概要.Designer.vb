@@ -209,9 +209,9 @@ Partial Class 入力フォーム_棟概要
         Me.Label_床面積 = NewControl(Of NormalLabel)("Label_床面積", "　12．床面積")
         Me.Panel_床面積 = NewControl(Of Panel)("Panel_床面積")
         Me.DataGridView_床面積 = NewControl(Of NumberOfStoriesDataGridView)("DataGridView_床面積")
-        Me.床面積_階種別 = New DataGridViewTextBoxColumn() With {.Name = "床面積_階種別", .Visible = False}
-        Me.床面積_階番号 = New DataGridViewTextBoxColumn() With {.Name = "床面積_階番号", .Visible = False}
-        Me.床面積_統合階 = New DataGridViewTextBoxColumn() With {.Name = "床面積_統合階", .HeaderText = "階", .ReadOnly = True, .Width = 50}
+        Me.床面積_階種別 = New DataGridViewTextBoxColumn() With {.Name = "床面積_階種別", .HeaderText = "階", .ReadOnly = True, .Width = 20}
+        Me.床面積_階番号 = New DataGridViewTextBoxColumn() With {.Name = "床面積_階番号", .HeaderText = "", .ReadOnly = True, .Width = 20}
+        Me.床面積_統合階 = New DataGridViewTextBoxColumn() With {.Name = "床面積_統合階", .HeaderText = "統合階", .ReadOnly = True, .Width = 50}
         Me.床面積_統合 = New DataGridViewCheckBoxColumn() With {.Name = "床面積_統合", .HeaderText = "統合", .Width = 40}
         Me.床面積_階名ラベル = New DataGridViewTextBoxColumn() With {.Name = "床面積_階名ラベル", .HeaderText = "", .ReadOnly = True, .Width = 30}
         Me.床面積_階名 = New NormalDataGridView.CustomTextBoxColumnHiragana() With {.Name = "床面積_階名", .HeaderText = "階名", .Width = 80}
@@ -366,7 +366,7 @@ Partial Class 入力フォーム_棟概要
             .AllowUserToDeleteRows = False
             .RowHeadersVisible = False
             .Location = New Point(3, 3)
-            .Size = New Size(540, 200)
+            .Size = New Size(614, 200)
         End With
         PlaceStack(Me.Panel_床面積, Me.DataGridView_床面積)
         Dim x As Integer = 3

@@ -447,4 +447,31 @@ Public Class ApplicationEditorTests
         Assert.True(box.Parent.ClientRectangle.Contains(box.Bounds), box.Bounds.ToString() & " / " & box.Parent.ClientRectangle.ToString())
     End Sub
 
+    ''' <summary>第三面で棟を1つ作り、第四面で地上2階の階情報を作った棟概要の入力フォーム</summary>
+    Private Function TwoFloors(ctl As RequestInputControl) As 入力フォーム_棟概要
+        Type(ShowPage(ctl, 13), "TextBox_建築物の数_申請に係る建築物の数", "1")
+        Click(Page(ctl), "Button_棟情報を新規作成")
+        Dim p4 = ShowPage(ctl, 14)
+        Invoke(p4, "GridButtonClick", 0)
+        Application.DoEvents()
+        Dim form = Find(Of 入力フォーム_棟概要)(p4)
+        Type(form, "TextBox_階数_地階を除く階数", "2")
+        Click(form, "Button_階情報を新規作成")
+        Return form
+    End Function
+
+    ''' <summary>12.床面積の各行が階 (F2, F1) を見せ、階概要ボタンの文字が描かれる (ボタンの内側に暗い画素がある)。</summary>
+    <Fact>
+    Public Sub 第四面の床面積の行は階と階概要ボタンの文字を見せる()
+        Dim grid = DirectCast(M(TwoFloors(OpenNew(1, 1)), "DataGridView_床面積"), DataGridView)
+        Assert.Equal({"F2", "F1"}, grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Concat(r.Cells.Cast(Of DataGridViewCell).Where(Function(c) c.Visible).Take(2).Select(Function(c) c.FormattedValue))))
+        Dim cell = grid.GetCellDisplayRectangle(grid.Columns("床面積_概要").Index, 0, False)
+        cell.Inflate(-4, -4)
+        Using bmp As New Drawing.Bitmap(grid.Width, grid.Height)
+            grid.DrawToBitmap(bmp, New Drawing.Rectangle(Drawing.Point.Empty, grid.Size))
+            Dim dark = Enumerable.Range(cell.Left, cell.Width).Sum(Function(x) Enumerable.Range(cell.Top, cell.Height).Count(Function(y) bmp.GetPixel(x, y).GetBrightness() < 0.4))
+            Assert.True(dark > 10, dark.ToString())
+        End Using
+    End Sub
+
 End Class
