@@ -65,6 +65,8 @@ Public Class RequestInputIndexControl(Of T As {Entity.IIndexable, New})
             .ReadOnly = True
             .BackgroundColor = System.Drawing.SystemColors.Control
             .BorderStyle = System.Windows.Forms.BorderStyle.None
+            '自前のBindingContext（Monoのグリッドは親から届くBindingContextChangedで現在のセルを先頭行に戻す）
+            .BindingContext = New BindingContext()
         End With
         Me.ClearButton.Name = "ClearButton"
         Me.ClearButton.Text = "クリア"

@@ -474,4 +474,20 @@ Public Class ApplicationEditorTests
         End Using
     End Sub
 
+    ''' <summary>2階のうち F1 の行から開いた階概要入力ダイアログは、階の一覧で F1 を選んだ状態で F1 を見せる。</summary>
+    <Fact>
+    Public Sub 床面積のF1の行から開いた階概要入力ダイアログは一覧でF1を選ぶ()
+        Dim form = TwoFloors(OpenNew(1, 1))
+        Dim shown As String = Nothing
+        OnDialog(Of 階概要入力ダイアログ)(Sub(d)
+                                          Dim index = d.入力フォーム_他の階概要.IndexDataGridView
+                                          shown = index.CurrentCell.Value & " " & String.Join(",", index.SelectedCells.Cast(Of DataGridViewCell).Select(Function(c) c.Value)) & " " &
+                                                  DirectCast(d.入力フォーム_他の階概要.InputFlowLayoutPanel.Controls(0), 入力フォーム_階概要).GetValues().番号
+                                          d.Close()
+                                      End Sub)
+        Invoke(form, "GridButtonClick", 1)
+        Assert.Equal("F1 F1 1", shown)
+        Assert.Equal("", Errors())
+    End Sub
+
 End Class
