@@ -464,4 +464,47 @@ Public Class ApplicationEditorTests
         Assert.Equal("", Errors())
     End Sub
 
+    ''' <summary>第三面で棟を1つ作り、第四面で地上2階の階情報を作った棟概要の入力フォーム</summary>
+    Private Function TwoFloors(ctl As RequestInputControl) As 入力フォーム_棟概要
+        Type(ShowPage(ctl, 13), "TextBox_建築物の数_申請に係る建築物の数", "1")
+        Click(Page(ctl), "Button_棟情報を新規作成")
+        Dim p4 = ShowPage(ctl, 14)
+        Invoke(p4, "GridButtonClick", 0)
+        Application.DoEvents()
+        Dim form = Find(Of 入力フォーム_棟概要)(p4)
+        Type(form, "TextBox_階数_地階を除く階数", "2")
+        Click(form, "Button_階情報を新規作成")
+        Return form
+    End Function
+
+    ''' <summary>12.床面積の各行が階 (F2, F1) を見せ、階概要ボタンの文字が描かれる (ボタンの内側に暗い画素がある)。</summary>
+    <Fact>
+    Public Sub 第四面の床面積の行は階と階概要ボタンの文字を見せる()
+        Dim grid = DirectCast(M(TwoFloors(OpenNew(1, 1)), "DataGridView_床面積"), DataGridView)
+        Assert.Equal({"F2", "F1"}, grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Concat(r.Cells.Cast(Of DataGridViewCell).Where(Function(c) c.Visible).Take(2).Select(Function(c) c.FormattedValue))))
+        Dim cell = grid.GetCellDisplayRectangle(grid.Columns("床面積_概要").Index, 0, False)
+        cell.Inflate(-4, -4)
+        Using bmp As New Drawing.Bitmap(grid.Width, grid.Height)
+            grid.DrawToBitmap(bmp, New Drawing.Rectangle(Drawing.Point.Empty, grid.Size))
+            Dim dark = Enumerable.Range(cell.Left, cell.Width).Sum(Function(x) Enumerable.Range(cell.Top, cell.Height).Count(Function(y) bmp.GetPixel(x, y).GetBrightness() < 0.4))
+            Assert.True(dark > 10, dark.ToString())
+        End Using
+    End Sub
+
+    ''' <summary>2階のうち F1 の行から開いた階概要入力ダイアログは、階の一覧で F1 を選んだ状態で F1 を見せる。</summary>
+    <Fact>
+    Public Sub 床面積のF1の行から開いた階概要入力ダイアログは一覧でF1を選ぶ()
+        Dim form = TwoFloors(OpenNew(1, 1))
+        Dim shown As String = Nothing
+        OnDialog(Of 階概要入力ダイアログ)(Sub(d)
+                                          Dim index = d.入力フォーム_他の階概要.IndexDataGridView
+                                          shown = index.CurrentCell.Value & " " & String.Join(",", index.SelectedCells.Cast(Of DataGridViewCell).Select(Function(c) c.Value)) & " " &
+                                                  DirectCast(d.入力フォーム_他の階概要.InputFlowLayoutPanel.Controls(0), 入力フォーム_階概要).GetValues().番号
+                                          d.Close()
+                                      End Sub)
+        Invoke(form, "GridButtonClick", 1)
+        Assert.Equal("F1 F1 1", shown)
+        Assert.Equal("", Errors())
+    End Sub
+
 End Class
