@@ -180,9 +180,9 @@ Partial Public Class 申請書作成画面_仮使用認定申請書_第二面
 		Me.TextBox_申請の理由.Text = entity.仮使用認定申請書.第二面.申請の理由
 		Me.TextBox_備考.Text = entity.仮使用認定申請書.第二面.備考
 		'/* 建築確認
-		If Me.仮使用認定申請書.第二面.建築確認.検査機関 = GlobalConst.検査機関.当機関.ToString("D") Then
+		If entity.仮使用認定申請書.第二面.建築確認.検査機関 = GlobalConst.検査機関.当機関.ToString("D") Then
 			Me.RadioButton_建築確認_検査機関_当機関.Checked = True
-		ElseIf Me.仮使用認定申請書.第二面.建築確認.検査機関 = GlobalConst.検査機関.他機関.ToString("D") Then
+		ElseIf entity.仮使用認定申請書.第二面.建築確認.検査機関 = GlobalConst.検査機関.他機関.ToString("D") Then
 			Me.RadioButton_建築確認更_検査機関_他機関.Checked = True
 		End If
 		Me.TextBox_建築確認_確認済証番号.Text = entity.仮使用認定申請書.第二面.建築確認.確認済証番号
