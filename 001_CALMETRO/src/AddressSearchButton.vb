@@ -118,14 +118,14 @@ Public Class AddressSearchButton
                 SetAddressControls(address(0))
             Else
                 ' アドレスに値が2件以上の場合、住所一覧ダイアログを表示する
-                Dim addressDialog As 住所一覧ダイアログ = New 住所一覧ダイアログ(address)
+                Using addressDialog As 住所一覧ダイアログ = New 住所一覧ダイアログ(address)
                 ' This blocks until the dialog closes. If it closes with nothing selected,
                 ' SelectedAddress is Nothing and the controls stay unchanged.
                 addressDialog.ShowDialog()
                 If Not addressDialog.SelectedAddress Is Nothing Then
                     SetAddressControls(addressDialog.SelectedAddress)
                 End If
-                addressDialog = Nothing
+                End Using
             End If
         Catch ex As Exception
             ' Every failure lands here, including one raised because a required linked control was
