@@ -35,7 +35,7 @@ Public Class BuildingDataGridViewFor6thScreen_独立部分の名称
             MyBase.OnCellFormatting(e)
 
             '対象が行の範囲を超えていた場合は抜ける(行追加のタイミングで行数が減ります)
-            If e.RowIndex >= Me.Rows.Count Then
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse e.RowIndex >= Me.Rows.Count Then
                 Exit Sub
             End If
 
