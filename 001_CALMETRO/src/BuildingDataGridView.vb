@@ -117,8 +117,8 @@ Public Class BuildingDataGridView
         Try
             MyBase.OnCellFormatting(e)
 
-            ' Skips formatting requests for a row index past the current rows.
-            If (e.RowIndex >= Me.Rows.Count) Then Exit Sub
+            ' Skips formatting requests for header cells or a row index past the current rows.
+            If (e.RowIndex < 0) OrElse (e.ColumnIndex < 0) OrElse (e.RowIndex >= Me.Rows.Count) Then Exit Sub
 
             'ボタンセル以外、無効セル以外であればフォーカス時の色を設定
             If (Me.Rows(e.RowIndex).Cells(e.ColumnIndex).OwningColumn.CellType IsNot GetType(DataGridViewButtonCell)) Then
