@@ -595,7 +595,7 @@ Public Module CommonTools
     Public Function CheckFormImageSize(filePath As String) As Boolean
         ' FileShare.Delete lets another process delete or rename the file while it is open.
         Using st As Stream = New FileStream(filePath, FileMode.Open, FileAccess.Read, FileShare.Delete)
-            Dim img As Image = Image.FromStream(st)
+            Using img As Image = Image.FromStream(st)
 
             Dim width As Integer = img.Size.Width
             Dim height As Integer = img.Size.Height
@@ -606,6 +606,7 @@ Public Module CommonTools
             Else
                 Return False
             End If
+            End Using
         End Using
     End Function
 
