@@ -48,6 +48,9 @@ Public Class 検査機関
         Get
             ' Picks the first 発行者 whose Default attribute reads true in any letter case. At least
             ' one such entry must exist, since the result is dereferenced directly.
+            If _doc Is Nothing Then
+                Return String.Empty
+            End If
             Return Get発行者リスト().FirstOrDefault(Function(p) p.IsDefault).発行者名
         End Get
     End Property
@@ -109,6 +112,9 @@ Public Class 検査機関
         ' Rebuilt from the document on each call. Callers get fresh objects, and changes made to
         ' them are not stored back.
         Dim results As New List(Of 検査機関_発行者)
+        If _doc Is Nothing Then
+            Return results
+        End If
         For Each elm As XElement In _doc.XPathSelectElements("検査機関/発行者")
             ' A missing Default attribute counts as False. "True", "true" and "TRUE" all count as
             ' True.
@@ -149,7 +155,7 @@ Public Class 検査機関
         For Each entity As 検査機関_発行者 In Get発行者リスト()
             ' Substring match, so checkName may carry the 役職 and spacing of 発行者名 and still match
             ' an entry.
-            If checkName.Contains(entity.姓) AndAlso checkName.Contains(entity.名) Then
+            If checkName.Contains(If(entity.姓, String.Empty)) AndAlso checkName.Contains(If(entity.名, String.Empty)) Then
                 ' Being outside the term on either side counts as alternated; a date on 就任日 or 退任日
                 ' itself does not. One matching entry out of term is enough, even if another entry
                 ' with the same name covers issueDate.
