@@ -151,7 +151,7 @@ Public Class 代理者_設計者_工事監理者
             Return m_ファックス番号
         End Get
         Set(value As String)
-            m_ファックス番号 = String.Empty
+            m_ファックス番号 = value
         End Set
     End Property
     Dim m_ファックス番号 As String = String.Empty
