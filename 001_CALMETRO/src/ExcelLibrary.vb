@@ -25,7 +25,14 @@ Public Class ExcelLibrary
 
     Public Sub ExcelOpen(FilePath As String)
         xlApp = New Excel.Application()
-        xlBook = xlApp.Workbooks.Open(FilePath)
+        Try
+            xlBook = xlApp.Workbooks.Open(FilePath)
+        Catch
+            xlApp.Quit()
+            If Marshal.IsComObject(xlApp) Then Marshal.ReleaseComObject(xlApp)
+            xlApp = Nothing
+            Throw
+        End Try
         xlApp.Visible = False
     End Sub
 
@@ -84,7 +91,10 @@ Public Class ExcelLibrary
     Public Sub PageRightHeaderWrite(ByVal sheet As String, ByVal writeValue As String)
         If xlBook Is Nothing Then Return
         Dim xlSheet As Excel.Worksheet = xlBook.Worksheets(sheet)
-        xlSheet.PageSetup.RightHeader = writeValue
+        Dim ps As Excel.PageSetup = xlSheet.PageSetup
+        ps.RightHeader = writeValue
+        If Marshal.IsComObject(ps) Then Marshal.ReleaseComObject(ps)
+        If Marshal.IsComObject(xlSheet) Then Marshal.ReleaseComObject(xlSheet)
     End Sub
 
     Public Sub ExcelCloseAs(fileName As String, Optional macroEnabled As Boolean = False)
