@@ -169,7 +169,7 @@ Public Class IndexFileController
     Public Function Check物件名(物件名 As String, Optional 物件ID As String = "") As Boolean
         ' Projects with the given 物件ID are left out, so a project is not reported as a duplicate
         ' of itself.
-        Return XElement.Load(AppSettings.GetFilePath_物件インデックス()).XPathSelectElements(String.Format("//物件[物件名='{0}'][物件ID!='{1}']", 物件名, 物件ID)).Count > 0
+        Return XElement.Load(AppSettings.GetFilePath_物件インデックス()).DescendantsAndSelf("物件").Where(Function(n) n.Elements("物件名").Any(Function(e) e.Value = 物件名) AndAlso n.Elements("物件ID").Any(Function(e) e.Value <> 物件ID)).Count > 0
     End Function
 
     Public Function Check申請書(物件ID As String, 申請区分 As Integer, 区分 As Integer, 申請書種別 As Integer) As Boolean
