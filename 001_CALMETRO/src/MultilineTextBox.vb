@@ -136,7 +136,7 @@ Public Class MultilineTextBox
 
             If (_RowsPosition > CurrentLine()) Then
                 RaiseEvent RowsMoveUp(CurrentLine())
-            ElseIf (_RowsPosition < EndCurrentLine) AndAlso (_RowsPosition <> 1) Then
+            ElseIf (_RowsPosition < EndCurrentLine) Then
                 RaiseEvent RowsMoveDown(EndCurrentLine())
             End If
 
