@@ -1132,7 +1132,7 @@ Public Class NormalDataGridView
 
         Public Overrides Property CellTemplate() As DataGridViewCell
             Get
-                Return New CustomDataGridViewEditDialogCell()
+                Return MyBase.CellTemplate
             End Get
             Set(ByVal value As DataGridViewCell)
 
@@ -1184,21 +1184,22 @@ Public Class NormalDataGridView
             Dim header As String = Me.OwningColumn.HeaderText
             ' The current value is passed as text, and MasterType comes from the owning column.
             ' The owning column must therefore be a CustomDataGridViewEditDialogColumn.
-            Dim dlg As New マスタ編集ダイアログ(Convert.ToString(Me.Value), CType(Me.OwningColumn, CustomDataGridViewEditDialogColumn).MasterType, マスタ編集ダイアログ.RequestTypes.マスタ設定画面)
-            If dlg.ShowDialog = Windows.Forms.DialogResult.OK Then
-                ' The result is recorded only when the cell already had a value and the dialog
-                ' returned something different. A cell whose Value is Nothing never gets a
-                ' ResultValue.
-                If Me.Value IsNot Nothing AndAlso Me.Value.ToString <> dlg.ReturnValue Then
-                    _resultValue = dlg.ReturnValue
-                    ' The flag is only ever set to True in this class, so once set it stays set
-                    ' for the life of the cell.
-                    _valueChanged = True
+            Using dlg As New マスタ編集ダイアログ(Convert.ToString(Me.Value), CType(Me.OwningColumn, CustomDataGridViewEditDialogColumn).MasterType, マスタ編集ダイアログ.RequestTypes.マスタ設定画面)
+                If dlg.ShowDialog = Windows.Forms.DialogResult.OK Then
+                    ' The result is recorded only when the dialog returned something different
+                    ' from the current value as text. A cell whose Value is Nothing compares as
+                    ' an empty string.
+                    If Convert.ToString(Me.Value) <> dlg.ReturnValue Then
+                        _resultValue = dlg.ReturnValue
+                        ' The flag is only ever set to True in this class, so once set it stays set
+                        ' for the life of the cell.
+                        _valueChanged = True
+                    End If
+                    ' The cell is marked dirty on every OK, even when nothing changed. The cell Value
+                    ' itself is not touched here; callers read ResultValue and ValueChanged.
+                    Me.DataGridView.NotifyCurrentCellDirty(True)
                 End If
-                ' The cell is marked dirty on every OK, even when nothing changed. The cell Value
-                ' itself is not touched here; callers read ResultValue and ValueChanged.
-                Me.DataGridView.NotifyCurrentCellDirty(True)
-            End If
+            End Using
         End Sub
 
         'でマスタの一覧を表示し、選択して編集を促す
