@@ -886,14 +886,14 @@ Public Class NumberOfStoriesDataGridView
                             ' values.
                             Me.Rows(rowIndex).Cells(Me._IntegrationColumn.Name).Value = btn_IntegrationRowBtnOperation
                         End If
-                        If btn_IntegrationRowBtnOperation = True Then
+                        If CommonTools.ValBoolean(Me.Rows(rowIndex).Cells(Me._IntegrationColumn.Name).Value) Then
                             mode = mode + 10
                         End If
                     End If
 
                     ' The number cells of merged rows are read-only because they hold copies
                     ' of the parent's values.
-                    If btn_IntegrationRowBtnOperation = True Then
+                    If CommonTools.ValBoolean(Me.Rows(rowIndex).Cells(Me._IntegrationColumn.Name).Value) Then
                         Me.Rows(rowIndex).Cells(Me._Number1Column.Name).ReadOnly = True
                         Me.Rows(rowIndex).Cells(Me._Number2Column.Name).ReadOnly = True
                     End If
