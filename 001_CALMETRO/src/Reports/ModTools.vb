@@ -130,10 +130,10 @@ Module ModTools
                 '対象文字を追加
                 ret = ret & CStr(c)
                 '改行文字の場合、BYTE数を更新
-                If CStr(c) = Environment.NewLine OrElse CStr(c) = vbCrLf OrElse CStr(c) = vbCr Then
+                If CStr(c) = Environment.NewLine OrElse CStr(c) = vbCrLf OrElse CStr(c) = vbCr OrElse CStr(c) = vbLf Then
                     byteCnt = 0
                 End If
-            ElseIf CStr(c) = Environment.NewLine OrElse CStr(c) = vbCrLf OrElse CStr(c) = vbCr Then
+            ElseIf CStr(c) = Environment.NewLine OrElse CStr(c) = vbCrLf OrElse CStr(c) = vbCr OrElse CStr(c) = vbLf Then
                 ret = ret & CStr(c)
                 byteCnt = 0
             Else
