@@ -113,14 +113,14 @@ Partial Public Class 建築工事届_第2面
             ' use code is present, a structure value other than "000000" or empty is present, or
             ' any of floor area, planned cost, or floors above or below ground is filled in.
             ' OrElse stops at the first match.
-            If ((myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[1]/用途/多用途")).ToString = "1" _
-            OrElse (myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[1]/用途/用途種別")).ToString <> String.Empty _
-            OrElse ((myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[1]/工事部分の構造")).ToString <> "000000" _
-                AndAlso (myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[1]/工事部分の構造")).ToString <> String.Empty) _
-            OrElse ((myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[1]/工事部分の床面積の合計")).ToString <> String.Empty _
-                OrElse (myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[1]/建築工事費予定額")).ToString <> String.Empty _
-                OrElse (myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[1]/地上の階数")).ToString <> String.Empty _
-                OrElse (myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[1]/地下の階数")).ToString <> String.Empty)) Then
+            If (ModTools.NothingToEmpty(myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[1]/用途/多用途")).ToString = "1" _
+            OrElse ModTools.NothingToEmpty(myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[1]/用途/用途種別")).ToString <> String.Empty _
+            OrElse (ModTools.NothingToEmpty(myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[1]/工事部分の構造")).ToString <> "000000" _
+                AndAlso ModTools.NothingToEmpty(myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[1]/工事部分の構造")).ToString <> String.Empty) _
+            OrElse (ModTools.NothingToEmpty(myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[1]/工事部分の床面積の合計")).ToString <> String.Empty _
+                OrElse ModTools.NothingToEmpty(myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[1]/建築工事費予定額")).ToString <> String.Empty _
+                OrElse ModTools.NothingToEmpty(myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[1]/地上の階数")).ToString <> String.Empty _
+                OrElse ModTools.NothingToEmpty(myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[1]/地下の階数")).ToString <> String.Empty)) Then
                 ' The number printed is the row's own position, so it stays "1" even when other
                 ' rows are empty.
                 Me.TextBox_一の建築物ごとの内容_一の建築物ごとの内容_1_番号.Text = "1"
@@ -171,14 +171,14 @@ Partial Public Class 建築工事届_第2面
         If myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[2]") IsNot Nothing Then
             ' Same data test as for building row 1, applied to row 2. If the row has data, its
             ' number is "2".
-            If ((myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[2]/用途/多用途")).ToString = "1" _
-            OrElse (myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[2]/用途/用途種別")).ToString <> String.Empty _
-            OrElse ((myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[2]/工事部分の構造")).ToString <> "000000" _
-                AndAlso (myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[2]/工事部分の構造")).ToString <> String.Empty) _
-            OrElse ((myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[2]/工事部分の床面積の合計")).ToString <> String.Empty _
-                OrElse (myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[2]/建築工事費予定額")).ToString <> String.Empty _
-                OrElse (myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[2]/地上の階数")).ToString <> String.Empty _
-                OrElse (myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[2]/地下の階数")).ToString <> String.Empty)) Then
+            If (ModTools.NothingToEmpty(myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[2]/用途/多用途")).ToString = "1" _
+            OrElse ModTools.NothingToEmpty(myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[2]/用途/用途種別")).ToString <> String.Empty _
+            OrElse (ModTools.NothingToEmpty(myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[2]/工事部分の構造")).ToString <> "000000" _
+                AndAlso ModTools.NothingToEmpty(myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[2]/工事部分の構造")).ToString <> String.Empty) _
+            OrElse (ModTools.NothingToEmpty(myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[2]/工事部分の床面積の合計")).ToString <> String.Empty _
+                OrElse ModTools.NothingToEmpty(myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[2]/建築工事費予定額")).ToString <> String.Empty _
+                OrElse ModTools.NothingToEmpty(myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[2]/地上の階数")).ToString <> String.Empty _
+                OrElse ModTools.NothingToEmpty(myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[2]/地下の階数")).ToString <> String.Empty)) Then
                 Me.TextBox_一の建築物ごとの内容_一の建築物ごとの内容_2_番号.Text = "2"
             Else
                 ' Row 2 is present but holds no tested data, so it gets no number.
@@ -224,14 +224,14 @@ Partial Public Class 建築工事届_第2面
         If myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[3]") IsNot Nothing Then
             ' Same data test as for building row 1, applied to row 3. If the row has data, its
             ' number is "3".
-            If ((myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[3]/用途/多用途")).ToString = "1" _
-            OrElse (myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[3]/用途/用途種別")).ToString <> String.Empty _
-            OrElse ((myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[3]/工事部分の構造")).ToString <> "000000" _
-                AndAlso (myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[3]/工事部分の構造")).ToString <> String.Empty) _
-            OrElse ((myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[3]/工事部分の床面積の合計")).ToString <> String.Empty _
-                OrElse (myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[3]/建築工事費予定額")).ToString <> String.Empty _
-                OrElse (myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[3]/地上の階数")).ToString <> String.Empty _
-                OrElse (myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[3]/地下の階数")).ToString <> String.Empty)) Then
+            If (ModTools.NothingToEmpty(myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[3]/用途/多用途")).ToString = "1" _
+            OrElse ModTools.NothingToEmpty(myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[3]/用途/用途種別")).ToString <> String.Empty _
+            OrElse (ModTools.NothingToEmpty(myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[3]/工事部分の構造")).ToString <> "000000" _
+                AndAlso ModTools.NothingToEmpty(myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[3]/工事部分の構造")).ToString <> String.Empty) _
+            OrElse (ModTools.NothingToEmpty(myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[3]/工事部分の床面積の合計")).ToString <> String.Empty _
+                OrElse ModTools.NothingToEmpty(myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[3]/建築工事費予定額")).ToString <> String.Empty _
+                OrElse ModTools.NothingToEmpty(myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[3]/地上の階数")).ToString <> String.Empty _
+                OrElse ModTools.NothingToEmpty(myDs.Field("一の建築物ごとの内容/一の建築物ごとの内容[3]/地下の階数")).ToString <> String.Empty)) Then
                 Me.TextBox_一の建築物ごとの内容_一の建築物ごとの内容_3_番号.Text = "3"
             Else
                 ' Row 3 is present but holds no tested data, so it gets no number.
