@@ -47,6 +47,9 @@ Public Class 確認申請書_建築物_第6面
             ' fields are empty, so blank lines still print the suffix.
             Label_建築物の高さ等_構造_造.Visible = True
             Label_建築物の高さ等_構造_一部_造.Visible = True
+        Else
+            Label_建築物の高さ等_構造_造.Visible = False
+            Label_建築物の高さ等_構造_一部_造.Visible = False
         End If
 
         '4.特定構造計算基準又は特定増改築構造計算基準の別
