@@ -1,3 +1,4 @@
+Imports System.Globalization
 Imports GrapeCity.ActiveReports.Document.Section
 Imports GrapeCity.ActiveReports.SectionReportModel
 Namespace Reports
@@ -15,10 +16,18 @@ Public Class 確認申請書_建築物_別紙_床面積
 
 
             ' Footer totals are read through each row's 合計 node two levels up.
-            Me.TextBox_合計_申請部分.Text = String.Format("{0:#,##0.000}", ModTools.NothingToEmpty(.Field("../../合計/申請部分", False))) & "  ㎡"
-            Me.TextBox_合計_申請以外の部分.Text = String.Format("{0:#,##0.000}", ModTools.NothingToEmpty(.Field("../../合計/申請以外の部分", False))) & "  ㎡"
-            Me.TextBox_合計_合計.Text = String.Format("{0:#,##0.000}", ModTools.NothingToEmpty(.Field("../../合計/合計", False))) & "  ㎡"
+            Me.TextBox_合計_申請部分.Text = FormatArea(ModTools.NothingToEmpty(.Field("../../合計/申請部分", False))) & "  ㎡"
+            Me.TextBox_合計_申請以外の部分.Text = FormatArea(ModTools.NothingToEmpty(.Field("../../合計/申請以外の部分", False))) & "  ㎡"
+            Me.TextBox_合計_合計.Text = FormatArea(ModTools.NothingToEmpty(.Field("../../合計/合計", False))) & "  ㎡"
         End With
     End Sub
+
+    Private Shared Function FormatArea(value As Object) As String
+        Dim number As Decimal
+        If Decimal.TryParse(Convert.ToString(value, CultureInfo.InvariantCulture), NumberStyles.Number, CultureInfo.InvariantCulture, number) Then
+            Return String.Format("{0:#,##0.000}", number)
+        End If
+        Return String.Format("{0:#,##0.000}", value)
+    End Function
 End Class
 End Namespace
