@@ -97,11 +97,15 @@ Partial Public Class RequestInputControl
                     alphacellbounds.X -= 2
                     alphacellbounds.Y -= 1
 
-                    e.Graphics.FillRectangle(New SolidBrush(e.CellStyle.BackColor), _
-                                        alphacellbounds)
+                    Using backBrush As New SolidBrush(e.CellStyle.BackColor)
+                        e.Graphics.FillRectangle(backBrush, _
+                                            alphacellbounds)
+                    End Using
 
-                    e.Graphics.DrawRectangle(New Pen(Me.ControlMenuDataGridView.GridColor), _
-                                        alphacellbounds)
+                    Using gridPen As New Pen(Me.ControlMenuDataGridView.GridColor)
+                        e.Graphics.DrawRectangle(gridPen, _
+                                            alphacellbounds)
+                    End Using
 
                     TextRenderer.DrawText(e.Graphics, _
                                           e.FormattedValue.ToString, _
@@ -130,11 +134,15 @@ Partial Public Class RequestInputControl
                     alphacellbounds.X = -2
                     alphacellbounds.Y -= 1
 
-                    e.Graphics.FillRectangle(New SolidBrush(Me.ControlMenuDataGridView.Rows.Item(e.RowIndex).Cells(0).Style.BackColor), _
-                                             alphacellbounds)
+                    Using backBrush As New SolidBrush(Me.ControlMenuDataGridView.Rows.Item(e.RowIndex).Cells(0).Style.BackColor)
+                        e.Graphics.FillRectangle(backBrush, _
+                                                 alphacellbounds)
+                    End Using
 
-                    e.Graphics.DrawRectangle(New Pen(Me.ControlMenuDataGridView.GridColor), _
-                                             alphacellbounds)
+                    Using gridPen As New Pen(Me.ControlMenuDataGridView.GridColor)
+                        e.Graphics.DrawRectangle(gridPen, _
+                                                 alphacellbounds)
+                    End Using
 
                     TextRenderer.DrawText(e.Graphics, _
                                           Me.ControlMenuDataGridView.Rows.Item(e.RowIndex).Cells("タイトル").Value.ToString, _
@@ -439,6 +447,10 @@ Partial Public Class RequestInputControl
             申請書.基本情報.更新日 = System.DateTime.Now
 
             Me.SaveEntityToXml(保存先パス, messageCaption, True, 申請書)
+            ' 申請書定義ファイルがない場合は保存されていないため、処理終了
+            If File.Exists(AppSettings.GetTemplateFilePath(_申請書.基本情報.申請書種別.Value, _申請書.基本情報.区分.Value)) = False Then
+                Return
+            End If
 
 
             ' Map pictures are handled only for 確認申請書 and 計画変更確認申請書 in these three 区分. _SaveEntity must be
