@@ -180,7 +180,7 @@ Partial Public Class RequestInputControl
         ' 表示期限日.
         For Each entity_特定工程工事終了予定年月日 In 申請書.検査予定インデックス.特定工程工事終了予定年月日
 
-            Dim element = From tb In doc.Elements(XName.Get("検査予定一覧", "")).Elements(XName.Get("検査予定", "")) Where tb.@申請書ID = 申請書.基本情報.申請書ID And tb.<区分>.Value = 区分 And tb.<番号>.Value = entity_特定工程工事終了予定年月日.番号.Value.ToString
+            Dim element = From tb In doc.Elements(XName.Get("検査予定一覧", "")).Elements(XName.Get("検査予定", "")) Where tb.<申請書ID>.Value = 申請書.基本情報.申請書ID And tb.<区分>.Value = 区分 And tb.<番号>.Value = entity_特定工程工事終了予定年月日.番号.Value.ToString
 
             If Not element Is Nothing AndAlso element.Count > 0 Then
                 ' A stored deadline is kept unless the planned date changed and moved past it;
@@ -202,7 +202,7 @@ Partial Public Class RequestInputControl
 
         With 申請書.検査予定インデックス
             ' Same rule for the single 工事終了届 entry; the element axis reads the first match.
-            Dim element = doc.Elements(XName.Get("検査予定一覧", "")).Elements(XName.Get("検査予定", "")).Where(Function(tb) tb.@申請書ID = 申請書.基本情報.申請書ID _
+            Dim element = doc.Elements(XName.Get("検査予定一覧", "")).Elements(XName.Get("検査予定", "")).Where(Function(tb) tb.<申請書ID>.Value = 申請書.基本情報.申請書ID _
                                                                                       And tb.<区分>.Value = 区分 _
                                                                                       And (tb.<業務>.Value = GlobalConst.Get検査業務名(GlobalConst.申請書種別.完了検査申請書)))
 
