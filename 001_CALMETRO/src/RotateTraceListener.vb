@@ -26,9 +26,12 @@ Public Class RotateTraceListener
         ' Appends to the file and closes it after each line, so no file handle stays open between
         ' messages.
         Dim st As StreamWriter = New StreamWriter(logPath, True)
-        st.WriteLine(message)
-        st.Flush()
-        st.Close()
+        Try
+            st.WriteLine(message)
+            st.Flush()
+        Finally
+            st.Close()
+        End Try
     End Sub
 
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
