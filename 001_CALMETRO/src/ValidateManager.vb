@@ -632,20 +632,21 @@ Public Class ValidateManager
                 End Select
 
                 Dim arrRequriedValue() As String = dic.Value.Split(",")
+                Dim elmValue As String = If(elm Is Nothing, String.Empty, elm.Value)
 
-                If elm IsNot Nothing AndAlso Not String.IsNullOrEmpty(elm.Value) AndAlso Array.IndexOf(arrRequriedValue, elm.Value) >= 0 Then
+                If elm IsNot Nothing AndAlso Not String.IsNullOrEmpty(elmValue) AndAlso Array.IndexOf(arrRequriedValue, elmValue) >= 0 Then
                     result = True
-                ElseIf dic.Value.StartsWith("!") AndAlso dic.Value.Length >= 2 AndAlso elm.Value <> dic.Value.Substring(1) Then
+                ElseIf dic.Value.StartsWith("!") AndAlso dic.Value.Length >= 2 AndAlso elmValue <> dic.Value.Substring(1) Then
                     result = True
-                ElseIf dic.Value = "Input" AndAlso Not String.IsNullOrEmpty(elm.Value) Then
+                ElseIf dic.Value = "Input" AndAlso Not String.IsNullOrEmpty(elmValue) Then
                     result = True
-                ElseIf dic.Value = "Empty" AndAlso String.IsNullOrEmpty(elm.Value) Then
+                ElseIf dic.Value = "Empty" AndAlso String.IsNullOrEmpty(elmValue) Then
                     result = True
-                ElseIf Not String.IsNullOrEmpty(elm.Value) AndAlso elm.Value = ve.BothValue Then
+                ElseIf Not String.IsNullOrEmpty(elmValue) AndAlso elmValue = ve.BothValue Then
                     result = True
                     checkBothFlag = True
 
-                ElseIf String.IsNullOrEmpty(dic.Value) AndAlso Not String.IsNullOrEmpty(elm.Value) AndAlso String.IsNullOrEmpty(ve.BothValue) Then
+                ElseIf String.IsNullOrEmpty(dic.Value) AndAlso Not String.IsNullOrEmpty(elmValue) AndAlso String.IsNullOrEmpty(ve.BothValue) Then
                     If String.IsNullOrEmpty(ve.RequiredItemType) Then
                         result = True
                     Else
@@ -699,7 +700,7 @@ Public Class ValidateManager
 
                 End Select
 
-                If elm.Value = val Then
+                If elm IsNot Nothing AndAlso elm.Value = val Then
                     result = True
                     Exit For
                 End If
@@ -831,14 +832,14 @@ Public Class ValidateManager
         ElseIf Type.GetType(ve.DataType) Is GetType(Date) Then
 
             Dim datVal As Date
-            If ve.FormatAtt IsNot Nothing Then
+            If Not String.IsNullOrEmpty(ve.FormatAtt) Then
                 If DateTryParseExact(ve.Element.Value, ve.FormatAtt, datVal) Then
                 Else
                     msg = String.Format("{0}が{1}ではありません。", ve.Address, "Date型") + Environment.NewLine + _
                         String.Format("{0}が{1}ではありません。", ve.Address, ve.FormatAtt)
                 End If
             Else
-                If DateTryParseExact(ve.Element.Value, "yyyyMMdddd", datVal) Then
+                If DateTryParseExact(ve.Element.Value, "yyyyMMdd", datVal) Then
                 Else
                     msg = String.Format("{0}が{1}ではありません。", ve.Address, "Date型")
                 End If
@@ -887,7 +888,7 @@ Public Class ValidateManager
         ' Rows are the number of line-break characters plus 1, so an empty value counts as one
         ' row.
         Dim len As Integer = 1
-        For Each c As Char In ve.Element.Value
+        For Each c As Char In ve.Element.Value.Replace(vbCrLf, vbLf)
             If c = vbCr _
                 OrElse c = vbLf _
                 OrElse c = vbCrLf _
@@ -1067,7 +1068,7 @@ Public Class ValidateManager
                     Return String.Format("{0}が入力されていません。", ve.Address)
                 End If
             Else
-                If Not String.IsNullOrEmpty(ve.Element.Value) OrElse (ve.DataType = "Boolean" AndAlso ve.Element.Value = "1") Then
+                If (ve.DataType <> "Boolean" AndAlso Not String.IsNullOrEmpty(ve.Element.Value)) OrElse (ve.DataType = "Boolean" AndAlso ve.Element.Value = "1") Then
                     Return String.Format("{0}が入力されています。", ve.Address)
                 End If
             End If
@@ -1140,7 +1141,7 @@ Public Class ValidateManager
                     groupList.Add(desc.Name.LocalName)
                 End If
 
-                If (GetAttributeValue(ve.Define.Parent.Descendants(desc.Name.LocalName).FirstOrDefault(), "DataType") = "Boolean" AndAlso desc.Value <> "0") OrElse Not String.IsNullOrEmpty(desc.Value) Then
+                If Not String.IsNullOrEmpty(desc.Value) AndAlso Not (GetAttributeValue(ve.Define.Parent.Descendants(desc.Name.LocalName).FirstOrDefault(), "DataType") = "Boolean" AndAlso desc.Value = "0") Then
                     groupResult = True
                     Exit For
                 End If
