@@ -60,8 +60,11 @@ Public Class XmlController
         ExcelFile = New ExcelLibrary()
         ' The template workbook is expected beside the executable.
         ExcelFile.ExcelOpen(System.AppDomain.CurrentDomain.BaseDirectory.ToString() & "確認申請書(建築物).xls")
-        ExcelReadXmlChange(xmlNode)
-        ExcelFile.ExcelClose()
+        Try
+            ExcelReadXmlChange(xmlNode)
+        Finally
+            ExcelFile.ExcelClose()
+        End Try
 
         Return True
 
