@@ -62,7 +62,7 @@ Public Class 申請書作成画面_中間検査申請書_第四面
         Try
 
             '申請書データ読込ダイアログを開く。
-            Dim dialog As New 申請書データ読込ダイアログ(_申請書_中間検査申請書, 2)
+            Using dialog As New 申請書データ読込ダイアログ(_申請書_中間検査申請書, 2)
             dialog.ShowDialog()
             ' False means nothing was copied, so the controls keep their current values.
             If dialog.ChangeInfo = False Then
@@ -73,6 +73,7 @@ Public Class 申請書作成画面_中間検査申請書_第四面
                 ' the dialog wrote into that same object.
                 SetValues(中間完了検査申請書_第四面) 'エンティティの値を各コントロールに設定する
             End If
+            End Using
         Catch ex As Exception
             OnError(ex, True)
         End Try
