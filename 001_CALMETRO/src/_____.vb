@@ -22,6 +22,7 @@ Public Class マスタ登録ダイアログ_工事施工者
     ''' </summary>
     Private _FilePath As String = AppSettings.GetFilePath_マスタデータ_工事施工者()
     Private _IndexRow As DataGridViewRow
+    Private _ReplaceTarget As XElement
 
     Private jenre As String = String.Empty
 
@@ -222,6 +223,7 @@ Public Class マスタ登録ダイアログ_工事施工者
             Next
             ' The new element is inserted after the old one before the old one is removed, so the
             ' record keeps its place in the file.
+            Me._ReplaceTarget = element.Elements("工事施工者")(replaceIndex - 1)
             element.Elements("工事施工者")(replaceIndex - 1).AddAfterSelf(
             CreateLiteral(SaveOrInscript))
             element.Elements("工事施工者")(replaceIndex - 1).Remove()
@@ -260,8 +262,8 @@ Public Class マスタ登録ダイアログ_工事施工者
         Dim elevator As Integer = 0
         Dim factory As Integer = 0
 
-        ' On overwrite, the existing category flags come from the BuildingContractor passed to the
-        ' constructor, not from the selected grid row. On a new save, every flag starts at 0.
+        ' On overwrite, the existing category flags are taken below from the selected record in
+        ' the file. On a new save, every flag starts at 0.
         If SaveOrInscript = 0 Then
             If Me.BuildingContractor.建築物.HasValue Then
                 If Me.BuildingContractor.建築物 = True Then
@@ -291,6 +293,12 @@ Public Class マスタ登録ダイアログ_工事施工者
         End If
         If Me.BuildingContractor.工作物.HasValue = False Then
             factory = 0
+        End If
+
+        If SaveOrInscript = 0 Then
+            build = If(Me._ReplaceTarget.<建築物>.Value = "1", 1, 0)
+            elevator = If(Me._ReplaceTarget.<昇降機>.Value = "1", 1, 0)
+            factory = If(Me._ReplaceTarget.<工作物>.Value = "1", 1, 0)
         End If
 
         ' The current category's flag is always forced to 1, so a saved record always shows up in
