@@ -208,8 +208,8 @@ Partial Public Class 入力フォーム_他の許可_認定等
             End If
         Next
 
-        '99行表示されていたら追加不可にしておく
-        If entity.Count() = 99 Then
+        '99行または出力限界まで表示されていたら追加不可にしておく
+        If entity.Count() = 99 OrElse entity.Count() >= Me.出力限界 Then
             Me.DataGridView_他の許可_認定等.AllowUserToAddRows = False
         End If
 
