@@ -90,7 +90,6 @@ Public Class お知らせ画面
                                     subtb.Element("表示期限日").Value = dialog.CalendarDate.Date.ToString("yyyyMMdd")
                                     ' The file is saved only when the entry is found.
                                     xDoc.Save(sPath)
-                                End If
 
                                 With InfomationDataGridView
                                     ' The hidden column is set first because the next line reads
@@ -99,8 +98,10 @@ Public Class お知らせ画面
                                     .Rows(e.RowIndex).Cells(予定年月日_表示期限日.Name).Value = CommonTools.DateFormat(.Rows(e.RowIndex).Cells(予定年月日.Name).Value.ToString) & ControlChars.NewLine & CommonTools.DateFormatCustom(.Rows(e.RowIndex).Cells(表示期限日.Name).Value.ToString)
                                     .Refresh()
                                 End With
+                                End If
                             End If
                         End If
+                        dialog.Dispose()
                         dialog = Nothing
                     End If
 
