@@ -325,8 +325,9 @@ Partial Public Class マスタ設定画面
     Private Sub ImportButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AreaImportButton.Click, BuildingFacilityImportButton.Click, RoofImportButton.Click, WallImportButton.Click, SoffitImportButton.Click, SpecificProcessImportButton.Click, BuildingOwnerImportButton.Click, BuildingAgentImportButton.Click, BuildingContractorImportButton.Click, BuildingSupervisorImportButton.Click
         Try
             ' The import dialog receives this screen as its argument.
-            Dim dialog = New マスタインポートダイアログ(Me)
-            dialog.ShowDialog()
+            Using dialog = New マスタインポートダイアログ(Me)
+                dialog.ShowDialog()
+            End Using
         Catch ex As Exception
             OnError(ex, True)
         End Try
