@@ -173,8 +173,10 @@ Public Class 申請書一覧画面
                     ' no line shows through the merged area.
                     rect.X -= 2
                     rect.Y -= 1
-                    e.Graphics.FillRectangle(New SolidBrush(e.CellStyle.BackColor), rect)
-                    e.Graphics.DrawRectangle(New Pen(Me.RequestDataGridView.GridColor), rect)
+                    Using brush As New SolidBrush(e.CellStyle.BackColor), pen As New Pen(Me.RequestDataGridView.GridColor)
+                        e.Graphics.FillRectangle(brush, rect)
+                        e.Graphics.DrawRectangle(pen, rect)
+                    End Using
                     TextRenderer.DrawText(e.Graphics, e.FormattedValue.ToString, e.CellStyle.Font, rect, e.CellStyle.ForeColor, GlobalConst.GridHeaderBackColor, TextFormatFlags.VerticalCenter)
                     e.Handled = True
                 Else
@@ -189,8 +191,10 @@ Public Class 申請書一覧画面
                     rect.Width = borderWidth
                     rect.X -= 1
                     rect.Y -= 1
-                    e.Graphics.FillRectangle(New SolidBrush(e.CellStyle.BackColor), rect)
-                    e.Graphics.DrawRectangle(New Pen(Me.RequestDataGridView.GridColor), rect)
+                    Using brush As New SolidBrush(e.CellStyle.BackColor), pen As New Pen(Me.RequestDataGridView.GridColor)
+                        e.Graphics.FillRectangle(brush, rect)
+                        e.Graphics.DrawRectangle(pen, rect)
+                    End Using
                     TextRenderer.DrawText(e.Graphics, e.FormattedValue.ToString, e.CellStyle.Font, rect, e.CellStyle.ForeColor, GlobalConst.GridHeaderBackColor, TextFormatFlags.VerticalCenter)
                     e.Handled = True
                 Else
@@ -208,8 +212,10 @@ Public Class 申請書一覧画面
                     rect.Width = borderWidth + borderWidth2
                     rect.X -= 1
                     rect.Y -= 1
-                    e.Graphics.FillRectangle(New SolidBrush(e.CellStyle.BackColor), rect)
-                    e.Graphics.DrawRectangle(New Pen(Me.RequestDataGridView.GridColor), rect)
+                    Using brush As New SolidBrush(e.CellStyle.BackColor), pen As New Pen(Me.RequestDataGridView.GridColor)
+                        e.Graphics.FillRectangle(brush, rect)
+                        e.Graphics.DrawRectangle(pen, rect)
+                    End Using
                     TextRenderer.DrawText(e.Graphics, e.FormattedValue.ToString, e.CellStyle.Font, rect, e.CellStyle.ForeColor, GlobalConst.GridHeaderBackColor, TextFormatFlags.VerticalCenter)
                     e.Handled = True
                 Else
@@ -260,17 +266,20 @@ Public Class 申請書一覧画面
                 'ドキュメントとして読み込み
                 xmlDoc.LoadXml(loadline)
                 Dim list As XmlNodeList = xmlDoc.GetElementsByTagName("物件ID")
-                ' Flags are matched to IDs by position. The i-th 物件ID in the whole document must
-                ' belong to the same 物件 as the i-th お知らせ表示フラグ, so every 物件 needs exactly one of
-                ' each, in the same order.
+                ' The flag is taken from the same 物件 element as the matching 物件ID. A 物件 without
+                ' a flag gets one added.
                 For i As Integer = 0 To list.Count - 1
                     If (list(i).InnerText = Me._物件ID) Then
+                        Dim flagNode As XmlNode = list(i).ParentNode.SelectSingleNode("お知らせ表示フラグ")
+                        If (flagNode Is Nothing) Then
+                            flagNode = list(i).ParentNode.AppendChild(xmlDoc.CreateElement("お知らせ表示フラグ"))
+                        End If
                         If (_infoVisible) Then
                             '非表示に設定
-                            xmlDoc.GetElementsByTagName("お知らせ表示フラグ").Item(i).InnerText = "0"
+                            flagNode.InnerText = "0"
                         Else
                             '表示に設定
-                            xmlDoc.GetElementsByTagName("お知らせ表示フラグ").Item(i).InnerText = "1"
+                            flagNode.InnerText = "1"
                         End If
                     End If
                 Next
@@ -330,6 +339,7 @@ Public Class 申請書一覧画面
                 Me.Label_物件名.Text = dialog.物件名
             End If
             dialog.Close()
+            dialog.Dispose()
             dialog = Nothing
         Catch ex As Exception
             OnError(ex, True)
