@@ -108,6 +108,7 @@ Public Class メインメニュー
             'オプション設定ダイアログを開く
             Dim OptionDialog As New オプションダイアログ(オプションダイアログ.CallType.Normal)
             OptionDialog.ShowDialog(Me)
+            OptionDialog.Dispose()
 
         Catch ex As Exception
 
@@ -152,7 +153,7 @@ Public Class メインメニュー
             'バージョン情報ダイアログを表示
             Dim VersionInfoDialog As New バージョン情報ダイアログ
             VersionInfoDialog.ShowDialog()
-            VersionInfoDialog.Close()
+            VersionInfoDialog.Dispose()
             Me.Refresh()
         Catch ex As Exception
 
@@ -241,7 +242,7 @@ Public Class メインメニュー
         NewRequestDialog.ShowDialog()
 
         Dim スタートUp As 物件申請書作成 = NewRequestDialog.物件申請書作成
-        NewRequestDialog.Close()
+        NewRequestDialog.Dispose()
         NewRequestDialog = Nothing
 
         ' Nothing means the dialog was cancelled. The menu screen then gets its active-dialog
@@ -390,9 +391,11 @@ Public Class メインメニュー
 
         End Select
 
-        Me.MasterPanel.Controls(0).Dock = DockStyle.Fill
+        If Me.MasterPanel.Controls.Count > 0 Then
+            Me.MasterPanel.Controls(0).Dock = DockStyle.Fill
 
-        LockChange(Me.MasterPanel.Controls(0), True)
+            LockChange(Me.MasterPanel.Controls(0), True)
+        End If
 
     End Sub
 
