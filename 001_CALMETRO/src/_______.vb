@@ -322,6 +322,7 @@ Partial Public Class マスタ設定画面
                 select_row = Nothing
                 rtn_row = Nothing
                 masterDialog.BuildingOwner = Nothing
+                masterDialog.Dispose()
 
             End If
 
@@ -414,6 +415,7 @@ Partial Public Class マスタ設定画面
                 select_row = Nothing
                 rtn_row = Nothing
                 masterDialog.BuildingAgent = Nothing
+                masterDialog.Dispose()
 
             End If
 
@@ -488,6 +490,7 @@ Partial Public Class マスタ設定画面
                 select_row = Nothing
                 rtn_row = Nothing
                 masterDialog.BuildingContractor = Nothing
+                masterDialog.Dispose()
 
             End If
 
@@ -563,6 +566,7 @@ Partial Public Class マスタ設定画面
                 select_row = Nothing
                 rtn_row = Nothing
                 masterDialog.BuildingSupervisor = Nothing
+                masterDialog.Dispose()
 
             End If
 
