@@ -118,6 +118,7 @@ Public Class メニュー選択画面
             MenuActiveControl(True, dialog)
             dialog.ShowDialog()
             dialog.Close()
+            dialog.Dispose()
             dialog = Nothing
 
             ' After the dialog closes, the highlight is rebuilt from the screen shown in
