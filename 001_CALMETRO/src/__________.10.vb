@@ -22,6 +22,8 @@ Partial Public Class 入力フォーム_棟概要
     ''' </summary>
     Public Property 独立部分の数 As Integer?
 
+    Private _備考_説明_既定Margin As Padding?
+
     ''' <summary>
     ''' 入力データ
     ''' </summary>
@@ -49,8 +51,9 @@ Partial Public Class 入力フォーム_棟概要
 
                     Label_変更概要_説明.Visible = True
                     ' Gives the notes explanation a 10-pixel bottom margin (left 3, top 0, right
-                    ' 3) when the change-summary controls appear. Neither Else branch sets this
-                    ' margin back.
+                    ' 3) when the change-summary controls appear. Both Else branches restore the
+                    ' margin the label had before.
+                    If Not _備考_説明_既定Margin.HasValue Then _備考_説明_既定Margin = Label_備考_説明.Margin
                     Label_備考_説明.Margin = New Padding(3, 0, 3, 10)
 
                 Else
@@ -58,6 +61,7 @@ Partial Public Class 入力フォーム_棟概要
                     TextBox_変更概要.Visible = False
 
                     Label_変更概要_説明.Visible = False
+                    If _備考_説明_既定Margin.HasValue Then Label_備考_説明.Margin = _備考_説明_既定Margin.Value
                 End If
             Else
 
@@ -67,6 +71,7 @@ Partial Public Class 入力フォーム_棟概要
                 TextBox_変更概要.Visible = False
 
                 Label_変更概要_説明.Visible = False
+                If _備考_説明_既定Margin.HasValue Then Label_備考_説明.Margin = _備考_説明_既定Margin.Value
             End If
 
         End Set
