@@ -161,6 +161,10 @@ Partial Public Class 入力フォーム_棟概要
                                             p.階種別 = 階種別 AndAlso
                                             p.番号 = CommonTools.ValInt(DataGridView_床面積.Rows(dgv_row.Index + index).Cells(Me.床面積_階番号.Name).Value.ToString)
                                       Select p).FirstOrDefault
+                                If 階 Is Nothing Then
+                                    完了フラグ = True
+                                    Continue While
+                                End If
 
                                 '---兄弟のコピーを用意
                                 Dim memoryStream As New MemoryStream()
