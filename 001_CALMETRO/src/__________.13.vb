@@ -114,7 +114,7 @@ Partial Public Class 入力フォーム_棟概要
                 End If
 
                 ' 第五面
-                Dim db_建物の階別概要 = Me.申請書_確認申請書_建築物.確認申請書_建築物.第五面.Find(Function(p) p.番号 = csb_設備種別 AndAlso p.階種別 = s_設備種別)
+                Dim db_建物の階別概要 = Me.申請書_確認申請書_建築物.確認申請書_建築物.第五面.Find(Function(p) p.番号 = csb_設備種別 AndAlso p.階種別 = s_設備種別 AndAlso p.棟番号 = Me.番号.Value)
                 ' An existing 第五面 sheet takes its floor name and deletion flag from the grid. A
                 ' new sheet also gets this building's number.
                 If db_建物の階別概要 IsNot Nothing Then
