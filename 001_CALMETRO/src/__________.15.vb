@@ -126,6 +126,7 @@ Partial Public Class 入力フォーム_棟概要
                 Me.TextBox_用途_区分_1.Text = strCut(form.Selected.Value, 100)
             End If
 
+            form.Dispose()
             form = Nothing
 
         Catch ex As Exception
@@ -151,6 +152,7 @@ Partial Public Class 入力フォーム_棟概要
                 Me.TextBox_用途_区分_2.Text = strCut(form.Selected.Value, 100)
             End If
 
+            form.Dispose()
             form = Nothing
 
         Catch ex As Exception
@@ -175,6 +177,7 @@ Partial Public Class 入力フォーム_棟概要
                 Me.TextBox_用途_区分_3.Text = strCut(form.Selected.Value, 100)
             End If
 
+            form.Dispose()
             form = Nothing
 
         Catch ex As Exception
@@ -199,6 +202,7 @@ Partial Public Class 入力フォーム_棟概要
                 Me.TextBox_用途_区分_4.Text = strCut(form.Selected.Value, 100)
             End If
 
+            form.Dispose()
             form = Nothing
 
         Catch ex As Exception
@@ -223,6 +227,7 @@ Partial Public Class 入力フォーム_棟概要
                 Me.TextBox_用途_区分_5.Text = strCut(form.Selected.Value, 100)
             End If
 
+            form.Dispose()
             form = Nothing
 
         Catch ex As Exception
@@ -247,6 +252,7 @@ Partial Public Class 入力フォーム_棟概要
                 Me.TextBox_用途_区分_6.Text = strCut(form.Selected.Value, 100)
             End If
 
+            form.Dispose()
             form = Nothing
 
         Catch ex As Exception
@@ -272,6 +278,7 @@ Partial Public Class 入力フォーム_棟概要
                 Me.TextBox_用途_区分_7.Text = strCut(form.Selected.Value, 100)
             End If
 
+            form.Dispose()
             form = Nothing
 
         Catch ex As Exception
@@ -296,6 +303,7 @@ Partial Public Class 入力フォーム_棟概要
                 Me.TextBox_用途_区分_8.Text = strCut(form.Selected.Value, 100)
             End If
 
+            form.Dispose()
             form = Nothing
 
         Catch ex As Exception
@@ -320,6 +328,7 @@ Partial Public Class 入力フォーム_棟概要
                 Me.TextBox_用途_区分_9.Text = strCut(form.Selected.Value, 100)
             End If
 
+            form.Dispose()
             form = Nothing
 
         Catch ex As Exception
@@ -344,6 +353,7 @@ Partial Public Class 入力フォーム_棟概要
                 Me.TextBox_用途_区分_10.Text = strCut(form.Selected.Value, 100)
             End If
 
+            form.Dispose()
             form = Nothing
 
         Catch ex As Exception
@@ -416,8 +426,9 @@ Partial Public Class 入力フォーム_棟概要
         Try
             ' The current text is passed in as the starting value for the master entry. Nothing is
             ' read back from the dialog, so this form's text stays as it was.
-            Dim dialog As New マスタ編集ダイアログ(Me.TextBox_建築設備の種類.Text, GlobalConst.マスタ種別.建築設備の種類, マスタ編集ダイアログ.RequestTypes.確認申請)
-            dialog.ShowDialog()
+            Using dialog As New マスタ編集ダイアログ(Me.TextBox_建築設備の種類.Text, GlobalConst.マスタ種別.建築設備の種類, マスタ編集ダイアログ.RequestTypes.確認申請)
+                dialog.ShowDialog()
+            End Using
         Catch ex As Exception
             Me.OnError(ex, True)
         End Try
@@ -431,12 +442,13 @@ Partial Public Class 入力フォーム_棟概要
         Try
             ' The master kind and application type decide which roof list the dialog shows. The
             ' wall and eaves buttons below differ only in the master kind they pass.
-            Dim form As New マスタ参照ダイアログ_屋根_外壁_軒裏(CALMETRO.GlobalConst.マスタ種別.屋根, CALMETRO.GlobalConst.申請書種別.確認申請書)
+            Using form As New マスタ参照ダイアログ_屋根_外壁_軒裏(CALMETRO.GlobalConst.マスタ種別.屋根, CALMETRO.GlobalConst.申請書種別.確認申請書)
 
-            ' Only an OK result replaces the roof text. A cancel keeps what was there.
-            If form.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                Me.TextBox_屋根.Text = form.Value
-            End If
+                ' Only an OK result replaces the roof text. A cancel keeps what was there.
+                If form.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                    Me.TextBox_屋根.Text = form.Value
+                End If
+            End Using
 
         Catch ex As Exception
             Me.OnError(ex, True)
@@ -447,8 +459,9 @@ Partial Public Class 入力フォーム_棟概要
         Try
             ' The current roof text is sent to the master edit dialog. The dialog's result is not
             ' read, so the text box is unchanged afterward.
-            Dim form As New マスタ編集ダイアログ(Me.TextBox_屋根.Text, CALMETRO.GlobalConst.マスタ種別.屋根, マスタ編集ダイアログ.RequestTypes.確認申請)
-            form.ShowDialog()
+            Using form As New マスタ編集ダイアログ(Me.TextBox_屋根.Text, CALMETRO.GlobalConst.マスタ種別.屋根, マスタ編集ダイアログ.RequestTypes.確認申請)
+                form.ShowDialog()
+            End Using
         Catch ex As Exception
             Me.OnError(ex, True)
         End Try
@@ -457,11 +470,12 @@ Partial Public Class 入力フォーム_棟概要
     Private Sub Button_外壁_参照_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_外壁_参照.Click
         Try
             ' The same reference dialog as the roof button is used, with the wall master kind.
-            Dim form As New マスタ参照ダイアログ_屋根_外壁_軒裏(CALMETRO.GlobalConst.マスタ種別.外壁, CALMETRO.GlobalConst.申請書種別.確認申請書)
+            Using form As New マスタ参照ダイアログ_屋根_外壁_軒裏(CALMETRO.GlobalConst.マスタ種別.外壁, CALMETRO.GlobalConst.申請書種別.確認申請書)
 
-            If form.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                Me.TextBox_外壁.Text = form.Value
-            End If
+                If form.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                    Me.TextBox_外壁.Text = form.Value
+                End If
+            End Using
 
         Catch ex As Exception
             Me.OnError(ex, True)
@@ -472,8 +486,9 @@ Partial Public Class 入力フォーム_棟概要
         Try
             ' The current wall text is sent to the master edit dialog, and the text box is not
             ' updated from it.
-            Dim form As New マスタ編集ダイアログ(Me.TextBox_外壁.Text, CALMETRO.GlobalConst.マスタ種別.外壁, マスタ編集ダイアログ.RequestTypes.確認申請)
-            form.ShowDialog()
+            Using form As New マスタ編集ダイアログ(Me.TextBox_外壁.Text, CALMETRO.GlobalConst.マスタ種別.外壁, マスタ編集ダイアログ.RequestTypes.確認申請)
+                form.ShowDialog()
+            End Using
         Catch ex As Exception
             Me.OnError(ex, True)
         End Try
@@ -482,11 +497,12 @@ Partial Public Class 入力フォーム_棟概要
     Private Sub Button_軒裏_参照_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_軒裏_参照.Click
         Try
             ' The same reference dialog as the roof button is used, with the eaves master kind.
-            Dim form As New マスタ参照ダイアログ_屋根_外壁_軒裏(CALMETRO.GlobalConst.マスタ種別.軒裏, CALMETRO.GlobalConst.申請書種別.確認申請書)
+            Using form As New マスタ参照ダイアログ_屋根_外壁_軒裏(CALMETRO.GlobalConst.マスタ種別.軒裏, CALMETRO.GlobalConst.申請書種別.確認申請書)
 
-            If form.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                Me.TextBox_軒裏.Text = form.Value
-            End If
+                If form.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                    Me.TextBox_軒裏.Text = form.Value
+                End If
+            End Using
 
         Catch ex As Exception
             Me.OnError(ex, True)
@@ -497,8 +513,9 @@ Partial Public Class 入力フォーム_棟概要
         Try
             ' The current eaves text is sent to the master edit dialog, and the text box is not
             ' updated from it.
-            Dim form As New マスタ編集ダイアログ(Me.TextBox_軒裏.Text, CALMETRO.GlobalConst.マスタ種別.軒裏, マスタ編集ダイアログ.RequestTypes.確認申請)
-            form.ShowDialog()
+            Using form As New マスタ編集ダイアログ(Me.TextBox_軒裏.Text, CALMETRO.GlobalConst.マスタ種別.軒裏, マスタ編集ダイアログ.RequestTypes.確認申請)
+                form.ShowDialog()
+            End Using
         Catch ex As Exception
             Me.OnError(ex, True)
         End Try
