@@ -316,7 +316,7 @@ Public Class マスタ編集ダイアログ
                        Me.MultilineTextBox_マスタ編集.Text))
             Case GlobalConst.マスタ種別.特定工程
                 ' CreateLiteral runs only when the request is not マスタ設定画面, so exactly one of the
-                ' three flags is "1". That entry then shows up only for the request it was saved
+                ' three flags is "1". A new entry then shows up only for the request it was saved
                 ' from.
                 Return New XElement(XName.Get("特定工程マスタ", ""), _
                        New XElement(XName.Get("確認申請", ""), If(Me._requestType = RequestTypes.確認申請, "1", "0")), _
@@ -421,7 +421,13 @@ Public Class マスタ編集ダイアログ
                         End If
 
                         '' 1.書き換える行データの次に新しいデータで行を追加する
-                        xDoc.Root.Elements.ElementAt(targetIndex - 1).AddAfterSelf(Me.CreateLiteral())
+                        Dim newElem As XElement = Me.CreateLiteral()
+                        If (Me._masterType = GlobalConst.マスタ種別.特定工程) Then
+                            For Each flagName As String In New String() {"確認申請", "中間検査", "完了検査"}
+                                If (xDoc.Root.Elements.ElementAt(targetIndex - 1).Elements(flagName).Value = "1") Then newElem.SetElementValue(flagName, "1")
+                            Next
+                        End If
+                        xDoc.Root.Elements.ElementAt(targetIndex - 1).AddAfterSelf(newElem)
                         '' 2.書き換える前のデータを削除する
                         xDoc.Root.Elements.ElementAt(targetIndex - 1).Remove()
 
