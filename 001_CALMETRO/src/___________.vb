@@ -194,6 +194,7 @@ Public Class 用途区分選択ダイアログ
                     ' If the block's top has scrolled under the header, clamp it there and skip
                     ' the text, which would otherwise be drawn partly hidden.
                     If rect.Y < dgv.ColumnHeadersHeight Then
+                        tmpH -= dgv.ColumnHeadersHeight - rect.Y
                         rect.Y = dgv.ColumnHeadersHeight
                         txtFlg = False
                     End If
@@ -211,8 +212,12 @@ Public Class 用途区分選択ダイアログ
                 rect.Y -= 1
                 rect.Height += tmpH
                 '描画する
-                e.Graphics.FillRectangle(New SolidBrush(e.CellStyle.BackColor), rect)
-                e.Graphics.DrawRectangle(New Pen(dgv.GridColor), rect)
+                Using br As New SolidBrush(e.CellStyle.BackColor)
+                    e.Graphics.FillRectangle(br, rect)
+                End Using
+                Using pn As New Pen(dgv.GridColor)
+                    e.Graphics.DrawRectangle(pn, rect)
+                End Using
                 rect.Y += 3 '少し下げる
                 If txtFlg Then
                     TextRenderer.DrawText(e.Graphics, e.FormattedValue.ToString(),
