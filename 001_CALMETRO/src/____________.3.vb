@@ -267,6 +267,7 @@ Public Class 階情報をコピーダイアログ
                 Next
 
                 For Each cp_番号 As Integer In 加算する番号リスト
+                    Dim 既存_階別概要2 As Entity.確認申請書_建築物_建築物の階別概要 = 建築物の階別概要リスト.Find(Function(p) p.番号.HasValue AndAlso p.番号.Value = cp_番号 AndAlso p.棟番号.HasValue AndAlso p.棟番号.Value = Me.棟番号 AndAlso p.階種別 = ComboBox_コピー元.Text.Substring(0, 1))
                     Me.建築物の階別概要リスト.RemoveAll(Function(p) p.番号.HasValue AndAlso p.番号.Value = cp_番号 AndAlso p.棟番号.HasValue AndAlso p.棟番号.Value = Me.棟番号 AndAlso p.階種別 = ComboBox_コピー元.Text.Substring(0, 1)) '既存を消す
                     Dim buffer2 As New System.IO.MemoryStream
                     serializer.Serialize(buffer2, entity階別概要_コピー前)  'ローカル変数のシリアライズ
@@ -274,6 +275,9 @@ Public Class 階情報をコピーダイアログ
                     Dim clone_階別概要2 As Entity.確認申請書_建築物_建築物の階別概要 = serializer.Deserialize(buffer2) 'デシリアライズ
                     buffer2.Dispose()
                     clone_階別概要2.番号 = cp_番号
+                    If 既存_階別概要2 IsNot Nothing Then
+                        clone_階別概要2.階 = 既存_階別概要2.階
+                    End If
                     建築物の階別概要リスト.Add(clone_階別概要2)
 
                 Next
