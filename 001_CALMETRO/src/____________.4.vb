@@ -22,7 +22,11 @@ Public NotInheritable Class バージョン情報ダイアログ
             If AppSettings.GetCapsNetEnabled() Then
                 ' Only when the setting is enabled, the designer logo is swapped for this
                 ' resource, wrapped in a new Bitmap.
-                LogoPictureBox.Image = New Bitmap(My.Resources.CAPS_NET_Splash)
+                Using splash As Bitmap = My.Resources.CAPS_NET_Splash
+                    Dim oldImage As Image = LogoPictureBox.Image
+                    LogoPictureBox.Image = New Bitmap(splash)
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
+                End Using
             End If
         Catch ex As Exception
             OnError(ex, True)
