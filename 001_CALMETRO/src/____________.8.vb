@@ -96,10 +96,15 @@ Partial Public Class 入力フォーム_工事施工者
             _区分_建築物 = .建築物
             _区分_昇降機 = .昇降機
             _区分_工作物 = .工作物
-            ' This is set before the text fields. Checking the box raises CheckedChanged, which
-            ' may prompt and clear the form while it still holds the old values. The fields below
-            ' then overwrite everything with the entity's values. A null flag counts as unchecked.
-            Me.CheckBox_未定.Checked = If(.未定フラグ.HasValue, .未定フラグ.Value, False)
+            ' This is set before the text fields, with CheckedChanged detached so that loading
+            ' neither prompts nor clears the form. The fields below then overwrite everything
+            ' with the entity's values. A null flag counts as unchecked.
+            RemoveHandler Me.CheckBox_未定.CheckedChanged, AddressOf CheckBox_未定_CheckedChanged
+            Try
+                Me.CheckBox_未定.Checked = If(.未定フラグ.HasValue, .未定フラグ.Value, False)
+            Finally
+                AddHandler Me.CheckBox_未定.CheckedChanged, AddressOf CheckBox_未定_CheckedChanged
+            End Try
             ' 表示フィールド
             Me.TextBox_氏名.Text = .氏名
             Me.ComboBox_営業所名_建設業許可.Text = .営業所名_建設業許可
@@ -151,11 +156,12 @@ Partial Public Class 入力フォーム_工事施工者
         Try
             ' Choosing OK replaces every field, including the hidden 区分 flags and 未定. Cancel
             ' leaves the form unchanged.
-            Dim frm As New マスタ参照ダイアログ(2, 区分)
-            If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
-                ' 取得した値を画面に表示
-                SetValues(CType(frm.工事施工者, 工事施工者))
-            End If
+            Using frm As New マスタ参照ダイアログ(2, 区分)
+                If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
+                    ' 取得した値を画面に表示
+                    SetValues(CType(frm.工事施工者, 工事施工者))
+                End If
+            End Using
         Catch ex As Exception
             OnError(ex, True)
         End Try
@@ -170,8 +176,9 @@ Partial Public Class 入力フォーム_工事施工者
     Private Sub Button_登録_Click(sender As Object, e As EventArgs) Handles Button_登録.Click
         Try
             ' 登録ダイアログを表示
-            Dim frm As New マスタ登録ダイアログ_工事施工者(GetValues(), 区分)
-            frm.ShowDialog()
+            Using frm As New マスタ登録ダイアログ_工事施工者(GetValues(), 区分)
+                frm.ShowDialog()
+            End Using
         Catch ex As Exception
             OnError(ex, True)
         End Try
