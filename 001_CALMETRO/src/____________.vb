@@ -68,7 +68,12 @@ Public Class 棟情報をコピーダイアログ
             For 現在の上書き開始No = 上書き開始No To 上書き終了No
                 ' 第4面
                 Dim 削除フラグ As Boolean?
-                削除フラグ = 申請書_確認申請書_建築物.確認申請書_建築物.第四面.Find(Function(p) p.番号.HasValue AndAlso p.番号.Value = 現在の上書き開始No).削除フラグ
+                Dim 上書き先 As CALMETRO.Entity.確認申請書_建築物_建築物別概要
+                上書き先 = 申請書_確認申請書_建築物.確認申請書_建築物.第四面.Find(Function(p) p.番号.HasValue AndAlso p.番号.Value = 現在の上書き開始No)
+                If 上書き先 Is Nothing Then
+                    Continue For
+                End If
+                削除フラグ = 上書き先.削除フラグ
                 申請書_確認申請書_建築物.確認申請書_建築物.第四面.RemoveAll(Function(p) p.番号.HasValue AndAlso p.番号.Value = 現在の上書き開始No)
                 Dim ms As New MemoryStream()
                 BinaryFormatter.Serialize(ms, 第4面モト)
