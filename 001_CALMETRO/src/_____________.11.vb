@@ -249,9 +249,9 @@ Partial Public Class 申請書データ読込ダイアログ
                             Case 0
                                 If 有無フラグ = False Then
                                     ' Keeps only the last entry. With 5 entries, RemoveRange(0, 4)
-                                    ' removes the first four. A list of 2 or fewer is left as it
+                                    ' removes the first four. A list of 1 or fewer is left as it
                                     ' is.
-                                    If .中間検査申請書.第三面.今回申請以前の中間検査.Count > 2 Then
+                                    If .中間検査申請書.第三面.今回申請以前の中間検査.Count > 1 Then
                                         .中間検査申請書.第三面.今回申請以前の中間検査.RemoveRange(0, .中間検査申請書.第三面.今回申請以前の中間検査.Count - 1)
                                     End If
                                 End If
@@ -266,9 +266,9 @@ Partial Public Class 申請書データ読込ダイアログ
                     '完了検査
                 Case 3
                     If 有無フラグ = False Then
-                        ' Same rule as the interim list: 5 entries become 1, and 2 or fewer are
+                        ' Keeps only the last entry: 5 entries become 1, and 1 or fewer are
                         ' untouched.
-                        If CType(_申請書, Entity.申請書_完了検査申請書).完了検査申請書.第三面.検査経過.Count > 2 Then
+                        If CType(_申請書, Entity.申請書_完了検査申請書).完了検査申請書.第三面.検査経過.Count > 1 Then
                             CType(_申請書, Entity.申請書_完了検査申請書).完了検査申請書.第三面.検査経過.RemoveRange(0, CType(_申請書, Entity.申請書_完了検査申請書).完了検査申請書.第三面.検査経過.Count - 1)
                         End If
                     End If
