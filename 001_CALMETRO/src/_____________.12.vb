@@ -85,14 +85,7 @@ Partial Public Class 申請書データ読込ダイアログ
                             中間検査表.第三面.特定工程.特定工程 = 中間検査表.第三面.今回申請以降の中間検査(0).特定工程
                         End If
 
-                        ' Numbers follow the last row rather than the count. For example, rows
-                        ' numbered 1 and 3 give 4, and an empty list gives 1.
                         Dim 記録済データ As New Entity.中間検査申請書_第三面_今回申請以前の中間検査
-                        If 中間検査表.第三面.今回申請以前の中間検査.Count > 0 Then
-                            記録済データ.番号 = 中間検査表.第三面.今回申請以前の中間検査.LastOrDefault.番号 + 1
-                        Else
-                            記録済データ.番号 = 1
-                        End If
                         記録済データ.検査機関 = 中間検査表.第三面.検査機関
                         記録済データ.特定工程 = 過去の特定工程
 
@@ -125,6 +118,13 @@ Partial Public Class 申請書データ読込ダイアログ
                             End If
                         End If
 
+                        ' Numbers follow the last row rather than the count. For example, rows
+                        ' numbered 1 and 3 give 4, and an empty list gives 1.
+                        If 中間検査表.第三面.今回申請以前の中間検査.Count > 0 Then
+                            記録済データ.番号 = 中間検査表.第三面.今回申請以前の中間検査.LastOrDefault.番号 + 1
+                        Else
+                            記録済データ.番号 = 1
+                        End If
                         中間検査表.第三面.今回申請以前の中間検査.Add(記録済データ)
                         ' History is capped at 99 rows. The oldest row is dropped and every number
                         ' shifts down by one, so rows 1 to 100 become 0 to 98.
