@@ -132,10 +132,11 @@ Partial Public Class 申請書データ読込ダイアログ
                                     Dim val As String
                                     Select Case GetAttributeValue(element, "Type")
                                         Case "Merge"
-                                            ' For Merge, XPath1 must select an existing element,
-                                            ' or reading its Value throws. The two values are
-                                            ' joined with a full-width space.
-                                            val = pathElement.Value & "　" & rootElement.XPathSelectElement(GetAttributeValue(element, "XPath1")).Value
+                                            ' For Merge, when XPath1 selects an existing element,
+                                            ' the two values are joined with a full-width space;
+                                            ' otherwise only the first value is used.
+                                            Dim mergeElement As XElement = rootElement.XPathSelectElement(GetAttributeValue(element, "XPath1"))
+                                            val = pathElement.Value & If(mergeElement IsNot Nothing, "　" & mergeElement.Value, String.Empty)
                                         Case Else
                                             val = pathElement.Value
                                     End Select
