@@ -425,7 +425,7 @@ Partial Public Class 申請書データ読込ダイアログ
         Try
 
             ' Only clicks in the select-button column load data.
-            If e.ColumnIndex = SearchEnergySavingDataGridView.Columns.Item(省エネ選択.Name).Index Then
+            If e.RowIndex >= 0 AndAlso e.ColumnIndex = SearchEnergySavingDataGridView.Columns.Item(省エネ選択.Name).Index Then
 
                 Dim bukkenId As String = SearchEnergySavingDataGridView.Rows(e.RowIndex).Cells(省エネ物件ID.Name).Value.ToString()
                 Dim shsezuId As String = GetLatest申請書ID(bukkenId)
