@@ -90,8 +90,8 @@ Partial Public Class 申請書データ読込ダイアログ
                 Next
             End With
         End If
-        ' This refreshes SearchDataGridView and selects its first row only when it has rows.
-        With Me.SearchDataGridView
+        ' This refreshes SearchEnergySavingDataGridView and selects its first row only when it has rows.
+        With Me.SearchEnergySavingDataGridView
             .Refresh()
             If 0 < .RowCount Then
                 'データグリッドの一行目選択
