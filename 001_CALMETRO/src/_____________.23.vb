@@ -359,7 +359,7 @@ Public Class 入力フォーム_他の特定工程
 
             ' The button acts only on committed rows; the last row is the add-row unless adding is
             ' disabled.
-            If e.ColumnIndex = 登録.Index AndAlso _
+            If e.ColumnIndex = 登録.Index AndAlso e.RowIndex >= 0 AndAlso _
                 ((dgv.Rows.Count - 1 > e.RowIndex) OrElse _
                 dgv.AllowUserToAddRows = False) Then
 
