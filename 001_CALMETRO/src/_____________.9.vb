@@ -338,17 +338,6 @@ Public Class 申請書インポートダイアログ
                         End If
                     End If
 
-                    ' Layout is DataPath\物件ID\区分名\申請書ID.xml. For an existing property its folders
-                    ' are reused.
-                    _新物件フォルダパス = Path.Combine(AppSettings.UserConfig.DataPath, _新物件ID)
-                    If Not Directory.Exists(_新物件フォルダパス) Then
-                        Directory.CreateDirectory(_新物件フォルダパス)
-                    End If
-                    _新区分フォルダパス = Path.Combine(_新物件フォルダパス, GlobalConst.Get区分名(CommonTools.ValInt(_import区分)))
-                    If Not Directory.Exists(_新区分フォルダパス) Then
-                        Directory.CreateDirectory(_新区分フォルダパス)
-                    End If
-                    _新申請書ファイルパス = Path.Combine(_新区分フォルダパス, _新申請書ID) & ".xml"
                     _申請書Entity = Nothing
                     Select Case _新申請書種別
                         ' Types 1 and 4 share one entity class per 区分 1 to 5. Types 2, 3 and 5
@@ -373,11 +362,22 @@ Public Class 申請書インポートダイアログ
                         Case 5
                             _申請書Entity = New Entity.申請書_仮使用認定申請書
                     End Select
-                    ' The folders created above remain when this check fails.
+                    ' No folder has been created yet when this check fails.
                     If _申請書Entity Is Nothing Then
                         MessageBox.Show("未定義の区分、申請書が指定されています。", "申請書インポート", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Exit Sub
                     End If
+                    ' Layout is DataPath\物件ID\区分名\申請書ID.xml. For an existing property its folders
+                    ' are reused.
+                    _新物件フォルダパス = Path.Combine(AppSettings.UserConfig.DataPath, _新物件ID)
+                    If Not Directory.Exists(_新物件フォルダパス) Then
+                        Directory.CreateDirectory(_新物件フォルダパス)
+                    End If
+                    _新区分フォルダパス = Path.Combine(_新物件フォルダパス, GlobalConst.Get区分名(CommonTools.ValInt(_import区分)))
+                    If Not Directory.Exists(_新区分フォルダパス) Then
+                        Directory.CreateDirectory(_新区分フォルダパス)
+                    End If
+                    _新申請書ファイルパス = Path.Combine(_新区分フォルダパス, _新申請書ID) & ".xml"
                     ' The basic info is built from the values chosen here before the file is read
                     ' into the entity. The new IDs, dates and current program version are set at
                     ' this point, not read from the file.
@@ -454,6 +454,7 @@ Public Class 申請書インポートダイアログ
     ''' <remarks></remarks>
     Private Sub 物件RadioButtonChanged()
         If Me.RadioButton_新規物件.Checked Then
+            Me.CheckBox_建物名.Visible = True
             Me.TextBox_物件名.ReadOnly = False
             Me.Button_物件選択.Visible = False
         ElseIf Me.RadioButton_既存物件.Checked Then
@@ -508,6 +509,7 @@ Public Class 申請書インポートダイアログ
                 Me.TextBox_物件名.Text = dialog.物件名
             End If
             dialog.Close()
+            dialog.Dispose()
             dialog = Nothing
         Catch ex As Exception
             Me.OnError(ex, True)
