@@ -446,6 +446,12 @@ TextBox_照合内容.MouseDown, TextBox_確認を行った.MouseDown
                             Dim element = _中間完了検査申請書_第四面.工事監理の状況.FirstOrDefault(Function(x) x.項目名 = ObsoleteManager.Version1022.GetChangedElementName_工事監理の状況(ObsoleteManager.NewOrOld.OldVersion))
                             If element IsNot Nothing Then
                                 element.項目名 = ObsoleteManager.Version1022.GetChangedElementName_工事監理の状況(ObsoleteManager.NewOrOld.NewVersion)
+                            Else
+                                '//新規項目作成
+                                Dim newData = New CALMETRO.Entity.工事監理の状況
+                                newData.番号 = .Max(Function(p) p.番号) + 1
+                                newData.項目名 = item
+                                _中間完了検査申請書_第四面.工事監理の状況.Add(newData)
                             End If
                         Else
                             '//新規項目作成
