@@ -355,7 +355,9 @@ Public Class 申請書作成画面_見取図_配置図
             detail.DataSource = New GrapeCity.ActiveReports.Data.XMLDataSource(filePath, "//建築計画概要書/見取図_配置図")
             '付近見取図_画像
             Dim FileStream_付近見取図 As FileStream = Nothing
+            Dim FileStream_配置図 As FileStream = Nothing
             Dim FilePath_付近見取図 As String = 見取図_配置図.付近見取図.ファイル名
+            Try
             If IO.File.Exists(FilePath_付近見取図) Then
                 ' FileShare.Delete lets the temp image be deleted while this stream is open.
                 ' Image.FromStream needs the stream to stay open for as long as the image is used,
@@ -368,7 +370,6 @@ Public Class 申請書作成画面_見取図_配置図
             End If
 
             '配置図_画像
-            Dim FileStream_配置図 As FileStream = Nothing
             Dim FilePath_配置図 As String = 見取図_配置図.配置図.ファイル名
             If IO.File.Exists(FilePath_配置図) Then
                 FileStream_配置図 = New IO.FileStream(FilePath_配置図, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.Delete)
@@ -383,6 +384,7 @@ Public Class 申請書作成画面_見取図_配置図
             ' 最新のSectionDocumentにデータを追加する
             report.Pages.AddRange(detail.Document.Pages)
 
+            Finally
             ' Close the streams only after the pages have been rendered and copied. Closing them
             ' earlier would leave the report images without their source stream.
             If FileStream_付近見取図 IsNot Nothing Then
@@ -391,6 +393,7 @@ Public Class 申請書作成画面_見取図_配置図
             If FileStream_配置図 IsNot Nothing Then
                 FileStream_配置図.Close()
             End If
+            End Try
 
         ElseIf _出力帳票 = GlobalConst.申請書出力種別.築造計画概要書 Then
             Dim detail As New Reports.築造計画概要書_第2面
@@ -398,7 +401,9 @@ Public Class 申請書作成画面_見取図_配置図
             detail.DataSource = New GrapeCity.ActiveReports.Data.XMLDataSource(filePath, "//築造計画概要書/見取図_配置図")
             '付近見取図_画像
             Dim FileStream_付近見取図 As FileStream = Nothing
+            Dim FileStream_配置図 As FileStream = Nothing
             Dim FilePath_付近見取図 As String = 見取図_配置図.付近見取図.ファイル名
+            Try
             If IO.File.Exists(FilePath_付近見取図) Then
                 FileStream_付近見取図 = New IO.FileStream(FilePath_付近見取図, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.Delete)
                 detail.Picture_付近見取図.Image = System.Drawing.Image.FromStream(FileStream_付近見取図)
@@ -406,7 +411,6 @@ Public Class 申請書作成画面_見取図_配置図
             End If
 
             '配置図_画像
-            Dim FileStream_配置図 As FileStream = Nothing
             Dim FilePath_配置図 As String = 見取図_配置図.配置図.ファイル名
             If IO.File.Exists(FilePath_配置図) Then
                 FileStream_配置図 = New IO.FileStream(FilePath_配置図, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.Delete)
@@ -419,12 +423,14 @@ Public Class 申請書作成画面_見取図_配置図
             ' 最新のSectionDocumentにデータを追加する
             report.Pages.AddRange(detail.Document.Pages)
 
+            Finally
             If FileStream_付近見取図 IsNot Nothing Then
                 FileStream_付近見取図.Close()
             End If
             If FileStream_配置図 IsNot Nothing Then
                 FileStream_配置図.Close()
             End If
+            End Try
         End If
 
         Return report
