@@ -305,7 +305,7 @@ Partial Class 印刷ダイアログ_確認申請書_建築物
         Me.CheckBox_建築計画概要書_第二面.Location = New System.Drawing.Point(400, 190)
         Me.CheckBox_建築計画概要書_第二面.Name = "CheckBox_建築計画概要書_第二面"
         Me.CheckBox_建築計画概要書_第二面.Size = New System.Drawing.Size(156, 16)
-        Me.CheckBox_建築計画概要書_第二面.TabIndex = OutputStart_確認申請書_建築物_床面積
+        Me.CheckBox_建築計画概要書_第二面.TabIndex = 26
         Me.CheckBox_建築計画概要書_第二面.Text = "建築計画概要書（第二面）"
         Me.CheckBox_建築計画概要書_第二面.UseVisualStyleBackColor = True
         '
