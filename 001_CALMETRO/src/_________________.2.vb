@@ -188,14 +188,14 @@ Partial Public Class 印刷ダイアログ_確認申請書_建築物
                     Dim 棟番号 As String = item.<棟番号>.Value
                     If 棟番号 = watashi.<番号>.Value Then
                         Dim CurEle = From curKaisou In watashi.<床面積>.<階別>.<階>
-                                     Where curKaisou.<統合>.Value = "0"
+                                     Where curKaisou.<番号>.Value = item.<番号>.Value AndAlso curKaisou.<階種別>.Value = item.<階種別>.Value
                                      Select curKaisou
-                        If CurEle.FirstOrDefault.<統合>.Value = "0" Then
+                        If CurEle.FirstOrDefault IsNot Nothing AndAlso CurEle.FirstOrDefault.<統合>.Value = "0" Then
 
                             ' CurrentRowNumber of 番号 sets the order in which the loop below walks
                             ' the floors.
                             Dim EleList = From kariKaisou In watashi.<床面積>.<階別>.<階>
-                                          Where kariKaisou.<統合>.Value = "0"
+                                          Where kariKaisou.<階種別>.Value = item.<階種別>.Value
                                           Select kariKaisou Order By CurrentRowNumber(kariKaisou.<番号>.Value)
 
 
