@@ -350,13 +350,14 @@ Public Class 申請書作成画面_建築工事届_第二面
                 Return
             End If
 
-            Dim dialog As New 用途区分選択ダイアログ(genre)
-            dialog.ShowDialog(Me)
+            Using dialog As New 用途区分選択ダイアログ(genre)
+                dialog.ShowDialog(Me)
 
-            ' On cancel the current category label is kept.
-            If dialog.IsCancel = False Then
-                targetLabel.Text = dialog.Selected.Key
-            End If
+                ' On cancel the current category label is kept.
+                If dialog.IsCancel = False Then
+                    targetLabel.Text = dialog.Selected.Key
+                End If
+            End Using
         Catch ex As Exception
             Me.OnError(ex, True)
         End Try
