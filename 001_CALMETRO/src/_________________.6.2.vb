@@ -218,7 +218,7 @@ Public Class 申請書作成画面_建築工事届_第四面
                 Exit Sub
             End If
 
-            Dim dialog As New 用途区分選択ダイアログ(KT)
+            Using dialog As New 用途区分選択ダイアログ(KT)
 
             dialog.ShowDialog(Me)
 
@@ -226,6 +226,7 @@ Public Class 申請書作成画面_建築工事届_第四面
             If Not dialog.IsCancel Then
                 OC.Text = dialog.Selected.Key
             End If
+            End Using
         Catch ex As Exception
             OnError(ex, True)
         End Try
