@@ -276,7 +276,7 @@ Partial Class 申請書作成画面_確認申請書_工作物2_第二面
         Me.TableLayoutPanel_工作物の名称又は工事名.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 100.0!))
         Me.TableLayoutPanel_工作物の名称又は工事名.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 100.0!))
         Me.TableLayoutPanel_工作物の名称又は工事名.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
-        Me.TableLayoutPanel_工作物の名称又は工事名.Controls.Add(Me.TextBox_工作物の名称又は工事名, 0, 0)
+        Me.TableLayoutPanel_工作物の名称又は工事名.Controls.Add(Me.TextBox_工作物の名称又は工事名, 2, 0)
         Me.TableLayoutPanel_工作物の名称又は工事名.Controls.Add(Me.Label_工作物の名称又は工事名, 0, 0)
         Me.TableLayoutPanel_工作物の名称又は工事名.Location = New System.Drawing.Point(13, 2741)
         Me.TableLayoutPanel_工作物の名称又は工事名.Margin = New System.Windows.Forms.Padding(3, 0, 3, 10)
