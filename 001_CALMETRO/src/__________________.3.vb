@@ -442,6 +442,7 @@ Public Class 入力フォーム_特定工程終了予定年月日
             .Enabled = True
             .Checked = True
         End With
+        Me.ComboBox_特定工程マスタグループ.Visible = True
         AddHandler Me.CheckBox_特定工程マスタの内容を表示.CheckedChanged, AddressOf Me.CheckBox_特定工程マスタの内容を表示_CheckedChanged
 
         For Each row As DataGridViewRow In Me.DataGridView_特定工程工事終了予定年月日.Rows
