@@ -173,7 +173,7 @@ Public Class 入力フォーム_建築主_設置者_築造主
 
     Private Sub Button_参照_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_参照.Click
         Try
-            Dim mdialog As New マスタ参照ダイアログ(0, Me.区分)
+            Using mdialog As New マスタ参照ダイアログ(0, Me.区分)
 
             If mdialog.ShowDialog = Windows.Forms.DialogResult.OK Then
                 Dim entity As Entity.建築主_設置者_築造主 = mdialog.建築主_設置者_築造主
@@ -183,6 +183,7 @@ Public Class 入力フォーム_建築主_設置者_築造主
 
                 Me.SetValues(entity)
             End If
+            End Using
 
         Catch ex As Exception
             OnError(ex, True)
@@ -193,8 +194,9 @@ Public Class 入力フォーム_建築主_設置者_築造主
         Try
             ' The dialog gets a snapshot of the current input, and nothing it returns is written
             ' back to this panel.
-            Dim mDialog As New マスタ登録ダイアログ_建築主_設置者_築造主(Me.GetValues, Me.区分)
-            mDialog.ShowDialog()
+            Using mDialog As New マスタ登録ダイアログ_建築主_設置者_築造主(Me.GetValues, Me.区分)
+                mDialog.ShowDialog()
+            End Using
 
         Catch ex As Exception
             OnError(ex, True)
