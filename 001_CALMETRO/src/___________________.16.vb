@@ -76,6 +76,7 @@ Public Class 申請書作成画面_完了検査申請書_第四面
             ' When the dialog reports no change, the screen is left as it was. Fields are reloaded
             ' only after a copy.
             If Not dialog.ChangeInfo Then
+                dialog.Dispose()
                 Return
             End If
             dialog.Dispose()
