@@ -289,7 +289,9 @@ Public Class 入力フォーム_代理者_設計者_工事監理者
         _区分_工作物 = entity.工作物
 
         ' A null 未定フラグ leaves the box unchecked.
+        RemoveHandler CheckBox_未定.CheckedChanged, AddressOf CheckBox_未定_CheckedChanged
         CheckBox_未定.Checked = If(entity.未定フラグ.HasValue, entity.未定フラグ.Value, False)
+        AddHandler CheckBox_未定.CheckedChanged, AddressOf CheckBox_未定_CheckedChanged
         ' The name is set before the 20条 numbers. When the name is empty, its TextChanged handler
         ' clears those boxes, and the lines below then write them again.
         TextBox_氏名.Text = entity.氏名
