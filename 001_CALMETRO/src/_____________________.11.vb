@@ -311,12 +311,13 @@ Partial Public Class 申請書作成画面_確認申請書_建築物_第三面
 
             ' The reference dialog is opened for the other-area master of the confirmation
             ' application.
-            Dim dialog As New マスタ参照ダイアログ_屋根_外壁_軒裏(GlobalConst.マスタ種別.その他の区域_地域_地区又は街区, GlobalConst.申請書種別.確認申請書)
+            Using dialog As New マスタ参照ダイアログ_屋根_外壁_軒裏(GlobalConst.マスタ種別.その他の区域_地域_地区又は街区, GlobalConst.申請書種別.確認申請書)
 
             ' The text box changes only on OK. Any other result keeps the current entry.
             If dialog.ShowDialog() = DialogResult.OK Then
                 Me.TextBox_その他の区域_地域_地区又は街区.Text = dialog.Value
             End If
+            End Using
 
         Catch ex As Exception
             OnError(ex, True)
@@ -328,11 +329,12 @@ Partial Public Class 申請書作成画面_確認申請書_建築物_第三面
 
             ' The current text is passed as the starting value for the master entry being
             ' registered.
-            Dim dialog As New マスタ編集ダイアログ(Me.TextBox_その他の区域_地域_地区又は街区.Text, GlobalConst.マスタ種別.その他の区域_地域_地区又は街区, マスタ編集ダイアログ.RequestTypes.確認申請)
+            Using dialog As New マスタ編集ダイアログ(Me.TextBox_その他の区域_地域_地区又は街区.Text, GlobalConst.マスタ種別.その他の区域_地域_地区又は街区, マスタ編集ダイアログ.RequestTypes.確認申請)
 
             ' The dialog result is not used here, and the text box is never updated from this
             ' dialog.
             dialog.ShowDialog()
+            End Using
 
         Catch ex As Exception
             OnError(ex, True)
