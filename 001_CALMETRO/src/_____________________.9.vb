@@ -13,8 +13,8 @@ Partial Public Class 申請書作成画面_確認申請書_建築物_第三面
     Inherits MasterControl
 
     ''' <summary>
-    ''' Sheet totals are summed only where a value is present. Sheets flagged for deletion are not
-    ''' filtered out and are included.
+    ''' Sheet totals are summed only where a value is present. Sheets flagged for deletion are
+    ''' left out of the totals.
     ''' </summary>
     Private Sub Button_延べ面積_第四面の内容を反映_Click(sender As Object, e As EventArgs) Handles Button_延べ面積_第四面の内容を反映.Click
 
@@ -42,14 +42,14 @@ Partial Public Class 申請書作成画面_確認申請書_建築物_第三面
                     '上の合計値
 
                     Dim 使用合計_Pre = From p In 申請書_確認申請書_建築物.確認申請書_建築物.第四面
-                                       Where p.床面積.合計.申請部分.HasValue
+                                       Where p.床面積.合計.申請部分.HasValue AndAlso Not (p.削除フラグ.HasValue AndAlso p.削除フラグ.Value = True)
                     Dim 使用合計 = (From p In 使用合計_Pre
                             Select p.床面積.合計.申請部分.Value).Sum
 
                     '下の合計値
 
                     Dim 申請以外の部分合計_Pre = From p In 申請書_確認申請書_建築物.確認申請書_建築物.第四面
-                                  Where p.床面積.合計.申請以外の部分.HasValue
+                                  Where p.床面積.合計.申請以外の部分.HasValue AndAlso Not (p.削除フラグ.HasValue AndAlso p.削除フラグ.Value = True)
                     Dim 申請以外の部分 = (From p In 申請以外の部分合計_Pre
                             Select p.床面積.合計.申請以外の部分.Value).Sum
 
