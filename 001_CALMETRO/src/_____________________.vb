@@ -86,7 +86,7 @@ Public Class 申請書作成画面_確認申請書_建築物_第六面
                 .Cells(Column_独立部分入力_棟番号.Name).Value = p_棟番号
 
                 'データ表示のため
-                If _申請書_確認申請書_建築物.確認申請書_建築物.第六面.Where(Function(p) p.棟番号.Value = p_棟番号).Count > 1 Then
+                If _申請書_確認申請書_建築物.確認申請書_建築物.第六面.Where(Function(p) p.棟番号.HasValue AndAlso p.棟番号.Value = p_棟番号).Count > 1 Then
                     .Cells(Column_独立部分入力_表示番号.Name).Value = String.Format("{0}-{1}", p_棟番号, p_番号)
                 Else
                     .Cells(Column_独立部分入力_表示番号.Name).Value = p_棟番号.ToString
@@ -381,6 +381,12 @@ Public Class 申請書作成画面_確認申請書_建築物_第六面
             For Each t_建築物別概要 As 確認申請書_建築物_建築物独立部分概要 In _申請書_確認申請書_建築物.確認申請書_建築物.第六面.Where(Function(p) p.棟番号.HasValue AndAlso p.棟番号.Value = p_棟番号 AndAlso p.番号.HasValue AndAlso p.番号.Value > p_番号)
                 t_建築物別概要.番号 = t_建築物別概要.番号.Value - 1
             Next
+            ' The wing's stored count drops by one when the removed section was within it.
+            Dim t_棟 As 確認申請書_建築物_建築物別概要 = _申請書_確認申請書_建築物.確認申請書_建築物.第四面.Find(Function(p) p.番号 = p_棟番号)
+            If t_棟 IsNot Nothing AndAlso p_番号 <= ValInt(t_棟.独立部分の数) Then
+                t_棟.独立部分の数 = ValInt(t_棟.独立部分の数) - 1
+            End If
+            EntityToDataGridView_独立部分の数()
             EntityToDataGridView_独立部分入力()
             If _申請書_確認申請書_建築物.確認申請書_建築物.第六面.Count = 0 Then
                 SetControlVisible(False)
