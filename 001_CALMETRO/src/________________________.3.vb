@@ -127,11 +127,12 @@ Public Class 入力フォーム_建築設備の設計に関し意見を聴いた
 
     Private Sub Button_参照_Click(sender As Object, e As EventArgs) Handles Button_参照.Click
         Try
-            Dim dlg As New マスタ参照ダイアログ(3, 区分)
-            ' The master entry is applied only when the dialog returns OK.
-            If dlg.ShowDialog() = DialogResult.OK Then
-                SetValues(dlg.建築設備の設計に関し意見を聴いた者)
-            End If
+            Using dlg As New マスタ参照ダイアログ(3, 区分)
+                ' The master entry is applied only when the dialog returns OK.
+                If dlg.ShowDialog() = DialogResult.OK Then
+                    SetValues(dlg.建築設備の設計に関し意見を聴いた者)
+                End If
+            End Using
 
         Catch ex As Exception
             OnError(ex, True)
@@ -141,8 +142,9 @@ Public Class 入力フォーム_建築設備の設計に関し意見を聴いた
     Private Sub Button_登録_Click(sender As Object, e As EventArgs) Handles Button_登録.Click
         Try
             ' The dialog receives a snapshot from GetValues; its result is not read back.
-            Dim dlg As New マスタ登録ダイアログ_建築設備の設計に関し意見を聴いた者(GetValues(), 区分)
-            dlg.ShowDialog()
+            Using dlg As New マスタ登録ダイアログ_建築設備の設計に関し意見を聴いた者(GetValues(), 区分)
+                dlg.ShowDialog()
+            End Using
 
         Catch ex As Exception
             OnError(ex, True)
