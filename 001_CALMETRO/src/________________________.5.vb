@@ -10,6 +10,7 @@ Public Class マスタ登録ダイアログ_代理者_設計者_工事監理者
     Private _FilePath As String = AppSettings.GetFilePath_マスタデータ_代理者_設計者_工事監理者
     Private _IndexRow As DataGridViewRow
     Private jenre As String = String.Empty
+    Private _TargetElement As XElement
 
     Public Property BuildingAgent As CALMETRO.Entity.代理者_設計者_工事監理者
         Get
@@ -207,6 +208,7 @@ Public Class マスタ登録ダイアログ_代理者_設計者_工事監理者
             Next
             ' The new element is inserted after the old one before that one is removed, so the
             ' entry keeps its place in the file order.
+            Me._TargetElement = masterPath.Elements("代理者等")(targetRow - 1)
             masterPath.Elements("代理者等")(targetRow - 1).AddAfterSelf(CreateLiteral(SaveOrInscript))
             masterPath.Elements("代理者等")(targetRow - 1).Remove()
         Else
@@ -238,9 +240,9 @@ Public Class マスタ登録ダイアログ_代理者_設計者_工事監理者
         ' Overwriting keeps the category flags already on the entry and adds the current one. A
         ' new entry gets only the current category. A flag of Nothing counts as 0.
         If SaveOrInscript = 0 Then
-            If Me._MasterData.建築物.HasValue AndAlso Me._MasterData.建築物.Value Then iKenchiku = 1
-            If Me._MasterData.昇降機.HasValue AndAlso Me._MasterData.昇降機.Value Then iLyori = 1
-            If Me._MasterData.工作物.HasValue AndAlso Me._MasterData.工作物.Value Then iKosaku = 1
+            If Me._TargetElement IsNot Nothing AndAlso Me._TargetElement.Elements("建築物").Value = "1" Then iKenchiku = 1
+            If Me._TargetElement IsNot Nothing AndAlso Me._TargetElement.Elements("昇降機").Value = "1" Then iLyori = 1
+            If Me._TargetElement IsNot Nothing AndAlso Me._TargetElement.Elements("工作物").Value = "1" Then iKosaku = 1
         End If
         Select Case Me.区分
             Case 1
@@ -252,7 +254,7 @@ Public Class マスタ登録ダイアログ_代理者_設計者_工事監理者
         End Select
 
         ' Field values come straight from the input controls' Text, not from _MasterData. Only the
-        ' category flags use _MasterData.
+        ' category flags come from the stored entry and the current category.
         elm = _
 <代理者等>
     <建築物><%= iKenchiku %></建築物>
