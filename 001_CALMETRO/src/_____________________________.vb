@@ -55,6 +55,10 @@ Public Class 入力フォーム_構造設備設計一級建築士である旨の
         Me.CheckBox_建築士法第20条の2第3項の表示をした者.Checked = If(Me.確認申請書_建築物.第二面.構造設備設計一級建築士である旨の表示をした者.建築士法第20条の2第3項の表示をした者チェック, False)
         Me.CheckBox_建築士法第20条の3第1項の表示をした者.Checked = If(Me.確認申請書_建築物.第二面.構造設備設計一級建築士である旨の表示をした者.建築士法第20条の3第1項の表示をした者チェック, False)
         Me.CheckBox_建築士法第20条の3第3項の表示をした者.Checked = If(Me.確認申請書_建築物.第二面.構造設備設計一級建築士である旨の表示をした者.建築士法第20条の3第3項の表示をした者チェック, False)
+        CheckBox_CheckedChanged(Me.CheckBox_建築士法第20条の2第1項の表示をした者, EventArgs.Empty)
+        CheckBox_CheckedChanged(Me.CheckBox_建築士法第20条の2第3項の表示をした者, EventArgs.Empty)
+        CheckBox_CheckedChanged(Me.CheckBox_建築士法第20条の3第1項の表示をした者, EventArgs.Empty)
+        CheckBox_CheckedChanged(Me.CheckBox_建築士法第20条の3第3項の表示をした者, EventArgs.Empty)
     End Sub
 
     '-----------------------------------------------------------------
@@ -66,7 +70,12 @@ Public Class 入力フォーム_構造設備設計一級建築士である旨の
 
         ' Cleared first so that calling SetValues again replaces the ten rows instead of adding
         ' ten more.
+        Dim oldControls(panel.Controls.Count - 1) As System.Windows.Forms.Control
+        panel.Controls.CopyTo(oldControls, 0)
         panel.Controls.Clear()
+        For Each oldControl As System.Windows.Forms.Control In oldControls
+            oldControl.Dispose()
+        Next
 
         Dim 設計者リスト = Get設計者リスト()
 
