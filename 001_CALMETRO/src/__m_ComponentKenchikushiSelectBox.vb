@@ -151,7 +151,7 @@ Partial Public Class 申請書作成画面_完了検査申請書_第三面
             ' lost.
             GetValues()
 
-            Dim form As New 中間検査選択ダイアログ(_申請書_基本情報, 1, 3)
+            Using form As New 中間検査選択ダイアログ(_申請書_基本情報, 1, 3)
             form.今回の特定工程 = True
             form.SetEntity()
             form.DirectReturn()
@@ -177,7 +177,7 @@ Partial Public Class 申請書作成画面_完了検査申請書_第三面
                 End If
                 Me.RadioButton_検査経過チェック_有.Checked = True
             End If
-            form.Dispose()
+            End Using
 
         Catch ex As Exception
             OnError(ex, True)
