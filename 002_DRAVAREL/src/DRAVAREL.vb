@@ -279,9 +279,10 @@ Public Class DRAVAREL
     Private Function GetRegistry(keyRegistry As String, valueRegistry As String) As String
         Try
             ' OpenSubKey opens read-only and gives Nothing for a missing key.
-            Dim reg As RegistryKey = Registry.LocalMachine.OpenSubKey(keyRegistry)
-            GetRegistry = reg.GetValue(valueRegistry).ToString
-            reg.Close()
+            Using reg As RegistryKey = Registry.LocalMachine.OpenSubKey(keyRegistry)
+                GetRegistry = reg.GetValue(valueRegistry).ToString
+                reg.Close()
+            End Using
         Catch ex As NullReferenceException
             GetRegistry = String.Empty
         End Try
