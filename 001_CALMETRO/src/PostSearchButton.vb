@@ -75,11 +75,12 @@ Public Class PostSearchButton
             ElseIf address.Count = 1 Then
                 SetPostControls(address(0))
             Else
-                Dim addressDialog As New 住所一覧ダイアログ(address)
-                addressDialog.ShowDialog()
-                If Not addressDialog.SelectedAddress Is Nothing Then
-                    SetPostControls(addressDialog.SelectedAddress)
-                End If
+                Using addressDialog As New 住所一覧ダイアログ(address)
+                    addressDialog.ShowDialog()
+                    If Not addressDialog.SelectedAddress Is Nothing Then
+                        SetPostControls(addressDialog.SelectedAddress)
+                    End If
+                End Using
             End If
         Catch ex As Exception
             ErrorCatch.ErrorCall(ex, True)
