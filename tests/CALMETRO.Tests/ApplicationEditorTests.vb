@@ -507,4 +507,15 @@ Public Class ApplicationEditorTests
         Assert.Equal("", Errors())
     End Sub
 
+    <Fact>
+    Public Sub 第二面の代理者のファックス番号を保存する()
+        Dim ctl = OpenNew(1, 1)
+        Dim form = DirectCast(M(ShowPage(ctl, 12), "入力フォーム_代理者"), Control)
+        Type(form, "TextBox_ファックス番号", "03-1234-5678")
+        Save(ctl)
+        Assert.Equal("03-1234-5678", DirectCast(ctl.申請書, 申請書_確認申請書_建築物).確認申請書_建築物.第二面.代理者.ファックス番号)
+        Assert.Contains("<ファックス番号>03-1234-5678</ファックス番号>", File.ReadAllText(AppSettings.GetDataFilePath(ctl.申請書.基本情報)))
+        Assert.Equal("", Errors())
+    End Sub
+
 End Class
