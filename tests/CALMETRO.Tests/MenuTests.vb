@@ -552,4 +552,26 @@ Public Class MenuTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub MainMenu_NewProperty_NameWithAnApostrophe_IsCheckedForDuplicates()
+        Dim data = MenuData.NewData()
+        MenuData.AddProperty(data, "20240101000000", "O'Brien邸")
+        Dim fill = New Action(Of Form)(
+            Sub(f)
+                Dim d = DirectCast(f, 申請書新規作成ダイアログ)
+                d.TextBox_物件名.Text = "O'Brien邸"
+                d.ComboBox_申請区分.SelectedValue = 1
+                d.ComboBox_区分.SelectedValue = 1
+                d.ComboBox_申請書種別.SelectedValue = 1
+                d.NewButton.PerformClick()                                   ' 重複 → はい
+            End Sub)
+        Using main = MenuData.ShowMainMenu(), m As New Modals(fill, DialogResult.Yes)
+            main.NewFileMenuItem.PerformClick()
+            Application.DoEvents()
+            Assert.Equal({"申請書新規作成", "物件名の重複チェック"}, m.Seen)
+            Dim screen = Assert.IsType(Of 申請書作成画面_確認申請書_建築物)(main.MasterPanel.Controls(0))
+            Assert.Equal("O'Brien邸", screen.申請書.基本情報.物件名)
+        End Using
+    End Sub
+
 End Class
