@@ -116,4 +116,14 @@ Public Class ReportTests
         Assert.Contains("構造二郎", Texts(page))
         Assert.Contains("構造三郎", Texts(page))
     End Sub
+
+    ''' <summary>The floor-area annex prints the building's saved totals with thousands separators and three decimals.</summary>
+    <Fact>
+    Public Sub FloorAreaAnnexFormatsTheSavedTotals()
+        Dim file = NewApplication("確認申請書_建築物", Sub(x) x.XPathSelectElement("確認申請書_建築物/第四面/建築物別概要/床面積/合計/申請部分").Value = "1234.5")
+
+        Dim pages = Run(New 確認申請書_建築物_別紙_床面積, file, "//確認申請書_建築物/第四面/建築物別概要[1]/床面積/階別/階")
+
+        Assert.Contains("1,234.500  ㎡", Texts(pages(0)))
+    End Sub
 End Class
