@@ -518,4 +518,26 @@ Public Class ApplicationEditorTests
         Assert.Equal("", Errors())
     End Sub
 
+    <Fact>
+    Public Sub 延長した検査予定の表示期限日は申請書を上書保存しても残る()
+        Dim ctl = OpenNew(1, 1)
+        Dim form = Find(Of 入力フォーム_特定工程終了予定年月日)(ShowPage(ctl, 13))
+        Dim grid = DirectCast(M(form, "DataGridView_特定工程工事終了予定年月日"), DataGridView)
+        grid.Focus()
+        grid.CurrentCell = grid.Rows(0).Cells(DirectCast(M(form, "工事終了予定日"), DataGridViewColumn).Index)
+        grid.BeginEdit(True)
+        DirectCast(M(grid.EditingControl, "CalendarJpTextBox"), Control).Text = Date.Today.AddDays(2).ToString("yyyy/MM/dd")
+        grid.EndEdit()
+        Save(ctl)
+        ' お知らせ画面の延長と同じく、索引の表示期限日を延ばす
+        Dim path = AppSettings.GetFilePath_検査予定インデックス()
+        Dim doc = XDocument.Load(path)
+        Dim later = Date.Today.AddDays(10).ToString("yyyyMMdd")
+        doc.Root.Elements("検査予定").Single().Element("表示期限日").Value = later
+        doc.Save(path)
+        Save(ctl)
+        Assert.Equal(later, XDocument.Load(path).Root.Elements("検査予定").Single().Element("表示期限日").Value)
+        Assert.Equal("", Errors())
+    End Sub
+
 End Class
