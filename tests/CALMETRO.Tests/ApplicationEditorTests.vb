@@ -540,4 +540,18 @@ Public Class ApplicationEditorTests
         Assert.Equal("", Errors())
     End Sub
 
+    <Fact>
+    Public Sub 工事施工者の登録で上書保存しても他の区分の印は残る()
+        File.WriteAllText(AppSettings.GetFilePath_マスタデータ_工事施工者(),
+            "<マスタ情報><工事施工者><建築物>1</建築物><昇降機>1</昇降機><工作物>0</工作物><氏名>甲</氏名><営業所名_建設業許可 /><営業所名_登録番号 /><営業所名_営業所名 /><郵便番号 /><所在地_都道府県 /><所在地_市区郡 /><所在地_区町村 /><所在地_番地 /><電話番号 /></工事施工者></マスタ情報>")
+        Dim ctl = OpenNew(1, 2)
+        Dim form = Find(Of 入力フォーム_工事施工者)(ShowPage(ctl, 12))
+        Type(form, "TextBox_氏名", "乙")
+        OnDialog(Of マスタ登録ダイアログ_工事施工者)(Sub(d) d.BeginInvoke(New Action(AddressOf DirectCast(M(d, "InscriptionButton"), Button).PerformClick)))
+        Click(form, "Button_登録")
+        Dim record = XElement.Load(AppSettings.GetFilePath_マスタデータ_工事施工者()).Elements("工事施工者").Single()
+        Assert.Equal({"乙", "1", "1", "0"}, {"氏名", "建築物", "昇降機", "工作物"}.Select(Function(n) record.Element(n).Value))
+        Assert.Equal("", Errors())
+    End Sub
+
 End Class
