@@ -293,10 +293,10 @@ ShowMessage:
 
             ' This list is taken before the removal and holds only unflagged sheets of this type.
             ' Only these sheets are renumbered, so flagged sheets keep their numbers.
-            Dim db_建物の階別概要_tmp As List(Of CALMETRO.Entity.確認申請書_建築物_建築物の階別概要) = Me.申請書_確認申請書_建築物.確認申請書_建築物.第五面.Where(Function(p) (p.削除フラグ Is Nothing OrElse p.削除フラグ = False) AndAlso p.階種別 = s_設備種別).ToList()
+            Dim db_建物の階別概要_tmp As List(Of CALMETRO.Entity.確認申請書_建築物_建築物の階別概要) = Me.申請書_確認申請書_建築物.確認申請書_建築物.第五面.Where(Function(p) (p.削除フラグ Is Nothing OrElse p.削除フラグ = False) AndAlso p.階種別 = s_設備種別 AndAlso p.棟番号 = Me.番号.Value).ToList()
 
             ' Only a sheet flagged for deletion with the deleted number is removed.
-            Me.申請書_確認申請書_建築物.確認申請書_建築物.第五面.RemoveAll(Function(p) p.削除フラグ = True AndAlso p.階種別 = s_設備種別 AndAlso p.番号 = csb_設備種別)
+            Me.申請書_確認申請書_建築物.確認申請書_建築物.第五面.RemoveAll(Function(p) p.削除フラグ = True AndAlso p.階種別 = s_設備種別 AndAlso p.番号 = csb_設備種別 AndAlso p.棟番号 = Me.番号.Value)
             For Each 階別概要 In db_建物の階別概要_tmp.Where(Function(p) p.番号 > csb_設備種別)
                 階別概要.番号 = 階別概要.番号.Value - 1
             Next
