@@ -169,8 +169,8 @@ Public Class マスタ登録ダイアログ_特定工程
         Dim element As XElement
         element = New XElement("特定工程マスタ")
         With element
-            ' Exactly one request-type flag is "1". An overwritten entry keeps no flags it had for
-            ' other request types.
+            ' Exactly one request-type flag is "1". SaveXml adds back, on overwrite, the flags the
+            ' entry had for other request types.
             .Add(New XElement("確認申請", If(Me._requestType = RequestTypes.確認申請, "1", "0")))
             .Add(New XElement("中間検査", If(Me._requestType = RequestTypes.中間検査, "1", "0")))
             .Add(New XElement("完了検査", If(Me._requestType = RequestTypes.完了検査, "1", "0")))
@@ -264,7 +264,11 @@ Public Class マスタ登録ダイアログ_特定工程
                 End If
 
                 'Xmlから該当データを削除
-                xDoc.Root.Elements.ElementAt(dataTriger - 1).AddAfterSelf(CreateLiteral)
+                Dim newElement As XElement = CreateLiteral()
+                For Each flagName As String In New String() {"確認申請", "中間検査", "完了検査"}
+                    If xDoc.Root.Elements.ElementAt(dataTriger - 1).Elements(flagName).Value = "1" Then newElement.SetElementValue(flagName, "1")
+                Next
+                xDoc.Root.Elements.ElementAt(dataTriger - 1).AddAfterSelf(newElement)
                 ' After the insert, index dataTriger-1 still points at the old element, so
                 ' removing it leaves the new entry in the same position.
                 xDoc.Root.Elements.ElementAt(dataTriger - 1).Remove()
