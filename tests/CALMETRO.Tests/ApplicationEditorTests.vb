@@ -554,4 +554,24 @@ Public Class ApplicationEditorTests
         Assert.Equal("", Errors())
     End Sub
 
+    ''' <summary>二つ目の棟で階情報を作ると、一つ目の棟の第五面を書き換えずに二つ目の棟の第五面ができる。</summary>
+    <Fact>
+    Public Sub 二つ目の棟の階情報を作るとその棟の第五面ができる()
+        Dim ctl = OpenNew(1, 1)
+        Type(ShowPage(ctl, 13), "TextBox_建築物の数_申請に係る建築物の数", "2")
+        Click(Page(ctl), "Button_棟情報を新規作成")
+        Dim p4 = ShowPage(ctl, 14)
+        For i = 0 To 1
+            DirectCast(M(p4, "TabControl"), TabControl).SelectTab("TabPage_棟入力")
+            Application.DoEvents()
+            Invoke(p4, "GridButtonClick", i)
+            Application.DoEvents()
+            Dim form = Find(Of 入力フォーム_棟概要)(p4)
+            Type(form, "TextBox_階数_地階を除く階数", "2")
+            Click(form, "Button_階情報を新規作成")
+        Next
+        Assert.Equal({"1F1", "1F2", "2F1", "2F2"}, DirectCast(ctl.申請書, 申請書_確認申請書_建築物).確認申請書_建築物.第五面.Select(Function(f) f.棟番号 & f.階種別 & f.番号))
+        Assert.Equal("", Errors())
+    End Sub
+
 End Class
