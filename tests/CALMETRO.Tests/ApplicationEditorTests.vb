@@ -574,4 +574,14 @@ Public Class ApplicationEditorTests
         Assert.Equal("", Errors())
     End Sub
 
+    ''' <summary>F2 を F1 に統合した棟概要を保存すると、F1 の第五面を F2 に移したあとで棟概要をもう一度読むが、エラーを出さずに保存する。</summary>
+    <Fact>
+    Public Sub 統合した階のある棟概要をエラーなしで保存する()
+        Dim ctl = OpenNew(1, 1)
+        Dim form = TwoFloors(ctl)
+        DirectCast(M(form, "DataGridView_床面積"), DataGridView).Rows(0).Cells("床面積_統合").Value = True
+        Save(ctl)
+        Assert.Equal({"申請書データを保存しました。"}, _messages.Skip(2).Where(Function(m) Not m.Contains("よろしいですか")).Select(Function(m) m.Trim()))
+    End Sub
+
 End Class
