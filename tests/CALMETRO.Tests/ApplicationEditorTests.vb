@@ -584,4 +584,17 @@ Public Class ApplicationEditorTests
         Assert.Equal({"申請書データを保存しました。"}, _messages.Skip(2).Where(Function(m) Not m.Contains("よろしいですか")).Select(Function(m) m.Trim()))
     End Sub
 
+    ''' <summary>確認申請から特定工程マスタの行を上書きしても、その行の中間検査の印は残る。</summary>
+    <Fact>
+    Public Sub 特定工程マスタを確認申請から上書きしても中間検査の印は残る()
+        Dim path = AppSettings.GetFilePath_マスタデータ_特定工程()
+        File.WriteAllText(path, "<マスタ情報><特定工程マスタ><確認申請>1</確認申請><中間検査>1</中間検査><完了検査>0</完了検査><グループ /><特定工程>基礎</特定工程></特定工程マスタ></マスタ情報>")
+        OnDialog(Of マスタ登録ダイアログ_特定工程)(Sub(d) d.BeginInvoke(Sub() Click(d, "InscriptionButton")))
+        Using dialog As New マスタ登録ダイアログ_特定工程("基礎工事", String.Empty, マスタ登録ダイアログ_特定工程.RequestTypes.確認申請)
+            dialog.ShowDialog()
+        End Using
+        Assert.Equal({"110基礎工事"}, XElement.Load(path).Elements().Select(Function(x) x.Value))
+        Assert.Equal("", Errors())
+    End Sub
+
 End Class
