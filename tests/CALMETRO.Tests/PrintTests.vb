@@ -181,4 +181,24 @@ Public Class PrintTests
         Assert.Equal(2, _messages.Where(Function(m) m.Contains(Messages.Error007)).Count())
         Assert.Empty(Directory.GetFiles(_out))
     End Sub
+
+    <Fact>
+    Public Sub 第五面は統合した階を下の階の行に範囲で示す()
+        Dim ctl = Saved(1, 1, Sub(a)
+                                  Dim b As New 確認申請書_建築物_建築物別概要 With {.番号 = 1}
+                                  For n = 1 To 2
+                                      b.床面積.階別.Add(New 確認申請書_建築物_建築物別概要_床面積_階 With {.番号 = n, .階種別 = "F", .階名 = CStr(n), .統合 = (n = 2)})
+                                      a.確認申請書_建築物.第五面.Add(New 確認申請書_建築物_建築物の階別概要 With {.番号 = n, .棟番号 = 1, .階種別 = "F", .階 = CStr(n)})
+                                  Next
+                                  a.確認申請書_建築物.第四面.Add(b)
+                              End Sub)
+        ViaCheckPassed(ctl, Sub(d)
+                                d.AllUnSelectButton.PerformClick()
+                                Tick(d, "CheckBox_確認申請書_建築物_第五面")
+                                d.OutputButton.PerformClick()
+                            End Sub)
+        Dim text = Pdf(Directory.GetFiles(_out, "*.pdf").Single()).Text
+        Assert.Contains("1　階　～　2　階", text)
+        Assert.DoesNotContain(vbLf & "2　階", text)
+    End Sub
 End Class
