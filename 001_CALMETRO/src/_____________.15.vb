@@ -253,7 +253,7 @@ Partial Public Class 申請書データ読込ダイアログ
 
     Private Sub SearchDataGridView_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles SearchDataGridView.CellContentClick
         Try
-            If e.ColumnIndex = SearchDataGridView.Columns(選択.Name).Index Then
+            If e.RowIndex >= 0 AndAlso e.ColumnIndex = SearchDataGridView.Columns(選択.Name).Index Then
                 ' Copy mode replaces all supervision data in the form, so the user must confirm
                 ' first.
                 If _呼出元 = 2 Then
