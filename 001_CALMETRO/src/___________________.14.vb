@@ -344,7 +344,7 @@ Partial Public Class 申請書作成画面_完了検査申請書_第三面
     Private Sub DataGridView_検査経過_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView_検査経過.CellContentClick
         Try
             Dim dgv As DataGridView = DirectCast(sender, DataGridView)
-            If e.ColumnIndex = 申請する工事の概要_検査経過_登録.Index Then
+            If e.RowIndex >= 0 AndAlso e.ColumnIndex = 申請する工事の概要_検査経過_登録.Index Then
                 Dim cellValue As Object = dgv.Rows(e.RowIndex).Cells(申請する工事の概要_検査経過_特定工程.Name).Value
                 Call CallDialog(If(cellValue IsNot Nothing, cellValue.ToString(), String.Empty), Me.ComboBox_検査経過_特定工程マスタグループ.Text)
 
@@ -357,7 +357,7 @@ Partial Public Class 申請書作成画面_完了検査申請書_第三面
     Private Sub DataGridView_他の検査経過_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView_他の検査経過.CellContentClick
         Try
             Dim dgv As DataGridView = DirectCast(sender, DataGridView)
-            If e.ColumnIndex = 他の検査経過_登録.Index Then
+            If e.RowIndex >= 0 AndAlso e.ColumnIndex = 他の検査経過_登録.Index Then
                 ' When rows can be added, the last row is the new-row placeholder. Its button
                 ' opens no dialog.
                 If (dgv.Rows.Count - 1) <= e.RowIndex AndAlso dgv.AllowUserToAddRows Then
