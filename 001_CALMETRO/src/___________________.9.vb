@@ -376,7 +376,7 @@ Partial Public Class 申請書作成画面_中間検査申請書_第三面
     Private Sub DataGridView_今回申請以前の中間検査_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView_今回申請以前の中間検査.CellContentClick
         Try
             Dim dgv As DataGridView = CType(sender, DataGridView)
-            If e.ColumnIndex = Me.申請する工事の概要_今回申請以前の中間検査_登録.Index Then
+            If e.RowIndex >= 0 AndAlso e.ColumnIndex = Me.申請する工事の概要_今回申請以前の中間検査_登録.Index Then
                 Dim cellValue As Object = dgv.Rows(e.RowIndex).Cells(Me.申請する工事の概要_今回申請以前の中間検査_特定工程.Name).Value
                 ' An empty cell is passed on as an empty string, never as Nothing.
                 Me.CallDialog(If(cellValue IsNot Nothing, cellValue.ToString, String.Empty), Me.ComboBox_今回申請以前の中間検査_特定工程マスタグループ.Text)
@@ -389,7 +389,7 @@ Partial Public Class 申請書作成画面_中間検査申請書_第三面
     Private Sub DataGridView_今回申請以降の中間検査_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView_今回申請以降の中間検査.CellContentClick
         Try
             Dim dgv As DataGridView = CType(sender, DataGridView)
-            If e.ColumnIndex = Me.申請する工事の概要_今回申請以降の中間検査_登録.Index Then
+            If e.RowIndex >= 0 AndAlso e.ColumnIndex = Me.申請する工事の概要_今回申請以降の中間検査_登録.Index Then
                 Dim cellValue As Object = dgv.Rows(e.RowIndex).Cells(Me.申請する工事の概要_今回申請以降の中間検査_特定工程.Name).Value
                 Me.CallDialog(If(cellValue IsNot Nothing, cellValue.ToString, String.Empty), Me.ComboBox_今回申請以降の中間検査_特定工程マスタグループ.Text)
             End If
@@ -401,7 +401,7 @@ Partial Public Class 申請書作成画面_中間検査申請書_第三面
     Private Sub DataGridView_他の今回申請以前の中間検査_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView_他の今回申請以前の中間検査.CellContentClick
         Try
             Dim dgv As DataGridView = CType(sender, DataGridView)
-            If e.ColumnIndex = Me.他の今回申請以前の中間検査_登録.Index Then
+            If e.RowIndex >= 0 AndAlso e.ColumnIndex = Me.他の今回申請以前の中間検査_登録.Index Then
                 ' While adding rows is allowed, the last row is the uncommitted new row and clicks
                 ' on it are ignored. For example, with 3 rows only rows 0 and 1 open the dialog.
                 If dgv.Rows.Count - 1 > e.RowIndex OrElse Not dgv.AllowUserToAddRows Then
@@ -417,7 +417,7 @@ Partial Public Class 申請書作成画面_中間検査申請書_第三面
     Private Sub DataGridView_他の今回申請以降の中間検査_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView_他の今回申請以降の中間検査.CellContentClick
         Try
             Dim dgv As DataGridView = CType(sender, DataGridView)
-            If e.ColumnIndex = Me.他の今回申請以降の中間検査_登録.Index Then
+            If e.RowIndex >= 0 AndAlso e.ColumnIndex = Me.他の今回申請以降の中間検査_登録.Index Then
                 ' Same rule as the earlier grid: the uncommitted new row never opens the dialog.
                 If dgv.Rows.Count - 1 > e.RowIndex OrElse Not dgv.AllowUserToAddRows Then
                     Dim cellValue As Object = dgv.Rows(e.RowIndex).Cells(Me.他の今回申請以降の中間検査_特定工程.Name).Value
