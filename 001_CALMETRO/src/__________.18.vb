@@ -359,7 +359,7 @@ Public Class 入力フォーム_階概要
     Private Sub DataGridView_用途別床面積_CellContentClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles DataGridView_用途別床面積.CellContentClick
         Try
 
-            If Me.DataGridView_用途別床面積.Columns(e.ColumnIndex) Is Me.Column_区分選択 Then
+            If e.RowIndex >= 0 AndAlso Me.DataGridView_用途別床面積.Columns(e.ColumnIndex) Is Me.Column_区分選択 Then
                 Dim frm = New CALMETRO.用途区分選択ダイアログ(用途区分選択ダイアログ.UseGenre.建築物)
                 frm.ShowDialog(Me)
                 If Not frm.IsCancel Then
