@@ -367,6 +367,7 @@ Public Class 入力フォーム_階概要
                     Me.DataGridView_用途別床面積.Rows(e.RowIndex).Cells(Me.Column_用途の区分.Name).Value = selected.Key
                     Me.DataGridView_用途別床面積.Rows(e.RowIndex).Cells(Me.Column_用途の名称.Name).Value = If(selected.Value.Length > 100, selected.Value.Substring(0, 100), selected.Value)
                 End If
+                frm.Dispose()
             End If
 
         Catch ex As Exception
