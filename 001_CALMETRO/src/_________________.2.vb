@@ -415,6 +415,8 @@ Partial Public Class 印刷ダイアログ_確認申請書_建築物
             Dim Rep As New CALMETRO.Reports.建築計画概要書_第3面
 
             Dim fs1 As System.IO.FileStream = Nothing
+            Dim fs2 As System.IO.FileStream = Nothing
+            Try
             Dim Filename1 As String = xdoc.<建築計画概要書>.<見取図_配置図>.<付近見取図>.<ファイル名>.Value
             ' If the map file is missing, the picture is left unset and the page still prints.
             If System.IO.File.Exists(Filename1) Then
@@ -426,7 +428,6 @@ Partial Public Class 印刷ダイアログ_確認申請書_建築物
                 Rep.Picture_付近見取図.SizeMode = If(CommonTools.CheckReportImageSize(Rep.Picture_付近見取図.Image), GrapeCity.ActiveReports.SectionReportModel.SizeModes.Clip, GrapeCity.ActiveReports.SectionReportModel.SizeModes.Zoom)
 
             End If
-            Dim fs2 As System.IO.FileStream = Nothing
             Dim Filename2 As String = xdoc.<建築計画概要書>.<見取図_配置図>.<配置図>.<ファイル名>.Value
             If System.IO.File.Exists(Filename2) Then
                 fs2 = New System.IO.FileStream(Filename2, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.Delete)
@@ -436,6 +437,7 @@ Partial Public Class 印刷ダイアログ_確認申請書_建築物
             End If
             AddReportPage(Report2, Rep, "//建築計画概要書/見取図_配置図")
 
+            Finally
             If Not fs1 Is Nothing Then
                 fs1.Close()
             End If
@@ -443,6 +445,7 @@ Partial Public Class 印刷ダイアログ_確認申請書_建築物
             If Not fs2 Is Nothing Then
                 fs2.Close()
             End If
+            End Try
 
         End If
 
