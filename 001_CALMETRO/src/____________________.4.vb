@@ -375,7 +375,7 @@ Public Class 入力フォーム_代理者_設計者_工事監理者
     '''   1.マスター参照ダイアログから取得された情報を画面項目に設定する </remarks>
     Private Sub Button_参照_Click(sender As Object, e As EventArgs) Handles Button_参照.Click
         Try
-            Dim master_refer_dialog As New マスタ参照ダイアログ(1, Me.区分)
+            Using master_refer_dialog As New マスタ参照ダイアログ(1, Me.区分)
             Dim result As DialogResult = master_refer_dialog.ShowDialog()
             If result = Windows.Forms.DialogResult.OK Then
                 ' Before a master record is loaded, this panel's entries are removed from all four
@@ -389,6 +389,7 @@ Public Class 入力フォーム_代理者_設計者_工事監理者
                 End If
                 SetValues(master_refer_dialog.代理者_設計者_工事監理者)
             End If
+            End Using
         Catch ex As Exception
             OnError(ex, True)
         End Try
@@ -401,8 +402,9 @@ Public Class 入力フォーム_代理者_設計者_工事監理者
             ' Runs before GetValues so an all-empty panel is sent with cleared controls.
             ResetTextControl() '   空の文字ボックスを未選択Style設定にする
             ' GetValues here also rewrites the shared 20条 lists.
-            Dim master_regist_dialog As New マスタ登録ダイアログ_代理者_設計者_工事監理者(GetValues(), CInt(Me.区分))
-            master_regist_dialog.ShowDialog()
+            Using master_regist_dialog As New マスタ登録ダイアログ_代理者_設計者_工事監理者(GetValues(), CInt(Me.区分))
+                master_regist_dialog.ShowDialog()
+            End Using
         Catch ex As Exception
             OnError(ex, True)
         End Try
