@@ -185,7 +185,7 @@ Partial Public Class 申請書作成画面_中間検査申請書_第三面
             ' overwrite unsaved input.
             Me.GetValues()
 
-            Dim advancedSearch As New 中間検査選択ダイアログ(_申請書_基本情報, 1, 1)
+            Using advancedSearch As New 中間検査選択ダイアログ(_申請書_基本情報, 1, 1)
             advancedSearch.今回の特定工程 = True
             advancedSearch.SetEntity()
             ' The dialog is not shown here; its result is read directly after SetEntity.
@@ -219,7 +219,7 @@ Partial Public Class 申請書作成画面_中間検査申請書_第三面
             End If
             ' This is set even when the dialog returned no list.
             Me.RadioButton_今回申請以前の中間検査チェック_有.Checked = True
-            advancedSearch.Dispose()
+            End Using
         Catch ex As Exception
             Call OnError(ex, True)
         End Try
@@ -230,7 +230,7 @@ Partial Public Class 申請書作成画面_中間検査申請書_第三面
             ' Screen entries are saved first so SetValues below does not discard them.
             Me.GetValues()
 
-            Dim advancedSearch As New 中間検査選択ダイアログ(_申請書_基本情報, 2, 2)
+            Using advancedSearch As New 中間検査選択ダイアログ(_申請書_基本情報, 2, 2)
 
             '今回申請以降の中間検査チェックがTrueで引き継いだ場合や過去一度でも変更した場合は
             '変更後の申請書ID以降をプロパティにセットする
@@ -251,7 +251,7 @@ Partial Public Class 申請書作成画面_中間検査申請書_第三面
                 Me.DataGridView_今回申請以前の中間検査.ClearSelection()
                 Me.DataGridView_今回申請以降の中間検査.ClearSelection()
             End If
-            advancedSearch.Dispose()
+            End Using
         Catch ex As Exception
             Call OnError(ex, True)
         End Try
@@ -263,7 +263,7 @@ Partial Public Class 申請書作成画面_中間検査申請書_第三面
             ' Screen entries are saved first so SetValues below does not discard them.
             Me.GetValues()
 
-            Dim advancedSearch As New 中間検査選択ダイアログ(_申請書_基本情報, 0, 2)
+            Using advancedSearch As New 中間検査選択ダイアログ(_申請書_基本情報, 0, 2)
 
             '特定工程工事終了予定年月日チェックがTrueの場合は
             '変更後の申請書ID以降をプロパティにセットする
@@ -284,7 +284,7 @@ Partial Public Class 申請書作成画面_中間検査申請書_第三面
                 Me.DataGridView_今回申請以前の中間検査.ClearSelection()
                 Me.DataGridView_今回申請以降の中間検査.ClearSelection()
             End If
-            advancedSearch.Dispose()
+            End Using
         Catch ex As Exception
             Call OnError(ex, True)
         End Try
