@@ -597,4 +597,22 @@ Public Class ApplicationEditorTests
         Assert.Equal("", Errors())
     End Sub
 
+    ''' <summary>棟数を3から2に減らした後の「第四面の内容を反映」は、削除対象の棟の床面積を建築物全体の延べ面積に入れない。</summary>
+    <Fact>
+    Public Sub 第四面の内容を反映は削除対象の棟の床面積を延べ面積に入れない()
+        Dim ctl = OpenNew(1, 1)
+        Dim p3 = ShowPage(ctl, 13)
+        Type(p3, "TextBox_建築物の数_申請に係る建築物の数", "3")
+        Click(p3, "Button_棟情報を新規作成")
+        For Each b In DirectCast(ctl.申請書, 申請書_確認申請書_建築物).確認申請書_建築物.第四面
+            b.床面積.合計.申請部分 = 100
+            b.床面積.合計.申請以外の部分 = 10
+        Next
+        Type(p3, "TextBox_建築物の数_申請に係る建築物の数", "2")
+        Click(p3, "Button_棟情報を新規作成")
+        Click(p3, "Button_延べ面積_第四面の内容を反映")
+        Assert.Equal({"200.00", "20.00"}, {"TextBox_延べ面積_建築物全体_申請部分", "TextBox_延べ面積_建築物全体_申請以外の部分"}.Select(Function(n) DirectCast(M(p3, n), Control).Text))
+        Assert.Equal("", Errors())
+    End Sub
+
 End Class
