@@ -615,4 +615,26 @@ Public Class ApplicationEditorTests
         Assert.Equal("", Errors())
     End Sub
 
+    ''' <summary>第六面で棟1の独立部分を1つ削除すると棟1の独立部分の数も減り、数を変えずに追加を押しても削除した独立部分は戻らない。</summary>
+    <Fact>
+    Public Sub 第六面で削除した独立部分は追加で作り直されない()
+        Dim ctl = OpenNew(1, 1)
+        Dim p3 = ShowPage(ctl, 13)
+        Type(p3, "TextBox_建築物の数_申請に係る建築物の数", "1")
+        Click(p3, "Button_棟情報を新規作成")
+        Dim p6 = ShowPage(ctl, 15)
+        Dim counts = DirectCast(M(p6, "DataGridView_独立部分の数"), DataGridView)
+        counts.Rows(0).Cells(DirectCast(M(p6, "Column_独立部分の数_独立部分の数"), DataGridViewColumn).Index).Value = 3
+        Click(p6, "Button_追加")
+        Dim 確認 = DirectCast(ctl.申請書, 申請書_確認申請書_建築物).確認申請書_建築物
+        Assert.Equal(3, 確認.第六面.Count)
+        Dim parts = DirectCast(M(p6, "DataGridView_独立部分入力"), DataGridView)
+        parts.CurrentCell = parts.Rows(1).Cells(DirectCast(M(p6, "Column_独立部分入力_独立部分の名称"), DataGridViewColumn).Index)
+        Click(p6, "Button_削除")
+        Click(p6, "Button_追加")
+        Assert.Equal(2, 確認.第六面.Count)
+        Assert.Equal(2, 確認.第四面(0).独立部分の数)
+        Assert.Equal("", Errors())
+    End Sub
+
 End Class
