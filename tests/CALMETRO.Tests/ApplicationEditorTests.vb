@@ -637,4 +637,19 @@ Public Class ApplicationEditorTests
         Assert.Equal("", Errors())
     End Sub
 
+    ''' <summary>代理者のマスタ登録で、建築物と昇降機の両方の一覧にある登録を建築物の申請書から上書きしても、昇降機の一覧から消えない。</summary>
+    <Fact>
+    Public Sub 代理者のマスタ上書き保存は他の区分の一覧の印を残す()
+        IO.File.WriteAllText(AppSettings.GetFilePath_マスタデータ_代理者_設計者_工事監理者,
+            "<マスタ情報><代理者等><建築物>1</建築物><昇降機>1</昇降機><工作物>0</工作物><氏名>旧 一郎</氏名><建築士事務所名_事務所名>甲設計</建築士事務所名_事務所名></代理者等></マスタ情報>")
+        Dim ctl = OpenNew(1, 1)
+        Dim form = DirectCast(M(ShowPage(ctl, 12), "入力フォーム_代理者"), 入力フォーム_代理者_設計者_工事監理者)
+        Type(form, "TextBox_氏名", "新 二郎")
+        OnDialog(Of マスタ登録ダイアログ_代理者_設計者_工事監理者)(Sub(d) d.BeginInvoke(New Action(AddressOf DirectCast(M(d, "InscriptionButton"), Button).PerformClick)))
+        Click(form, "Button_登録")
+        Dim entry = XElement.Load(AppSettings.GetFilePath_マスタデータ_代理者_設計者_工事監理者).<代理者等>.Single()
+        Assert.Equal({"新 二郎", "1", "1"}, {entry.<氏名>.Value, entry.<建築物>.Value, entry.<昇降機>.Value})
+        Assert.Equal("", Errors())
+    End Sub
+
 End Class
