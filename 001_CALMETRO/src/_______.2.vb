@@ -14,7 +14,7 @@ Partial Public Class マスタ設定画面
             ' The last grid row is skipped, so clicking its selection cell opens no dialog. The
             ' dialog edits the value column of the clicked row, not the clicked cell, and only
             ' when that cell is a CustomDataGridViewEditDialogCell.
-            If その他の区域_地域_地区又は街区_選択.Index = e.ColumnIndex AndAlso AreaDataGridView.Rows.Count - 1 > e.RowIndex Then
+            If その他の区域_地域_地区又は街区_選択.Index = e.ColumnIndex AndAlso e.RowIndex >= 0 AndAlso AreaDataGridView.Rows.Count - 1 > e.RowIndex Then
                 Dim cell = AreaDataGridView.Rows(e.RowIndex).Cells(その他の区域_地域_地区又は街区.Name)
 
                 If TypeOf cell Is NormalDataGridView.CustomDataGridViewEditDialogCell Then
@@ -48,7 +48,7 @@ Partial Public Class マスタ設定画面
     '********************************************************************************
     Private Sub BuildingFacilityDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles BuildingFacilityDataGridView.CellContentClick
         Try
-            If 建築設備の種類_選択.Index = e.ColumnIndex AndAlso BuildingFacilityDataGridView.Rows.Count - 1 > e.RowIndex Then
+            If 建築設備の種類_選択.Index = e.ColumnIndex AndAlso e.RowIndex >= 0 AndAlso BuildingFacilityDataGridView.Rows.Count - 1 > e.RowIndex Then
                 Dim cell = BuildingFacilityDataGridView.Rows(e.RowIndex).Cells(建築設備の種類.Name)
 
                 If TypeOf cell Is NormalDataGridView.CustomDataGridViewEditDialogCell Then
@@ -81,7 +81,7 @@ Partial Public Class マスタ設定画面
     '********************************************************************************
     Private Sub RoofDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles RoofDataGridView.CellContentClick
         Try
-            If 屋根_選択.Index = e.ColumnIndex AndAlso RoofDataGridView.Rows.Count - 1 > e.RowIndex Then
+            If 屋根_選択.Index = e.ColumnIndex AndAlso e.RowIndex >= 0 AndAlso RoofDataGridView.Rows.Count - 1 > e.RowIndex Then
                 Dim cell = RoofDataGridView.Rows(e.RowIndex).Cells(屋根_屋根.Name)
 
                 If TypeOf cell Is NormalDataGridView.CustomDataGridViewEditDialogCell Then
@@ -112,7 +112,7 @@ Partial Public Class マスタ設定画面
     '********************************************************************************
     Private Sub WallDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles WallDataGridView.CellContentClick
         Try
-            If 外壁_選択.Index = e.ColumnIndex AndAlso WallDataGridView.Rows.Count - 1 > e.RowIndex Then
+            If 外壁_選択.Index = e.ColumnIndex AndAlso e.RowIndex >= 0 AndAlso WallDataGridView.Rows.Count - 1 > e.RowIndex Then
                 Dim cell = WallDataGridView.Rows(e.RowIndex).Cells(外壁_外壁.Name)
 
                 If TypeOf cell Is NormalDataGridView.CustomDataGridViewEditDialogCell Then
@@ -144,7 +144,7 @@ Partial Public Class マスタ設定画面
     '********************************************************************************
     Private Sub SoffitDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles SoffitDataGridView.CellContentClick
         Try
-            If 軒裏_選択.Index = e.ColumnIndex AndAlso SoffitDataGridView.Rows.Count - 1 > e.RowIndex Then
+            If 軒裏_選択.Index = e.ColumnIndex AndAlso e.RowIndex >= 0 AndAlso SoffitDataGridView.Rows.Count - 1 > e.RowIndex Then
                 Dim row = SoffitDataGridView.Rows(e.RowIndex)
                 ' This list uses マスタ編集ダイアログ with the 軒裏 kind directly instead of an edit-dialog
                 ' cell, so the change check is done on the returned text.
@@ -177,7 +177,7 @@ Partial Public Class マスタ設定画面
     '********************************************************************************
     Private Sub SpecificProcessDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles SpecificProcessDataGridView.CellContentClick
         Try
-            If 特定工程_選択.Index = e.ColumnIndex AndAlso SpecificProcessDataGridView.Rows.Count - 1 > e.RowIndex Then
+            If 特定工程_選択.Index = e.ColumnIndex AndAlso e.RowIndex >= 0 AndAlso SpecificProcessDataGridView.Rows.Count - 1 > e.RowIndex Then
                 Dim row = SpecificProcessDataGridView.Rows(e.RowIndex)
                 Using specificProcessDialog = New マスタ登録ダイアログ_特定工程(row.Cells(特定工程_特定工程.Name).Value.ToString, row.Cells(特定工程_グループ.Name).Value.ToString, マスタ登録ダイアログ_特定工程.RequestTypes.マスタ設定画面)
 
