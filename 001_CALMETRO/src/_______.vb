@@ -263,7 +263,7 @@ Partial Public Class マスタ設定画面
 
         Try
             ' 該当行がある場合
-            If BuildingOwnerDataGridView.Columns("建築主_選択").Index = e.ColumnIndex AndAlso BuildingOwnerDataGridView.Rows.Count - 1 > e.RowIndex Then
+            If BuildingOwnerDataGridView.Columns("建築主_選択").Index = e.ColumnIndex AndAlso e.RowIndex >= 0 AndAlso BuildingOwnerDataGridView.Rows.Count - 1 > e.RowIndex Then
                 ' ダイアログ用Entity生成
                 Dim select_row As Entity.建築主_設置者_築造主 = New Entity.建築主_設置者_築造主
                 Dim rtn_row As Entity.建築主_設置者_築造主
@@ -344,7 +344,7 @@ Partial Public Class マスタ設定画面
 
         Try
             ' 該当行がある場合
-            If BuildingAgentDataGridView.Columns("代理者_選択").Index = e.ColumnIndex AndAlso BuildingAgentDataGridView.Rows.Count - 1 > e.RowIndex Then
+            If BuildingAgentDataGridView.Columns("代理者_選択").Index = e.ColumnIndex AndAlso e.RowIndex >= 0 AndAlso BuildingAgentDataGridView.Rows.Count - 1 > e.RowIndex Then
                 ' ダイアログ用Entity生成
                 Dim select_row As Entity.代理者_設計者_工事監理者 = New Entity.代理者_設計者_工事監理者
                 Dim rtn_row As Entity.代理者_設計者_工事監理者
@@ -437,7 +437,7 @@ Partial Public Class マスタ設定画面
 
         Try
             ' 該当行がある場合
-            If BuildingContractorDataGridView.Columns("施工者_選択").Index = e.ColumnIndex AndAlso BuildingContractorDataGridView.Rows.Count - 1 > e.RowIndex Then
+            If BuildingContractorDataGridView.Columns("施工者_選択").Index = e.ColumnIndex AndAlso e.RowIndex >= 0 AndAlso BuildingContractorDataGridView.Rows.Count - 1 > e.RowIndex Then
                 ' ダイアログ用Entity生成
                 Dim select_row As Entity.工事施工者 = New Entity.工事施工者
                 Dim rtn_row As Entity.工事施工者
@@ -511,7 +511,7 @@ Partial Public Class マスタ設定画面
 
         Try
             ' 該当行がある場合
-            If BuildingSupervisorDataGridView.Columns("建築設備の設計に関し意見を聴いた者_選択").Index = e.ColumnIndex AndAlso BuildingSupervisorDataGridView.Rows.Count - 1 > e.RowIndex Then
+            If BuildingSupervisorDataGridView.Columns("建築設備の設計に関し意見を聴いた者_選択").Index = e.ColumnIndex AndAlso e.RowIndex >= 0 AndAlso BuildingSupervisorDataGridView.Rows.Count - 1 > e.RowIndex Then
                 ' ダイアログ用Entity生成
                 Dim select_row As Entity.建築設備の設計に関し意見を聴いた者 = New Entity.建築設備の設計に関し意見を聴いた者
                 Dim rtn_row As Entity.建築設備の設計に関し意見を聴いた者
