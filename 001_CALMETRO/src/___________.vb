@@ -132,7 +132,7 @@ Public Class 用途区分選択ダイアログ
         Try
             Dim dgv As DataGridView = DirectCast(sender, DataGridView)
 
-            If dgv.Columns(e.ColumnIndex) Is ButtonColumn_選択 Then
+            If e.RowIndex >= 0 AndAlso dgv.Columns(e.ColumnIndex) Is ButtonColumn_選択 Then
                 ' Only the blank first row has this flag set; on every other row the cell holds
                 ' DBNull, whose text is empty, so it never equals "True".
                 If dgv.Rows(e.RowIndex).Cells(ColumnDeleteKey.Name).Value.ToString <> True.ToString() Then
