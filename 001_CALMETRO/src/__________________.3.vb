@@ -167,7 +167,7 @@ Public Class 入力フォーム_特定工程終了予定年月日
     Private Sub DataGridView_特定工程工事終了予定年月日_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView_特定工程工事終了予定年月日.CellContentClick
         Try
             Dim view As DataGridView = CType(sender, DataGridView)
-            If e.ColumnIndex = Me.登録.Index Then
+            If e.RowIndex >= 0 AndAlso e.ColumnIndex = Me.登録.Index Then
                 ' An empty row passes an empty string. The current group is handed to the dialog.
                 Dim itemValue As Object = view.Rows(e.RowIndex).Cells(Me.特定工程.Name).Value
                 Using frm As New マスタ登録ダイアログ_特定工程(If(itemValue Is Nothing, String.Empty, itemValue.ToString), Me.ComboBox_特定工程マスタグループ.Text, マスタ登録ダイアログ_特定工程.RequestTypes.確認申請)
