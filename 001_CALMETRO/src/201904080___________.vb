@@ -409,6 +409,7 @@ Partial Public Class 申請書作成画面_仮使用認定申請書_第二面
 				' current text unchanged.
 				Me.TextBox_仮使用の用途.Text = strCut(libSelectBox.Selected.Value, 100)
 			End If
+			libSelectBox.Dispose()
 			libSelectBox = Nothing
 
 		Catch ex As Exception
