@@ -404,6 +404,10 @@ Public Class 申請書インポートダイアログ
                         ' Saves the file first, then updates the property, application and
                         ' inspection-schedule indexes from that saved state.
                         requestInputControl.SaveEntityToXml(_新申請書ファイルパス, "申請書インポート", True, _申請書Entity)
+                        ' With no template file nothing was saved, so the indexes stay as they are.
+                        If File.Exists(AppSettings.GetTemplateFilePath(_申請書Entity.基本情報.申請書種別.Value, _申請書Entity.基本情報.区分.Value)) = False Then
+                            Return
+                        End If
                         requestInputControl.Update物件インデックス()
                         requestInputControl.Update申請書インデックス()
                         requestInputControl.Update検査予定インデックス()
