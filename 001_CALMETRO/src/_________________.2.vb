@@ -188,14 +188,14 @@ Partial Public Class 印刷ダイアログ_確認申請書_建築物
                     Dim 棟番号 As String = item.<棟番号>.Value
                     If 棟番号 = watashi.<番号>.Value Then
                         Dim CurEle = From curKaisou In watashi.<床面積>.<階別>.<階>
-                                     Where curKaisou.<統合>.Value = "0"
+                                     Where curKaisou.<番号>.Value = item.<番号>.Value AndAlso curKaisou.<階種別>.Value = item.<階種別>.Value
                                      Select curKaisou
-                        If CurEle.FirstOrDefault.<統合>.Value = "0" Then
+                        If CurEle.FirstOrDefault IsNot Nothing AndAlso CurEle.FirstOrDefault.<統合>.Value = "0" Then
 
                             ' CurrentRowNumber of 番号 sets the order in which the loop below walks
                             ' the floors.
                             Dim EleList = From kariKaisou In watashi.<床面積>.<階別>.<階>
-                                          Where kariKaisou.<統合>.Value = "0"
+                                          Where kariKaisou.<階種別>.Value = item.<階種別>.Value
                                           Select kariKaisou Order By CurrentRowNumber(kariKaisou.<番号>.Value)
 
 
@@ -415,6 +415,8 @@ Partial Public Class 印刷ダイアログ_確認申請書_建築物
             Dim Rep As New CALMETRO.Reports.建築計画概要書_第3面
 
             Dim fs1 As System.IO.FileStream = Nothing
+            Dim fs2 As System.IO.FileStream = Nothing
+            Try
             Dim Filename1 As String = xdoc.<建築計画概要書>.<見取図_配置図>.<付近見取図>.<ファイル名>.Value
             ' If the map file is missing, the picture is left unset and the page still prints.
             If System.IO.File.Exists(Filename1) Then
@@ -426,7 +428,6 @@ Partial Public Class 印刷ダイアログ_確認申請書_建築物
                 Rep.Picture_付近見取図.SizeMode = If(CommonTools.CheckReportImageSize(Rep.Picture_付近見取図.Image), GrapeCity.ActiveReports.SectionReportModel.SizeModes.Clip, GrapeCity.ActiveReports.SectionReportModel.SizeModes.Zoom)
 
             End If
-            Dim fs2 As System.IO.FileStream = Nothing
             Dim Filename2 As String = xdoc.<建築計画概要書>.<見取図_配置図>.<配置図>.<ファイル名>.Value
             If System.IO.File.Exists(Filename2) Then
                 fs2 = New System.IO.FileStream(Filename2, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.Delete)
@@ -436,6 +437,7 @@ Partial Public Class 印刷ダイアログ_確認申請書_建築物
             End If
             AddReportPage(Report2, Rep, "//建築計画概要書/見取図_配置図")
 
+            Finally
             If Not fs1 Is Nothing Then
                 fs1.Close()
             End If
@@ -443,6 +445,7 @@ Partial Public Class 印刷ダイアログ_確認申請書_建築物
             If Not fs2 Is Nothing Then
                 fs2.Close()
             End If
+            End Try
 
         End If
 

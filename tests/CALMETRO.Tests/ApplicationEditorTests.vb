@@ -507,4 +507,149 @@ Public Class ApplicationEditorTests
         Assert.Equal("", Errors())
     End Sub
 
+    <Fact>
+    Public Sub 第二面の代理者のファックス番号を保存する()
+        Dim ctl = OpenNew(1, 1)
+        Dim form = DirectCast(M(ShowPage(ctl, 12), "入力フォーム_代理者"), Control)
+        Type(form, "TextBox_ファックス番号", "03-1234-5678")
+        Save(ctl)
+        Assert.Equal("03-1234-5678", DirectCast(ctl.申請書, 申請書_確認申請書_建築物).確認申請書_建築物.第二面.代理者.ファックス番号)
+        Assert.Contains("<ファックス番号>03-1234-5678</ファックス番号>", File.ReadAllText(AppSettings.GetDataFilePath(ctl.申請書.基本情報)))
+        Assert.Equal("", Errors())
+    End Sub
+
+    <Fact>
+    Public Sub 延長した検査予定の表示期限日は申請書を上書保存しても残る()
+        Dim ctl = OpenNew(1, 1)
+        Dim form = Find(Of 入力フォーム_特定工程終了予定年月日)(ShowPage(ctl, 13))
+        Dim grid = DirectCast(M(form, "DataGridView_特定工程工事終了予定年月日"), DataGridView)
+        grid.Focus()
+        grid.CurrentCell = grid.Rows(0).Cells(DirectCast(M(form, "工事終了予定日"), DataGridViewColumn).Index)
+        grid.BeginEdit(True)
+        DirectCast(M(grid.EditingControl, "CalendarJpTextBox"), Control).Text = Date.Today.AddDays(2).ToString("yyyy/MM/dd")
+        grid.EndEdit()
+        Save(ctl)
+        ' お知らせ画面の延長と同じく、索引の表示期限日を延ばす
+        Dim path = AppSettings.GetFilePath_検査予定インデックス()
+        Dim doc = XDocument.Load(path)
+        Dim later = Date.Today.AddDays(10).ToString("yyyyMMdd")
+        doc.Root.Elements("検査予定").Single().Element("表示期限日").Value = later
+        doc.Save(path)
+        Save(ctl)
+        Assert.Equal(later, XDocument.Load(path).Root.Elements("検査予定").Single().Element("表示期限日").Value)
+        Assert.Equal("", Errors())
+    End Sub
+
+    <Fact>
+    Public Sub 工事施工者の登録で上書保存しても他の区分の印は残る()
+        File.WriteAllText(AppSettings.GetFilePath_マスタデータ_工事施工者(),
+            "<マスタ情報><工事施工者><建築物>1</建築物><昇降機>1</昇降機><工作物>0</工作物><氏名>甲</氏名><営業所名_建設業許可 /><営業所名_登録番号 /><営業所名_営業所名 /><郵便番号 /><所在地_都道府県 /><所在地_市区郡 /><所在地_区町村 /><所在地_番地 /><電話番号 /></工事施工者></マスタ情報>")
+        Dim ctl = OpenNew(1, 2)
+        Dim form = Find(Of 入力フォーム_工事施工者)(ShowPage(ctl, 12))
+        Type(form, "TextBox_氏名", "乙")
+        OnDialog(Of マスタ登録ダイアログ_工事施工者)(Sub(d) d.BeginInvoke(New Action(AddressOf DirectCast(M(d, "InscriptionButton"), Button).PerformClick)))
+        Click(form, "Button_登録")
+        Dim record = XElement.Load(AppSettings.GetFilePath_マスタデータ_工事施工者()).Elements("工事施工者").Single()
+        Assert.Equal({"乙", "1", "1", "0"}, {"氏名", "建築物", "昇降機", "工作物"}.Select(Function(n) record.Element(n).Value))
+        Assert.Equal("", Errors())
+    End Sub
+
+    ''' <summary>二つ目の棟で階情報を作ると、一つ目の棟の第五面を書き換えずに二つ目の棟の第五面ができる。</summary>
+    <Fact>
+    Public Sub 二つ目の棟の階情報を作るとその棟の第五面ができる()
+        Dim ctl = OpenNew(1, 1)
+        Type(ShowPage(ctl, 13), "TextBox_建築物の数_申請に係る建築物の数", "2")
+        Click(Page(ctl), "Button_棟情報を新規作成")
+        Dim p4 = ShowPage(ctl, 14)
+        For i = 0 To 1
+            DirectCast(M(p4, "TabControl"), TabControl).SelectTab("TabPage_棟入力")
+            Application.DoEvents()
+            Invoke(p4, "GridButtonClick", i)
+            Application.DoEvents()
+            Dim form = Find(Of 入力フォーム_棟概要)(p4)
+            Type(form, "TextBox_階数_地階を除く階数", "2")
+            Click(form, "Button_階情報を新規作成")
+        Next
+        Assert.Equal({"1F1", "1F2", "2F1", "2F2"}, DirectCast(ctl.申請書, 申請書_確認申請書_建築物).確認申請書_建築物.第五面.Select(Function(f) f.棟番号 & f.階種別 & f.番号))
+        Assert.Equal("", Errors())
+    End Sub
+
+    ''' <summary>F2 を F1 に統合した棟概要を保存すると、F1 の第五面を F2 に移したあとで棟概要をもう一度読むが、エラーを出さずに保存する。</summary>
+    <Fact>
+    Public Sub 統合した階のある棟概要をエラーなしで保存する()
+        Dim ctl = OpenNew(1, 1)
+        Dim form = TwoFloors(ctl)
+        DirectCast(M(form, "DataGridView_床面積"), DataGridView).Rows(0).Cells("床面積_統合").Value = True
+        Save(ctl)
+        Assert.Equal({"申請書データを保存しました。"}, _messages.Skip(2).Where(Function(m) Not m.Contains("よろしいですか")).Select(Function(m) m.Trim()))
+    End Sub
+
+    ''' <summary>確認申請から特定工程マスタの行を上書きしても、その行の中間検査の印は残る。</summary>
+    <Fact>
+    Public Sub 特定工程マスタを確認申請から上書きしても中間検査の印は残る()
+        Dim path = AppSettings.GetFilePath_マスタデータ_特定工程()
+        File.WriteAllText(path, "<マスタ情報><特定工程マスタ><確認申請>1</確認申請><中間検査>1</中間検査><完了検査>0</完了検査><グループ /><特定工程>基礎</特定工程></特定工程マスタ></マスタ情報>")
+        OnDialog(Of マスタ登録ダイアログ_特定工程)(Sub(d) d.BeginInvoke(Sub() Click(d, "InscriptionButton")))
+        Using dialog As New マスタ登録ダイアログ_特定工程("基礎工事", String.Empty, マスタ登録ダイアログ_特定工程.RequestTypes.確認申請)
+            dialog.ShowDialog()
+        End Using
+        Assert.Equal({"110基礎工事"}, XElement.Load(path).Elements().Select(Function(x) x.Value))
+        Assert.Equal("", Errors())
+    End Sub
+
+    ''' <summary>棟数を3から2に減らした後の「第四面の内容を反映」は、削除対象の棟の床面積を建築物全体の延べ面積に入れない。</summary>
+    <Fact>
+    Public Sub 第四面の内容を反映は削除対象の棟の床面積を延べ面積に入れない()
+        Dim ctl = OpenNew(1, 1)
+        Dim p3 = ShowPage(ctl, 13)
+        Type(p3, "TextBox_建築物の数_申請に係る建築物の数", "3")
+        Click(p3, "Button_棟情報を新規作成")
+        For Each b In DirectCast(ctl.申請書, 申請書_確認申請書_建築物).確認申請書_建築物.第四面
+            b.床面積.合計.申請部分 = 100
+            b.床面積.合計.申請以外の部分 = 10
+        Next
+        Type(p3, "TextBox_建築物の数_申請に係る建築物の数", "2")
+        Click(p3, "Button_棟情報を新規作成")
+        Click(p3, "Button_延べ面積_第四面の内容を反映")
+        Assert.Equal({"200.00", "20.00"}, {"TextBox_延べ面積_建築物全体_申請部分", "TextBox_延べ面積_建築物全体_申請以外の部分"}.Select(Function(n) DirectCast(M(p3, n), Control).Text))
+        Assert.Equal("", Errors())
+    End Sub
+
+    ''' <summary>第六面で棟1の独立部分を1つ削除すると棟1の独立部分の数も減り、数を変えずに追加を押しても削除した独立部分は戻らない。</summary>
+    <Fact>
+    Public Sub 第六面で削除した独立部分は追加で作り直されない()
+        Dim ctl = OpenNew(1, 1)
+        Dim p3 = ShowPage(ctl, 13)
+        Type(p3, "TextBox_建築物の数_申請に係る建築物の数", "1")
+        Click(p3, "Button_棟情報を新規作成")
+        Dim p6 = ShowPage(ctl, 15)
+        Dim counts = DirectCast(M(p6, "DataGridView_独立部分の数"), DataGridView)
+        counts.Rows(0).Cells(DirectCast(M(p6, "Column_独立部分の数_独立部分の数"), DataGridViewColumn).Index).Value = 3
+        Click(p6, "Button_追加")
+        Dim 確認 = DirectCast(ctl.申請書, 申請書_確認申請書_建築物).確認申請書_建築物
+        Assert.Equal(3, 確認.第六面.Count)
+        Dim parts = DirectCast(M(p6, "DataGridView_独立部分入力"), DataGridView)
+        parts.CurrentCell = parts.Rows(1).Cells(DirectCast(M(p6, "Column_独立部分入力_独立部分の名称"), DataGridViewColumn).Index)
+        Click(p6, "Button_削除")
+        Click(p6, "Button_追加")
+        Assert.Equal(2, 確認.第六面.Count)
+        Assert.Equal(2, 確認.第四面(0).独立部分の数)
+        Assert.Equal("", Errors())
+    End Sub
+
+    ''' <summary>代理者のマスタ登録で、建築物と昇降機の両方の一覧にある登録を建築物の申請書から上書きしても、昇降機の一覧から消えない。</summary>
+    <Fact>
+    Public Sub 代理者のマスタ上書き保存は他の区分の一覧の印を残す()
+        IO.File.WriteAllText(AppSettings.GetFilePath_マスタデータ_代理者_設計者_工事監理者,
+            "<マスタ情報><代理者等><建築物>1</建築物><昇降機>1</昇降機><工作物>0</工作物><氏名>旧 一郎</氏名><建築士事務所名_事務所名>甲設計</建築士事務所名_事務所名></代理者等></マスタ情報>")
+        Dim ctl = OpenNew(1, 1)
+        Dim form = DirectCast(M(ShowPage(ctl, 12), "入力フォーム_代理者"), 入力フォーム_代理者_設計者_工事監理者)
+        Type(form, "TextBox_氏名", "新 二郎")
+        OnDialog(Of マスタ登録ダイアログ_代理者_設計者_工事監理者)(Sub(d) d.BeginInvoke(New Action(AddressOf DirectCast(M(d, "InscriptionButton"), Button).PerformClick)))
+        Click(form, "Button_登録")
+        Dim entry = XElement.Load(AppSettings.GetFilePath_マスタデータ_代理者_設計者_工事監理者).<代理者等>.Single()
+        Assert.Equal({"新 二郎", "1", "1"}, {entry.<氏名>.Value, entry.<建築物>.Value, entry.<昇降機>.Value})
+        Assert.Equal("", Errors())
+    End Sub
+
 End Class
