@@ -131,7 +131,7 @@ Partial Public Class 申請書データ読込ダイアログ
         End Try
     End Sub
 
-    Private Function FileSerchError(ByVal text As String) As Boolean
+    Private Function FileExists(ByVal text As String) As Boolean
         ' Returns True only when the path is non-empty and the file exists. Otherwise it shows a
         ' warning and returns False.
         If String.IsNullOrEmpty(text) Then

@@ -273,7 +273,7 @@ Partial Public Class 申請書データ読込ダイアログ
                 ' The file is found at DataPath\<物件ID>\<区分名>\<申請書ID>.xml.
                 Dim filePath As String = Path.Combine(AppSettings.UserConfig.DataPath, id, 区分, 申請書id & ".xml")
                 ' A False result stops loading.
-                If FileSerchError(filePath) = False Then Exit Sub
+                If FileExists(filePath) = False Then Exit Sub
 
                 ReadXml(filePath, False, False)
             End If

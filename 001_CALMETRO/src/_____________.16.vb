@@ -18,7 +18,7 @@ Partial Public Class 申請書データ読込ダイアログ
     ''' <remarks></remarks>
     Private Sub TakingButton_申請ファイル読込_Click(sender As Object, e As EventArgs) Handles TakingButton_申請ファイル読込.Click
         Try
-            If Not FileSerchError(TextBox_申請ファイル読込.Text) Then
+            If Not FileExists(TextBox_申請ファイル読込.Text) Then
                 Exit Sub
             End If
             ' The comparison ignores case, so ".CALMETRO" is accepted as well.
@@ -103,7 +103,7 @@ Partial Public Class 申請書データ読込ダイアログ
             Cursor = Cursors.WaitCursor
 
             'EXCELデータチェック
-            If Not FileSerchError(TextBox_EXCEL読込.Text) Then
+            If Not FileExists(TextBox_EXCEL読込.Text) Then
                 Exit Sub
             End If
 

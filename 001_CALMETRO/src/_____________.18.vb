@@ -149,7 +149,7 @@ Partial Public Class 申請書データ読込ダイアログ
     Private Sub TakingButton_性能評価申請ファイル_Click(sender As Object, e As EventArgs) Handles TakingButton_性能評価申請ファイル.Click
         Try
             Dim wksPath As String = TextBox_性能評価申請ファイル.Text
-            If FileSerchError(wksPath) = False Then
+            If FileExists(wksPath) = False Then
                 Return
             End If
 
@@ -320,7 +320,7 @@ Partial Public Class 申請書データ読込ダイアログ
     Private Sub TakingButton_エクスポートファイル読込_Click(sender As Object, e As EventArgs) Handles TakingButton_エクスポートファイル読込.Click
         Try
             Dim wksPath As String = CType(TextBox_エクスポートファイル読込, TextBox).Text
-            If FileSerchError(wksPath) = False Then
+            If FileExists(wksPath) = False Then
                 Return
             End If
 
@@ -438,7 +438,7 @@ Partial Public Class 申請書データ読込ダイアログ
                 End If
 
                 'ファイルの状態をチェッック
-                If FileSerchError(shsezuXml) = False Then
+                If FileExists(shsezuXml) = False Then
                     Return
                 End If
 

@@ -15,7 +15,7 @@ Partial Public Class 申請書データ読込ダイアログ
             Me.Cursor = Cursors.WaitCursor
 
             'ファイルの存在チェック
-            If FileSerchError(TextBox_申プロデータ読込.Text) = False Then
+            If FileExists(TextBox_申プロデータ読込.Text) = False Then
                 Exit Sub
             End If
 
