@@ -457,17 +457,17 @@ Partial Public Class 申請書データ読込ダイアログ
     Private Function GetLatest申請書ID(物件ID As String) As String
         ' Ordering is by string, newest 登録日時 first and then newest 編集日時. Both timestamps must
         ' share one fixed-width sortable format, and every 申請書 needs both elements.
-        Dim 介護申請書ID = XDocument.Load(Path.Combine(AppSettings.GetJALMETROConfigValue("DataPath"), "申請書インデックス.xml")).
+        Dim 最新申請書 = XDocument.Load(Path.Combine(AppSettings.GetJALMETROConfigValue("DataPath"), "申請書インデックス.xml")).
             XPathSelectElements(String.Format("//物件[物件ID='{0}']/申請書", 物件ID)).
             OrderByDescending(Function(x) CStr(x.Element(XName.Get("登録日時")).Value)).
             ThenByDescending(Function(x) CStr(x.Element(XName.Get("編集日時")).Value)).
             FirstOrDefault()
-        If 介護申請書ID Is Nothing Then
+        If 最新申請書 Is Nothing Then
             ' No match returns an empty ID. The path built from it then names no file, so the
             ' existence check reports missing data.
             Return String.Empty
         End If
-        Return 介護申請書ID.Elements(XName.Get("申請書ID")).Value
+        Return 最新申請書.Elements(XName.Get("申請書ID")).Value
     End Function
 
 #End Region
