@@ -712,32 +712,32 @@ Public Class ValidateManager
         ' For floor rows, the building in 第四面 is picked by 棟番号, or by the 番号 of an enclosing
         ' 建築物別概要. The row's own 番号 and 階種別 then pick the matching 階 under that building's 床面積/階別.
         If ve.Define.Parent.Name.LocalName = "建築物の階別概要" OrElse ve.Define.Parent.Name.LocalName = "階" Then
-            Dim chao As String = String.Empty
-            Dim tou As String = String.Empty
+            Dim 棟番号 As String = String.Empty
+            Dim 階番号 As String = String.Empty
             Dim kaikashu As String = String.Empty
 
             If ve.Element.Parent.Element("棟番号") IsNot Nothing Then
-                chao = ve.Element.Parent.Element("棟番号").Value
+                棟番号 = ve.Element.Parent.Element("棟番号").Value
             End If
 
-            tou = ve.Element.Parent.Element("番号").Value
+            階番号 = ve.Element.Parent.Element("番号").Value
             kaikashu = ve.Element.Parent.Element("階種別").Value
 
             Dim parentTou As XElement = ve.Element
 
             While parentTou.Name.LocalName <> "確認申請書_建築物"
                 If parentTou.Name.LocalName = "建築物別概要" Then
-                    chao = parentTou.Element("番号").Value
+                    棟番号 = parentTou.Element("番号").Value
                 End If
                 parentTou = parentTou.Parent
 
             End While
 
-            Dim query = From q In parentTou.Elements("第四面").Elements("建築物別概要") Where q.Elements("番号").Value = chao
+            Dim query = From q In parentTou.Elements("第四面").Elements("建築物別概要") Where q.Elements("番号").Value = 棟番号
 
             Dim sakuin As XElement = query.Select(Function(db) db).FirstOrDefault()
             Dim qTu = sakuin.Elements("床面積").Elements("階別").Elements("階")
-            Dim total = From q In sakuin.Elements("床面積").Elements("階別").Elements("階") Where q.Elements("番号").Value = tou AndAlso q.Elements("階種別").Value = kaikashu
+            Dim total = From q In sakuin.Elements("床面積").Elements("階別").Elements("階") Where q.Elements("番号").Value = 階番号 AndAlso q.Elements("階種別").Value = kaikashu
 
             ' A floor marked 統合 = "1" is not required.
             If (From q In total Select q.Elements("統合").Value).FirstOrDefault() = "1" Then
@@ -750,23 +750,23 @@ Public Class ValidateManager
             Dim isOnePai As Boolean = False
             Dim floorPCount = qTu.Where(Function(p) p.Elements("階種別").Value = "P").Count()
 
-            If kaikashu = "P" AndAlso ValInt(tou) = floorPCount Then
+            If kaikashu = "P" AndAlso ValInt(階番号) = floorPCount Then
                 isOnePai = True
             End If
 
             Dim floorFCount = qTu.Where(Function(p) p.Elements("階種別").Value = "F").Count()
 
-            If floorPCount = 0 AndAlso kaikashu = "F" AndAlso ValInt(tou) = floorFCount Then
+            If floorPCount = 0 AndAlso kaikashu = "F" AndAlso ValInt(階番号) = floorFCount Then
                 isOnePai = True
             End If
 
             Dim hasFloorB As Boolean = qTu.Any(Function(p) p.Elements("階種別").Value = "B")
 
-            If floorPCount = 0 AndAlso floorFCount = 0 AndAlso kaikashu = "B" AndAlso ValInt(tou) = 1 Then
+            If floorPCount = 0 AndAlso floorFCount = 0 AndAlso kaikashu = "B" AndAlso ValInt(階番号) = 1 Then
                 isOnePai = True
             End If
 
-            If floorPCount = 0 AndAlso floorFCount = 0 AndAlso Not hasFloorB AndAlso kaikashu = "M" AndAlso ValInt(tou) = 1 Then
+            If floorPCount = 0 AndAlso floorFCount = 0 AndAlso Not hasFloorB AndAlso kaikashu = "M" AndAlso ValInt(階番号) = 1 Then
                 isOnePai = True
             End If
 
