@@ -289,20 +289,20 @@ Public Class ValidateManager
 
             ElseIf currentElement.Name.LocalName = "階" Then
 
-                Dim testEte = currentElement
-                While testEte.Name.LocalName <> "建築物別概要"
+                Dim buildingElement = currentElement
+                While buildingElement.Name.LocalName <> "建築物別概要"
 
-                    viewAddress = viewAddress.Substring(0, viewAddress.Length - (testEte.Name.LocalName.Length + 1))
-                    floorList.Add("/" + testEte.Name.LocalName)
+                    viewAddress = viewAddress.Substring(0, viewAddress.Length - (buildingElement.Name.LocalName.Length + 1))
+                    floorList.Add("/" + buildingElement.Name.LocalName)
 
-                    testEte = testEte.Parent
+                    buildingElement = buildingElement.Parent
                 End While
 
 
-                If testEte.Element("番号") IsNot Nothing AndAlso Not String.IsNullOrEmpty(testEte.Element("番号").Value) Then
+                If buildingElement.Element("番号") IsNot Nothing AndAlso Not String.IsNullOrEmpty(buildingElement.Element("番号").Value) Then
                     ' If the building 番号 is empty, neither the building label nor the first
                     ' stacked name is appended. The floor label still replaces that stacked name.
-                    viewAddress = viewAddress + "[棟" + testEte.Element("番号").Value + "]" + floorList(floorList.Count - 1)
+                    viewAddress = viewAddress + "[棟" + buildingElement.Element("番号").Value + "]" + floorList(floorList.Count - 1)
                 End If
                 floorList(floorList.Count - 1) = "[" + currentElement.Element("階種別").Value + currentElement.Element("番号").Value + "]"
 
