@@ -26,9 +26,9 @@ Partial Public Class 中間検査申請書_第1面
         ' which shares this data source.
         ary(0) = New RequesterControlsList.UnManageSection(Label_工事監理者氏名, TextBox_工事監理者_会社名, TextBox_工事監理者_氏名, Label_工事監理者_印)
 
-        Dim hoge = New 中間_完了検査_申請者(ary)
-        hoge.DataSource = xmlDs
-        SubReport_申請者.Report = hoge
+        Dim report申請者 = New 中間_完了検査_申請者(ary)
+        report申請者.DataSource = xmlDs
+        SubReport_申請者.Report = report申請者
 
         TextBox_申請日.Text = ModTools.ConvertJapanCalendar(xmlDs.Field("申請日"))
 
