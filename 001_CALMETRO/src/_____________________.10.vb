@@ -79,16 +79,16 @@ Partial Public Class 申請書作成画面_確認申請書_建築物_第三面
         Try
             Dim emptyList As New List(Of Entity.特定工程工事終了予定年月日)
 
-            Dim aa As List(Of Entity.特定工程工事終了予定年月日) = 入力フォーム_特定工程終了予定年月日.GetValuesList(emptyList)
+            Dim 特定工程工事終了予定年月日 As List(Of Entity.特定工程工事終了予定年月日) = 入力フォーム_特定工程終了予定年月日.GetValuesList(emptyList)
             ' Counts as existing input if any scheduled-date row is non-empty, or if the
             ' other-process list holds more than three entries.
-            Dim nonEmptyExits As Boolean = aa.Where(Function(p) Not p.IsEmpty).Any() OrElse 入力フォーム_他の特定工程.GetValuesList(emptyList).Count > 3
+            Dim nonEmptyExists As Boolean = 特定工程工事終了予定年月日.Where(Function(p) Not p.IsEmpty).Any() OrElse 入力フォーム_他の特定工程.GetValuesList(emptyList).Count > 3
             Dim enabled As Boolean = True
 
             ' The grids are disabled only when "無" is selected. With no existing input they are
             ' disabled without asking.
             If 入力フォーム_特定工程終了予定年月日.RadioButton_特定工程工事終了予定年月日チェック_無.Checked Then
-                If nonEmptyExits Then
+                If nonEmptyExists Then
                     ' Declining keeps the grids enabled and calls RecoveryConstuructionCheck on
                     ' the date form. Either way the other-process list is written back to the
                     ' third page below.
