@@ -23,7 +23,7 @@ Public Partial Class EntityMasterControl(Of T As {Entity.IIndexable, New})
     ''' Viewの内容をListでEntityにセット
     ''' </summary>
     ''' <remarks></remarks>
-    Public Overridable Function GetValuesList(bybal As List(Of T)) As List(Of T)
+    Public Overridable Function GetValuesList(entityList As List(Of T)) As List(Of T)
         ' The argument is not read here, and the base version returns Nothing.
         Return Nothing
     End Function
