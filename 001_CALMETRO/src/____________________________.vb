@@ -274,14 +274,14 @@ Public Class マスタ登録ダイアログ_建築設備の設計に関し意見
     Private Function CreateLiteral(ByVal SaveOrInscript As Integer) As Xml.Linq.XElement
 
         ' Entries written here are always flagged 建築物 = 1, with 昇降機 and 工作物 = 0.
-        Dim Kubun As Integer = 1
-        Dim KuDummy As Integer = 0
-        Dim KuDummy2 As Integer = 0
+        Dim flag建築物 As Integer = 1
+        Dim flag昇降機 As Integer = 0
+        Dim flag工作物 As Integer = 0
 
         CreateLiteral = <建築設備の設計に関し意見を聴いた者>
-                           <建築物><%= Kubun %></建築物>
-                           <昇降機><%= KuDummy %></昇降機>
-                           <工作物><%= KuDummy2 %></工作物>
+                           <建築物><%= flag建築物 %></建築物>
+                           <昇降機><%= flag昇降機 %></昇降機>
+                           <工作物><%= flag工作物 %></工作物>
                            <氏名><%= 入力フォーム_建築設備の設計に関し意見を聴いた者.TextBox_氏名.Text %></氏名>
                            <勤務先><%= 入力フォーム_建築設備の設計に関し意見を聴いた者.TextBox_勤務先.Text %></勤務先>
                            <郵便番号><%= 入力フォーム_建築設備の設計に関し意見を聴いた者.TextBox_郵便番号.Text %></郵便番号>
