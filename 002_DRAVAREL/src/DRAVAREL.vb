@@ -33,7 +33,7 @@ Public Class DRAVAREL
     ''' <summary>
     ''' Name of the appSettings key that holds the URL, not the URL itself.
     ''' </summary>
-    Const _DownloadUrl As String = "DravaRelDownloadUrl"
+    Const _DownloadUrlKey As String = "DravaRelDownloadUrl"
 
     'イニシャル
     Dim _RegistryAST As String
@@ -256,7 +256,7 @@ Public Class DRAVAREL
             ' Both links share this handler. The sender picks the config key, and any sender other
             ' than the latest-version link reads DocumentDownloadUrl.
             If sender Is LinkLabel_最新版のダウンロード Then
-                _url = ConfigurationManager.AppSettings(_DownloadUrl)
+                _url = ConfigurationManager.AppSettings(_DownloadUrlKey)
             Else
                 _url = ConfigurationManager.AppSettings("DocumentDownloadUrl")
             End If
