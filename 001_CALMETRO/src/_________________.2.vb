@@ -180,26 +180,23 @@ Partial Public Class 印刷ダイアログ_確認申請書_建築物
             For Each kenbutuKaisou As XElement In xdoc.<確認申請書_建築物>.<第四面>.<建築物別概要>
                 Dim xdocKaisou As New XDocument(New XDeclaration("1.0", "utf-8", "yes"), <DataSource/>)
 
-                Dim watashi As XElement = kenbutuKaisou
-
-                Dim MyKaiteki As New List(Of XElement)
+                Dim 棟の階 As New List(Of XElement)
 
                 For Each item In xdoc.<確認申請書_建築物>.<第五面>.<建築物の階別概要>
                     Dim 棟番号 As String = item.<棟番号>.Value
-                    If 棟番号 = watashi.<番号>.Value Then
-                        Dim CurEle = From curKaisou In watashi.<床面積>.<階別>.<階>
+                    If 棟番号 = kenbutuKaisou.<番号>.Value Then
+                        Dim CurEle = From curKaisou In kenbutuKaisou.<床面積>.<階別>.<階>
                                      Where curKaisou.<番号>.Value = item.<番号>.Value AndAlso curKaisou.<階種別>.Value = item.<階種別>.Value
                                      Select curKaisou
                         If CurEle.FirstOrDefault IsNot Nothing AndAlso CurEle.FirstOrDefault.<統合>.Value = "0" Then
 
                             ' CurrentRowNumber of 番号 sets the order in which the loop below walks
                             ' the floors.
-                            Dim EleList = From kariKaisou In watashi.<床面積>.<階別>.<階>
+                            Dim EleList = From kariKaisou In kenbutuKaisou.<床面積>.<階別>.<階>
                                           Where kariKaisou.<階種別>.Value = item.<階種別>.Value
                                           Select kariKaisou Order By CurrentRowNumber(kariKaisou.<番号>.Value)
 
 
-                            Dim aaa As String = item.<棟番号>.Value
                             Dim kaiString As String = item.<階>.Value
                             For idx As Integer = 0 To EleList.Count - 1
                                 If CommonTools.ValInt(EleList.ElementAtOrDefault(idx).<番号>.Value) > CommonTools.ValInt(item.<番号>.Value) Then
@@ -227,20 +224,20 @@ Partial Public Class 印刷ダイアログ_確認申請書_建築物
                             item.<階>.Value = kaiString + "　階"
 
                             '追加処理
-                            MyKaiteki.Add(item)
+                            棟の階.Add(item)
 
                         End If
                     End If
 
                 Next
 
-                Dim emptyEle As New List(Of XElement)
+                Dim sortedRows As New List(Of XElement)
 
                 ' Group order on the sheet is M, B, F, P. Inside F and P the rows ascend by 階別順,
                 ' and inside M and B they descend.
                 For Each strID As String In New String() {"M", "B", "F", "P"}
                     Dim kaiShu As String = strID
-                    Dim ASCKaiScore = From sel In MyKaiteki Where sel.<階種別>.Value = kaiShu Order By sel.<階>.Value Select sel
+                    Dim ASCKaiScore = From sel In 棟の階 Where sel.<階種別>.Value = kaiShu Order By sel.<階>.Value Select sel
                     If ASCKaiScore IsNot Nothing Then
                         If kaiShu = "P" OrElse kaiShu = "F" Then
                             ' This Order By replaces the sort on 階 as the primary key. LINQ
@@ -252,11 +249,11 @@ Partial Public Class 印刷ダイアログ_確認申請書_建築物
                         End If
 
                         For Each ASCScoreItem In ASCKaiScore
-                            emptyEle.Add(ASCScoreItem)
+                            sortedRows.Add(ASCScoreItem)
                         Next
                     End If
                 Next
-                For Each ScoreItem In emptyEle
+                For Each ScoreItem In sortedRows
                     ' The target is the <DataSource/> root. The rows already have a parent in
                     ' xdoc, so LINQ to XML adds copies and leaves the originals in place.
                     xdocKaisou.Elements.LastOrDefault.Add(ScoreItem)
