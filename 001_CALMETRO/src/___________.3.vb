@@ -169,9 +169,8 @@ Public Class 申請書作成画面_委任状
                     ' Dates are matched by row number, not by person, so a date entered on row 3
                     ' stays on whichever applicant now lands on row 3. Only numbers present in
                     ' both lists are taken, so the lookup below always finds its item.
-                    For Each inpPou In (From x In .GetValues() Where (From y In items Select y.番号).Contains(x.番号))
-                        Dim salePou As 委任状_委任者 = inpPou
-                        items.FirstOrDefault(Function(x) x.番号.Value = salePou.番号.Value).日付 = inpPou.日付
+                    For Each 委任者 In (From x In .GetValues() Where (From y In items Select y.番号).Contains(x.番号))
+                        items.FirstOrDefault(Function(x) x.番号.Value = 委任者.番号.Value).日付 = 委任者.日付
                     Next
                     .SetValues(items)
                     .ResetControls()
