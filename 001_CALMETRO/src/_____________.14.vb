@@ -468,26 +468,26 @@ Partial Public Class 申請書データ読込ダイアログ
                         ElseIf _申請書.基本情報.申請書種別 = 2 Then
                             ' Form type 2 is relied on to mean that _申請書 is a 申請書_中間検査申請書. Any
                             ' other object here raises InvalidCastException.
-                            Dim mydocre As 申請書_中間検査申請書 = _申請書
+                            Dim 中間検査申請書 As 申請書_中間検査申請書 = _申請書
                             Dim builds = _申請書.基本情報.区分
                             If builds = 区分.建築物 Then
-                                mydocre.中間検査申請書.第一面.検査を申請する建築物等.建築物 = True
+                                中間検査申請書.中間検査申請書.第一面.検査を申請する建築物等.建築物 = True
                             ElseIf builds = 区分.昇降機 Then
-                                mydocre.中間検査申請書.第一面.検査を申請する建築物等.建築設備_昇降機 = True
+                                中間検査申請書.中間検査申請書.第一面.検査を申請する建築物等.建築設備_昇降機 = True
                             ElseIf builds = 区分.工作物 Then
-                                mydocre.中間検査申請書.第一面.検査を申請する建築物等.工作物_法第88条第1項 = True
+                                中間検査申請書.中間検査申請書.第一面.検査を申請する建築物等.工作物_法第88条第1項 = True
                             ElseIf builds = 区分.工作物２ Then
-                                mydocre.中間検査申請書.第一面.検査を申請する建築物等.工作物_法第88条第2項 = True
+                                中間検査申請書.中間検査申請書.第一面.検査を申請する建築物等.工作物_法第88条第2項 = True
                             ElseIf builds = 区分.昇降機以外の建築設備 Then
-                                mydocre.中間検査申請書.第一面.検査を申請する建築物等.建築設備_昇降機以外 = True
+                                中間検査申請書.中間検査申請書.第一面.検査を申請する建築物等.建築設備_昇降機以外 = True
                             End If
-                            mydocre.中間検査申請書.第三面.検査機関 = CInt(GlobalConst.検査機関.当機関).ToString("D")
+                            中間検査申請書.中間検査申請書.第三面.検査機関 = CInt(GlobalConst.検査機関.当機関).ToString("D")
                             ' The organization and the representative are joined by a full-width
                             ' space into a single field.
-                            mydocre.中間検査申請書.第三面.確認済証交付者 =
+                            中間検査申請書.中間検査申請書.第三面.確認済証交付者 =
                                 AppSettings.UserConfig.Organization & "　" & AppSettings.UserConfig.Representative
                             '委任状に反映
-                            mydocre.委任状.委任する業務.中間検査申請業務 = True
+                            中間検査申請書.委任状.委任する業務.中間検査申請業務 = True
 
                         ElseIf _申請書.基本情報.申請書種別 = 3 Then
                             Dim mydocre As 申請書_完了検査申請書 = _申請書
