@@ -203,8 +203,7 @@ Public Class ObsoleteManager
     Public Shared Function CompareVersion(dataVersion As String, checkVersion As String) As Integer
         Dim version As New Version(dataVersion)
         Dim version2 As New Version(checkVersion)
-        Dim r = version.CompareTo(version2)
-        Return r
+        Return version.CompareTo(version2)
     End Function
 
     ''' <summary>
