@@ -247,8 +247,7 @@ Public Class マスタ登録ダイアログ_工事施工者
     ''' <returns>XElement</returns>
     ''' <remarks></remarks>
     Private Function XmlFileLoad() As XElement
-        Dim element As XElement = XElement.Load(Me._FilePath)
-        Return element
+        Return XElement.Load(Me._FilePath)
     End Function
 
     ''' <summary>
