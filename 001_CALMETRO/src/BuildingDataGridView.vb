@@ -241,7 +241,7 @@ Public Class BuildingDataGridView
 
 
         '並び順に沿った行ヘッダを表示するため再描写
-        CType(Me, DataGridView).Refresh()
+        Me.Refresh()
     End Sub
 
     ''' <summary>
@@ -303,7 +303,7 @@ Public Class BuildingDataGridView
             Next
 
             '並び順に沿った行ヘッダを表示するため再描写
-            CType(Me, DataGridView).Refresh()
+            Me.Refresh()
 
             Return True
         Else
@@ -351,7 +351,7 @@ Public Class BuildingDataGridView
         Me.Sort(_SortColumn, System.ComponentModel.ListSortDirection.Ascending)
 
         '並び順に沿った行ヘッダを表示するため再描写
-        CType(Me, DataGridView).Refresh()
+        Me.Refresh()
 
         Return True
     End Function
@@ -394,7 +394,7 @@ Public Class BuildingDataGridView
         Me.Sort(_SortColumn, System.ComponentModel.ListSortDirection.Ascending)
 
         '並び順に沿った行ヘッダを表示するため再描写
-        CType(Me, DataGridView).Refresh()
+        Me.Refresh()
 
         Return True
     End Function
