@@ -295,7 +295,7 @@ Partial Public Class 申請書作成画面_確認申請書_建築物_第三面
             Using dialog = New 用途区分複数選択ダイアログ()
                 ' The category label and the summary text are both replaced only on OK. Cancel
                 ' leaves both as they were.
-                If dialog.ShowDialog(CType(Me, System.Windows.Forms.IWin32Window)) = DialogResult.OK Then
+                If dialog.ShowDialog(Me) = DialogResult.OK Then
                     Me.Label_主要用途_区分.Text = dialog.Selected用途区分
                     Me.TextBox_主要用途_概要.Text = dialog.Selected用途概要
                 End If
