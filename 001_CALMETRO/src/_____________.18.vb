@@ -459,8 +459,8 @@ Partial Public Class 申請書データ読込ダイアログ
         ' share one fixed-width sortable format, and every 申請書 needs both elements.
         Dim 最新申請書 = XDocument.Load(Path.Combine(AppSettings.GetJALMETROConfigValue("DataPath"), "申請書インデックス.xml")).
             XPathSelectElements(String.Format("//物件[物件ID='{0}']/申請書", 物件ID)).
-            OrderByDescending(Function(x) CStr(x.Element(XName.Get("登録日時")).Value)).
-            ThenByDescending(Function(x) CStr(x.Element(XName.Get("編集日時")).Value)).
+            OrderByDescending(Function(x) x.Element(XName.Get("登録日時")).Value).
+            ThenByDescending(Function(x) x.Element(XName.Get("編集日時")).Value).
             FirstOrDefault()
         If 最新申請書 Is Nothing Then
             ' No match returns an empty ID. The path built from it then names no file, so the
