@@ -95,7 +95,7 @@ Public Class マスタ登録ダイアログ_建築設備の設計に関し意見
                             Where (String.IsNullOrEmpty(TaskName) OrElse Repeater.Element(TaskName).Value = "1") Select Repeater
             For Each TaskElement In tasks
                 ' An entry whose text is empty in every child is a placeholder. It is not listed.
-                Dim StringValue As String = CType(TaskElement.Value, String)
+                Dim StringValue As String = TaskElement.Value
                 If Not String.IsNullOrEmpty(StringValue) Then
                     With RegisteredDataGridView
                         .Rows.Add()
@@ -223,7 +223,7 @@ Public Class マスタ登録ダイアログ_建築設備の設計に関し意見
                     ' Grid numbers count only entries whose 建築物 flag is "1". The loop counts those
                     ' entries while index counts every child element. Example: with flags 0, 1, 1
                     ' and grid No. 2, the match comes on the third element, so targetIndex = 3.
-                    If CType(mainElement.Descendants("建築物").Value, String) = "1" Then
+                    If mainElement.Descendants("建築物").Value = "1" Then
                         '対象区分加算'
                         elementCount += 1
                     End If
