@@ -140,13 +140,13 @@ Public Class ObsoleteManager
                 name = name.Replace("計画変更確認申請書", "計画変更通知書")
             End If
             ' For 申請書種別 5 the date label keeps "申請日".
-            If name.IndexOf("申請日") >= 0 AndAlso 申請書種別 <> 5 Then
+            If name.IndexOf("申請日") >= 0 AndAlso 申請書種別 <> GlobalConst.申請書種別.仮使用認定申請書 Then
                 name = name.Replace("申請日", "通知日")
             End If
             ' "申請者" becomes "申請者官職" for 申請書種別 5 and "通知者官職" otherwise. "会社名" is renamed only in
             ' names that also contain "申請者".
             If name.IndexOf("申請者") >= 0 Then
-                If 申請書種別 = 5 Then
+                If 申請書種別 = GlobalConst.申請書種別.仮使用認定申請書 Then
                     name = name.Replace("申請者", "申請者官職")
                 Else
                     name = name.Replace("申請者", "通知者官職")
@@ -223,7 +223,7 @@ Public Class ObsoleteManager
         If CompareVersion(version, "1.2.0.14") < 0 Then
             ' Only these kinds are cast to 申請書_確認申請書_建築物. The DirectCast throws for any other
             ' entity type.
-            If entity.基本情報.区分 = 1 AndAlso (entity.基本情報.申請書種別 = 1 OrElse entity.基本情報.申請書種別 = 4) Then
+            If entity.基本情報.区分 = 1 AndAlso (entity.基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書 OrElse entity.基本情報.申請書種別 = GlobalConst.申請書種別.計画変更確認申請書) Then
                 Dim entity_建築物 = DirectCast(entity, 申請書_確認申請書_建築物)
                 ' Numbers are cleared first so that the conversion below fills them from the
                 ' displayed persons' 資格 instead of keeping the old values.
@@ -249,7 +249,7 @@ Public Class ObsoleteManager
         'Ver 1.2.0.25 より
         '構造計算適合性判定の対象規模の判定が必要な申請項目の追加による修正
         If CompareVersion(version, "1.2.0.25") < 0 Then
-            If entity.基本情報.区分 = 1 AndAlso (entity.基本情報.申請書種別 = 1 OrElse entity.基本情報.申請書種別 = 4) Then
+            If entity.基本情報.区分 = 1 AndAlso (entity.基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書 OrElse entity.基本情報.申請書種別 = GlobalConst.申請書種別.計画変更確認申請書) Then
                 Dim entity_建築物 = DirectCast(entity, 申請書_確認申請書_建築物)
                 ' Clearing first means each list ends with at most one entry, built from the old
                 ' single field.

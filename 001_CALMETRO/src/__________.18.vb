@@ -28,7 +28,7 @@ Public Class 入力フォーム_階概要
             '「変更概要」の表示制御
             If Me._申請書_確認申請書_建築物 IsNot Nothing AndAlso
                Me._申請書_確認申請書_建築物.基本情報 IsNot Nothing AndAlso
-               Me._申請書_確認申請書_建築物.基本情報.申請書種別 = 4 Then
+               Me._申請書_確認申請書_建築物.基本情報.申請書種別 = GlobalConst.申請書種別.計画変更確認申請書 Then
                 Me.Label_変更概要.Visible = True
                 Me.TextBox_変更概要.Visible = True
                 Me.Label_変更概要_説明.Visible = True

@@ -71,7 +71,7 @@ Partial Public Class 申請書データ読込ダイアログ
 
                     ' For 区分 1, 申請書種別 2 and 3 drop the same three tabs that the other 区分 always
                     ' drop.
-                    If _申請書.基本情報.申請書種別 = 2 OrElse _申請書.基本情報.申請書種別 = 3 Then
+                    If _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.中間検査申請書 OrElse _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.完了検査申請書 Then
                         TabControl.TabPages.Remove(Me.TabPage_性能評価物件読込)
                         TabControl.TabPages.Remove(Me.TabPage_省エネ計画書物件選択)
                         TabControl.TabPages.Remove(Me.TabPage_申プロデータ読込)

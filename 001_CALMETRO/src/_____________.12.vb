@@ -16,7 +16,7 @@ Partial Public Class 申請書データ読込ダイアログ
     ''' completion application built from intermediate data.
     ''' </summary>
     Public Sub DecisionProgress(ByVal 元データコード As 申請書データ読込ダイアログ.DataCodeEnum, Optional FromExcel As Boolean = False, Optional myDoc As System.Xml.Linq.XElement = Nothing)
-        If _申請書.基本情報.申請書種別 = 1 OrElse _申請書.基本情報.申請書種別 = 4 Then
+        If _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書 OrElse _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.計画変更確認申請書 Then
             If _申請書.基本情報.区分 = 1 Then
                 '検査経過は3行まで
                 With CType(_申請書, Entity.申請書_確認申請書_建築物).確認申請書_建築物.第三面
@@ -56,7 +56,7 @@ Partial Public Class 申請書データ読込ダイアログ
                 Loop
             End If
 
-        ElseIf _申請書.基本情報.申請書種別 = 2 Then
+        ElseIf _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.中間検査申請書 Then
             ' Type 2 is expected to hold a 申請書_中間検査申請書. Any other object throws
             ' InvalidCastException on this assignment.
             Dim 中間検査申請書 As Entity.申請書_中間検査申請書 = _申請書
@@ -160,7 +160,7 @@ Partial Public Class 申請書データ読込ダイアログ
 
             End Select
 
-        ElseIf _申請書.基本情報.申請書種別 = 3 Then
+        ElseIf _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.完了検査申請書 Then
             With CType(_申請書, Entity.申請書_完了検査申請書)
                 Select Case 元データコード
                     ' Confirmation data carries no inspection history, so nothing is changed here.
@@ -228,7 +228,7 @@ Partial Public Class 申請書データ読込ダイアログ
     ''' Every branch returns right after setting its marks.
     ''' </summary>
     Public Sub InputProgressCheck(ByVal 元データコード As 申請書データ読込ダイアログ.DataCodeEnum)
-        If _申請書.基本情報.申請書種別 = 1 OrElse _申請書.基本情報.申請書種別 = 4 Then
+        If _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書 OrElse _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.計画変更確認申請書 Then
             If _申請書.基本情報.区分 = 1 Then
                 With CType(_申請書, Entity.申請書_確認申請書_建築物).確認申請書_建築物.第三面
                     ' "1" only when CheckInspectionProgress finds content in the padded list.
@@ -277,7 +277,7 @@ Partial Public Class 申請書データ読込ダイアログ
                 Return
             End If
 
-        ElseIf _申請書.基本情報.申請書種別 = 2 Then
+        ElseIf _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.中間検査申請書 Then
             Dim 中間検査申請書 As Entity.申請書_中間検査申請書 = _申請書
             Select Case 元データコード
                 ' Confirmation data has no earlier intermediate inspections, so the history mark
@@ -303,7 +303,7 @@ Partial Public Class 申請書データ読込ダイアログ
                     End If
             End Select
             Return
-        ElseIf _申請書.基本情報.申請書種別 = 3 Then
+        ElseIf _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.完了検査申請書 Then
             With CType(_申請書, Entity.申請書_完了検査申請書)
                 Select Case 元データコード
                     ' Completion built from confirmation data has no inspection history to mark.

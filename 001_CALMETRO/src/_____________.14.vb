@@ -67,7 +67,7 @@ Partial Public Class 申請書データ読込ダイアログ
         ' form. Otherwise a definition file for the pair of kinds drives the mapping.
         If Get区分名(_申請書.基本情報.区分) = pBuilding Then
 
-            If _申請書.基本情報.申請書種別 = 1 OrElse _申請書.基本情報.申請書種別 = 4 Then
+            If _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書 OrElse _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.計画変更確認申請書 Then
 
                 Dim infoBuilding As String = String.Empty
                 ' The current name of the building or structure is kept here and written back
@@ -84,7 +84,7 @@ Partial Public Class 申請書データ読込ダイアログ
 
                 ' A confirmation source loaded into a plan-change form drops its own 計画変更 and
                 ' 委任する業務. The current values of those parts are then kept.
-                If _申請書.基本情報.申請書種別 = 4 AndAlso documentType = 1 Then
+                If _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.計画変更確認申請書 AndAlso documentType = 1 Then
                     '確認済証交付予定日を制御している第1面のコードをどこかの場所で削除する
                     myDoc.Descendants("第一面").Elements("計画変更").Remove()
                     '委任状の第2面の「確認済証交付予定日」を参照しているコードをどこかの場所で削除する。
@@ -92,7 +92,7 @@ Partial Public Class 申請書データ読込ダイアログ
                 End If
 
                 '計画変更と委任する業務を取り込まない
-                If _申請書.基本情報.申請書種別 = 1 AndAlso documentType = 4 Then
+                If _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書 AndAlso documentType = 4 Then
                     ' A plan-change source loaded into a confirmation form drops the
                     ' plan-change-only parts. The XML axis calls used here do nothing when a node
                     ' is missing.
@@ -225,8 +225,8 @@ Partial Public Class 申請書データ読込ダイアログ
                     CType(_申請書, 申請書_確認申請書_工作物2).築造計画概要書.見取図_配置図.配置図.一時ファイルフラグ = fThumbnailDeleteFlg2
                 End If
 
-            ElseIf _申請書.基本情報.申請書種別 = 2 OrElse
-               _申請書.基本情報.申請書種別 = 3 Then
+            ElseIf _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.中間検査申請書 OrElse
+               _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.完了検査申請書 Then
 
                 ' Example name: Get申請書種別名(1, 2) & "_" & Get区分名(kind) & "取込.xml" in the template
                 ' folder. This definition maps a confirmation or plan-change source onto an
@@ -247,9 +247,9 @@ Partial Public Class 申請書データ読込ダイアログ
                     Dim infoBuilding2 As String = String.Empty
 
                     If Not importMode Then
-                        If _申請書.基本情報.申請書種別 = 2 Then
+                        If _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.中間検査申請書 Then
                             infoBuilding2 = CType(_申請書, 申請書_中間検査申請書).中間検査申請書.第二面.備考.建築物の名称又は工作物の名称又は工事名
-                        ElseIf _申請書.基本情報.申請書種別 = 3 Then
+                        ElseIf _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.完了検査申請書 Then
                             infoBuilding2 = CType(_申請書, 申請書_完了検査申請書).完了検査申請書.第二面.備考.建築物の名称又は工作物の名称又は工事名
                         End If
                     End If
@@ -258,15 +258,15 @@ Partial Public Class 申請書データ読込ダイアログ
 
                     '取込以外の場合復元
                     If Not importMode Then
-                        If _申請書.基本情報.申請書種別 = 2 Then
+                        If _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.中間検査申請書 Then
                             CType(_申請書, 申請書_中間検査申請書).中間検査申請書.第二面.備考.建築物の名称又は工作物の名称又は工事名 = infoBuilding2
-                        ElseIf _申請書.基本情報.申請書種別 = 3 Then
+                        ElseIf _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.完了検査申請書 Then
                             CType(_申請書, 申請書_完了検査申請書).完了検査申請書.第二面.備考.建築物の名称又は工作物の名称又は工事名 = infoBuilding2
                         End If
                     ElseIf isNewImport Then
-                        If _申請書.基本情報.申請書種別 = 2 Then
+                        If _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.中間検査申請書 Then
                             CType(_申請書, 申請書_中間検査申請書).中間検査申請書.第二面.備考.建築物の名称又は工作物の名称又は工事名 = _申請書.基本情報.物件名
-                        ElseIf _申請書.基本情報.申請書種別 = 3 Then
+                        ElseIf _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.完了検査申請書 Then
                             CType(_申請書, 申請書_完了検査申請書).完了検査申請書.第二面.備考.建築物の名称又は工作物の名称又は工事名 = _申請書.基本情報.物件名
                         End If
                     End If
@@ -284,7 +284,7 @@ Partial Public Class 申請書データ読込ダイアログ
                 ElseIf documentType = 2 Then
 
                     '中間検査申請書を取込む
-                    If _申請書.基本情報.申請書種別 = 2 Then
+                    If _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.中間検査申請書 Then
                         Dim infoBuilding3 As String = String.Empty
                         If Not importMode Then
                             infoBuilding3 = CType(_申請書, 申請書_中間検査申請書).中間検査申請書.第二面.備考.建築物の名称又は工作物の名称又は工事名
@@ -308,7 +308,7 @@ Partial Public Class 申請書データ読込ダイアログ
                             InputProgressCheck(DataCodeEnum.中間検査)
                         End If
 
-                    ElseIf _申請書.基本情報.申請書種別 = 3 Then
+                    ElseIf _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.完了検査申請書 Then
                         Dim fname1 As String = Path.Combine(AppSettings.GetTemplatePath(), Get申請書種別名(1, _申請書.基本情報.申請書種別) & "_中間検査取込.xml")
 
 
@@ -356,7 +356,7 @@ Partial Public Class 申請書データ読込ダイアログ
 
                 ElseIf documentType = 3 Then
 
-                    If _申請書.基本情報.申請書種別 = 3 Then
+                    If _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.完了検査申請書 Then
                         Dim infoBuilding6 As String = String.Empty
                         If Not importMode Then
                             infoBuilding6 = CType(_申請書, 申請書_完了検査申請書).完了検査申請書.第二面.備考.建築物の名称又は工作物の名称又は工事名
@@ -370,7 +370,7 @@ Partial Public Class 申請書データ読込ダイアログ
                             CType(_申請書, 申請書_完了検査申請書).完了検査申請書.第二面.備考.建築物の名称又は工作物の名称又は工事名 = _申請書.基本情報.物件名
                         End If
 
-                    ElseIf _申請書.基本情報.申請書種別 = 2 Then
+                    ElseIf _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.中間検査申請書 Then
                         Dim fname1 As String = Path.Combine(AppSettings.GetTemplatePath(), Get申請書種別名(1, _申請書.基本情報.申請書種別) & "_完了検査取込.xml")
 
 
@@ -398,7 +398,7 @@ Partial Public Class 申請書データ読込ダイアログ
                     End If
                 End If
 
-            ElseIf _申請書.基本情報.申請書種別 = 5 Then
+            ElseIf _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.仮使用認定申請書 Then
                 ' Source type 3 matches no Case below, so fname1 stays the template folder path.
                 ' File.Exists returns False for a folder, so the missing-definition message is
                 ' shown.
@@ -437,9 +437,9 @@ Partial Public Class 申請書データ読込ダイアログ
             If importMode Then
                 Select Case documentType
                     Case 1, 4
-                        If _申請書.基本情報.申請書種別 = 1 OrElse _申請書.基本情報.申請書種別 = 4 Then
+                        If _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書 OrElse _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.計画変更確認申請書 Then
                             If documentType = 1 Then
-                                If _申請書.基本情報.申請書種別 = 4 Then
+                                If _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.計画変更確認申請書 Then
                                     ' Only a confirmation source loaded into a plan-change form
                                     ' gets its plan-change issuer filled in. For a plan-change
                                     ' source, its own 計画変更 is left as loaded.
@@ -465,7 +465,7 @@ Partial Public Class 申請書データ読込ダイアログ
                                     keikakuHenkou.確認済証交付者_機関名 = AppSettings.UserConfig.Organization
                                 End If
                             End If
-                        ElseIf _申請書.基本情報.申請書種別 = 2 Then
+                        ElseIf _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.中間検査申請書 Then
                             ' Form type 2 is relied on to mean that _申請書 is a 申請書_中間検査申請書. Any
                             ' other object here raises InvalidCastException.
                             Dim 中間検査申請書 As 申請書_中間検査申請書 = _申請書
@@ -489,7 +489,7 @@ Partial Public Class 申請書データ読込ダイアログ
                             '委任状に反映
                             中間検査申請書.委任状.委任する業務.中間検査申請業務 = True
 
-                        ElseIf _申請書.基本情報.申請書種別 = 3 Then
+                        ElseIf _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.完了検査申請書 Then
                             Dim mydocre As 申請書_完了検査申請書 = _申請書
                             Dim builds = _申請書.基本情報.区分
                             If builds = 区分.建築物 Then
@@ -509,7 +509,7 @@ Partial Public Class 申請書データ読込ダイアログ
                             '委任状に反映
                             mydocre.委任状.委任する業務.完了検査申請業務 = True
 
-                        ElseIf _申請書.基本情報.申請書種別 = 5 Then
+                        ElseIf _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.仮使用認定申請書 Then
                             Dim mydocre As 申請書_仮使用認定申請書 = _申請書
                             Dim builds = _申請書.基本情報.区分
                             If builds = 区分.建築物 Then

@@ -21,7 +21,7 @@ Partial Public Class 申請書データ読込ダイアログ
         End If
 
         '申請書種別によるチェック
-        If _申請書.基本情報.申請書種別 = 1 OrElse _申請書.基本情報.申請書種別 = 4 Then
+        If _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書 OrElse _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.計画変更確認申請書 Then
             '計画通知、着工通知
             If (title = GlobalConst.Get検査業務名(2)) OrElse (title = GlobalConst.Get検査業務名(3)) Then
                 MessageBox.Show("指定したEXCELファイルが読み込み対象ではありません。" + vbCrLf + "確認申請書のEXCELファイルのみ読み込むことができます。", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -31,7 +31,7 @@ Partial Public Class 申請書データ読込ダイアログ
                 MessageBox.Show("指定したEXCELファイルと区分が一致しません。" + vbCrLf + "区分が同一のEXCELファイルのみ読み込むことができます。", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return False
             End If
-        ElseIf _申請書.基本情報.申請書種別 = 2 Then
+        ElseIf _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.中間検査申請書 Then
             '確認中間
             If (title = GlobalConst.Get検査業務名(3)) Then
                 MessageBox.Show("指定したEXCELファイルが読み込み対象ではありません。" + vbCrLf + "確認申請書又は中間検査申請書のEXCELファイルのみ読み込むことができます。", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -43,7 +43,7 @@ Partial Public Class 申請書データ読込ダイアログ
                 MessageBox.Show("指定したEXCELファイルと区分が一致しません。" + vbCrLf + "区分が同一のEXCELファイルのみ読み込むことができます。", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return False
             End If
-        ElseIf _申請書.基本情報.申請書種別 = 3 Then
+        ElseIf _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.完了検査申請書 Then
             '完了検査
             If (title <> GlobalConst.Get検査業務名(2)) AndAlso (title <> GlobalConst.Get検査業務名(3)) Then
                 If title <> GlobalConst.Get区分名(_申請書.基本情報.区分) Then

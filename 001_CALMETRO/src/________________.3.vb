@@ -12,7 +12,7 @@ Public Class 入力フォーム_建築物独立部分概要
             If _申請書_確認申請書_建築物 IsNot Nothing AndAlso _申請書_確認申請書_建築物.基本情報 IsNot Nothing Then
                 ' Only 申請書種別 4 shows the change summary fields. Any other value, or a missing
                 ' 基本情報, hides them.
-                If _申請書_確認申請書_建築物.基本情報.申請書種別 = 4 Then
+                If _申請書_確認申請書_建築物.基本情報.申請書種別 = GlobalConst.申請書種別.計画変更確認申請書 Then
                     '棟の変更概要（建築物）入力欄を表示
                     Label_変更概要.Visible = True
                     TextBox_変更概要.Visible = True

@@ -33,7 +33,7 @@ Public Class 申請書作成画面_確認申請書_工作物2_第二面
         申請書_確認申請書_工作物2 = entity
 
         '申請種別によって「計画変更概要」の「表示/非表示」を切り替え
-        If 申請書_確認申請書_工作物2.基本情報.申請書種別 = 4 Then
+        If 申請書_確認申請書_工作物2.基本情報.申請書種別 = GlobalConst.申請書種別.計画変更確認申請書 Then
             ' 申請書種別 4 shows the change summary. The remarks box then drops its bottom margin from
             ' 30 to 10 so the summary label sits right below it.
             Label_変更概要.Visible = True
@@ -489,7 +489,7 @@ Public Class 申請書作成画面_確認申請書_工作物2_第二面
 
             If Event_Preview IsNot Nothing Then
                 ' 申請書種別 1 (確認申請書) previews as 確認申請書; any other value as 計画変更確認申請書.
-                Event_Preview.Invoke(AddressOf GetReport, If(申請書_確認申請書_工作物2.基本情報.申請書種別 = 1, GlobalConst.申請書出力種別.確認申請書, GlobalConst.申請書出力種別.計画変更確認申請書))
+                Event_Preview.Invoke(AddressOf GetReport, If(申請書_確認申請書_工作物2.基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書, GlobalConst.申請書出力種別.確認申請書, GlobalConst.申請書出力種別.計画変更確認申請書))
             End If
 
         Catch ex As Exception

@@ -105,7 +105,7 @@ Public Class 申請書作成画面_確認申請書_工作物2_第一面
             申請書_確認申請書_工作物2.確認申請書_工作物2.第一面.その他の申請者 = 入力フォーム_その他の申請者.GetValues()
 
             ' 申請書種別 1 (確認申請書) previews as 確認申請書; any other value as 計画変更確認申請書.
-            If (Event_Preview IsNot Nothing) Then Event_Preview.Invoke(AddressOf GetReport, If(_申請書_確認申請書_工作物2.基本情報.申請書種別 = 1, _
+            If (Event_Preview IsNot Nothing) Then Event_Preview.Invoke(AddressOf GetReport, If(_申請書_確認申請書_工作物2.基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書, _
                                                                                  GlobalConst.申請書出力種別.確認申請書, _
                                                                                  GlobalConst.申請書出力種別.計画変更確認申請書))
         Catch ex As Exception

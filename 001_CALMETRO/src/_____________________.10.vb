@@ -124,7 +124,7 @@ Partial Public Class 申請書作成画面_確認申請書_建築物_第三面
         Try
             Save_建築物及びその敷地に関する事項()
             ' 申請書種別 1 (確認申請書) previews as 確認申請書; any other value as 計画変更確認申請書.
-            If Event_Preview IsNot Nothing Then Event_Preview.Invoke(AddressOf GetReport, If(_申請書_確認申請書_建築物.基本情報.申請書種別 = 1, GlobalConst.申請書出力種別.確認申請書, GlobalConst.申請書出力種別.計画変更確認申請書))
+            If Event_Preview IsNot Nothing Then Event_Preview.Invoke(AddressOf GetReport, If(_申請書_確認申請書_建築物.基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書, GlobalConst.申請書出力種別.確認申請書, GlobalConst.申請書出力種別.計画変更確認申請書))
         Catch ex As Exception
             OnError(ex, True)
         End Try

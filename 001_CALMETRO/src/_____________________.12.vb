@@ -325,7 +325,7 @@ Public Class 申請書作成画面_確認申請書_建築物_第二面
 
             If Event_Preview IsNot Nothing Then
                 ' 申請書種別 1 (確認申請書) previews as 確認申請書; any other value as 計画変更確認申請書.
-                Event_Preview(AddressOf GetReport, If(Me.申請書_確認申請書_建築物.基本情報.申請書種別 = 1, GlobalConst.申請書出力種別.確認申請書, GlobalConst.申請書出力種別.計画変更確認申請書))
+                Event_Preview(AddressOf GetReport, If(Me.申請書_確認申請書_建築物.基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書, GlobalConst.申請書出力種別.確認申請書, GlobalConst.申請書出力種別.計画変更確認申請書))
             End If
 
         Catch ex As Exception

@@ -378,7 +378,7 @@ Public Class 申請書作成画面_確認申請書_建築物_第四面
             If Not Event_Preview Is Nothing Then
                 ' 申請書種別 1 (確認申請書) previews as 確認申請書; any other value as 計画変更確認申請書.
                 Event_Preview.Invoke(AddressOf GetReport,
-                                     If(_申請書_確認申請書_建築物.基本情報.申請書種別 = 1,
+                                     If(_申請書_確認申請書_建築物.基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書,
                                         GlobalConst.申請書出力種別.確認申請書,
                                         GlobalConst.申請書出力種別.計画変更確認申請書))
             End If

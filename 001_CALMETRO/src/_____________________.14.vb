@@ -132,7 +132,7 @@ Public Class 申請書作成画面_確認申請書_昇降機_第一面
             Me.申請書_確認申請書_昇降機.確認申請書_昇降機.第一面.その他の申請者 = Me.入力フォーム_その他の申請者.GetValues()
             If Me.Event_Preview IsNot Nothing Then
                 ' 申請書種別 1 (確認申請書) previews as 確認申請書; any other value as 計画変更確認申請書.
-                Event_Preview.Invoke(AddressOf GetReport, If(Me._申請書_確認申請書_昇降機.基本情報.申請書種別 = 1,
+                Event_Preview.Invoke(AddressOf GetReport, If(Me._申請書_確認申請書_昇降機.基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書,
                                                                                      GlobalConst.申請書出力種別.確認申請書,
                                                                                      GlobalConst.申請書出力種別.計画変更確認申請書
                                                                                      ))

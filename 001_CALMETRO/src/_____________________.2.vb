@@ -92,7 +92,7 @@ Public Class 申請書作成画面_確認申請書_工作物_第一面
             申請書_確認申請書_工作物.確認申請書_工作物.第一面.その他の申請者 = 入力フォーム_その他の申請者.GetValues
             If Me.Event_Preview IsNot Nothing Then
                 ' 申請書種別 1 (確認申請書) previews as 確認申請書; any other value as 計画変更確認申請書.
-                Event_Preview.Invoke(AddressOf GetReport, If(_申請書_確認申請書_工作物.基本情報.申請書種別 = 1, GlobalConst.申請書出力種別.確認申請書, GlobalConst.申請書出力種別.計画変更確認申請書))
+                Event_Preview.Invoke(AddressOf GetReport, If(_申請書_確認申請書_工作物.基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書, GlobalConst.申請書出力種別.確認申請書, GlobalConst.申請書出力種別.計画変更確認申請書))
             End If
         Catch ex As Exception
             OnError(ex, True)

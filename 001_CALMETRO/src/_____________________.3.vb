@@ -17,7 +17,7 @@ Public Class 申請書作成画面_確認申請書_工作物_第二面
         ' Only when 申請書種別 is 4 are the change-summary label and box shown. The remarks box then
         ' takes a bottom margin of 10 instead of the designer's 30, so the two boxes sit close
         ' together.
-        If 申請書_確認申請書_工作物.基本情報.申請書種別 = 4 Then
+        If 申請書_確認申請書_工作物.基本情報.申請書種別 = GlobalConst.申請書種別.計画変更確認申請書 Then
             Label_変更概要.Visible = True
             TextBox_変更概要.Visible = True
             TextBox_備考.Margin = New Padding(6, 0, 3, 10)
@@ -357,7 +357,7 @@ Public Class 申請書作成画面_確認申請書_工作物_第二面
             Call GetValues_築造主等の概要()
 
             ' 申請書種別 1 (確認申請書) previews as 確認申請書; any other value as 計画変更確認申請書.
-            If Event_Preview IsNot Nothing Then Event_Preview.Invoke(AddressOf GetReport, If(申請書_確認申請書_工作物.基本情報.申請書種別 = 1, GlobalConst.申請書出力種別.確認申請書, GlobalConst.申請書出力種別.計画変更確認申請書))
+            If Event_Preview IsNot Nothing Then Event_Preview.Invoke(AddressOf GetReport, If(申請書_確認申請書_工作物.基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書, GlobalConst.申請書出力種別.確認申請書, GlobalConst.申請書出力種別.計画変更確認申請書))
 
         Catch ex As Exception
             OnError(ex, True)

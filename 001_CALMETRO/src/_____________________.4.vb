@@ -156,7 +156,7 @@ Public Class 申請書作成画面_確認申請書_建築物_第一面
 
             If Event_Preview IsNot Nothing Then
                 '呼び出し元のプレビュー処理をよぶ
-                Event_Preview.Invoke(AddressOf GetReport, If(Me._申請書_確認申請書_建築物.基本情報.申請書種別 = 1, GlobalConst.申請書出力種別.確認申請書, GlobalConst.申請書出力種別.計画変更確認申請書))
+                Event_Preview.Invoke(AddressOf GetReport, If(Me._申請書_確認申請書_建築物.基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書, GlobalConst.申請書出力種別.確認申請書, GlobalConst.申請書出力種別.計画変更確認申請書))
             End If
 
 

@@ -59,7 +59,7 @@ Partial Public Class 申請書作成画面_確認申請書_建築物_第三面
         Me.入力フォーム_特定工程終了予定年月日.Event_特定工程有無チェック_CheckChanged = AddressOf Me.Event_特定工程有無変更
 
         ' 変更申請の場合
-        If 申請書_確認申請書_建築物.基本情報.申請書種別.Value = 4 Then
+        If 申請書_確認申請書_建築物.基本情報.申請書種別.Value = GlobalConst.申請書種別.計画変更確認申請書 Then
             ' Type 4 is the change application, the only type that shows the change summary.
             Me.Label_変更概要.Visible = True
             Me.TextBox_変更概要.Visible = True
