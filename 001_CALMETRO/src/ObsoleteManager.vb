@@ -223,7 +223,7 @@ Public Class ObsoleteManager
         If CompareVersion(version, "1.2.0.14") < 0 Then
             ' Only these kinds are cast to 申請書_確認申請書_建築物. The DirectCast throws for any other
             ' entity type.
-            If entity.基本情報.区分 = 1 AndAlso (entity.基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書 OrElse entity.基本情報.申請書種別 = GlobalConst.申請書種別.計画変更確認申請書) Then
+            If entity.基本情報.区分 = GlobalConst.区分.建築物 AndAlso (entity.基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書 OrElse entity.基本情報.申請書種別 = GlobalConst.申請書種別.計画変更確認申請書) Then
                 Dim entity_建築物 = DirectCast(entity, 申請書_確認申請書_建築物)
                 ' Numbers are cleared first so that the conversion below fills them from the
                 ' displayed persons' 資格 instead of keeping the old values.
@@ -249,7 +249,7 @@ Public Class ObsoleteManager
         'Ver 1.2.0.25 より
         '構造計算適合性判定の対象規模の判定が必要な申請項目の追加による修正
         If CompareVersion(version, "1.2.0.25") < 0 Then
-            If entity.基本情報.区分 = 1 AndAlso (entity.基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書 OrElse entity.基本情報.申請書種別 = GlobalConst.申請書種別.計画変更確認申請書) Then
+            If entity.基本情報.区分 = GlobalConst.区分.建築物 AndAlso (entity.基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書 OrElse entity.基本情報.申請書種別 = GlobalConst.申請書種別.計画変更確認申請書) Then
                 Dim entity_建築物 = DirectCast(entity, 申請書_確認申請書_建築物)
                 ' Clearing first means each list ends with at most one entry, built from the old
                 ' single field.

@@ -17,7 +17,7 @@ Partial Public Class 申請書データ読込ダイアログ
     ''' </summary>
     Public Sub DecisionProgress(ByVal 元データコード As 申請書データ読込ダイアログ.DataCodeEnum, Optional FromExcel As Boolean = False, Optional myDoc As System.Xml.Linq.XElement = Nothing)
         If _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書 OrElse _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.計画変更確認申請書 Then
-            If _申請書.基本情報.区分 = 1 Then
+            If _申請書.基本情報.区分 = GlobalConst.区分.建築物 Then
                 '検査経過は3行まで
                 With CType(_申請書, Entity.申請書_確認申請書_建築物).確認申請書_建築物.第三面
                     ' Pads to at least three rows. Longer lists are left untouched.
@@ -28,7 +28,7 @@ Partial Public Class 申請書データ読込ダイアログ
                         .許可_認定等.Add(New Entity.許可_認定等)
                     Loop
                 End With
-            ElseIf _申請書.基本情報.区分 = 4 Then
+            ElseIf _申請書.基本情報.区分 = GlobalConst.区分.工作物２ Then
                 With CType(_申請書, Entity.申請書_確認申請書_工作物2).確認申請書_工作物2.第二面
                     ' Pads to at least two rows for this 区分, the same minimum used for 区分 2, 3 and
                     ' 5 below.
@@ -229,7 +229,7 @@ Partial Public Class 申請書データ読込ダイアログ
     ''' </summary>
     Public Sub InputProgressCheck(ByVal 元データコード As 申請書データ読込ダイアログ.DataCodeEnum)
         If _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.確認申請書 OrElse _申請書.基本情報.申請書種別 = GlobalConst.申請書種別.計画変更確認申請書 Then
-            If _申請書.基本情報.区分 = 1 Then
+            If _申請書.基本情報.区分 = GlobalConst.区分.建築物 Then
                 With CType(_申請書, Entity.申請書_確認申請書_建築物).確認申請書_建築物.第三面
                     ' "1" only when CheckInspectionProgress finds content in the padded list.
                     If CheckInspectionProgress(.特定工程工事終了予定年月日) = True Then
@@ -239,7 +239,7 @@ Partial Public Class 申請書データ読込ダイアログ
                     End If
                 End With
                 Return
-            ElseIf _申請書.基本情報.区分 = 2 Then
+            ElseIf _申請書.基本情報.区分 = GlobalConst.区分.昇降機 Then
                 With CType(_申請書, Entity.申請書_確認申請書_昇降機).確認申請書_昇降機.第二面
                     If CheckInspectionProgress(.特定工程工事終了予定年月日) = True Then
                         .特定工程工事終了予定年月日チェック = "1"
@@ -248,7 +248,7 @@ Partial Public Class 申請書データ読込ダイアログ
                     End If
                 End With
                 Return
-            ElseIf _申請書.基本情報.区分 = 3 Then
+            ElseIf _申請書.基本情報.区分 = GlobalConst.区分.工作物 Then
                 With CType(_申請書, Entity.申請書_確認申請書_工作物).確認申請書_工作物.第二面
                     If CheckInspectionProgress(.特定工程工事終了予定年月日) = True Then
                         .特定工程工事終了予定年月日チェック = "1"
@@ -257,7 +257,7 @@ Partial Public Class 申請書データ読込ダイアログ
                     End If
                 End With
                 Return
-            ElseIf _申請書.基本情報.区分 = 4 Then
+            ElseIf _申請書.基本情報.区分 = GlobalConst.区分.工作物２ Then
                 With CType(_申請書, Entity.申請書_確認申請書_工作物2).確認申請書_工作物2.第二面
                     If CheckInspectionProgress(.特定工程工事終了予定年月日) = True Then
                         .特定工程工事終了予定年月日チェック = "1"
@@ -266,7 +266,7 @@ Partial Public Class 申請書データ読込ダイアログ
                     End If
                 End With
                 Return
-            ElseIf _申請書.基本情報.区分 = 5 Then
+            ElseIf _申請書.基本情報.区分 = GlobalConst.区分.昇降機以外の建築設備 Then
                 With CType(_申請書, Entity.申請書_確認申請書_昇降機以外の建築設備).確認申請書_昇降機以外の建築設備.第二面
                     If CheckInspectionProgress(.特定工程工事終了予定年月日) = True Then
                         .特定工程工事終了予定年月日チェック = "1"

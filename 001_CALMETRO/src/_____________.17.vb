@@ -54,15 +54,15 @@ Partial Public Class 申請書データ読込ダイアログ
         End If
 
         '旧申請書の場合
-        If _申請書.基本情報.区分.Value = 1 AndAlso _excelLibrary.SheetSerch("建築物及びその敷地に関する事項") Then
+        If _申請書.基本情報.区分.Value = GlobalConst.区分.建築物 AndAlso _excelLibrary.SheetSerch("建築物及びその敷地に関する事項") Then
             version = _excelLibrary.CellRead("建築物及びその敷地に関する事項", 2, 1)
-        ElseIf _申請書.基本情報.区分.Value = 2 AndAlso _excelLibrary.SheetSerch("設置者等の概要") Then
+        ElseIf _申請書.基本情報.区分.Value = GlobalConst.区分.昇降機 AndAlso _excelLibrary.SheetSerch("設置者等の概要") Then
             version = _excelLibrary.CellRead("設置者等の概要", 4, 2)
-        ElseIf _申請書.基本情報.区分.Value = 3 AndAlso _excelLibrary.SheetSerch("築造主等の概要") Then
+        ElseIf _申請書.基本情報.区分.Value = GlobalConst.区分.工作物 AndAlso _excelLibrary.SheetSerch("築造主等の概要") Then
             version = _excelLibrary.CellRead("築造主等の概要", 4, 2)
-        ElseIf _申請書.基本情報.区分.Value = 4 AndAlso _excelLibrary.SheetSerch("築造主等の概要") Then
+        ElseIf _申請書.基本情報.区分.Value = GlobalConst.区分.工作物２ AndAlso _excelLibrary.SheetSerch("築造主等の概要") Then
             version = _excelLibrary.CellRead("築造主等の概要", 4, 2)
-        ElseIf _申請書.基本情報.区分.Value = 5 AndAlso _excelLibrary.SheetSerch("設置者等の概要") Then
+        ElseIf _申請書.基本情報.区分.Value = GlobalConst.区分.昇降機以外の建築設備 AndAlso _excelLibrary.SheetSerch("設置者等の概要") Then
             version = _excelLibrary.CellRead("設置者等の概要", 4, 2)
             '新申請書の場合
         ElseIf _excelLibrary.SheetSerch("建築主、設置者又は築造主等の概要") Then
@@ -71,21 +71,21 @@ Partial Public Class 申請書データ読込ダイアログ
                 ' The Then branch is empty on purpose: the check box for the current 区分 must hold
                 ' "■", otherwise the file is rejected. 区分 4 has no cell in this list, so it is
                 ' always rejected under this title.
-                If (_申請書.基本情報.区分 = 1 AndAlso _excelLibrary.CellRead("建築主、設置者又は築造主等の概要", 8, 5) = "■") OrElse
-                   (_申請書.基本情報.区分 = 2 AndAlso _excelLibrary.CellRead("建築主、設置者又は築造主等の概要", 8, 14) = "■") OrElse
-                   (_申請書.基本情報.区分 = 3 AndAlso _excelLibrary.CellRead("建築主、設置者又は築造主等の概要", 9, 14) = "■") OrElse
-                   (_申請書.基本情報.区分 = 5 AndAlso _excelLibrary.CellRead("建築主、設置者又は築造主等の概要", 8, 23) = "■") Then
+                If (_申請書.基本情報.区分 = GlobalConst.区分.建築物 AndAlso _excelLibrary.CellRead("建築主、設置者又は築造主等の概要", 8, 5) = "■") OrElse
+                   (_申請書.基本情報.区分 = GlobalConst.区分.昇降機 AndAlso _excelLibrary.CellRead("建築主、設置者又は築造主等の概要", 8, 14) = "■") OrElse
+                   (_申請書.基本情報.区分 = GlobalConst.区分.工作物 AndAlso _excelLibrary.CellRead("建築主、設置者又は築造主等の概要", 9, 14) = "■") OrElse
+                   (_申請書.基本情報.区分 = GlobalConst.区分.昇降機以外の建築設備 AndAlso _excelLibrary.CellRead("建築主、設置者又は築造主等の概要", 8, 23) = "■") Then
                 Else
                     MessageBox.Show("指定したEXCELファイルと区分が一致しません。" + vbCrLf + "区分が同一のEXCELファイルのみ読み込むことができます。", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return False
                 End If
             ElseIf title = GlobalConst.Get検査業務名(3) Then
                 version = _excelLibrary.CellRead("建築主、設置者又は築造主等の概要", 4, 8)
-                If (_申請書.基本情報.区分 = 1 AndAlso _excelLibrary.CellRead("建築主、設置者又は築造主等の概要", 8, 5) = "■") OrElse
-                   (_申請書.基本情報.区分 = 2 AndAlso _excelLibrary.CellRead("建築主、設置者又は築造主等の概要", 8, 14) = "■") OrElse
-                   (_申請書.基本情報.区分 = 3 AndAlso _excelLibrary.CellRead("建築主、設置者又は築造主等の概要", 9, 14) = "■") OrElse
-                   (_申請書.基本情報.区分 = 4 AndAlso _excelLibrary.CellRead("建築主、設置者又は築造主等の概要", 9, 23) = "■") OrElse
-                   (_申請書.基本情報.区分 = 5 AndAlso _excelLibrary.CellRead("建築主、設置者又は築造主等の概要", 8, 23) = "■") Then
+                If (_申請書.基本情報.区分 = GlobalConst.区分.建築物 AndAlso _excelLibrary.CellRead("建築主、設置者又は築造主等の概要", 8, 5) = "■") OrElse
+                   (_申請書.基本情報.区分 = GlobalConst.区分.昇降機 AndAlso _excelLibrary.CellRead("建築主、設置者又は築造主等の概要", 8, 14) = "■") OrElse
+                   (_申請書.基本情報.区分 = GlobalConst.区分.工作物 AndAlso _excelLibrary.CellRead("建築主、設置者又は築造主等の概要", 9, 14) = "■") OrElse
+                   (_申請書.基本情報.区分 = GlobalConst.区分.工作物２ AndAlso _excelLibrary.CellRead("建築主、設置者又は築造主等の概要", 9, 23) = "■") OrElse
+                   (_申請書.基本情報.区分 = GlobalConst.区分.昇降機以外の建築設備 AndAlso _excelLibrary.CellRead("建築主、設置者又は築造主等の概要", 8, 23) = "■") Then
                 Else
                     MessageBox.Show("指定したEXCELファイルと区分が一致しません。" + vbCrLf + "区分が同一のEXCELファイルのみ読み込むことができます。", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return False

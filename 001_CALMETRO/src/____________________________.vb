@@ -82,11 +82,11 @@ Public Class マスタ登録ダイアログ_建築設備の設計に関し意見
             Select Case _区分
                 ' Each 区分 value selects which flag element must be "1" for an entry to be listed.
                 ' Any other value, including 0, leaves TaskName empty and lists every entry.
-                Case 1
+                Case GlobalConst.区分.建築物
                     TaskName = "建築物"
-                Case 2, 5
+                Case GlobalConst.区分.昇降機, GlobalConst.区分.昇降機以外の建築設備
                     TaskName = "昇降機"
-                Case 3, 4
+                Case GlobalConst.区分.工作物, GlobalConst.区分.工作物２
                     TaskName = "工作物"
             End Select
 
