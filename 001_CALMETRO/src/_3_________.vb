@@ -1,6 +1,5 @@
 Imports CALMETRO.Util
 Imports CoreUtil = CALMETRO.Util.Util
-Imports GlobalConst = CALMETRO.Constants.Constant
 Imports [Interface]
 Imports CALMETRO.CustomControl
 
