@@ -261,39 +261,8 @@ Public Class マスタ登録ダイアログ_工事施工者
         Dim elevator As Integer = 0
         Dim factory As Integer = 0
 
-        ' On overwrite, the existing category flags are taken below from the selected record in
-        ' the file. On a new save, every flag starts at 0.
-        If SaveOrInscript = 0 Then
-            If Me.BuildingContractor.建築物.HasValue Then
-                If Me.BuildingContractor.建築物 = True Then
-                    build = 1
-                End If
-            End If
-
-            If Me.BuildingContractor.昇降機.HasValue Then
-                If Me.BuildingContractor.昇降機 = True Then
-                    elevator = 1
-                End If
-            End If
-
-            If Me.BuildingContractor.工作物.HasValue Then
-                If Me.BuildingContractor.工作物 = True Then
-                    factory = 1
-                End If
-            End If
-        End If
-
-        ' A flag with no value counts as 0.
-        If Me.BuildingContractor.建築物.HasValue = False Then
-            build = 0
-        End If
-        If Me.BuildingContractor.昇降機.HasValue = False Then
-            elevator = 0
-        End If
-        If Me.BuildingContractor.工作物.HasValue = False Then
-            factory = 0
-        End If
-
+        ' On overwrite, the existing category flags are taken from the selected record in the
+        ' file. On a new save, every flag starts at 0.
         If SaveOrInscript = 0 Then
             build = If(Me._ReplaceTarget.<建築物>.Value = "1", 1, 0)
             elevator = If(Me._ReplaceTarget.<昇降機>.Value = "1", 1, 0)
