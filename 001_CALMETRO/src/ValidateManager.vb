@@ -634,7 +634,7 @@ Public Class ValidateManager
                 Dim arrRequriedValue() As String = dic.Value.Split(",")
                 Dim elmValue As String = If(elm Is Nothing, String.Empty, elm.Value)
 
-                If elm IsNot Nothing AndAlso Not String.IsNullOrEmpty(elmValue) AndAlso Array.IndexOf(arrRequriedValue, elmValue) >= 0 Then
+                If Not String.IsNullOrEmpty(elmValue) AndAlso Array.IndexOf(arrRequriedValue, elmValue) >= 0 Then
                     result = True
                 ElseIf dic.Value.StartsWith("!") AndAlso dic.Value.Length >= 2 AndAlso elmValue <> dic.Value.Substring(1) Then
                     result = True

@@ -281,7 +281,6 @@ Public Class DRAVAREL
             ' OpenSubKey opens read-only and gives Nothing for a missing key.
             Using reg As RegistryKey = Registry.LocalMachine.OpenSubKey(keyRegistry)
                 GetRegistry = reg.GetValue(valueRegistry).ToString
-                reg.Close()
             End Using
         Catch ex As NullReferenceException
             GetRegistry = String.Empty

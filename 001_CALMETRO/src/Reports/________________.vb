@@ -22,12 +22,12 @@ Public Class 確認申請書_建築物_別紙_床面積
         End With
     End Sub
 
-    Private Shared Function FormatArea(value As Object) As String
+    Private Shared Function FormatArea(value As String) As String
         Dim number As Decimal
-        If Decimal.TryParse(Convert.ToString(value, CultureInfo.InvariantCulture), NumberStyles.Number, CultureInfo.InvariantCulture, number) Then
+        If Decimal.TryParse(value, NumberStyles.Number, CultureInfo.InvariantCulture, number) Then
             Return String.Format("{0:#,##0.000}", number)
         End If
-        Return String.Format("{0:#,##0.000}", value)
+        Return value
     End Function
 End Class
 End Namespace
