@@ -10,8 +10,8 @@ Public Class IndexFileController
     Private _doc As XDocument
 
     ''' <summary>
-    ''' The index file is read only once, here, so later changes to the file from another process
-    ''' are not seen by this instance.
+    ''' The index file is read here. Only Lock物件 and Unlock物件 read it again, so other lookups do
+    ''' not see later changes to the file from another process.
     ''' </summary>
     Public Sub New()
         _filePath = AppSettings.GetIndexFilePath()
@@ -87,6 +87,7 @@ Public Class IndexFileController
     End Function
 
     Public Function Lock物件(物件ID As String) As LockResult
+        If File.Exists(_filePath) Then _doc = XDocument.Load(_filePath)
         Dim xe = _doc.XPathSelectElement(String.Format("//物件[物件ID='{0}']", 物件ID))
         If xe Is Nothing Then
             Return LockResult.NotFound
@@ -106,6 +107,7 @@ Public Class IndexFileController
     End Function
 
     Public Function Unlock物件(物件ID As String, Optional forced As Boolean = False) As LockResult
+        If File.Exists(_filePath) Then _doc = XDocument.Load(_filePath)
         Dim xe = _doc.XPathSelectElement(String.Format("//物件[物件ID='{0}']", 物件ID))
         If xe Is Nothing Then
             Return LockResult.NotFound

@@ -61,8 +61,11 @@ Public Class StartTests
         Assert.Equal(IndexFileController.LockResult.NotLocked, New IndexFileController().CheckLocked物件("20240101000000"))
         Assert.Equal(IndexFileController.LockResult.NotFound, New IndexFileController().Lock物件("none"))
 
-        ' 別のプロセスがロックを持つ
+        ' 別のプロセスがロックを持つ（その前に作ったコントローラーでもロックできず、相手のロックは残る）
+        Dim before As New IndexFileController()
         MenuData.LockByOther(data, "20240101000000")
+        Assert.Equal(IndexFileController.LockResult.Locked, before.Lock物件("20240101000000"))
+        Assert.Equal("other-process", MenuData.Read(data, "申請書インデックス.xml").<物件>.First(Function(p) p.<物件ID>.Value = "20240101000000").@LockID)
         Dim ifc As New IndexFileController()
         Assert.Equal(IndexFileController.LockResult.Locked, ifc.CheckLocked物件("20240101000000"))
         Assert.Equal(IndexFileController.LockResult.Locked, ifc.Lock物件("20240101000000"))
