@@ -137,9 +137,7 @@ Partial Public Class 申請書データ読込ダイアログ
                         TypeListToEntityWithDefine_申プロ(rootElement, CType(pValue, IList), tagElement, parentXpath)
 
                     ElseIf TypeOf pValue Is Object Then
-                        If Not String.IsNullOrEmpty(parentXpath) AndAlso Not String.IsNullOrEmpty(tagXPath) Then
-                            tagXPath = parentXpath + "/" + tagXPath
-                        ElseIf Not String.IsNullOrEmpty(parentXpath) AndAlso String.IsNullOrEmpty(tagXPath) Then
+                        If Not String.IsNullOrEmpty(parentXpath) AndAlso String.IsNullOrEmpty(tagXPath) Then
                             ' A nested item with no XPath of its own resolves its children against
                             ' the parent path.
                             tagXPath = parentXpath
