@@ -310,12 +310,12 @@ Public Class 階情報をコピーダイアログ
 
     ''' <summary>
     ''' Reads the 統合 flag for one floor from 第四面. Every floor asked about must have a matching 第四面
-    ''' and 階別 entry with 統合 set, otherwise this throws. The constructor has no Try, so a throw
-    ''' there escapes.
+    ''' entry, otherwise this throws; a floor with no 階別 entry or with 統合 unset counts as not merged.
+    ''' The constructor has no Try, so a throw there escapes.
     ''' </summary>
     Private Function [Get統合](ByVal 番号 As Integer, 階種別 As String) As Boolean
 
-        Return Me.申請書_確認申請書_建築物.確認申請書_建築物.第四面.Where(Function(dc) dc.番号.Value = Me.棟番号).Select(Function(dc) dc).FirstOrDefault.床面積.階別.Where(Function(db) db.番号.Value = 番号 AndAlso db.階種別 = 階種別).Select(Function(db) db).FirstOrDefault.統合.Value
+        Return If(Me.申請書_確認申請書_建築物.確認申請書_建築物.第四面.Where(Function(dc) dc.番号.Value = Me.棟番号).Select(Function(dc) dc).FirstOrDefault.床面積.階別.Where(Function(db) db.番号.Value = 番号 AndAlso db.階種別 = 階種別).Select(Function(db) db).FirstOrDefault?.統合, False)
 
     End Function
 End Class

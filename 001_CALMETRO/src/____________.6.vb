@@ -540,7 +540,7 @@ Public Class 入力フォーム_他の階概要
         ' number of entities of that kind in the building, so the walk stops at the top floor.
         For i = 番号 + 1 To cntmax
             Dim f床 = Get床面積(棟番号, i, 階種別)
-            If Not If(f床.統合, False) Then
+            If Not If(f床?.統合, False) Then
                 Exit For
             End If
             li.Add(i)

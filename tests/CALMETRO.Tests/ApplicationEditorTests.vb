@@ -507,6 +507,33 @@ Public Class ApplicationEditorTests
         Assert.Equal("", Errors())
     End Sub
 
+    ''' <summary>第五面に第四面の床面積の行のない上の階 (F3) があっても、F2 の階概要から階コピーのダイアログを開き、F1 に移って適用できる。</summary>
+    <Fact>
+    Public Sub 床面積の行のない上の階があっても階概要で階コピーを開き階を移って適用する()
+        Dim ctl = OpenNew(1, 1)
+        Dim form = TwoFloors(ctl)
+        Dim 確認 = DirectCast(ctl.申請書, 申請書_確認申請書_建築物).確認申請書_建築物
+        確認.第五面.Add(New 確認申請書_建築物_建築物の階別概要 With {.棟番号 = 1, .階種別 = "F", .番号 = 3})
+        Dim sources As String = Nothing
+        OnDialog(Of 階概要入力ダイアログ)(Sub(d)
+                                          Dim floor = Function() DirectCast(d.入力フォーム_他の階概要.InputFlowLayoutPanel.Controls(0), 入力フォーム_階概要)
+                                          floor().DataGridView_用途別床面積.Rows(0).Cells("Column_床面積").Value = "80"
+                                          OnDialog(Of 階情報をコピーダイアログ)(Sub(c)
+                                                                               sources = String.Join(",", c.ComboBox_コピー元.Items.Cast(Of String))
+                                                                               c.Close()
+                                                                           End Sub)
+                                          d.BeginInvoke(Sub()
+                                                            Click(floor(), "Button_階コピー")
+                                                            Invoke(d.入力フォーム_他の階概要, "IndexDataGridView_CellContentClick", Nothing, New DataGridViewCellEventArgs(0, 2))
+                                                            Click(floor(), "Button_適用")
+                                                        End Sub)
+                                      End Sub)
+        Invoke(form, "GridButtonClick", 0)
+        Assert.Equal(",F3,F2,F1", sources)
+        Assert.Equal({"F1:0", "F2:80.00", "F3:0"}, 確認.第五面.OrderBy(Function(f) f.番号).Select(Function(f) f.階種別 & f.番号 & ":" & f.用途別床面積.床面積1.GetValueOrDefault()))
+        Assert.Equal("", Errors())
+    End Sub
+
     <Fact>
     Public Sub 第二面の代理者のファックス番号を保存する()
         Dim ctl = OpenNew(1, 1)
