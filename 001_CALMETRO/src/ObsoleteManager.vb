@@ -127,6 +127,9 @@ Public Class ObsoleteManager
 
         '【修正】用語修正（申請区分2の場合）
         If 申請区分 = 2 Then
+            If name.IndexOf("計画変更確認申請書") >= 0 Then
+                name = name.Replace("計画変更確認申請書", "計画変更通知書")
+            End If
             If name.IndexOf("確認申請書") >= 0 Then
                 name = name.Replace("確認申請書", "計画通知書")
             End If
@@ -135,9 +138,6 @@ Public Class ObsoleteManager
             End If
             If name.IndexOf("完了検査申請書") >= 0 Then
                 name = name.Replace("完了検査申請書", "工事完了通知書")
-            End If
-            If name.IndexOf("計画変更確認申請書") >= 0 Then
-                name = name.Replace("計画変更確認申請書", "計画変更通知書")
             End If
             ' For 申請書種別 5 the date label keeps "申請日".
             If name.IndexOf("申請日") >= 0 AndAlso 申請書種別 <> GlobalConst.申請書種別.仮使用認定申請書 Then

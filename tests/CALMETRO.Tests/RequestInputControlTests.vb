@@ -262,4 +262,12 @@ Public Class RequestInputControlTests
         Click(ctl, "Button_保存")
         Assert.Empty(DirectCast(ctl.申請書, 申請書_確認申請書_建築物).確認申請書_建築物.第二面.その他の建築主)
     End Sub
+
+    ''' <summary>整合性チェックのメッセージ変換（ObsoleteManager.ConvertItemName）：計画通知では「計画変更確認申請書」を「計画変更通知書」と呼ぶ（「計画変更計画通知書」にしない）。</summary>
+    <Fact>
+    Public Sub 計画通知の整合性チェックのメッセージでは計画変更確認申請書を計画変更通知書と呼ぶ()
+        Dim info = New 申請書_基本情報 With {.申請区分 = 2, .区分 = 1, .申請書種別 = GlobalConst.申請書種別.計画変更確認申請書}
+        Dim messages = New System.Text.StringBuilder().AppendLine(String.Format("{0}が入力されていません。", "計画変更確認申請書/第一面/計画変更/確認済証番号"))
+        Assert.Equal("計画変更通知書/第一面/計画変更/確認済証番号が入力されていません。" & Environment.NewLine, ObsoleteManager.ConvertItemName(info, messages).ToString())
+    End Sub
 End Class
